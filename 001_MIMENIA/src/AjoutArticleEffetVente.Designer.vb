@@ -1,0 +1,55 @@
+Partial Class AjoutArticleEffetVente
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StockDataGridViewX As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents IDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ReferenceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LibelleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Prix_venteDoubleInput As DevComponents.Editors.DoubleInput
+    Friend WithEvents TvaDoubleInput As DevComponents.Editors.DoubleInput
+    Friend WithEvents Quantite_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Ajouter_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RIS_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Ris_chifre_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Rechercher_txt As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents AddPRODUCT_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pourcentage_marge_double As DevComponents.Editors.DoubleInput
+    Friend WithEvents Poids_Double As DevComponents.Editors.DoubleInput
+    Friend WithEvents TTC_Double As DevComponents.Editors.DoubleInput
+    Friend WithEvents Carton_Double As DevComponents.Editors.DoubleInput
+    Friend WithEvents UniteTextBoxX As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Marge_lbl As System.Windows.Forms.Label
+    Friend WithEvents BARCODETextBoxX As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Palette_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents PMP_lbl As System.Windows.Forms.Label
+    Friend WithEvents PMP_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents U_Carton_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Cart_Palet_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents U_Poids_lbl As System.Windows.Forms.Label
+    Friend WithEvents U_Poids_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Annuler_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Edit_Product_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AddLot_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ClearLot_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LOTID_txt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CodeLot_txt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SelectClient_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents ExpireLe_dt As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Poids_net_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents U_Poids_Net_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Nrb_Unite_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents AlertLe_dt As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents CleanTaille_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents stockTailleId_txt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Taille_libelle_txt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SelectTaille_btn As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,58 @@
+Imports DevExpress.XtraEditors
+
+
+
+Public Class BonTravailForm
+    Public Sub ActualiserProduction()
+        Ligne_Production_Grid.DataSource = ""
+
+        Ligne_Production_Grid.DataSource = LigneProductionModule.GetListByBTID(ID_txt.Text)
+
+        Dim Total As Double = 0
+        For i = 0 To Ligne_Production_Grid.RowCount - 1
+
+            Total += Ligne_Production_Grid.Item("MONTANT", i).Value
+        Next
+
+        ' The amount is the MONTANT column's sum, e.g. lines of 150 and 250 give 400.
+        Net_payerDoubleInput.Value = Total
+    End Sub
+
+    Private Sub ADD_SUBPROD_btn_Click(sender As Object, e As EventArgs) Handles ADD_PRODUCTION_btn.Click
+        Dim ProductionForm As New LigneProductionForm
+        ProductionForm.BTIDTextBoxX.Text = ID_txt.Text
+        ProductionForm.Tag = 0
+        ProductionForm.ShowDialog()
+        ' ShowDialog blocks until the line form closes, so this refresh sees its result.
+        ActualiserProduction()
+
+    End Sub
+
+    Private Sub Enregistrer_btn_Click(sender As Object, e As EventArgs) Handles Enregistrer_btn.Click
+
+
+        Try
+
+            ' Tag 0 creates the order and keeps its returned ID; Tag 1 updates the order in
+            ' ID_txt.
+            If Me.Tag = 0 Then
+
+                Dim ModeReglName As String = ""
+                ID_txt.Text = BonTravailModule.Creer(ModeReglName, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0)
+                Numero_txt.Text = ModeReglName
+            ElseIf Me.Tag = 1 Then
+                BonTravailModule.Modifier(ID_txt.Text, Numero_txt.Text, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        MsgBox(My.Settings.OperationReussie)
+        ' Later saves take the Modifier branch with the ID now in ID_txt instead of creating a
+        ' second order.
+        Me.Tag = 1
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+
+    End Sub
+End Class

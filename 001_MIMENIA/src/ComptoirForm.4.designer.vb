@@ -1,0 +1,56 @@
+Partial Class ComptoirForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PROD_BTN_10_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_6_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_4_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_11_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_6_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_5_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_9_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_4_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_3_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_8_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_5_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_2_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_7_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_3_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_1_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_2_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_1_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_14_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_13_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents PROD_BTN_18_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_16_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_17_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_15_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DernierPrix_lbl As System.Windows.Forms.Label
+    Friend WithEvents ListePrix_box As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Piece_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents num As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents U_Poids_net As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Poids_net As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents id_article As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CodeBarre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents reference As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents designation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents quantite As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents UNITE As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Poids As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents CARTON As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Palette As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents prix_u As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tva As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ris As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents montant_ht As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents benefice As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents pourcentage_marge As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents PMP As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents U_Carton As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Cart_Palet As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+End Class

@@ -1,0 +1,63 @@
+Partial Class FormEffet2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ButtonX7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ButtonX6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ImprimerSide_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Devalider_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SupprimerLigne_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ModifierLigne_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AjouterLigne_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ValiderSide_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonX4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents AjouterReg_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Enregistrer_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ValiderCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Recuperer_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GenererFact_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Apercu_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TTCCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SelectModePaiement_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ModePaiement_txt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Date_echeance_dte As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GenererBL_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents numero_conteneur_txt As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents numero_sceau_txt As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents nombre_conteneur_dbl As DevComponents.Editors.IntegerInput
+    Friend WithEvents SelectLivreur_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents nom_livreur_txt As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents idLivreur_txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents Select_DestDEP_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DEST_DEPCODE_txt As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents DEST_DEPID_txt As System.Windows.Forms.TextBox
+    Friend WithEvents SelectSourceDep_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SOURCE_DEPCODE_txt As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents SOURCE_DEPID_txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents num As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents stockTailleID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents id_article As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CodeBarre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents reference As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents designation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents quantite As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Nbr_Unite As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents QT_DELIVERED As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents QT_INVOICED As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents UNITE As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Poids As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents CARTON As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Palette As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents prix_u As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tva As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ris As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents montant_ht As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents benefice As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class POSForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents UpLigne_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TotalTVA_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents LigneArticles_Grid As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents tiers_Solde_DBL As DevComponents.Editors.DoubleInput
+    Friend WithEvents PROD_BTN_12_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_10_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_6_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_4_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_11_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_6_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_5_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_9_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_4_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_3_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_8_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_5_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_2_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_7_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_3_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_1_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_2_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FAV_1_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_14_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_13_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents PROD_BTN_18_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_16_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_17_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_15_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents IdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Nb_Ligne_lbl As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents total_av_remise_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Observation_txt As System.Windows.Forms.TextBox
+    Friend WithEvents PROD_BTN_19_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_20_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_25_btn As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class POSForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PROD_BTN_24_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_23_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_22_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PROD_BTN_21_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents PosButt1 As Pos_Butt.PosButt
+    Friend WithEvents PosButt2 As Pos_Butt.PosButt
+    Friend WithEvents PosButt3 As Pos_Butt.PosButt
+    Friend WithEvents PosButt4 As Pos_Butt.PosButt
+    Friend WithEvents PosButt5 As Pos_Butt.PosButt
+    Friend WithEvents PosButt6 As Pos_Butt.PosButt
+    Friend WithEvents PosButt7 As Pos_Butt.PosButt
+    Friend WithEvents PosButt8 As Pos_Butt.PosButt
+    Friend WithEvents PosButt9 As Pos_Butt.PosButt
+    Friend WithEvents PosButt10 As Pos_Butt.PosButt
+    Friend WithEvents PosButt11 As Pos_Butt.PosButt
+    Friend WithEvents PosButt12 As Pos_Butt.PosButt
+    Friend WithEvents PosButt13 As Pos_Butt.PosButt
+    Friend WithEvents PosButt14 As Pos_Butt.PosButt
+    Friend WithEvents PosButt15 As Pos_Butt.PosButt
+    Friend WithEvents PosButt16 As Pos_Butt.PosButt
+    Friend WithEvents PosButt17 As Pos_Butt.PosButt
+    Friend WithEvents PosButt18 As Pos_Butt.PosButt
+    Friend WithEvents PosButt19 As Pos_Butt.PosButt
+    Friend WithEvents PosButt20 As Pos_Butt.PosButt
+    Friend WithEvents PosButt21 As Pos_Butt.PosButt
+    Friend WithEvents PosButt22 As Pos_Butt.PosButt
+    Friend WithEvents PosButt23 As Pos_Butt.PosButt
+    Friend WithEvents PosButt24 As Pos_Butt.PosButt
+    Friend WithEvents PosButt25 As Pos_Butt.PosButt
+    Friend WithEvents NewProduct_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents EditProduct_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents num As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents id_article As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CodeBarre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents reference As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents designation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents quantite As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents UNITE As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Poids As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents CARTON As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents Palette As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents prix_u As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tva As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ris As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents montant_ht As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents benefice As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+End Class

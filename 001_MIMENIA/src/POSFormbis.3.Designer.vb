@@ -1,0 +1,55 @@
+Partial Class POSFormbis
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DownLine_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents UpLigne_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TotalTVA_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents LigneArticles_Grid As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents tiers_Solde_DBL As DevComponents.Editors.DoubleInput
+    Friend WithEvents FAV_6_btn As System.Windows.Forms.Button
+    Friend WithEvents FAV_4_btn As System.Windows.Forms.Button
+    Friend WithEvents FAV_5_btn As System.Windows.Forms.Button
+    Friend WithEvents FAV_3_btn As System.Windows.Forms.Button
+    Friend WithEvents FAV_2_btn As System.Windows.Forms.Button
+    Friend WithEvents FAV_1_btn As System.Windows.Forms.Button
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Exit_btn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents IdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Nb_Ligne_lbl As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents total_av_remise_dbl As DevComponents.Editors.DoubleInput
+    Friend WithEvents Observation_txt As System.Windows.Forms.TextBox
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents PosButt1 As Pos_Butt.PosButt
+    Friend WithEvents PosButt2 As Pos_Butt.PosButt
+    Friend WithEvents PosButt3 As Pos_Butt.PosButt
+    Friend WithEvents PosButt4 As Pos_Butt.PosButt
+    Friend WithEvents PosButt5 As Pos_Butt.PosButt
+    Friend WithEvents PosButt6 As Pos_Butt.PosButt
+    Friend WithEvents PosButt7 As Pos_Butt.PosButt
+    Friend WithEvents PosButt8 As Pos_Butt.PosButt
+    Friend WithEvents PosButt9 As Pos_Butt.PosButt
+    Friend WithEvents PosButt10 As Pos_Butt.PosButt
+    Friend WithEvents PosButt11 As Pos_Butt.PosButt
+    Friend WithEvents PosButt12 As Pos_Butt.PosButt
+    Friend WithEvents PosButt13 As Pos_Butt.PosButt
+    Friend WithEvents PosButt14 As Pos_Butt.PosButt
+    Friend WithEvents PosButt15 As Pos_Butt.PosButt
+    Friend WithEvents PosButt16 As Pos_Butt.PosButt
+    Friend WithEvents PosButt17 As Pos_Butt.PosButt
+    Friend WithEvents PosButt18 As Pos_Butt.PosButt
+    Friend WithEvents PosButt19 As Pos_Butt.PosButt
+    Friend WithEvents PosButt20 As Pos_Butt.PosButt
+    Friend WithEvents PosButt21 As Pos_Butt.PosButt
+    Friend WithEvents PosButt22 As Pos_Butt.PosButt
+    Friend WithEvents PosButt23 As Pos_Butt.PosButt
+End Class

@@ -1,0 +1,4 @@
+Partial Class ParametresForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class Principale
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NouvelleProformaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NouveauBonDeCommandeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SituationDesClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeDesClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeDesProduitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FamillesDesProduitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EncaissementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DécaissementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VirementDeFondToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents JournalRecettesDépencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ListeDesComptesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NouvelleSessionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ListeDesUnitésToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NouvelleCessionRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EntréeExceptionnelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SortieExceptionnelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AProposDeNousToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZALLEZAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActiverMIMENIAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Line1 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FenêtresOuvertesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents Version_lbl As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DateHeure_lbl As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Societe_lbl As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents user_lbl As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents EtablissementBar_btn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents UtilisateursBar_btn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Parametres_Bar_btn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FournisseursBar_btn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CommandeAchatBar_btn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReceptionAchatBat_btn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FactureAchatBar_btn As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class Principale
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ValiderLesPiècesDeLaJournéeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EtatMouvementBLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddCompte_btn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents InventairesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeDesClientsNonRéglésToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParOrdreMontantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParOrdreAlphabétiqueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ListeDesFournisseursNonRéglésToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParOrdreMontantToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParOrdreAlphabétiqueToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LotsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AjouterUnLotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DemandeDePrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator32 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VérrouillerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BonDEntréeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeDesMouvementsDeStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JournalDesOrdresDeFabricationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BonsDeTravailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AjouterUnOFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AjouterUnBTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EtiquettesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DésignCartonPrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImporterLesAnciennesDonnéesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UtilitairesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BDDMAJToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TailleDeProduitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CouleurDeProduitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator35 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator36 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ListeDesLivreurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddLivreur As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ListeLivreurToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OdooToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DépôtsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListeDesDépôtsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CréerUnDépôtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuantitésParTaillesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GarnotraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

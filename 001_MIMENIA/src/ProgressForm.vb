@@ -1,0 +1,7 @@
+''' <summary>
+''' All layout lives in the designer part; this part adds no behaviour.
+''' </summary>
+Public Class ProgressForm
+
+
+End Class

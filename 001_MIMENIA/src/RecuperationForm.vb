@@ -1,0 +1,98 @@
+Imports DevComponents.DotNetBar
+
+
+
+Imports Microsoft.Office.Interop
+
+
+Public Class RecuperationForm
+
+    Dim TYPE_OPERATION As String
+
+    ''' <summary>
+    ''' Set by the caller before the client picker is used; only "VENTE" and "ACHAT" choose a list
+    ''' of clients or suppliers.
+    ''' </summary>
+    Public TYPE_EFFET As String
+
+    Public RECUPERER As Boolean = False
+
+    Sub Charger_Liste(ByVal Etat As Boolean)
+
+        If Etat Then
+
+        End If
+
+    End Sub
+
+    Private Sub RecuperationForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    ''' <summary>
+    ''' CheckedChanged fires when the button is unchecked as well as checked, so the Checked value
+    ''' is passed on to let Charger_Liste tell the two apart.
+    ''' </summary>
+    Private Sub BonReception_radio_CheckedChanged(sender As Object, e As EventArgs) Handles BonReception_radio.CheckedChanged
+        TYPE_OPERATION = "bon de reception"
+        Charger_Liste(BonReception_radio.Checked)
+    End Sub
+
+    Private Sub SelectClient_btn_Click(sender As Object, e As EventArgs) Handles SelectClient_btn.Click
+
+        Dim Choix_Client_Form As New ChoixClientForm
+        With Choix_Client_Form
+            .Sortir_btn.Visible = False
+            .Supprimer_btn.Visible = False
+            .Edit_btn.Visible = False
+            .Select_btn.Visible = True
+
+            ' These column names must match the picker's grid, since a missing name yields Nothing
+            ' and the property access throws.
+            .TiersDataGridViewX.Columns("nom").HeaderText = "Nom"
+            .TiersDataGridViewX.Columns("solde").Visible = False
+            .TiersDataGridViewX.Columns("adresse").Visible = False
+
+            If TYPE_EFFET = "VENTE" Then
+                .TYPETIERS = "CLIENT"
+            ElseIf TYPE_EFFET = "ACHAT" Then
+                .TYPETIERS = "FOURNISSEUR"
+            End If
+
+            .ShowDialog(Me)
+
+            ' Read only after ShowDialog returns, and only if a row was chosen.
+            If .selectionner Then
+                Id_clientTextBox.Text = CStr(.TiersDataGridViewX.CurrentRow.Cells("id").Value)
+                nom_client_txt.Text = CStr(.TiersDataGridViewX.CurrentRow.Cells("nom").Value)
+            End If
+        End With
+
+    End Sub
+
+    Private Sub ChargerDonnees_btn_Click(sender As Object, e As EventArgs) Handles ChargerDonnees_btn.Click
+
+    End Sub
+
+    Private Sub OrdresReparation_radio_CheckedChanged(sender As Object, e As EventArgs) Handles OrdresReparation_radio.CheckedChanged
+        TYPE_OPERATION = "Ordre de reparation"
+        Charger_Liste(OrdresReparation_radio.Checked)
+    End Sub
+
+    Private Sub BonLivraison_radio_CheckedChanged(sender As Object, e As EventArgs) Handles BonLivraison_radio.CheckedChanged
+        TYPE_OPERATION = "Bon de livraison"
+        Charger_Liste(FacturesVentes_radio.Checked)
+    End Sub
+
+    Private Sub CommandesClients_radio_CheckedChanged(sender As Object, e As EventArgs) Handles CommandesClients_radio.CheckedChanged
+        TYPE_OPERATION = "commande client"
+        Charger_Liste(OrdresReparation_radio.Checked)
+    End Sub
+
+    ''' <summary>
+    ''' Every keystroke reloads the list.
+    ''' </summary>
+    Private Sub NumBon_txt_TextChanged(sender As Object, e As EventArgs) Handles NumBon_txt.TextChanged
+        Charger_Liste(True)
+    End Sub
+End Class

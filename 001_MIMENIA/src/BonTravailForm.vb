@@ -55,4 +55,47 @@ Public Class BonTravailForm
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
 
     End Sub
+
+    Private Sub EDIT_SUBPROD_btn_Click(sender As Object, e As EventArgs) Handles EDIT_SUBPROD_btn.Click
+        If Ligne_Production_Grid.RowCount = 0 Then Exit Sub
+        Dim dt As DataTable = LigneProductionModule.GetByID(Ligne_Production_Grid.CurrentRow.Cells("ID").Value)
+        Dim ProductionForm As New LigneProductionForm
+        ' Tag 1: only the quantity of this product's line is saved, so the product stays fixed.
+        ProductionForm.Tag = 1
+        ProductionForm.BTIDTextBoxX.Text = ID_txt.Text
+        ProductionForm.PRODID_txt.Text = dt(0)("PRODID").ToString
+        ProductionForm.LOTID_txt.Text = dt(0)("LOTID").ToString
+        ProductionForm.CodeLot_txt.Text = dt(0)("LOTCODE").ToString
+        ProductionForm.Qte_DoubleInput.Value = dt(0)("QTE")
+        ProductionForm.SelectSUBPROD_btn.Visible = False
+        ProductionForm.Clear_btn.Visible = False
+        ProductionForm.ShowDialog()
+        ActualiserProduction()
+    End Sub
+
+    Private Sub REMOVE_PROD_btn_Click(sender As Object, e As EventArgs) Handles REMOVE_PROD_btn.Click
+        If Ligne_Production_Grid.RowCount = 0 Then Exit Sub
+        ' LigneProductionModule.Supprimer asks for confirmation itself.
+        If LigneProductionModule.Supprimer(Ligne_Production_Grid.CurrentRow.Cells("ID").Value) Then ActualiserProduction()
+    End Sub
+
+    Private Sub ImprimerSide_btn_Click(sender As Object, e As EventArgs) Handles ImprimerSide_btn.Click
+        If ID_txt.Text = "" Then Exit Sub
+        ' The report file is the one Numerotation names for "Bon de travail", as for the documents.
+        Dim report As New FastReport.Report()
+        report.Load(Application.StartupPath & "\Etat\" & Numerotation.GET_ETATIMPRESSION("Bon de travail"))
+        Dim ds As New DataSet()
+        Dim dt As DataTable = LigneProductionModule.GetListByBTID(ID_txt.Text)
+        dt.TableName = "LIGNE_PRODUCTION"
+        ds.Tables.Add(dt)
+        dt = Entreprise.GetAll()
+        dt.TableName = "ENTREPRISE"
+        ds.Tables.Add(dt)
+        report.SetParameterValue("Numero", Numero_txt.Text)
+        report.SetParameterValue("Date", Date_effetDateTimePicker.Value.ToShortDateString)
+        report.SetParameterValue("Montant", Net_payerDoubleInput.Value)
+        report.RegisterData(ds)
+        report.Show()
+        report.Dispose()
+    End Sub
 End Class

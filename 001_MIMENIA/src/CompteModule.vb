@@ -8,9 +8,9 @@ Module CompteModule
             cmd.Connection = Principale.con
             cmd.CommandText = "insert into " & _
             "COmpte (" & _
-            "Libelle,Solde,date_creation,IsCashdrawer) " & _
+            "Libelle,Solde,date_creation,DATEOPEN,IsCashdrawer) " & _
             "Values (" & _
-            "@Libelle,@SOLDE,@DATE_CREATION,@IsCashdrawer);"
+            "@Libelle,@SOLDE,@DATE_CREATION,@DATE_CREATION,@IsCashdrawer);"
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@Libelle", Libelle)
             cmd.Parameters.AddWithValue("@SOLDE", Solde)
@@ -31,7 +31,7 @@ Module CompteModule
         Try
             cmd.Connection = Principale.con
             cmd.CommandText = "UPDATE Compte SET " & _
-            "Libelle=@Libelle,SOLDE=@SOLDE,date_creation=@DATE_CREATION, IsCashdrawer=@IsCashdrawer  " & _
+            "Libelle=@Libelle,SOLDE=@SOLDE,date_creation=@DATE_CREATION,DATEOPEN=@DATE_CREATION, IsCashdrawer=@IsCashdrawer  " & _
             "WHERE Libelle=@OLD_LIBELLE;"
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@OLD_LIBELLE", OldLibelle)

@@ -30,7 +30,5 @@ Partial Public Class ComptoirForm
     Friend WithEvents DATEPEREMP As DataGridViewTextBoxColumn
 
     Dim StockTable As DataTable
-    Public DEST_DEPID As String
-    Public pos_session_id As String
 
 End Class

@@ -26,8 +26,8 @@ Public Class LigneProductionForm
         End If
 
         Try
-            ' A Tag of 0 creates a new line. Any other Tag only updates the quantity for the
-            ' product through NomenclatureModule.
+            ' A Tag of 0 creates a new line. Any other Tag only updates the quantity of the
+            ' product's line in this work order.
             If Me.Tag = 0 Then
                 ' The price is read from the product's first row when the line is saved, not when
                 ' the product is picked.
@@ -39,7 +39,7 @@ Public Class LigneProductionForm
                     Exit Sub
                 End If
             Else
-                If NomenclatureModule.Modifier(Me.BTIDTextBoxX.Text, Me.PRODID_txt.Text, Me.Qte_DoubleInput.Value) = False Then
+                If LigneProductionModule.Modifier(Me.BTIDTextBoxX.Text, Me.PRODID_txt.Text, Me.Qte_DoubleInput.Value) = False Then
                     Exit Sub
                 End If
             End If

@@ -44,22 +44,16 @@ Module LigneProductionModule
 
 	End Function
 
-	Public Function Modifier(ByVal id As Integer, ByVal CODELOT As String, ByVal LIBELLE As String, ByVal PRODID As Integer, ByVal DATEPEREMP As String, ByVal DATEALERT As String, ByVal QTE As Double, ByVal BLOQUE As Boolean) As Boolean
+	Public Function Modifier(ByVal BTID As String, ByVal PRODID As String, ByVal QTE As Double) As Boolean
 		Dim sqlConnection1 As New SqlConnection
 		Dim cmd As New SqlCommand
 
 		Try
 			cmd.Connection = Principale.con
-			cmd = New SqlCommand("Update  LOT SET  [CODELOT]=@CODELOT, [LIBELLE]=@LIBELLE, [PRODID]=@PRODID, [DATEPEREMP]=@DATEPEREMP, [DATEALERT]=@DATEALERT, [QTE]=@QTE, [BLOQUE]=@BLOQUE  WHERE ID =" + id.ToString() + ";", Principale.con)
-			cmd.Parameters.AddWithValue("@CODELOT", CODELOT)
-			cmd.Parameters.AddWithValue("@LIBELLE", LIBELLE)
+			cmd = New SqlCommand("Update  LIGNE_PRODUCTION SET  [QTE]=@QTE, [MONTANT]=@QTE*[CRUMP]  WHERE BTID=@BTID AND PRODID=@PRODID;", Principale.con)
+			cmd.Parameters.AddWithValue("@BTID", BTID)
 			cmd.Parameters.AddWithValue("@PRODID", PRODID)
-			' Each empty date becomes NULL. A lot with a NULL date is left out of both expiry
-			' counts.
-			cmd.Parameters.AddWithValue("@DATEPEREMP", If(DATEPEREMP <> "", DATEPEREMP, System.DBNull.Value))
-			cmd.Parameters.AddWithValue("@DATEALERT", If(DATEALERT <> "", DATEALERT, System.DBNull.Value))
 			cmd.Parameters.AddWithValue("@QTE", QTE)
-			cmd.Parameters.AddWithValue("@BLOQUE", BLOQUE)
 			cmd.ExecuteNonQuery()
 		Catch ex As Exception
 			MessageBox.Show("Invalid" + ex.Message)
@@ -77,11 +71,11 @@ Module LigneProductionModule
 		Dim cmd As New SqlCommand
 
 		' Answering No returns False before any query runs, the same result as a failed delete.
-		If MsgBox("Voullez-vous vraiment supprimer ce LOT ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Return False
+		If MsgBox("Voullez-vous vraiment supprimer cette ligne de production ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Return False
 
 		Try
 			cmd.Connection = Principale.con
-			cmd = New SqlCommand("Delete FROM Lot WHERE id =" + id.ToString() + ";", Principale.con)
+			cmd = New SqlCommand("Delete FROM LIGNE_PRODUCTION WHERE id =" + id.ToString() + ";", Principale.con)
 			cmd.ExecuteNonQuery()
 		Catch ex As Exception
 			MessageBox.Show("Invalid" + ex.Message)
@@ -151,6 +145,19 @@ Module LigneProductionModule
 
 		Return DT
 
+	End Function
+	Public Function GetByID(ByVal ID As String) As DataTable
+		Dim cmd As New SqlCommand("SELECT * from LIGNE_PRODUCTION WHERE ID=@ID;", Principale.con)
+		Dim DT As New DataTable
+		Try
+			cmd.Parameters.AddWithValue("@ID", ID)
+			Dim sqlDA As New SqlDataAdapter(cmd)
+			sqlDA.Fill(DT)
+		Catch ex As Exception
+			MessageBox.Show("Invalid" + ex.Message)
+			Return Nothing
+		End Try
+		Return DT
 	End Function
 	Public Function GetListByBTID(ByVal BTID As String) As DataTable
 		Dim cmd As New SqlCommand

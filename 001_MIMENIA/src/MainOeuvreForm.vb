@@ -25,6 +25,9 @@ Public Class MainOeuvreForm
         Try
 
             Me.Validate()
+            If Article.Creer(ReferenceTextBoxX.Text, FamilleTextBoxX.Text, LibelleTextBoxX.Text, 0, 0, "", 0, 0, Prix_venteDoubleInput.Value, 0, TvaDoubleInput.Value,
+                             Prix_revendeurDoubleInput.Value, 0, 0, Prix_achat_moyenDoubleInput.Value, 0, 0, 0, DescriptionTextBoxX.Text, "", "", "", "",
+                             TypeTextBox.Text, "", 0, False, 1, "", 0, False, 0, False, 0) = False Then Exit Sub
             MsgBox(My.Settings.OperationReussie)
 
             Me.Close()

@@ -6,7 +6,7 @@ Public Class NumerotationLigneForm
             ' Only a Tag of 1 saves through Modifier. The confirmation message below is shown
             ' whether or not that happened.
             If Tag = 1 Then
-                Modifier(champs_Txt.Text, prefix_txt.Text, sufix_txt.Text, EtatImpression_txt.Text, odoo_id_txt.Text)
+                Numerotation.Modifier(champs_Txt.Text, prefix_txt.Text, sufix_txt.Text, EtatImpression_txt.Text, odoo_id_txt.Text)
 
             End If
             MsgBox("Opération Terminée ", MsgBoxStyle.Information, "Enregistrement Terminé")

@@ -54,7 +54,7 @@ Public Class POSListeTiquetsForm
             End If
         End If
     End Sub
-    Sub actualiser()
+    Overridable Sub actualiser()
         ' Columns are cleared before rebinding so they are regenerated from the new data. Each
         ' column named below must exist in that data.
         ArticleGridView.Columns.Clear()

@@ -5,7 +5,7 @@ Partial Public Class Principale
     ''' <summary>
     ''' Closes the shared connection when the main window closes.
     ''' </summary>
-    Private Sub Principale_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Principale_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Con.Close()
     End Sub
     ''' <summary>
@@ -16,9 +16,9 @@ Partial Public Class Principale
     Private Sub HideMenus(ByVal UserName As String)
         If UserName <> "" Then
             Dim dt As DataTable = UserClass.GetList(UserName)
-            ' Menus are adjusted only when exactly one user row matches. With zero or duplicate
-            ' rows, every item keeps the visibility it already had.
-            If dt.Rows.Count = 1 Then
+            ' GetList matches names containing UserName ("Admin" also finds "Admin2"), so only
+            ' the row with exactly this name counts. With none, every item keeps its visibility.
+            If dt.Select("Nom = '" & UserName.Replace("'", "''") & "'").Length = 1 Then
                 If Test_Previlege(UserName, "PEntreprise") = True Then
                     InformationDeLentrepriseToolStripMenuItem.Visible = True
                     EtablissementBar_btn.Visible = True
@@ -112,7 +112,7 @@ Partial Public Class Principale
     ''' exception in the Try block shows its message and ends the whole application. The login
     ''' dialog sits outside the Try, so its errors are not caught here.
     ''' </summary>
-    Private Sub Principale_Load(sender As Object, e As EventArgs)
+    Private Sub Principale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             My.Application.Log.WriteEntry("exemple")
@@ -157,6 +157,9 @@ Partial Public Class Principale
         ' the dialog closes.
         LoginForm.ShowDialog()
         HideMenus(My.Settings.UserName)
+        Accueil.MdiParent = Me
+        Accueil.WindowState = FormWindowState.Maximized
+        Accueil.Show()
 
     End Sub
 

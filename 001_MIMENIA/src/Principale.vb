@@ -92,20 +92,20 @@ Partial Public Class Principale
     Private Declare Unicode Function GetPropertyValue Lib "Trial.dll" (ByVal aPropName As String, ByVal aResult As StringBuilder, ByRef aResultLen As UInteger) As UInteger
 
     'ENCRYPTION VARIABLES
-    Public txtPassPhrase As String
+    Public txtPassPhrase As String = "DRADETO-MIMENIA"
     ''' <summary>
-    ''' These licence fields are Public and can be changed from anywhere that holds the form. Until
-    ''' something assigns them, the integers read 0 and the booleans read False. In that state the
-    ''' form counts as neither in trial nor full version.
+    ''' These licence fields are Public and can be changed from anywhere that holds the form. The
+    ''' booleans read False until rc2.btnApplicationStatus sets them; in that state the form counts
+    ''' as neither in trial nor full version.
     ''' </summary>
-    Public kstrRegSubKeyName As String
+    Public kstrRegSubKeyName As String = "MIMENIA"
     ''' <summary>
     ''' Holds a count of days, not a date. Any remaining-days figure is derived as mintTrialPeriod
     ''' minus mintUsedTrialDays. For example, a 30-day period with 12 days used leaves 18, and the
     ''' result goes negative once usage passes the period.
     ''' </summary>
     Public mintUsedTrialDays As Integer
-    Public mintTrialPeriod As Integer
+    Public mintTrialPeriod As Integer = 30
     ''' <summary>
     ''' mblnInTrial and mblnFullVersion are separate flags. Code that reads them should treat both
     ''' False as "not yet determined" rather than assume one implies the other.

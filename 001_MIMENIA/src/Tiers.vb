@@ -469,8 +469,9 @@ Module Tiers
             cmd.CommandText = "SELECT    '' as IDEFFET," &
                                                       id_Tiers.ToString + " as TIERSID," +
                                                       "@NOM as NOM," +
-                                                       Date_Debut.ToShortDateString + " as [Date], 'Ancien Solde ' as Libelle," &
-                                                       "0  as Montant , 0 as Versement ," + Solde.ToString + "  as Solde,'' as idReglement "
+                                                       "@DATEDEBUT as [Date], 'Ancien Solde ' as Libelle," &
+                                                       "0  as Montant , 0 as Versement ,@SOLDE  as Solde,'' as idReglement "
+            Dim Solde1 = Solde
             If SecondTiers_id <> "" Then
                 Solde = GetSolde(SecondTiers_id, Type_Tiers, Date_Debut)
                 NomTiers2 = GetTiersByID(CInt(SecondTiers_id))(0)("Nom").ToString
@@ -479,8 +480,8 @@ Module Tiers
                 cmd.CommandText += " UNION SELECT    '-1' as IDEFFET," &
                                                       SecondTiers_id.ToString + " as TIERSID," +
                                                       "@NOM2 as NOM," +
-                                                       Date_Debut.ToShortDateString + " as [Date], 'Ancien Solde ' as Libelle," &
-                                                       "0  as Montant , 0 as Versement ," + Solde.ToString + "  as Solde,'' as idReglement "
+                                                       "@DATEDEBUT as [Date], 'Ancien Solde ' as Libelle," &
+                                                       "0  as Montant , 0 as Versement ,@SOLDE2  as Solde,'' as idReglement "
             End If
             ' UNION, unlike UNION ALL, merges rows that are identical in every column.
             cmd.CommandText += " UNION  SELECT    idEffet as IDEFFET,idTiers as TIERSID,NOM,[Date_operation] as [Date], Libelle, CAST(MONTANT AS DECIMAL(22,2)) as Montant , CAST(Versement AS DECIMAL(22,2)) as Versement,CAST(MONTANT-Versement AS DECIMAL(22,2)) as Solde,  idReglement " &
@@ -500,6 +501,8 @@ Module Tiers
             cmd.Parameters.AddWithValue("@TIERSTYPE", Type_Tiers)
             cmd.Parameters.AddWithValue("@TIERSID", id_Tiers)
             cmd.Parameters.AddWithValue("@NOM", NomTiers)
+            cmd.Parameters.AddWithValue("@SOLDE", Solde1)
+            If SecondTiers_id <> "" Then cmd.Parameters.AddWithValue("@SOLDE2", Solde)
             If SecondTiers_id <> "" Then cmd.Parameters.AddWithValue("@NOM2", NomTiers2)
             If SecondTiers_id <> "" Then cmd.Parameters.AddWithValue("@TIERSID2", SecondTiers_id)
             Dim da As SqlDataAdapter = New SqlDataAdapter(cmd)

@@ -1,0 +1,30 @@
+''' <summary>
+''' Signs in once for every test as the program does after its licence check: LoginForm.Connecter
+''' with the seeded Admin opens Principale.con on the SQL Server stand-in that tests/run.sh starts.
+''' </summary>
+<SetUpFixture>
+Public Class TestDb
+
+    <OneTimeSetUp>
+    Public Sub SignIn()
+        Assert.That(MIMENIA.My.MyProject.Forms.LoginForm.Connecter("Admin", "admin"), [Is].True)
+    End Sub
+
+    ''' <summary>Runs a query on the program's own connection, for checking what a job wrote.</summary>
+    Public Shared Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
+        Dim cmd As New SqlCommand(sql, MIMENIA.My.MyProject.Forms.Principale.con)
+        For i = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        Dim dt As New DataTable
+        Using da As New SqlDataAdapter(cmd)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    ''' <summary>A name no earlier run has used, for the rows a test makes.</summary>
+    Public Shared Function Unique(ByVal prefix As String) As String
+        Return prefix & "_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+End Class

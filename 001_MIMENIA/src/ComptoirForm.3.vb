@@ -104,6 +104,7 @@ Partial Public Class ComptoirForm
                                                  Math.Round((Table_Ligne.ElementAt(i).Item("montant_ht") * Table_Ligne.ElementAt(i).Item("tva")) / 100, PRECISION_TTC),
                                                  Table_Ligne.ElementAt(i).Item("MONTANT_TVA"))
                 .Cells("preparer").Value = Table_Ligne.ElementAt(i).Item("PREPARER")
+                .Cells("IDLigne").Value = Table_Ligne.ElementAt(i).Item("ID") : .Cells("to_update").Value = "ok"
 
 
             End With

@@ -131,10 +131,10 @@ Partial Public Class ComptoirForm
     End Sub
 
 
-    Private Sub FAV_1_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FAV_1_btn.Click
+    Private Sub FAV_1_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FAV_1_btn.Click, FAV_2_btn.Click, FAV_3_btn.Click, FAV_4_btn.Click, FAV_5_btn.Click, FAV_6_btn.Click
         ' favoris
-        If FAV_1_btn.Tag > 0 Then
-            CHARGER_BTNS(FAV_1_btn.Tag)
+        If sender.Tag > 0 Then
+            CHARGER_BTNS(sender.Tag)
 
 
         End If

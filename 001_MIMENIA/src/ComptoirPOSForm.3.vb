@@ -82,6 +82,7 @@ Partial Public Class ComptoirPOSForm
             ' for rebuilt lines.
             LigneItem.Cells("MONTANT_TVA").Value = If(IsDBNull(Lignes(i)("MONTANT_TVA")), Math.Round((Lignes(i)("montant_ht") * Lignes(i)("tva")) / 100, nombre_apres_virgule), Lignes(i)("MONTANT_TVA"))
             LigneItem.Cells("preparer").Value = Lignes(i)("PREPARER")
+            LigneItem.Cells("IDLigne").Value = Lignes(i)("ID") : LigneItem.Cells("to_update").Value = "ok"
 
         Next
         ' Totals are recomputed only after every line is in the grid, so the labels match the

@@ -215,14 +215,15 @@ Partial Public Class ComptoirPOSForm
 
         ' The walk-in client "Comptoir" is created if absent, then read back so its id, name and
         ' balance can be shown.
-        If Tiers.GetBynom("Comptoir", "Client", "", "").Rows.Count = 0 Then
+        If Tiers.GetBynom("Client", "Comptoir", "", "").Rows.Count = 0 Then
             Tiers.Creer("Client", "", "", "Comptoir", "", "", "", "", "", "", "", "", "", "", "", "", 0, 0, "", "", "", "", "", "", 0, "", "")
         End If
-        Dim dt As DataTable = Tiers.GetBynom("Comptoir", "Client", "", "")
+        Dim dt As DataTable = Tiers.GetBynom("Client", "Comptoir", "", "")
         id_tiers_lbl.Text = dt(0)("id")
         Client_lbl.Text = dt(0)("nom")
         tiers_Solde_lbl.Text = Format(dt(0)("Solde"), "# ##0.00")
         ListeArticle_Grid.BackgroundColor = Color.White
+        AjouterColonnesEffet(LigneArticles_Grid)
         LigneArticles_Grid.BackgroundColor = Color.White
 
         If Parametre.GetByDESIGPAR("BARCODE DEFAULT")(0)("VALPAR_BIT") Then

@@ -166,6 +166,7 @@ Partial Module Effet
             Dim ligneEffetLotString As String = ""
             Dim ligneEffetStockTailleIdString As String = ""
             Dim ligneVenteRowCount As Integer = LigneVente.RowCount
+            Dim idsLignes As New Dictionary(Of Integer, Object)
             For i As Integer = 0 To ligneVenteRowCount - 1
 
                 cmd.CommandText = " INSERT INTO LIGNE_EFFET (EFFETID,num_effet ,num,id_article,reference,Designation,Quantite,Poids,Carton,prix_u,tva,ris,montant_ht,unite,CodeBarre,Palette,PMP,U_carton,cart_Palet,U_Poids,TTC,MONTANT_TVA,RIS_CHIFFRE,PREPARER,LOTID,LOTCODE,DATEPEREMP,U_Poids_net,
@@ -237,6 +238,7 @@ Partial Module Effet
                 ' STOCK_MOVE and as the consumption lines' parent, so it must be read before any
                 ' other LIGNE_EFFET insert.
                 ligneEffetId = cmd.ExecuteScalar
+                idsLignes(i) = ligneEffetId
                 prixAchatCalcule = 0
                 ' Cells are converted implicitly. A cell that cannot be read as a number throws,
                 ' which rolls back the whole document.
@@ -415,6 +417,7 @@ Partial Module Effet
             ' Commit happens only after every line has been processed, so a partial document is
             ' never kept.
             CurrentTransaction.Commit()
+            RenvoyerIDLignes(LigneVente, idsLignes)
             Return EffetId
         Catch ex As Exception
             MessageBox.Show("Invalid" & ex.Message)
@@ -425,5 +428,20 @@ Partial Module Effet
         End Try
 
     End Function
+
+    ''' <summary>
+    ''' Après validation, écrit dans la grille l'ID des lignes créées et vide to_update, pour qu'un
+    ''' nouvel enregistrement (Modifier) ne les insère pas une seconde fois.
+    ''' </summary>
+    Sub RenvoyerIDLignes(LigneVente As DataGridView, ids As Dictionary(Of Integer, Object))
+        If Not LigneVente.Columns.Contains("IDLigne") Then Exit Sub
+        For Each kv In ids
+            LigneVente.Item("IDLigne", kv.Key).Value = kv.Value
+        Next
+        If Not LigneVente.Columns.Contains("to_update") Then Exit Sub
+        For i = 0 To LigneVente.RowCount - 1
+            LigneVente.Item("to_update", i).Value = Nothing
+        Next
+    End Sub
 
 End Module

@@ -218,6 +218,7 @@ Partial Module Effet
             'DETAIL LIGNE D'ANCIEN EFFET
 
             Dim ID_LIGNE_EFFET = ""
+            Dim idsLignes As New Dictionary(Of Integer, Object)
             ' The sense stays 0 when the stored type has no EFFET_TYPE row or a NULL sense. With
             ' 0, the stock, lot and size updates add nothing, and no purchase price or stock move
             ' is written. Reserved, invoiced and delivered quantities are still updated, because
@@ -357,6 +358,7 @@ Partial Module Effet
 
                     CMD.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_LigneEffetId' ;"
                     ID_LIGNE_EFFET = CMD.ExecuteScalar
+                    idsLignes(i) = ID_LIGNE_EFFET
 
                     'variable calcul
                     ANCIEN_PRIX_ACHAT_DEV = 0
@@ -930,6 +932,7 @@ Partial Module Effet
             ' The commit happens only after every row has been processed. Any failure before this
             ' point undoes the header update as well as all line, stock and movement changes.
             MyTrans.Commit()
+            RenvoyerIDLignes(LigneVente, idsLignes)
             Return True
         Catch ex As Exception
 

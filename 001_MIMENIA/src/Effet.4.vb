@@ -175,8 +175,9 @@ Partial Module Effet
         Dim Sens As Double = GetStockSensBy_EffetID(IDEFFET)
         Dim QTE As Double = GetQteStock_By_EffetID(idLigne)
         Dim tr As SqlTransaction = Nothing
-        Dim lotid As String = ""
-        Dim nbr_unite As Integer = 0
+        Dim ligne As DataTable = Get_Ligne_Effet_ByIDLigne(idLigne.ToString)
+        Dim lotid As String = If(ligne.Rows.Count > 0, ligne(0)("LOTID").ToString, "")
+        Dim nbr_unite As Integer = If(ligne.Rows.Count > 0 AndAlso Not IsDBNull(ligne(0)("NBR_UNITE")), ligne(0)("NBR_UNITE"), 0)
         Try
             tr = Principale.con.BeginTransaction("SupprimerEffetTransaction")
 

@@ -403,8 +403,8 @@ Partial Module Effet
         Dim cmd As New SqlCommand
         Dim table As New DataTable
         Try
-            Date_debut = "#" & Date_debut.Day.ToString & "/" & Date_debut.Month.ToString & "/" & Date_debut.Year.ToString & " 00:00:00#"
-            Date_fin = "#" & Date_fin.Day.ToString & "/" & Date_fin.Month.ToString & "/" & Date_fin.Year.ToString & " 23:59:59#"
+            Date_debut = Date_debut.Date
+            Date_fin = Date_fin.Date.AddDays(1).AddSeconds(-1)
             cmd.Connection = Principale.con
             Dim type_effet_condition As String = ""
             ' An empty Type_effet falls back to every type whose Effet_type row has the given
@@ -463,9 +463,9 @@ Partial Module Effet
             If current_preparation <> "" Then
                 type_regulation_condition = " AND id <> @current_id "
             End If
-            ' Only 'Comptoir' documents with ENATTENTE set are listed, in no fixed order.
+            ' Documents with ENATTENTE set are listed, whatever sale form held them, in no fixed order.
             cmd.CommandText = "SELECT ID,num_effet AS 'N°',date_effet AS 'Date e.',id_tiers,tiers AS 'Tiers',net_payer AS 'TTC',ris_chiffre AS 'RIS',ris_pourcentage AS 'RIS%' " &
-                                    " FROM  Effet WHERE  ENATTENTE = @ENATTENTE and type_effet='Comptoir' " & type_regulation_condition & " ;"
+                                    " FROM  Effet WHERE  ENATTENTE = @ENATTENTE " & type_regulation_condition & " ;"
 
             cmd.Parameters.AddWithValue("@current_id", current_preparation)
             ' ENATTENTE is compared with True, which SQL Server receives as bit 1.

@@ -196,7 +196,7 @@ Partial Public Class FormEffet
         End If
 
 
-        Frm.ShowDialog()
+        Frm.ShowDialog(Me)
 
     End Sub
 

@@ -16,7 +16,7 @@ Imports DevExpress.XtraEditors.Mask
 Imports DevExpress.Data
 Imports ValroLia.ModuleMain
 
-Partial Public Class FormEffet2
+Partial Public Class FormEffet
     Inherits DevExpress.XtraEditors.XtraForm
 
 
@@ -76,10 +76,10 @@ Partial Public Class FormEffet2
             ' The dialog is modal, so totals are recomputed only after the edited line has come
             ' back.
             AjoutArticleEffetVente.ShowDialog()
-            calculer()
+            calculerTotaux()
         End If
     End Sub
-    Public Sub calculer()
+    Public Sub calculerTotaux()
         Dim Mont_ht As Double = 0
         Dim Montant_tva As Double = 0
         Dim ris As Double = 0
@@ -140,7 +140,7 @@ Partial Public Class FormEffet2
         calculer_verssement()
 
     End Sub
-    Private Sub FormEffet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormEffet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Any failure here shows the message and then ends the whole application, not just
             ' this form.

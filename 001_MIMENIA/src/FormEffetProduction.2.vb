@@ -19,7 +19,7 @@ Partial Public Class FormEffetProduction
         Next
         ' If the item has no components, no rows are added, but the line's old rows have still
         ' been removed.
-        Dim Components As DataTable = GetListByPRODID(ID_ARTICLE)
+        Dim Components As DataTable = NomenclatureModule.GetListByPRODID(ID_ARTICLE)
         For Each row As Object In Components.Rows
             Me.Consommations_Grid.Rows.Add()
             Dim LastRow As Integer = Me.Consommations_Grid.RowCount - 1

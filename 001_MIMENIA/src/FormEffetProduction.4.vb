@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Partial Public Class FormEffetProduction
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub FormEffet_Load(sender As Object, e As EventArgs)
+    Private Sub FormEffet_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
 

@@ -44,7 +44,7 @@ Partial Public Class FormEffetProduction
 
         End If
 
-        f.ShowDialog()
+        f.ShowDialog(Me)
 
     End Sub
 

@@ -49,6 +49,13 @@ Public Class GetWeightForm
         sous_total_dbl.Value = Prix_Input_dbl.Value * Poids_dbl.Value
     End Sub
 
+    Private Sub Ebcaisser_btn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ebcaisser_btn.Click
+        If Not Poids_dbl.Value = 0 Then
+            Valide = True
+            Me.Close()
+        End If
+    End Sub
+
     Private Sub Poids_dbl_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Poids_dbl.KeyUp
         ' Enter confirms only while the weight editor has focus and the weight is not zero.
         ' Otherwise the key does nothing and the dialog stays open.

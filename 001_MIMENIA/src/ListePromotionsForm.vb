@@ -24,7 +24,7 @@ Public Class ListePromotionsForm
     Private Sub Supprimer_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Supprimer_btn.Click
 
 
-        If Not Test_Previlege(My.Settings.UserName, "PArticlesDeletee") Then
+        If Not Test_Previlege(My.Settings.UserName, "PArticlesDelete") Then
             MsgBox(My.Settings.NonAutorise)
         Else
 

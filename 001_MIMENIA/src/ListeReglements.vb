@@ -9,7 +9,7 @@ Public Class ListeReglements
         ' contain ID and id_tiers, which stay bound but hidden because delete and slip printing
         ' read them.
         ReglementsGridView.Columns.Clear()
-        ReglementsGridControl.DataSource = GetList(DateDebut_Dte.Value, DateFin_Dte.Value, IsCharge)
+        ReglementsGridControl.DataSource = ReglementModule.GetList(DateDebut_Dte.Value, DateFin_Dte.Value, IsCharge)
         ReglementsGridView.Columns("ID").Visible = False
         ReglementsGridView.Columns("id_tiers").Visible = False
     End Sub
@@ -42,7 +42,7 @@ Public Class ListeReglements
             If ReglementsGridView.RowCount > 0 Then
                 If MsgBox(My.Settings.QuestionSuppression, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Try
-                        Supprimer(CInt(ReglementsGridView.GetFocusedRowCellValue("ID")))
+                        ReglementModule.Supprimer(CInt(ReglementsGridView.GetFocusedRowCellValue("ID")))
                         Me.actualiser()
                     Catch ex As Exception
                         MsgBox(ex.Message)

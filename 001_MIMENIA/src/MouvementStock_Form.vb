@@ -8,7 +8,26 @@ Public Class MouvementStock_Form
     ''' </summary>
     Public Sub actualiser()
         Try
-
+            ' Per product over the period: purchases and sales signed by the document type's stock
+            ' direction (returns count negative), and the stock left now.
+            Dim cmd As New SqlClient.SqlCommand("SELECT S.ID, S.Reference AS 'Réf', S.libelle AS 'Désignation', ISNULL(M.Total_Qte_achat,0) AS Total_Qte_achat, ISNULL(M.Total_montant_achat,0) AS Total_montant_achat, " &
+                "ISNULL(M.Total_Qte_vente,0) AS Total_Qte_vente, ISNULL(M.Total_montant_vente,0) AS Total_montant_vente, S.Qt_Stock AS Total_Qte FROM STOCK AS S LEFT JOIN " &
+                "(SELECT L.id_article, SUM(CASE WHEN ET.Type_operation = 'achat' THEN L.Quantite * ET.OPERSTOCKSENS ELSE 0 END) AS Total_Qte_achat, " &
+                "SUM(CASE WHEN ET.Type_operation = 'achat' THEN L.montant_ht * ET.OPERSTOCKSENS ELSE 0 END) AS Total_montant_achat, " &
+                "SUM(CASE WHEN ET.Type_operation = 'VENTE' THEN -L.Quantite * ET.OPERSTOCKSENS ELSE 0 END) AS Total_Qte_vente, " &
+                "SUM(CASE WHEN ET.Type_operation = 'VENTE' THEN -L.montant_ht * ET.OPERSTOCKSENS ELSE 0 END) AS Total_montant_vente " &
+                "FROM LIGNE_EFFET AS L INNER JOIN EFFET AS E ON E.ID = L.EFFETID INNER JOIN EFFET_TYPE AS ET ON ET.libelle = E.type_effet " &
+                "WHERE CAST(E.date_effet AS DATE) BETWEEN CAST(@DATE_DEBUT AS DATE) AND CAST(@DATE_FIN AS DATE) GROUP BY L.id_article) AS M ON M.id_article = S.ID " &
+                "WHERE ISNULL(S.Reference,'') LIKE @REF AND ISNULL(S.libelle,'') LIKE @LIBELLE ORDER BY S.libelle ;", Principale.con)
+            cmd.Parameters.AddWithValue("@DATE_DEBUT", Date_Debut_Dt.Value)
+            cmd.Parameters.AddWithValue("@DATE_FIN", Date_Fin_Dt.Value)
+            cmd.Parameters.AddWithValue("@REF", "%" & ref_txt.Text & "%")
+            cmd.Parameters.AddWithValue("@LIBELLE", "%" & Client_txt.Text & "%")
+            Dim dt As New DataTable
+            Dim da As New SqlClient.SqlDataAdapter(cmd)
+            da.Fill(dt)
+            GET_MOUVEMENT_STOCKDataGridViewX.DataSource = dt
+            GET_MOUVEMENT_STOCKDataGridViewX.Columns("ID").Visible = False
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -210,6 +210,7 @@ Partial Public Class POSForm
             ' 0.8645, which rounds to 0.86 with DIGITS 2.
             Row.Cells("MONTANT_TVA").Value = If(IsDBNull(Ligne_Datasource(l)("MONTANT_TVA")), Math.Round((Ligne_Datasource(l)("montant_ht") * Ligne_Datasource(l)("tva")) / 100, DIGITS), Ligne_Datasource(l)("MONTANT_TVA"))
             Row.Cells("preparer").Value = Ligne_Datasource(l)("PREPARER")
+            Row.Cells("IDLigne").Value = Ligne_Datasource(l)("ID") : Row.Cells("to_update").Value = "ok"
 
         Next
 

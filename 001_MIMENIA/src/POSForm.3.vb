@@ -223,16 +223,17 @@ Partial Public Class POSForm
 
         ' Creates the walk-in customer "Comptoir" when missing, then reads it back so its id, name
         ' and balance can be shown.
-        If Tiers.GetBynom("Comptoir", "Client", "", "").Rows.Count = 0 Then
+        If Tiers.GetBynom("Client", "Comptoir", "", "").Rows.Count = 0 Then
             Tiers.Creer("Client", "", "", "Comptoir", "", "", "", "", "", "", "", "", "", "", "", "", 0, 0, "", "", "", "", "", "", 0, "", "")
 
         End If
         Dim tmpTiers As DataTable
-        tmpTiers = Tiers.GetBynom("Comptoir", "Client", "", "")
+        tmpTiers = Tiers.GetBynom("Client", "Comptoir", "", "")
         id_tiers_lbl.Text = tmpTiers(0).Item("id")
         Client_lbl.Text = tmpTiers(0).Item("nom")
         tiers_Solde_DBL.Value = tmpTiers(0).Item("Solde")
         LigneArticles_Grid.BackgroundColor = Color.White
+        AjouterColonnesEffet(LigneArticles_Grid)
 
         If Parametre.GetByDESIGPAR("VIEW POS_FAV")(0)("VALPAR_BIT") Then
             Dim ListeFAV As New DataTable

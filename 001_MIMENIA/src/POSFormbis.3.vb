@@ -98,6 +98,7 @@ Partial Public Class POSFormbis
                 .Cells("MONTANT_TVA").Value = If(IsDBNull(myDataLigneEffet(RowIndex).Item("MONTANT_TVA")), Math.Round(myDataLigneEffet(RowIndex).Item("montant_ht") * myDataLigneEffet(RowIndex).Item("tva") / 100, precisionTTC), myDataLigneEffet(RowIndex).Item("MONTANT_TVA"))
                 .Cells("preparer").Value = myDataLigneEffet(RowIndex).Item("PREPARER")
                 .Cells("stockTailleID").Value = myDataLigneEffet(RowIndex).Item("stockTailleID")
+                .Cells("IDLigne").Value = myDataLigneEffet(RowIndex).Item("ID") : .Cells("to_update").Value = "ok"
             End With
 
 

@@ -359,6 +359,7 @@ Partial Public Class POSFormbis
         ' cleared in every case.
         If type_effet <> "Bon de livraison" Then
             SauvegarderBon()
+            If IdTextBox.Text <> "" Then Effet.METTRE_ATTENTE(IdTextBox.Text, True)
         End If
         ViderLeBon()
         Beep()

@@ -136,7 +136,7 @@ Partial Public Class POSFormbis
 
     Private Sub PosButt1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles _
         PosButt1.Click, PosButt17.Click, PosButt16.Click, PosButt15.Click, PosButt14.Click, PosButt22.Click, PosButt21.Click, PosButt20.Click, PosButt19.Click, PosButt18.Click, PosButt12.Click, PosButt11.Click, _
-        PosButt10.Click, PosButt9.Click, PosButt8.Click, PosButt7.Click, PosButt6.Click, PosButt5.Click, PosButt4.Click, PosButt3.Click, PosButt2.Click, PosButt13.Click, PosButt23.Click
+        PosButt10.Click, PosButt9.Click, PosButt8.Click, PosButt7.Click, PosButt6.Click, PosButt5.Click, PosButt4.Click, PosButt3.Click, PosButt2.Click, PosButt13.Click, PosButt23.Click, PosButt24.Click, PosButt25.Click
 
         ' An empty product id marks a button with no linked product, so clicking it adds nothing.
         If Not sender.GetPROID() = "" Then
@@ -165,10 +165,10 @@ Partial Public Class POSFormbis
         Me.FlowLayoutPanel2.Height = Bouton.Height
     End Sub
 
-    Private Sub PosButt1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PosButt1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PosButt1.Load
     End Sub
 
-    Private Sub NewProduct_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewProduct_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewProduct_btn.Click
 
         If ProfilesModule.Test_Previlege(Vendeur_name_lbl.Text, "PArticlesCreate") = True Then
 
@@ -183,7 +183,7 @@ Partial Public Class POSFormbis
 
     End Sub
 
-    Private Sub EditProduct_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditProduct_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditProduct_btn.Click
 
 
         If ProfilesModule.Test_Previlege(Vendeur_name_lbl.Text, "PArticlesEdit") = True Then
@@ -217,7 +217,7 @@ Partial Public Class POSFormbis
 
     End Sub
 
-    Private Sub ModePrix_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ModePrix_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModePrix_btn.Click
 
         ' Cycles Détail → Demi-gros → Gros → Détail. Any other tag falls back to Détail. The
         ' background colour of the total shows the active mode at a glance.
@@ -261,7 +261,7 @@ Partial Public Class POSFormbis
         Next
     End Sub
 
-    Private Sub POSTiquetListe_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub POSTiquetListe_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles POSTiquetListe_btn.Click
 
         Dim ListTiketsForm As New POSListeTiquetsForm
 
@@ -326,7 +326,7 @@ Partial Public Class POSFormbis
 
     End Sub
 
-    Private Sub echange_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub echange_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles echange_btn.Click
 
         If LigneArticles_Grid.RowCount > 0 Then
 
@@ -339,7 +339,7 @@ Partial Public Class POSFormbis
 
     End Sub
 
-    Private Sub Favoris_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Favoris_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Favoris_btn.Click
 
 
         If ProfilesModule.Test_Previlege(Vendeur_name_lbl.Text, "PNumerotation") = True Then
@@ -360,7 +360,7 @@ Partial Public Class POSFormbis
         End If
     End Sub
 
-    Private Sub Retour_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Retour_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retour_btn.Click
 
 
         Dim comptoirlist As New ComptoirListProduct
@@ -401,11 +401,11 @@ Partial Public Class POSFormbis
 
     End Sub
 
-    Private Sub PosButt24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PosButt24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PosButt24.Load
 
     End Sub
 
-    Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles FavContextMenuStrip.Opening
 
         ' The right-clicked button is remembered here, because the menu item handler below has no
         ' other way to know which button opened the menu.
@@ -413,7 +413,7 @@ Partial Public Class POSFormbis
 
     End Sub
 
-    Private Sub LierÀUnProduitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LierÀUnProduitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LierÀUnProduitToolStripMenuItem.Click
 
         Dim LIER_BTN As New FAV_BTN_form
         LIER_BTN.PRODID_txt.Text = BTN.GetPROID()
@@ -438,7 +438,7 @@ Partial Public Class POSFormbis
 
     End Sub
 
-    Private Sub Coulisage_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Coulisage_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Coulisage_btn.Click
 
         If LigneArticles_Grid.RowCount > 0 Then
 

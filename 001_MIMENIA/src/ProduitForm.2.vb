@@ -25,7 +25,7 @@ Partial Public Class ProduitForm
         End If
     End Sub
 
-    Private Sub PRIX_3_TTC_dbl_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PRIX_3_TTC_dbl_ValueChanged(sender As System.Object, e As System.EventArgs) Handles PRIX_3_TTC_dbl.ValueChanged
         If PRIX_3_TTC_dbl.Focused Then
 
 
@@ -33,7 +33,7 @@ Partial Public Class ProduitForm
         End If
     End Sub
 
-    Private Sub PRIX_3_dbl_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PRIX_3_dbl_ValueChanged(sender As System.Object, e As System.EventArgs) Handles PRIX_3_dbl.ValueChanged
 
         If PRIX_3_dbl.Focused Then
 
@@ -41,7 +41,7 @@ Partial Public Class ProduitForm
         End If
     End Sub
 
-    Private Sub DesignBarcode_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub DesignBarcode_btn_Click(sender As System.Object, e As System.EventArgs) Handles DesignBarcode_btn.Click
         Dim report As New FastReport.Report()
         report.Load(Application.StartupPath + "\Etat\etiquette.frx")
         Call CreateDataSet(IDTextBoxX.Text, ReferenceTextBoxX.Text, LibelleTextBoxX.Text, BARCODETextBoxX.Text, Prix_venteDoubleInput.Value)
@@ -50,7 +50,7 @@ Partial Public Class ProduitForm
         report.Design()
         report.Dispose()
     End Sub
-    Private Sub PrintBarcode_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PrintBarcode_btn_Click(sender As System.Object, e As System.EventArgs) Handles PrintBarcode_btn.Click
         Dim report As New FastReport.Report()
         report.Load(Application.StartupPath + "\Etat\etiquette.frx")
         Dim ds As New DataSet
@@ -81,8 +81,8 @@ Partial Public Class ProduitForm
 
     End Sub
 
-    Private Sub GenererBarCode_btn_Click(sender As System.Object, e As System.EventArgs)
-        Dim seq = My.Settings.Barcode_sequence
+    Private Sub GenererBarCode_btn_Click(sender As System.Object, e As System.EventArgs) Handles GenererBarCode_btn.Click
+        Dim seq = My.Settings.Barcode_sequence.ToString
         For i = 1 To 8
             If seq.Length < 8 Then
                 seq = "0" + seq
@@ -96,7 +96,7 @@ Partial Public Class ProduitForm
     End Sub
 
 
-    Private Sub MultiBarCode_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MultiBarCode_btn_Click(sender As System.Object, e As System.EventArgs) Handles MultiBarCode_btn.Click
 
         If (Me.IDTextBoxX.Text <> "") Then
 
@@ -108,7 +108,7 @@ Partial Public Class ProduitForm
         End If
     End Sub
 
-    Private Sub clear_image_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub clear_image_btn_Click(sender As System.Object, e As System.EventArgs) Handles clear_image_btn.Click
         Dim FImage As Image
         Logo_Picture.Image = FImage
     End Sub
@@ -132,7 +132,7 @@ Partial Public Class ProduitForm
         End If
     End Sub
 
-    Private Sub manageTaille_check_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub manageTaille_check_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles manageTaille_check.CheckedChanged
         If manageTaille_check.Checked Then
             TaillePage.PageVisible = True
         Else
@@ -141,7 +141,7 @@ Partial Public Class ProduitForm
         End If
     End Sub
 
-    Private Sub Add_Taille_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Add_Taille_btn_Click(sender As System.Object, e As System.EventArgs) Handles Add_Taille_btn.Click
         Dim stock As New TailleStockForm
         stock.PRODID_txt.Text = IDTextBoxX.Text
         stock.ShowDialog()
@@ -151,7 +151,7 @@ Partial Public Class ProduitForm
     End Sub
 
 
-    Private Sub Delete_Taille_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Delete_Taille_btn_Click(sender As System.Object, e As System.EventArgs) Handles Delete_Taille_btn.Click
         If Test_Previlege(My.Settings.UserName, "PArticlesDelete") Then
 
             If StockTaille_datagridview.RowCount > 0 AndAlso Not IsNothing(StockTaille_datagridview.CurrentRow) Then
@@ -175,7 +175,7 @@ Partial Public Class ProduitForm
 
     End Sub
 
-    Private Sub Edit_Taille_btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Edit_Taille_btn_Click(sender As System.Object, e As System.EventArgs) Handles Edit_Taille_btn.Click
         If Test_Previlege(My.Settings.UserName, "PArticlesEdit") Then
             If StockTaille_datagridview.RowCount > 0 AndAlso Not IsNothing(StockTaille_datagridview.CurrentRow) Then
 

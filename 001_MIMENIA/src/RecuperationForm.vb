@@ -20,7 +20,8 @@ Public Class RecuperationForm
     Sub Charger_Liste(ByVal Etat As Boolean)
 
         If Etat Then
-
+            ' Pièces du type choisi pour ce tiers, filtrées par numéro.
+            EffetDataGridViewX.DataSource = Effet.GetList(NumBon_txt.Text, New Date(1900, 1, 1), Date.Today, TYPE_OPERATION, False, TYPE_EFFET, Id_clientTextBox.Text, "")
         End If
 
     End Sub
@@ -49,9 +50,11 @@ Public Class RecuperationForm
 
             ' These column names must match the picker's grid, since a missing name yields Nothing
             ' and the property access throws.
-            .TiersDataGridViewX.Columns("nom").HeaderText = "Nom"
-            .TiersDataGridViewX.Columns("solde").Visible = False
-            .TiersDataGridViewX.Columns("adresse").Visible = False
+            If .TiersDataGridViewX.ColumnCount > 0 Then
+                .TiersDataGridViewX.Columns("nom").HeaderText = "Nom"
+                .TiersDataGridViewX.Columns("solde").Visible = False
+                .TiersDataGridViewX.Columns("adresse").Visible = False
+            End If
 
             If TYPE_EFFET = "VENTE" Then
                 .TYPETIERS = "CLIENT"
@@ -71,7 +74,34 @@ Public Class RecuperationForm
     End Sub
 
     Private Sub ChargerDonnees_btn_Click(sender As Object, e As EventArgs) Handles ChargerDonnees_btn.Click
+        ' Les lignes de la pièce choisie passent dans la pièce appelante, qui lui est associée.
+        If IsNothing(EffetDataGridViewX.CurrentRow) Or IsNothing(Owner) Then Exit Sub
+        Dim f As Object = Owner
+        Dim id As String = EffetDataGridViewX.CurrentRow.Cells("ID").Value.ToString
+        f.AssocieTextBoxX.Text = id
+        If f.Id_clientTextBox.Text = "" Then f.Id_clientTextBox.Text = EffetDataGridViewX.CurrentRow.Cells("id_tiers").Value.ToString
+        If TypeOf f Is FormEffet Then
+            CType(f, FormEffet).ChargerLignes(Effet.Get_Ligne_Effet_ByID(id), False)
+            CType(f, FormEffet).calculerTotaux()
+        Else
+            Dim l As DataTable = Effet.Get_Ligne_Effet_ByID(id)
+            For k = 0 To l.Rows.Count - 1
+                f.Ligne_VenteDataGridViewX.Rows.Add()
+                With f.Ligne_VenteDataGridViewX.Rows(f.Ligne_VenteDataGridViewX.RowCount - 1)
+                    .Cells("num").Value = f.Ligne_VenteDataGridViewX.RowCount
+                    For Each c In {"id_article", "reference", "designation", "quantite", "prix_u", "tva", "ris", "ris_chiffre", "montant_ht", "Unite", "CodeBarre", "PMP"}
+                        .Cells(c).Value = l(k)(c)
+                    Next
+                End With
+            Next
+            f.calculer()
+        End If
+        Me.Close()
+    End Sub
 
+    Private Sub EffetDataGridViewX_SelectionChanged(sender As Object, e As EventArgs) Handles EffetDataGridViewX.SelectionChanged
+        If IsNothing(EffetDataGridViewX.CurrentRow) Then Exit Sub
+        Ligne_EffetDataGridViewX.DataSource = Effet.Get_Ligne_Effet_ByID(EffetDataGridViewX.CurrentRow.Cells("ID").Value.ToString)
     End Sub
 
     Private Sub OrdresReparation_radio_CheckedChanged(sender As Object, e As EventArgs) Handles OrdresReparation_radio.CheckedChanged
@@ -81,12 +111,12 @@ Public Class RecuperationForm
 
     Private Sub BonLivraison_radio_CheckedChanged(sender As Object, e As EventArgs) Handles BonLivraison_radio.CheckedChanged
         TYPE_OPERATION = "Bon de livraison"
-        Charger_Liste(FacturesVentes_radio.Checked)
+        Charger_Liste(BonLivraison_radio.Checked)
     End Sub
 
     Private Sub CommandesClients_radio_CheckedChanged(sender As Object, e As EventArgs) Handles CommandesClients_radio.CheckedChanged
         TYPE_OPERATION = "commande client"
-        Charger_Liste(OrdresReparation_radio.Checked)
+        Charger_Liste(CommandesClients_radio.Checked)
     End Sub
 
     ''' <summary>

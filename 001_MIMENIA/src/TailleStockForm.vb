@@ -51,6 +51,10 @@ Public Class TailleStockForm
         PRODID_txt.Text = ""
     End Sub
 
+    Private Sub ClearTaille_btn_Click(sender As Object, e As EventArgs) Handles ClearTaille_btn.Click
+        taille_id_txt.Text = ""
+    End Sub
+
     Private Sub AddPRod_btn_Click(sender As Object, e As EventArgs) Handles AddPRod_btn.Click
         Dim selecteur As New SelecteurForm
 

@@ -13,9 +13,9 @@ Public Class NomenclatureForm
         Try
             ' Tag 0 creates a new component line; any other Tag value updates the existing one.
             If Me.Tag = 0 Then
-                If Not Creer(IDTextBoxX.Text, SUBPRODID_txt.Text, Qte_DoubleInput.Value) Then Exit Sub
+                If Not NomenclatureModule.Creer(IDTextBoxX.Text, SUBPRODID_txt.Text, Qte_DoubleInput.Value) Then Exit Sub
             Else
-                If Not Modifier(IDTextBoxX.Text, SUBPRODID_txt.Text, Qte_DoubleInput.Value) Then Exit Sub
+                If Not NomenclatureModule.Modifier(IDTextBoxX.Text, SUBPRODID_txt.Text, Qte_DoubleInput.Value) Then Exit Sub
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -20,6 +20,24 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
+
+        Public Property BackgroundImageStore As Image
+            Get
+                Return BackgroundImage
+            End Get
+            Set(value As Image)
+                BackgroundImage = value
+            End Set
+        End Property
+
+        Public Property BackgroundImageLayoutStore As ImageLayout
+            Get
+                Return BackgroundImageLayout
+            End Get
+            Set(value As ImageLayout)
+                BackgroundImageLayout = value
+            End Set
+        End Property
     End Class
 
     Public Class LabelControl
@@ -147,6 +165,15 @@ Namespace DevExpress.XtraEditors
 
     Public Class ToggleSwitch
         Inherits CheckBox
+
+        Public Property IsOn As Boolean
+            Get
+                Return Checked
+            End Get
+            Set(value As Boolean)
+                Checked = value
+            End Set
+        End Property
     End Class
 
     Public Class PictureEdit

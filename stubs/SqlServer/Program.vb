@@ -43,7 +43,7 @@ Module Program
             End Using
             Dim q = "`" & name.Replace("`", "``") & "`"
             Using c As New MySqlCommand("SET SESSION sql_mode = 'MSSQL,NO_BACKSLASH_ESCAPES', NAMES utf8mb4 COLLATE utf8mb4_uca1400_as_ci; CREATE DATABASE " & q &
-                                        "; USE " & q & "; CREATE TABLE DISABLED_TRIGGERS (NAME VARCHAR(128) PRIMARY KEY)", db)
+                                        "; USE " & q, db)
                 c.ExecuteNonQuery()
             End Using
             Dim n = 0

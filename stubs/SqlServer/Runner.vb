@@ -45,6 +45,7 @@ Public Class Parser
     End Function
 
     Private Function ParseStmt() As Stmt
+        If p >= L.Count Then Throw New SqlFault(102, "Incorrect syntax near the end of the batch.", 15)
         Dim t = L(p)
         Dim nx = If(p + 1 < L.Count, L(p + 1), New Tok(TK.Semi, ";"))
         If t.IsW("IF") Then
@@ -160,15 +161,15 @@ Public Class Runner
                     Query(Rw(st), st)
                 Next
                 Return
-            Case "PRINT", "RECONFIGURE", "GO", "RETURN"
-                Return
+            Case "PRINT", "RECONFIGURE", "GO", "RETURN", "SP_CONFIGURE"
+                Return ' sp_configure: server options (language); this server always reads dd/MM/yyyy
             Case "EXEC", "EXECUTE"
                 If L.Count = 2 AndAlso L(1).Kind = TK.Group Then
                     Dim g = L(1).Kids
                     RunBatch(If(g.Count = 1 AndAlso g(0).Kind = TK.Str, g(0).Text, CStr(Scalar("SELECT " & Rw(g)))))
                     Return
                 End If
-                If u1 = "SP_CONFIGURE" Then Return ' server options (language): this server always reads dd/MM/yyyy
+                If u1 = "SP_CONFIGURE" Then Return
                 Throw New SqlFault(2812, "Could not find stored procedure '" & If(L.Count > 1, L(1).Text, "") & "'.")
             Case "BEGIN"
                 Query("START TRANSACTION", L) : Return
@@ -188,11 +189,24 @@ Public Class Runner
                 SetTrigger(L(k).IsW("ENABLE"), L(k + 2).Text, If(L(k + 2).IsW("ALL"), TableName(L), Nothing))
                 Return
             End If
+            ' ALTER COLUMN keeps the column's default in SQL Server; MariaDB's MODIFY would drop it
+            k = L.FindIndex(1, Function(x) x.IsW("ALTER"))
+            If k > 0 AndAlso k + 2 < L.Count AndAlso L(k + 1).IsW("COLUMN") AndAlso Not L.Any(Function(x) x.IsW("DEFAULT")) Then
+                Dim d = Scalar("SELECT COLUMN_DEFAULT FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = '" & TableName(L).Replace("'", "''") &
+                               "' AND COLUMN_NAME = '" & L(k + 2).Text.Replace("'", "''") & "'")
+                If d IsNot Nothing AndAlso Not IsDBNull(d) AndAlso CStr(d) <> "NULL" Then
+                    L = New List(Of Tok)(L)
+                    Dim at = If(L(L.Count - 1).Kind = TK.Semi, L.Count - 1, L.Count)
+                    L.InsertRange(at, {New Tok(TK.Word, "DEFAULT"), New Tok(TK.Group, "", TSql.Lex(CStr(d)))})
+                End If
+            End If
             If L.Any(Function(x) x.IsW("CHECK", "NOCHECK")) AndAlso Not L.Any(Function(x) x.IsW("ADD")) Then Return ' (re)enabling a constraint MariaDB always checks
             k = L.FindIndex(Function(x) x.IsW("DROP"))
             If k > 0 AndAlso k + 2 < L.Count AndAlso L(k + 1).IsW("CONSTRAINT") Then
-                Dim ty = Scalar("SELECT CONSTRAINT_TYPE FROM information_schema.TABLE_CONSTRAINTS WHERE CONSTRAINT_SCHEMA = DATABASE() AND TABLE_NAME = '" &
-                                TableName(L).Replace("'", "''") & "' AND CONSTRAINT_NAME = '" & L(k + 2).Text.Replace("'", "''") & "'")
+                Dim tn = TableName(L).Replace("'", "''"), cn = L(k + 2).Text.Replace("'", "''")
+                Dim ty = Scalar("SELECT CONSTRAINT_TYPE FROM information_schema.TABLE_CONSTRAINTS WHERE CONSTRAINT_SCHEMA = DATABASE() AND TABLE_NAME = '" & tn & "' AND CONSTRAINT_NAME = '" & cn &
+                                "' UNION SELECT 'PRIMARY KEY' FROM information_schema.STATISTICS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = '" & tn & "' AND INDEX_NAME = 'PRIMARY' AND INDEX_COMMENT = '" & cn & "'")
+                If CStr(ty) = "PRIMARY KEY" Then Query("ALTER TABLE `" & TableName(L) & "` DROP PRIMARY KEY", L) : Return
                 If ty Is Nothing OrElse IsDBNull(ty) Then Throw New SqlFault(3728, "'" & L(k + 2).Text & "' is not a constraint.")
                 Dim what = If(CStr(ty) = "FOREIGN KEY", "FOREIGN KEY", If(CStr(ty) = "CHECK", "CONSTRAINT", "INDEX"))
                 Query("ALTER TABLE `" & TableName(L) & "` DROP " & what & " `" & L(k + 2).Text & "`", L)
@@ -201,8 +215,11 @@ Public Class Runner
         End If
         If (u0 = "CREATE" OrElse u0 = "ALTER") AndAlso L.Count > 3 AndAlso L.Take(3).Any(Function(x) x.IsW("TRIGGER")) Then
             Dim ti = L.FindIndex(Function(x) x.IsW("TRIGGER"))
-            Dim nm = L.Skip(ti + 1).First(Function(x) x.IsName() AndAlso Not x.Text.Equals("dbo", StringComparison.OrdinalIgnoreCase)).Text
-            If L.Skip(ti + 1).Take(4).Any(Function(x) x.IsW("ON")) Then
+            Dim ni = ti + 1
+            If ni + 2 < L.Count AndAlso L(ni).IsW("IF") AndAlso L(ni + 1).IsW("NOT") Then ni += 3
+            If ni + 2 < L.Count AndAlso L(ni + 1).Kind = TK.Dot Then ni += 2
+            Dim nm = L(ni).Text
+            If ni + 1 < L.Count AndAlso L(ni + 1).IsW("ON") Then
                 ' A trigger in SQL Server's own form (statement-level, inserted/deleted): MariaDB keeps the
                 ' row-level trigger of the same name that the schema gives; an unknown one is refused.
                 If Scalar("SELECT COUNT(*) FROM information_schema.TRIGGERS WHERE TRIGGER_SCHEMA = DATABASE() AND TRIGGER_NAME = '" & nm.Replace("'", "''") & "'") > 0 AndAlso u0 = "ALTER" Then Return

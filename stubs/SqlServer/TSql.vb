@@ -228,7 +228,8 @@ Public Class TSql
         L = RewriteLevel(L, ddl, paramNames)
         If ddl Then L = RewriteTableDdl(L)
         If first = "CREATE" OrElse first = "DROP" OrElse first = "ALTER" Then L = RewriteIndexDdl(L)
-        If first = "UPDATE" Then L = RewriteUpdateFrom(L)
+        If first = "UPDATE" Then L = RewriteUpdateFrom(RewriteSetVar(L))
+        If L.Count > 1 AndAlso L(L.Count - 2).IsW("OPTION") AndAlso L(L.Count - 1).Kind = TK.Group Then L = L.Take(L.Count - 2).ToList()
         If first = "CREATE" AndAlso second = "OR" AndAlso L.Count > 2 AndAlso L(2).IsW("ALTER") Then L(2) = New Tok(TK.Word, "REPLACE")
         Return Emit(L)
     End Function
@@ -293,6 +294,16 @@ Public Class TSql
                 R.Add(New Tok(TK.Word, "sys_indexes"))
                 i += 3 : Continue While
             End If
+            ' INFORMATION_SCHEMA.x holds the current database only, as in SQL Server
+            If t.IsW("INFORMATION_SCHEMA") AndAlso nx IsNot Nothing AndAlso nx.Kind = TK.Dot AndAlso i + 2 < L.Count AndAlso L(i + 2).IsName() AndAlso
+                    (i + 3 >= L.Count OrElse L(i + 3).Kind <> TK.Dot) Then
+                Dim v = L(i + 2).Text.ToUpperInvariant()
+                Dim col = If(v = "TABLE_CONSTRAINTS" OrElse v = "REFERENTIAL_CONSTRAINTS", "CONSTRAINT_SCHEMA", If(v = "ROUTINES", "ROUTINE_SCHEMA", If(v = "TRIGGERS", "TRIGGER_SCHEMA", "TABLE_SCHEMA")))
+                R.Add(New Tok(TK.Group, "", Txt("SELECT * FROM information_schema." & v & " WHERE " & col & " = DATABASE()")))
+                Dim al = If(i + 3 < L.Count, L(i + 3), Nothing)
+                If al Is Nothing OrElse Not al.IsName() OrElse NotOperand.Contains(al.U()) OrElse al.IsW("GROUP", "ORDER", "CROSS", "FULL") Then R.Add(New Tok(TK.Ident, v))
+                i += 3 : Continue While
+            End If
             If t.Kind = TK.Word AndAlso nx IsNot Nothing AndAlso nx.Kind = TK.Group Then
                 Dim g = RewriteLevel(nx.Kids, ddl, pn)
                 Dim a = Args(g)
@@ -312,15 +323,20 @@ Public Class TSql
                     Case "CONCAT"
                         fn = "CONCAT_WS" : g.InsertRange(0, {New Tok(TK.Str, ""), New Tok(TK.Comma, ",")})
                     Case "FORMAT"
+                        ' FORMAT(x,'N2') in French: 1 234 567,89 (no-break space between thousands)
                         If a.Count = 2 AndAlso a(1).Count = 1 AndAlso a(1)(0).Kind = TK.Str AndAlso Regex.IsMatch(a(1)(0).Text, "^[NnFf]\d$") Then
-                            g = JoinArgs({a(0), New List(Of Tok) From {New Tok(TK.Num, a(1)(0).Text.Substring(1))}, New List(Of Tok) From {New Tok(TK.Str, "fr_FR")}})
+                            Dim inner = Txt("FORMAT(x, " & a(1)(0).Text.Substring(1) & ", 'de_DE')")
+                            inner(1).Kids.RemoveAt(0) : inner(1).Kids.InsertRange(0, a(0))
+                            Dim sep = If(a(1)(0).Text.ToUpperInvariant() = "F" & a(1)(0).Text.Substring(1), "", ChrW(160).ToString())
+                            fn = "REPLACE" : g = JoinArgs({inner, New List(Of Tok) From {New Tok(TK.Str, ".")}, New List(Of Tok) From {New Tok(TK.Str, sep)}})
                         End If
                     Case "OBJECT_ID"
                         Dim nm = NameExpr(a(0))
                         R.Add(New Tok(TK.Group, "", Txt("SELECT 1 FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = " & nm &
                             " UNION SELECT 1 FROM information_schema.TABLE_CONSTRAINTS WHERE CONSTRAINT_SCHEMA = DATABASE() AND CONSTRAINT_TYPE <> 'PRIMARY KEY' AND CONSTRAINT_NAME = " & nm &
                             " UNION SELECT 1 FROM information_schema.TRIGGERS WHERE TRIGGER_SCHEMA = DATABASE() AND TRIGGER_NAME = " & nm &
-                            " UNION SELECT 1 FROM information_schema.STATISTICS WHERE TABLE_SCHEMA = DATABASE() AND INDEX_NAME <> 'PRIMARY' AND INDEX_NAME = " & nm & " LIMIT 1")))
+                            " UNION SELECT 1 FROM information_schema.STATISTICS WHERE TABLE_SCHEMA = DATABASE() AND INDEX_NAME <> 'PRIMARY' AND INDEX_NAME = " & nm &
+                            " UNION SELECT 1 FROM information_schema.STATISTICS WHERE TABLE_SCHEMA = DATABASE() AND INDEX_NAME = 'PRIMARY' AND INDEX_COMMENT = " & nm & " LIMIT 1")))
                         i += 2 : Continue While
                     Case "COL_LENGTH"
                         R.Add(New Tok(TK.Group, "", Txt("SELECT COALESCE(CHARACTER_OCTET_LENGTH, NUMERIC_PRECISION, 8) FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = " &
@@ -471,7 +487,7 @@ Public Class TSql
             Case "float" : Return Txt("DOUBLE")
             Case "real" : Return Txt("FLOAT")
             Case "nvarchar", "varchar" : Return Txt(If(isMax, "LONGTEXT", "VARCHAR" & If(sz = "", "(1)", sz)))
-            Case "nchar", "char" : Return Txt("CHAR" & sz)
+            Case "nchar", "char" : Return Txt(If(size IsNot Nothing AndAlso Val(sz.Trim("("c, ")"c)) > 255, "VARCHAR", "CHAR") & sz)
             Case "ntext", "text", "xml" : Return Txt("LONGTEXT")
             Case "image" : Return Txt("LONGBLOB")
             Case "varbinary" : Return Txt(If(isMax, "LONGBLOB", "VARBINARY" & If(sz = "", "(1)", sz)))
@@ -493,7 +509,9 @@ Public Class TSql
         Dim seed As String = Nothing
         Dim R = MapTypes(L, seq, seed)
         If seq Then
-            ' AS type is dropped above; CACHE (with or without size) -> NOCACHE
+            ' AS type is dropped above; CACHE (with or without size) -> NOCACHE, so that the
+            ' sequence table shows the current value to every session
+            If L(0).IsW("CREATE") AndAlso Not R.Any(Function(x) x.IsW("CACHE", "NOCACHE")) Then R.Add(New Tok(TK.Word, "NOCACHE"))
             Dim S As New List(Of Tok)
             For k = 0 To R.Count - 1
                 If R(k).IsW("CACHE") Then
@@ -571,6 +589,15 @@ Public Class TSql
             If t.IsW("CONSTRAINT") AndAlso k + 2 < L.Count AndAlso L(k + 2).IsW("DEFAULT") AndAlso prev IsNot Nothing AndAlso Not prev.IsW("ADD") Then
                 k += 2 : Continue While
             End If
+            ' CONSTRAINT n PRIMARY KEY (…): MariaDB names every primary key PRIMARY; n is kept as its comment
+            If t.IsW("CONSTRAINT") AndAlso k + 4 < L.Count AndAlso L(k + 2).IsW("PRIMARY") AndAlso L(k + 3).IsW("KEY") Then
+                Dim g = L.FindIndex(k + 4, Function(x) x.Kind = TK.Group)
+                If g > 0 Then
+                    R.AddRange(L.GetRange(k, g - k + 1).Where(Function(x) Not x.IsW("CLUSTERED", "NONCLUSTERED")))
+                    R.Add(New Tok(TK.Word, "COMMENT")) : R.Add(New Tok(TK.Str, L(k + 1).Text))
+                    k = g + 1 : Continue While
+                End If
+            End If
             If t.IsW("IDENTITY") Then
                 If k + 1 < L.Count AndAlso L(k + 1).Kind = TK.Group Then
                     seed = Args(L(k + 1).Kids)(0).FirstOrDefault()?.Text
@@ -613,6 +640,25 @@ Public Class TSql
             Dim w = R.FindIndex(Function(x) x.IsW("WITH"))
             If w > 0 Then R = R.Take(w).ToList()
         End If
+        Return R
+    End Function
+
+    ' UPDATE t SET @v = c = expr  ->  UPDATE t SET c = (@v := expr)
+    Private Shared Function RewriteSetVar(L As List(Of Tok)) As List(Of Tok)
+        Dim R As New List(Of Tok)(L)
+        Dim k = 1
+        While k + 3 < R.Count
+            If R(k).Kind = TK.Var AndAlso R(k + 1).IsOp("=") AndAlso R(k + 2).IsName() AndAlso R(k + 3).IsOp("=") AndAlso (R(k - 1).IsW("SET") OrElse R(k - 1).Kind = TK.Comma) Then
+                Dim e = R.FindIndex(k + 4, Function(x) x.Kind = TK.Comma OrElse x.IsW("WHERE", "OPTION", "FROM"))
+                If e < 0 Then e = R.Count
+                Dim g As New List(Of Tok) From {R(k), New Tok(TK.Op, ":=")}
+                g.AddRange(R.GetRange(k + 4, e - k - 4))
+                Dim col = R(k + 2)
+                R.RemoveRange(k, e - k)
+                R.InsertRange(k, {col, New Tok(TK.Op, "="), New Tok(TK.Group, "", g)})
+            End If
+            k += 1
+        End While
         Return R
     End Function
 

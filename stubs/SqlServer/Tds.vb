@@ -123,7 +123,7 @@ Public Class TdsSession
             Using c As New MySqlCommand("SET SESSION sql_mode = 'MSSQL,NO_BACKSLASH_ESCAPES', NAMES utf8mb4 COLLATE utf8mb4_uca1400_as_ci; SET SESSION TRANSACTION ISOLATION LEVEL READ COMMITTED", db)
                 c.ExecuteNonQuery()
             End Using
-            If database <> "" Then UseDatabase(database)
+            If database <> "" Then UseDatabase(database, True)
         Catch ex As Exception
             Console.Error.WriteLine("login: " & ex.Message)
             w.Message(&HAA, 4060, 1, 11, "Cannot open database """ & database & """ requested by the login. The login failed.")
@@ -148,8 +148,9 @@ Public Class TdsSession
         Return True
     End Function
 
-    Private Sub UseDatabase(name As String)
-        Using c As New MySqlCommand("CREATE TABLE IF NOT EXISTS `" & name.Replace("`", "``") & "`.DISABLED_TRIGGERS (NAME VARCHAR(128) PRIMARY KEY); USE `" & name.Replace("`", "``") & "`", db)
+    Private Sub UseDatabase(name As String, Optional login As Boolean = False)
+        Dim q = "`" & name.Replace("`", "``") & "`"
+        Using c As New MySqlCommand(If(login, "CREATE TABLE IF NOT EXISTS " & q & ".DISABLED_TRIGGERS (NAME VARCHAR(128) PRIMARY KEY); ", "") & "USE " & q, db)
             c.ExecuteNonQuery()
         End Using
     End Sub
@@ -186,10 +187,10 @@ Public Class TdsSession
             Dim nl = r.U16()
             Dim proc = If(nl = &HFFFF, "#" & r.U16(), r.UStr(nl))
             r.U16()
-            Dim vals As New List(Of Object), names As New List(Of String)
+            Dim vals As New List(Of Object), names As New List(Of String), missing As String = Nothing
             While r.Pos < p.Length AndAlso p(r.Pos) <> &H80 AndAlso p(r.Pos) <> &HFF AndAlso p(r.Pos) <> &HFE
                 names.Add(r.UStr(r.B()))
-                r.B()
+                If (r.B() And 2) <> 0 AndAlso missing Is Nothing Then missing = names.Last()
                 vals.Add(r.Value())
             End While
             If proc = "#10" OrElse proc.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
@@ -199,7 +200,12 @@ Public Class TdsSession
                     If TypeOf v Is String Then v = TSql.IsoDate(CStr(v))
                     prm(names(i).ToLowerInvariant()) = v
                 Next
-                Run(w, CStr(vals(0)), prm, True)
+                If missing IsNot Nothing Then
+                    w.Message(&HAA, 8178, 1, 16, "The parameterized query '(" & CStr(vals(1)) & ")" & CStr(vals(0)) & "' expects the parameter '" & missing & "', which was not supplied.")
+                    w.Done(&HFF, &H3, 0, 0)
+                Else
+                    Run(w, CStr(vals(0)), prm, True)
+                End If
                 w.B(&H79) : w.I32(0)
                 w.Done(&HFE, 0, 0, 0)
             Else
@@ -455,6 +461,7 @@ Public Class TdsWriter
         Bytes(Encoding.Unicode.GetBytes(s))
     End Sub
     Sub BVar(s As String)
+        If s.Length > 255 Then s = s.Substring(0, 255)
         B(CByte(s.Length)) : UStr(s)
     End Sub
 
@@ -506,7 +513,8 @@ Public Class TdsWriter
         Dim t = c.Type
         If t Is GetType(Boolean) Then Return Wire.Bit
         If t Is GetType(SByte) OrElse t Is GetType(Byte) OrElse t Is GetType(Short) OrElse t Is GetType(UShort) OrElse t Is GetType(Integer) Then Return Wire.Int4
-        If t Is GetType(UInteger) OrElse t Is GetType(Long) OrElse t Is GetType(ULong) Then
+        If t Is GetType(UInteger) OrElse t Is GetType(Long) OrElse t Is GetType(ULong) OrElse (t Is GetType(Decimal) AndAlso c.Scale = 0 AndAlso
+                rows.All(Function(r) IsDBNull(r(i)) OrElse (Convert.ToDecimal(r(i)) >= Long.MinValue AndAlso Convert.ToDecimal(r(i)) <= Long.MaxValue))) Then
             ' COUNT(*), sequence values…: int as SQL Server gives them, while every value fits
             Return If(rows.All(Function(r) IsDBNull(r(i)) OrElse (Convert.ToDecimal(r(i)) >= Integer.MinValue AndAlso Convert.ToDecimal(r(i)) <= Integer.MaxValue)), Wire.Int4, Wire.Int8)
         End If

@@ -1,0 +1,328 @@
+Imports System.Reflection
+
+''' <summary>
+''' Sales and purchase documents (FormEffet) opened as their menu opens them: tiers pick, line entry,
+''' save and re-save, payment, printing, journal, statement; then the rules of the document code.
+''' </summary>
+<TestFixture>
+Public Class DocumentsTests
+
+    Private Shared ReadOnly Property P As Principale
+        Get
+            Return MIMENIA.My.MyProject.Forms.Principale
+        End Get
+    End Property
+
+    Private Shared Function Appeler(ByVal cible As Object, ByVal methode As String, ParamArray args() As Object) As Object
+        Return cible.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
+    End Function
+
+    ''' <summary>Runs one of Principale's menu handlers and returns the MDI child it opened.</summary>
+    Private Shared Function Menu(Of T As Form)(ByVal handler As String) As T
+        Dim avant = P.MdiChildren.ToList()
+        Appeler(P, handler, P, EventArgs.Empty)
+        Return P.MdiChildren.OfType(Of T).Except(avant.OfType(Of T)).Single()
+    End Function
+
+    ''' <summary>
+    ''' Runs action while a timer answers its modal windows: message boxes with their first button
+    ''' (OK / Oui), the program's MsgBoxForm with OK, other windows through reponse, then closes them.
+    ''' Returns the message texts and window type names seen.
+    ''' </summary>
+    Private Shared Function Dialogues(ByVal action As Action, Optional ByVal reponse As Action(Of Form) = Nothing) As List(Of String)
+        Dim vus As New List(Of String)
+        Dim traites As New HashSet(Of Form)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick,
+            Sub()
+                Console.WriteLine("TICK " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType.Name & ":" & x.Modal & ":" & x.Visible)))
+                Dim f As Form = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not traites.Contains(x)).LastOrDefault
+                If f Is Nothing Then Return
+                traites.Add(f)
+                If f.GetType.Name = "MessageBoxForm" Then
+                    Dim champ = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    vus.Add("MsgBox: " & If(champ Is Nothing, "", champ.GetValue(f)))
+                    f.Controls.OfType(Of Button).First.PerformClick()
+                ElseIf TypeOf f Is MsgBoxForm Then
+                    vus.Add("MsgBoxForm")
+                    CType(f, MsgBoxForm).Button_OK.PerformClick()
+                Else
+                    vus.Add(f.GetType.Name)
+                    If reponse IsNot Nothing Then reponse(f)
+                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                End If
+            End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return vus
+    End Function
+
+    Private Shared Function Scalaire(ByVal sql As String, ParamArray values() As Object) As Object
+        Dim dt = TestDb.Query(sql, values)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+    End Function
+
+    Private Shared Function NouveauTiers(ByVal type As String) As String
+        Dim nom = TestDb.Unique("Tiers")
+        TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale, remise_globale) VALUES (@p0, @p1, 0, 0, 0)", type, nom)
+        Return nom
+    End Function
+
+    ''' <summary>An article with 100 in stock, sold at 100 and bought at an average of 50.</summary>
+    Private Shared Function NouvelArticle() As String
+        Dim libelle = TestDb.Unique("Art")
+        TestDb.Query("INSERT INTO STOCK (Reference, Libelle, BARCODE, Qt_Stock, prix_vente, prix_achat, prix_achat_moyen, TVA, Type, unite) VALUES (@p0, @p0, @p0, 100, 100, 50, 50, 19, 'Article', 'U')", libelle)
+        Return libelle
+    End Function
+
+    Private Shared Function Stock(ByVal libelle As String) As Double
+        Return CDbl(Scalaire("SELECT Qt_Stock FROM STOCK WHERE Libelle = @p0", libelle))
+    End Function
+
+    ''' <summary>Picks a row of a SelecteurForm the way typing its name and double-clicking does.</summary>
+    Private Shared Sub Choisir(ByVal f As Form, ByVal nom As String)
+        Dim s = CType(f, SelecteurForm)
+        s.Rechercher_txt.Text = nom
+        s.GetTableListe(s.TableName, s.FirstField, s.SecondField, nom)
+        Appeler(s, "GridControl1_DoubleClick", s, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Searches an article in the line dialog, picks it, sets the quantity and adds the line.</summary>
+    Private Shared Sub Ajouter(ByVal a As AjoutArticleEffetVente, ByVal libelle As String, ByVal qte As Double)
+        a.Rechercher_txt.Text = libelle
+        Appeler(a, "Timer1_Tick", a, EventArgs.Empty)
+        a.StockDataGridViewX.CurrentCell = a.StockDataGridViewX.Rows(0).Cells("libelle")
+        Appeler(a, "StockDataGridViewX_CellDoubleClick", a, New DataGridViewCellEventArgs(0, 0))
+        a.Quantite_dbl.Value = qte
+        a.Ajouter_btn.PerformClick()
+    End Sub
+
+    Private Shared Sub Selectionner(ByVal f As FormEffet, ByVal ligne As Integer)
+        f.Ligne_VenteDataGridViewX.CurrentCell = f.Ligne_VenteDataGridViewX.Rows(ligne).Cells("designation")
+    End Sub
+
+    Private Shared Sub ModifierQuantite(ByVal f As FormEffet, ByVal ligne As Integer, ByVal qte As Double)
+        Selectionner(f, ligne)
+        Dialogues(Sub() f.ModifierLigne_btn.PerformClick(),
+                  Sub(d)
+                      CType(d, AjoutArticleEffetVente).Quantite_dbl.Value = qte
+                      CType(d, AjoutArticleEffetVente).Ajouter_btn.PerformClick()
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The document job from its menu: tiers picked, lines a (2) and b (1) added, a changed to 3,
+    ''' b removed, saved, saved again.
+    ''' </summary>
+    Private Shared Function Piece(ByVal handler As String, ByVal tiers As String, ByVal a As String, ByVal b As String) As FormEffet
+        Dim f = Menu(Of FormEffet)(handler)
+        Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, tiers))
+        Assert.That(f.nom_client_txt.Text, [Is].EqualTo(tiers))
+        Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
+                  Sub(d)
+                      Ajouter(CType(d, AjoutArticleEffetVente), a, 2)
+                      Ajouter(CType(d, AjoutArticleEffetVente), b, 1)
+                  End Sub)
+        Assert.That(f.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(2))
+        ModifierQuantite(f, 0, 3)
+        Selectionner(f, 1)
+        Assert.That(Dialogues(Sub() f.SupprimerLigne_btn.PerformClick()), Has.Count.EqualTo(1))
+        Assert.That(f.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
+        Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+        Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+        Return f
+    End Function
+
+    Private Shared Sub Payer(ByVal f As FormEffet, ByVal montant As Double)
+        Dialogues(Sub() f.AjouterReg_btn.PerformClick(),
+                  Sub(d)
+                      CType(d, ReglementForm).DoubleInput1.Value = montant
+                      CType(d, ReglementForm).Enregistrer_btn.PerformClick()
+                  End Sub)
+    End Sub
+
+    <TearDown>
+    Public Sub FermerFenetres()
+        For Each f As Form In P.MdiChildren
+            If f.GetType.Name <> "Accueil" Then f.Close()
+        Next
+    End Sub
+
+    <Test>
+    Public Sub Bon_de_livraison_saisi_enregistre_deux_fois_paye_imprime()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
+        Dim id = f.IdTextBox.Text
+
+        ' 3 x 100, no VAT (VENTE TTC off), cash stamp 1 % + 0.01.
+        Dim effet = TestDb.Query("SELECT * FROM EFFET WHERE ID = @p0", id)
+        Assert.That(effet.Rows(0)("type_effet"), [Is].EqualTo("Bon de livraison"))
+        Assert.That(effet.Rows(0)("net_payer"), [Is].EqualTo(303.01).Within(0.001))
+        Assert.That(TestDb.Query("SELECT Quantite FROM LIGNE_EFFET WHERE EFFETID = @p0", id).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))), [Is].EqualTo({3.0}))
+        Assert.That(Stock(a), [Is].EqualTo(97))
+        Assert.That(Stock(b), [Is].EqualTo(100))
+        Assert.That(Scalaire("SELECT SUM(M.Quantite) FROM STOCK_MOVE M INNER JOIN LIGNE_EFFET L ON M.LIGNE_EFFET_ID = L.ID WHERE L.EFFETID = @p0", id), [Is].EqualTo(-3))
+
+        Payer(f, 100)
+        Dim reg = TestDb.Query("SELECT MONTANT, SENS FROM REGLEMENT WHERE Piece_id = @p0", id)
+        Assert.That(reg.Rows.Count, [Is].EqualTo(1))
+        Assert.That(reg.Rows(0)("MONTANT"), [Is].EqualTo(100))
+        Assert.That(reg.Rows(0)("SENS"), [Is].EqualTo(1))
+        Assert.That(f.ResteDoubleInput.Value, [Is].EqualTo(203.01).Within(0.001))
+
+        Dim fichier = IO.Path.Combine(IO.Path.GetTempPath(), "Bon de livraison.txt")
+        IO.File.Delete(fichier)
+        f.ImprimerSide_btn.PerformClick()
+        Assert.That(IO.File.ReadAllText(fichier), Does.Contain(f.Num_venteTextBox.Text).And.Contain(client).And.Contain(a))
+    End Sub
+
+    <Test>
+    Public Sub Bon_de_reception_entre_le_stock_et_se_paie_en_decaissement()
+        Dim fournisseur = NouveauTiers("FOURNISSEUR"), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Piece("NouveauBonDeReceptionToolStripMenuItem_Click", fournisseur, a, b)
+        Dim id = f.IdTextBox.Text
+
+        ' Bought at the average price, 3 x 50 + stamp.
+        Assert.That(Scalaire("SELECT net_payer FROM EFFET WHERE ID = @p0", id), [Is].EqualTo(151.51).Within(0.001))
+        Assert.That(Stock(a), [Is].EqualTo(103))
+        Assert.That(Stock(b), [Is].EqualTo(100))
+        Assert.That(Scalaire("SELECT COUNT(*) FROM STOCK_MOVE M INNER JOIN LIGNE_EFFET L ON M.LIGNE_EFFET_ID = L.ID WHERE L.EFFETID = @p0", id), [Is].EqualTo(1))
+
+        Payer(f, 51.51)
+        Assert.That(Scalaire("SELECT SENS FROM REGLEMENT WHERE Piece_id = @p0", id), [Is].EqualTo(-1))
+        Assert.That(f.ResteDoubleInput.Value, [Is].EqualTo(100).Within(0.001))
+
+        Dim fichier = IO.Path.Combine(IO.Path.GetTempPath(), "Bon de reception.txt")
+        IO.File.Delete(fichier)
+        f.ImprimerSide_btn.PerformClick()
+        Assert.That(IO.File.ReadAllText(fichier), Does.Contain(f.Num_venteTextBox.Text))
+    End Sub
+
+    <Test>
+    Public Sub Journal_des_ventes_liste_et_rouvre_la_piece_dont_la_modification_ajuste_le_stock()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim id = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b).IdTextBox.Text
+
+        Dim liste = Menu(Of ListeAchats)("JournalDesBonsDeVenteToolStripMenuItem_Click")
+        Assert.That(liste.Name, [Is].EqualTo("ListeVentes"))
+        liste.Client_txt.Text = client
+        Assert.That(liste.EffetDataGridViewX.RowCount, [Is].EqualTo(1))
+        Assert.That(liste.EffetDataGridViewX.Rows(0).Cells("ID").Value.ToString, [Is].EqualTo(id))
+
+        Dim avant = P.MdiChildren.ToList()
+        Appeler(liste, "Edit_btn_Click", liste, EventArgs.Empty)
+        Dim f = P.MdiChildren.OfType(Of FormEffet).Except(avant.OfType(Of FormEffet)).Single()
+        Assert.That(f.Tag, [Is].EqualTo(1))
+        Assert.That(f.Type_effetLabel1.Text, [Is].EqualTo("Bon de livraison"))
+        Assert.That(f.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
+        Assert.That(f.Net_payerDoubleInput.Value, [Is].EqualTo(303.01).Within(0.001))
+
+        ModifierQuantite(f, 0, 4)
+        Dialogues(Sub() f.Enregistrer_btn.PerformClick())
+        Assert.That(Stock(a), [Is].EqualTo(96))
+        Assert.That(Scalaire("SELECT SUM(M.Quantite) FROM STOCK_MOVE M INNER JOIN LIGNE_EFFET L ON M.LIGNE_EFFET_ID = L.ID WHERE L.EFFETID = @p0", id), [Is].EqualTo(-4))
+        Assert.That(Scalaire("SELECT net_payer FROM EFFET WHERE ID = @p0", id), [Is].EqualTo(404.01).Within(0.001))
+    End Sub
+
+    <Test>
+    Public Sub Etat_du_client_montre_la_piece_et_son_reglement()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
+        Payer(f, 100)
+
+        Dim etat = Menu(Of EtatTiersForm)("SituationDesClientsToolStripMenuItem_Click")
+        Dialogues(Sub() etat.SelectClient_btn.PerformClick(),
+                  Sub(d)
+                      CType(d, ChoixClientForm).nom_txt.Text = client
+                      CType(d, ChoixClientForm).Select_btn.PerformClick()
+                  End Sub)
+        Assert.That(etat.nom_client_txt.Text, [Is].EqualTo(client))
+        Dim lignes = etat.GET_ETAT_TIERSDataGridViewX.Rows.Cast(Of DataGridViewRow)
+        Assert.That(lignes.Any(Function(r) r.Cells("IDEFFET").Value.ToString = f.IdTextBox.Text), [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub Supprimer_une_ligne_enregistree_rend_le_stock_et_son_mouvement()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
+        Selectionner(f, 0)
+        Assert.That(Dialogues(Sub() f.SupprimerLigne_btn.PerformClick()), [Is].EqualTo({"MsgBoxForm"}))
+        Assert.That(f.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(0))
+        Assert.That(Stock(a), [Is].EqualTo(100))
+        Assert.That(Scalaire("SELECT COUNT(*) FROM LIGNE_EFFET WHERE EFFETID = @p0", f.IdTextBox.Text), [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub Vente_refusee_au_dela_du_stock_et_enregistrement_refuse_sans_tiers()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle()
+        Dim f = Menu(Of FormEffet)("NouveauBonDeLivraisonToolStripMenuItem_Click")
+        Assert.That(Dialogues(Sub() f.AjouterLigne_btn.PerformClick()), [Is].EqualTo({"MsgBox: Vous devez choisir un Tiers"}))
+        Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, client))
+        Dim vus = Dialogues(Sub() f.AjouterLigne_btn.PerformClick(), Sub(d) Ajouter(CType(d, AjoutArticleEffetVente), a, 150))
+        Assert.That(vus, Does.Contain("MsgBox: La quantite est <= 0"))
+        Assert.That(f.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(0))
+        Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: Le montant doit etre > 0"}))
+    End Sub
+
+    <Test>
+    Public Sub Facture_generee_du_bon_de_livraison_compte_les_quantites_facturees()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim bl = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
+        Assert.That(bl.GenererFact_btn.Visible, [Is].True)
+        Dim avant = P.MdiChildren.ToList()
+        bl.GenererFact_btn.PerformClick()
+        Dim fv = P.MdiChildren.OfType(Of FormEffet).Except(avant.OfType(Of FormEffet)).Single()
+        Assert.That(fv.Type_effetLabel1.Text, [Is].EqualTo("Facture de vente"))
+        Assert.That(fv.AssocieTextBoxX.Text, [Is].EqualTo(bl.IdTextBox.Text))
+        Assert.That(fv.Net_payerDoubleInput.Value, [Is].EqualTo(303.01).Within(0.001))
+        Dialogues(Sub() fv.Enregistrer_btn.PerformClick())
+        Assert.That(Scalaire("SELECT QT_INVOICED FROM LIGNE_EFFET WHERE EFFETID = @p0", bl.IdTextBox.Text), [Is].EqualTo(3))
+        ' An invoice does not move stock again.
+        Assert.That(Stock(a), [Is].EqualTo(97))
+    End Sub
+
+    <Test>
+    Public Sub Recuperer_reprend_les_lignes_d_un_bon_de_livraison_dans_une_facture()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim bl = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
+        Dim fv = Menu(Of FormEffet)("NouvelleFactureDeVenteToolStripMenuItem_Click")
+        Dialogues(Sub() fv.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, client))
+        Dialogues(Sub() fv.Recuperer_btn.PerformClick(),
+                  Sub(d)
+                      Dim r = CType(d, RecuperationForm)
+                      Assert.That(r.EffetDataGridViewX.RowCount, [Is].EqualTo(1))
+                      Assert.That(r.Ligne_EffetDataGridViewX.RowCount, [Is].EqualTo(1))
+                      r.ChargerDonnees_btn.PerformClick()
+                  End Sub)
+        Assert.That(fv.AssocieTextBoxX.Text, [Is].EqualTo(bl.IdTextBox.Text))
+        Assert.That(fv.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
+        Assert.That(fv.Net_payerDoubleInput.Value, [Is].EqualTo(303.01).Within(0.001))
+    End Sub
+
+    <Test>
+    Public Sub Journal_des_reglements_liste_le_reglement_de_la_piece()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Payer(Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b), 42)
+        Dim liste = Menu(Of ListeReglements)("JournalRecettesDépencesToolStripMenuItem_Click")
+        Dim table = CType(liste.ReglementsGridControl.DataSource, DataTable)
+        Assert.That(table.Rows.Cast(Of DataRow).Any(Function(r) r("Nom").ToString = client AndAlso CDbl(r("Montant")) = 42), [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub Etat_des_ventes_liste_les_lignes_de_la_periode()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim num = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b).Num_venteTextBox.Text
+        Dim etat = Menu(Of ETAT_VETE_FORM)("JournalDesVentesParArticleToolStripMenuItem_Click")
+        etat.Numero_txt.Text = num
+        etat.Actualiser_btn.PerformClick()
+        Dim table = CType(etat.Etat_DataGridViewX.DataSource, DataTable)
+        Assert.That(table.Rows.Count, [Is].EqualTo(1))
+        Assert.That(table.Rows(0)("PRODDESIGN"), [Is].EqualTo(a))
+        Assert.That(table.Rows(0)("QTE"), [Is].EqualTo(3))
+    End Sub
+End Class

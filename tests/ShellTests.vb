@@ -1,0 +1,383 @@
+Imports System.Reflection
+Imports Microsoft.Win32
+
+''' <summary>
+''' The shell: start-up behind the licence check, login, rights, users, parameters, numbering,
+''' company, and the main window's menu handlers, each run the way its menu runs it.
+''' </summary>
+<TestFixture>
+Public Class ShellTests
+
+    Private Shared ReadOnly Property P As Principale
+        Get
+            Return MIMENIA.My.MyProject.Forms.Principale
+        End Get
+    End Property
+
+    ''' <summary>Calls one of Principale's handlers as its menu item would.</summary>
+    Private Shared Sub Clic(ByVal handler As String)
+        GetType(Principale).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(P, {P, EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Appeler(ByVal cible As Object, ByVal methode As String, ParamArray args() As Object)
+        cible.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
+    End Sub
+
+    ''' <summary>
+    ''' Runs action while a timer answers every modal window it opens, topmost first: message boxes
+    ''' with their first button (OK / Oui), other windows through reponse, then closed. Returns what
+    ''' was seen: "MsgBox: text" or the window's type name.
+    ''' </summary>
+    Private Shared Function Dialogues(ByVal action As Action, Optional ByVal reponse As Action(Of Form) = Nothing) As List(Of String)
+        Dim vus As New List(Of String)
+        Dim traites As New HashSet(Of Form)
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick,
+            Sub()
+                Dim f As Form = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso Not traites.Contains(x)).LastOrDefault
+                If f Is Nothing Then Return
+                traites.Add(f)
+                If f.GetType.Name = "MessageBoxForm" Then
+                    Dim champ = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    vus.Add("MsgBox: " & If(champ Is Nothing, "", champ.GetValue(f)))
+                    f.Controls.OfType(Of Button).First.PerformClick()
+                Else
+                    vus.Add(f.GetType.Name)
+                    If reponse IsNot Nothing Then reponse(f)
+                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                End If
+            End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return vus
+    End Function
+
+    Private Shared Function Erreurs(ByVal vus As List(Of String)) As IEnumerable(Of String)
+        Return vus.Where(Function(v) v.StartsWith("MsgBox: Invalid") OrElse v.Contains("Exception"))
+    End Function
+
+    <TearDown>
+    Public Sub FermerFenetres()
+        For Each f As Form In P.MdiChildren
+            If f.GetType.Name <> "Accueil" Then f.Close()
+        Next
+    End Sub
+
+    <Test>
+    Public Sub Demarrage_licence_absente_barres_desactivees_puis_login_et_accueil()
+        Dim vus = Dialogues(Sub() P.Show(),
+                            Sub(f)
+                                If TypeOf f Is LoginForm Then
+                                    Assert.That(CType(f, LoginForm).Connecter("Admin", "admin"), [Is].True)
+                                    f.DialogResult = DialogResult.OK
+                                End If
+                            End Sub)
+        Assert.That(vus.Take(2), [Is].EqualTo({"ActivationForm", "LoginForm"}))
+        Assert.That(P.mblnFullVersion, [Is].False)
+        Assert.That(P.MenuStrip1.Enabled, [Is].False)
+        Assert.That(P.ToolStrip1.Enabled, [Is].False)
+        Assert.That(P.user_lbl.Text, [Is].EqualTo("Utilisateur: Admin"))
+        Assert.That(P.MdiChildren.Select(Function(f) f.GetType.Name), Has.Member("Accueil"))
+        Assert.That(Erreurs(vus), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Activation_codes_faux_refuses_et_retires()
+        Dim Reussi As Boolean = New ActivationForm().Activer("ABCDEFGHIJKLMNOPQRST", "00", "00")
+        Assert.That(Reussi, [Is].False)
+        Assert.That(P.mblnFullVersion, [Is].False)
+        Using k As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\" & P.kstrRegSubKeyName)
+            Assert.That(k.GetValue("USERID"), [Is].Null)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub Licence_essai_expiree_au_dela_de_la_periode()
+        Dim cle As String = P.txtPassPhrase
+        Dim d As Date = Today.AddDays(-(P.mintTrialPeriod + 10))
+        Dim crypt As New Encryption.Symmetric(Encryption.Symmetric.Provider.Rijndael, True)
+        Using k As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\" & P.kstrRegSubKeyName)
+            k.SetValue("UserSettings", crypt.Encrypt(New Encryption.Data(d.Day.ToString), New Encryption.Data(cle)).ToHex)
+            k.SetValue("operatingsystem", crypt.Encrypt(New Encryption.Data(d.Month.ToString), New Encryption.Data(cle)).ToHex)
+            k.SetValue("GUID", crypt.Encrypt(New Encryption.Data(d.Year.ToString), New Encryption.Data(cle)).ToHex)
+            k.DeleteValue("Enable", False)
+        End Using
+        rc2.btnApplicationStatus()
+        Assert.That(P.mintUsedTrialDays, [Is].EqualTo(P.mintTrialPeriod + 10))
+        Assert.That(P.mblnInTrial, [Is].False)
+        Assert.That(P.mblnFullVersion, [Is].False)
+        Using k As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\" & P.kstrRegSubKeyName, True)
+            Assert.That(k.GetValue("Enable"), [Is].EqualTo("1"))
+            For Each v In {"UserSettings", "operatingsystem", "GUID", "Enable"}
+                k.DeleteValue(v, False)
+            Next
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub Login_mot_de_passe_faux_refuse()
+        Assert.That(New LoginForm().Connecter("Admin", "faux"), [Is].False)
+        Assert.That(MIMENIA.My.MySettings.Default.UserName, [Is].EqualTo("Admin"))
+    End Sub
+
+    <Test>
+    Public Sub Verrouiller_redemande_le_login()
+        Dim vus = Dialogues(Sub() Clic("VérrouillerToolStripMenuItem_Click"),
+                            Sub(f)
+                                If TypeOf f Is LoginForm Then
+                                    Assert.That(MIMENIA.My.MySettings.Default.UserName, [Is].EqualTo(""))
+                                    CType(f, LoginForm).Connecter("Admin", "admin")
+                                End If
+                            End Sub)
+        Assert.That(vus, Has.Member("LoginForm"))
+        Assert.That(MIMENIA.My.MySettings.Default.UserName, [Is].EqualTo("Admin"))
+        Assert.That(P.con.State, [Is].EqualTo(ConnectionState.Open))
+    End Sub
+
+    <Test>
+    Public Sub HideMenus_suit_les_droits_du_nom_exact()
+        Dim nom As String = TestDb.Unique("u")
+        TestDb.Query("INSERT INTO USERS (Nom, motdepasse, fonction, PNumerotation) VALUES (@p0, '', '', 1)", nom)
+        TestDb.Query("INSERT INTO USERS (Nom, motdepasse, fonction, PEntreprise) VALUES (@p0, '', '', 1)", nom & "2")
+        Try
+            P.InformationDeLentrepriseToolStripMenuItem.Available = True
+            P.ParametresToolStripMenuItem.Available = False
+            Appeler(P, "HideMenus", nom)
+            Assert.That(P.InformationDeLentrepriseToolStripMenuItem.Available, [Is].False)
+            Assert.That(P.ParametresToolStripMenuItem.Available, [Is].True)
+            Assert.That(P.UtilisateursToolStripMenuItem.Available, [Is].False)
+        Finally
+            TestDb.Query("DELETE FROM USERS WHERE Nom IN (@p0, @p1)", nom, nom & "2")
+            Appeler(P, "HideMenus", "Admin")
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub Utilisateur_cree_puis_modifie_depuis_la_liste()
+        Dim nom As String = TestDb.Unique("vendeur")
+        Dim liste As New ListeUtilisateurs
+        liste.Show()
+        Try
+            Dim vus = Dialogues(Sub() liste.Add_btn.PerformClick(),
+                                Sub(f)
+                                    Dim u = CType(f, UtilisateurForm)
+                                    u.NomTextBoxX.Text = nom
+                                    u.MotdepasseTextBoxX.Text = "1234"
+                                    u.FonctionTextBoxX.Text = "Vendeur"
+                                    u.PNumerotationCheckBox.Checked = True
+                                    u.Enregistrer_btn.PerformClick()
+                                End Sub)
+            Assert.That(Erreurs(vus), [Is].Empty)
+            Dim row = TestDb.Query("SELECT * FROM USERS WHERE Nom = @p0", nom)(0)
+            Assert.That(CBool(row("PNumerotation")), [Is].True)
+            Assert.That(CBool(row("PEntreprise")), [Is].False)
+
+            liste.Client_txt.Text = nom
+            vus = Dialogues(Sub() liste.Edit_btn.PerformClick(),
+                            Sub(f)
+                                Dim u = CType(f, UtilisateurForm)
+                                Assert.That(u.PNumerotationCheckBox.Checked, [Is].True)
+                                u.PEntrepriseCheckBox.Checked = True
+                                u.Enregistrer_btn.PerformClick()
+                            End Sub)
+            Assert.That(vus, Has.Member("UtilisateurForm"))
+            Assert.That(CBool(TestDb.Query("SELECT PEntreprise FROM USERS WHERE Nom = @p0", nom)(0)(0)), [Is].True)
+            Assert.That(New LoginForm().Connecter(nom, "1234"), [Is].True)
+        Finally
+            New LoginForm().Connecter("Admin", "admin")
+            TestDb.Query("DELETE FROM USERS WHERE Nom = @p0", nom)
+            liste.Close()
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub Parametres_enregistres_sans_toucher_les_autres_colonnes()
+        Dim avant = Parametre.GetByDESIGPAR("VENTE TTC")(0)
+        Dim prec = Parametre.GetByDESIGPAR("TTC precision")(0)
+        Dim f As New ParametresForm
+        f.Show()
+        Try
+            Assert.That(f.VenteTTC_Check.Checked, [Is].EqualTo(CBool(avant("VALPAR_BIT"))))
+            f.VenteTTC_Check.Checked = Not f.VenteTTC_Check.Checked
+            f.TTC_Numric.Value = If(prec("VALPAR") = 3, 2, 3)
+            Dim vus = Dialogues(Sub() f.Enregistrer_btn.PerformClick())
+            Assert.That(vus, [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+            Dim apres = Parametre.GetByDESIGPAR("VENTE TTC")(0)
+            Assert.That(CBool(apres("VALPAR_BIT")), [Is].EqualTo(Not CBool(avant("VALPAR_BIT"))))
+            Assert.That(apres("VALPAR_STRING").ToString, [Is].EqualTo(avant("VALPAR_STRING").ToString))
+            Assert.That(Parametre.GetByDESIGPAR("TTC precision")(0)("VALPAR"), [Is].EqualTo(f.TTC_Numric.Value))
+        Finally
+            f.Close()
+            For Each r In {avant, prec}
+                TestDb.Query("UPDATE PARAMETRES SET VALPAR = @p0, VALPAR_BIT = @p1 WHERE DESIGPAR = @p2", r("VALPAR"), r("VALPAR_BIT"), r("DESIGPAR"))
+            Next
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub Numerotation_modifiee_depuis_les_parametres()
+        Dim f As New ParametresForm
+        f.Show()
+        Dim grille = f.NumerotationDataGridViewX
+        grille.CurrentCell = grille.Rows(0).Cells("champs")
+        Dim champ As String = grille.Rows(0).Cells("champs").Value
+        Dim ancien As Object = grille.Rows(0).Cells("prefix").Value
+        Try
+            Dim vus = Dialogues(Sub() f.ModifierNumerotation_btn.PerformClick(),
+                                Sub(d)
+                                    Dim n = CType(d, NumerotationLigneForm)
+                                    n.prefix_txt.Text = "T9"
+                                    n.Enregistrer_btn.PerformClick()
+                                End Sub)
+            Assert.That(Erreurs(vus), [Is].Empty)
+            Assert.That(TestDb.Query("SELECT prefix FROM Numerotation WHERE champs = @p0", champ)(0)(0), [Is].EqualTo("T9"))
+        Finally
+            f.Close()
+            TestDb.Query("UPDATE Numerotation SET prefix = @p0 WHERE champs = @p1", ancien, champ)
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub Favoris_groupe_renomme_et_ses_boutons_charges()
+        Dim f As New ParametresForm
+        f.Show()
+        Dim ancien = POS.Charger_FAVS()(0)
+        Try
+            f.FAV_1_btn.PerformClick()
+            Assert.That(f.fav_id_txt.Text, [Is].EqualTo(ancien("FAVID").ToString))
+            f.fav_selected_txt.Text = "Boissons"
+            Dialogues(Sub() f.Savz_fav_btn.PerformClick())
+            Assert.That(f.FAV_1_btn.Text, [Is].EqualTo("Boissons"))
+            Dim ligne1 = POS.Charger_BTN_by_FAVID(ancien("FAVID")).Select("BTNID = 1")
+            Assert.That(f.PROD_BTN_1_btn.Text, [Is].EqualTo(If(ligne1.Length > 0, ligne1(0)("LIBELLE").ToString, "")))
+        Finally
+            f.Close()
+            POS.FAV_EDIT(ancien("FAVID").ToString, ancien("LIBELLE").ToString)
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub Entreprise_enregistree_avec_son_logo()
+        Dim ent = Entreprise.GetTop_1()(0)
+        Dim nom As String = TestDb.Unique("Societe")
+        Try
+            Dim vus = Dialogues(Sub() Clic("InformationDeLentrepriseToolStripMenuItem_Click"),
+                                Sub(f)
+                                    Dim n = CType(f, nis_2_txt)
+                                    Assert.That(n.Nom_txt.Text, [Is].EqualTo(ent("Nom").ToString))
+                                    n.Nom_txt.Text = nom
+                                    n.logo_pic.Image = New Bitmap(4, 4)
+                                    n.Enregistrer_btn.PerformClick()
+                                End Sub)
+            Assert.That(Erreurs(vus), [Is].Empty)
+            Dim lue As New nis_2_txt
+            LoadForm(lue, Entreprise.GetTop_1())
+            Assert.That(lue.Nom_txt.Text, [Is].EqualTo(nom))
+            Assert.That(lue.logo_pic.Image, [Is].Not.Null)
+            Assert.That(lue.RC_txt.Text, [Is].EqualTo(ent("RC").ToString))
+        Finally
+            TestDb.Query("UPDATE ENTREPRISE SET Nom = @p0, logo = NULL WHERE id = @p1", ent("Nom"), ent("id"))
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub Couleur_creee_depuis_son_menu()
+        Dim nom As String = TestDb.Unique("Rouge")
+        Dim vus = Dialogues(Sub() Clic("CouleurDeProduitsToolStripMenuItem_Click"),
+                            Sub(f)
+                                If TypeOf f Is CouleurForm Then
+                                    CType(f, CouleurForm).LibelleTextBoxX.Text = nom
+                                    CType(f, CouleurForm).Enregistrer_btn.PerformClick()
+                                End If
+                            End Sub)
+        Assert.That(vus.Where(Function(v) Not v.StartsWith("MsgBox")), [Is].EqualTo({"SelecteurForm", "CouleurForm"}))
+        Assert.That(TestDb.Query("SELECT COULEUR FROM COULEUR WHERE COULEUR = @p0", nom).Rows.Count, [Is].EqualTo(1))
+        TestDb.Query("DELETE FROM COULEUR WHERE COULEUR = @p0", nom)
+    End Sub
+
+    <Test>
+    Public Sub Depot_choisi_dans_la_liste_ouvert_pour_modification()
+        Dim code As String = ""
+        Dim vus = Dialogues(Sub() Clic("ListeDesDépôtsToolStripMenuItem_Click"),
+                            Sub(f)
+                                If TypeOf f Is SelecteurForm Then
+                                    Appeler(f, "GridControl1_DoubleClick", f, EventArgs.Empty)
+                                ElseIf TypeOf f Is DepotForm Then
+                                    code = CType(f, DepotForm).DEPCODE_txt.Text
+                                    Assert.That(f.Tag, [Is].EqualTo(1))
+                                End If
+                            End Sub)
+        Assert.That(vus, [Is].EqualTo({"SelecteurForm", "DepotForm"}))
+        Assert.That(TestDb.Query("SELECT ID FROM DEPOT WHERE DEPCODE = @p0", code).Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    ''' <summary>Each menu handler opens the window of its job, with no error shown.</summary>
+    <TestCase("QuantitésParTaillesToolStripMenuItem_Click", "ListeStockTailleForm")>
+    <TestCase("ListeDesMouvementsDeStockToolStripMenuItem_Click", "MouvementStock_Form")>
+    <TestCase("ChargesToolStripMenuItem_Click", "ListeReglements")>
+    <TestCase("TailleDeProduitsToolStripMenuItem_Click", "TailleListe")>
+    <TestCase("TypeDeChargesToolStripMenuItem_Click", "TypeListe")>
+    <TestCase("CréerUnDépôtToolStripMenuItem_Click", "DepotForm")>
+    <TestCase("RéceptionsToolStripMenuItem_Click", "Liste_Reception")>
+    <TestCase("NouvelleRéceptionToolStripMenuItem_Click", "FormEffet")>
+    <TestCase("ListeDesLivreurToolStripMenuItem_Click", "ListeClients")>
+    <TestCase("StatistiquesToolStripMenuItem_Click", "TBForm")>
+    <TestCase("ValiderLesPiècesDeLaJournéeToolStripMenuItem_Click", "ValiderPieceJourForm")>
+    <TestCase("AProposDeNousToolStripMenuItem_Click", "AboutBox1")>
+    <TestCase("UtilisateursToolStripMenuItem_Click", "ListeUtilisateurs")>
+    <TestCase("NumérotationToolStripMenuItem_Click", "ParametresForm")>
+    <TestCase("ActiverMIMENIAToolStripMenuItem_Click", "ActivationForm")>
+    Public Sub Menu_ouvre_sa_fenetre(ByVal handler As String, ByVal fenetre As String)
+        Dim vus = Dialogues(Sub() Clic(handler))
+        Assert.That(vus.Concat(P.MdiChildren.Select(Function(f) f.GetType.Name)), Has.Member(fenetre))
+        Assert.That(Erreurs(vus), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Livreur_cree_avec_le_type_LIVREUR()
+        Dim vus = Dialogues(Sub() Clic("AddLivreur_Click"),
+                            Sub(f) Assert.That(CType(f, ClientForm).TypeTiersTextBoxX.Text, [Is].EqualTo("LIVREUR")))
+        Assert.That(vus, [Is].EqualTo({"ClientForm"}))
+    End Sub
+
+    <Test>
+    Public Sub BDD_MAJ_puis_executer_SQL_et_reindexer()
+        Dim vus = Dialogues(Sub() Clic("BDDMAJToolStripMenuItem_Click"),
+                            Sub(f)
+                                Dim i = CType(f, ImportOldBDDForm)
+                                i.Historique_txt.Text = "SELECT COUNT(*) AS nb FROM USERS"
+                                i.Button1.PerformClick()
+                                Assert.That(i.resutl_txt.Text, Does.Contain("nb"))
+                                i.reindex_btn.PerformClick()
+                            End Sub)
+        Assert.That(vus, Has.Member("ImportOldBDDForm"))
+        Assert.That(Erreurs(vus), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Parametres_de_connexion_ecrits_et_utilisables()
+        Dim avant As String = MIMENIA.My.MySettings.Default.MIMENIAConnectionString
+        Try
+            Dim vus = Dialogues(Sub() Appeler(New LoginForm, "Connexion_btn_Click", Nothing, EventArgs.Empty),
+                                Sub(f)
+                                    Dim c = CType(f, ConnectionString)
+                                    Assert.That(c.Server_txt.Text, [Is].EqualTo(MIMENIA.My.MySettings.Default.Serveur))
+                                    c.Ok_btn.PerformClick()
+                                End Sub)
+            Assert.That(vus, [Is].EqualTo({"ConnectionString"}))
+            Dim chaine As String = MIMENIA.My.MySettings.Default.MIMENIAConnectionString
+            Assert.That(chaine, Does.StartWith("Provider=SQLOLEDB;Data Source=" & MIMENIA.My.MySettings.Default.Serveur & ";"))
+            Using c As New SqlConnection(chaine.Substring(chaine.IndexOf(";") + 1))
+                c.Open()
+            End Using
+        Finally
+            MIMENIA.My.MySettings.Default.MIMENIAConnectionString = avant
+            MIMENIA.My.MySettings.Default.Save()
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,250 @@
+Imports System.Reflection
+
+''' <summary>
+''' Products and stock: each job run from the menu handler or button that opens it, its dialogs
+''' filled in turn as a user would.
+''' </summary>
+<TestFixture>
+Public Class StockTests
+
+    Private Shared ReadOnly Property P As Principale
+        Get
+            Return MIMENIA.My.MyProject.Forms.Principale
+        End Get
+    End Property
+
+    ''' <summary>Runs a form's handler (menu item or button) as its event does.</summary>
+    Private Shared Sub Clic(ByVal cible As Object, ByVal handler As String)
+        cible.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, {cible, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs action while a timer answers the modal windows it opens, newest first: message boxes
+    ''' with their first button (Oui / OK), the others with the next step in turn, then closed if
+    ''' still open. Returns the message box texts; a failed step fails the test afterwards.
+    ''' </summary>
+    Private Shared Function Dialogues(ByVal action As Action, ParamArray etapes() As Action(Of Form)) As List(Of String)
+        Dim messages As New List(Of String)
+        Dim suite As New Queue(Of Action(Of Form))(etapes)
+        Dim vus As New HashSet(Of Form)
+        Dim echec As Exception = Nothing
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick,
+            Sub()
+                Dim f = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not vus.Contains(x)).LastOrDefault
+                If f Is Nothing Then Return
+                vus.Add(f)
+                If f.GetType.Name = "MessageBoxForm" Then
+                    messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                    f.Controls.OfType(Of Button).First.PerformClick()
+                Else
+                    Try
+                        If suite.Count > 0 Then suite.Dequeue()(f)
+                    Catch ex As Exception
+                        If echec Is Nothing Then echec = ex
+                    End Try
+                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                End If
+            End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+        If echec IsNot Nothing Then Throw New Exception("étape: " & echec.ToString)
+        Assert.That(messages.Where(Function(m) m.StartsWith("Invalid")), [Is].Empty)
+        Return messages
+    End Function
+
+    ''' <summary>Makes the first row whose column holds valeur the current row.</summary>
+    Private Shared Sub Choisir(ByVal g As DataGridView, ByVal colonne As String, ByVal valeur As Object)
+        Dim r = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(colonne).Value.ToString = valeur.ToString)
+        g.CurrentCell = r.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+    End Sub
+
+    ''' <summary>A step that picks a row in SelecteurForm, as a double-click does.</summary>
+    Private Shared Function Prendre(ByVal colonne As String, ByVal valeur As Object) As Action(Of Form)
+        Return Sub(f)
+                   Dim s = CType(f, SelecteurForm)
+                   Choisir(s.TableGridView, colonne, valeur)
+                   Clic(s, "GridControl1_DoubleClick")
+               End Sub
+    End Function
+
+    Private Shared Function NouvelArticle(ByVal libelle As String, ByVal qte As Double) As Integer
+        Article.Creer("", "", libelle, qte, qte, "", 0, 0, 10, 0, 0, 0, 0, 0, 4, 0, 0, 0, "", "", "", "", "", "Article", "", 0, False, 1, "", 0, False, 0, False, 0)
+        Return TestDb.Query("SELECT ID FROM STOCK WHERE libelle=@p0", libelle).Rows(0)("ID")
+    End Function
+
+    <TearDown>
+    Public Sub Fermer()
+        With MIMENIA.My.MyProject.Forms.ListeProduits
+            .nom_txt.Text = ""
+            .En_repture_check.Checked = False
+            .Disponible_check.Checked = False
+        End With
+        For Each f As Form In P.MdiChildren
+            If Not TypeOf f Is Accueil Then f.Close()
+        Next
+    End Sub
+
+    <Test>
+    Public Sub Produit_cree_puis_edite_avec_lot_taille_composant_liste_et_filtre()
+        Dim nom = TestDb.Unique("Produit"), fam = TestDb.Unique("Fam"), lotCode = TestDb.Unique("L"), tailleNom = TestDb.Unique("T")
+        Dim compoId = NouvelArticle(TestDb.Unique("Compo"), 0)
+        Taille.Creer(tailleNom)
+        Dim tailleId = TestDb.Query("SELECT ID FROM TAILLE WHERE TAILLE=@p0", tailleNom).Rows(0)("ID").ToString
+        Dim ttc As Double
+
+        ' Toolbar "Ajouter un nouvel article": price, VAT picked from TVA, family made and picked, unit, image.
+        Dialogues(Sub() P.AddArticleside_btn_Click(P, EventArgs.Empty),
+                  Sub(f)
+                      Dim pf = CType(f, ProduitForm)
+                      pf.LibelleTextBoxX.Text = nom
+                      pf.Prix_achatDoubleInput.Value = 80
+                      pf.Prix_venteDoubleInput.Value = 100
+                      Clic(pf, "SelectTVA_btn_Click")
+                      Clic(pf, "AddFamille_btn_Click")
+                      Clic(pf, "listeUnites_bnt_Click")
+                      pf.Logo_Picture.Image = New Bitmap(4, 4)
+                      ttc = pf.TTC1_Double.Value
+                      Clic(pf, "Enregistrer_btn_Click")
+                  End Sub,
+                  Prendre("TVA", 19),
+                  Sub(f)
+                      Dim lf = CType(f, ListeFamille)
+                      lf.Libelle_txt.Text = fam
+                      Clic(lf, "Enregistrer_btn_Click")
+                      Choisir(lf.Familles_DataGridViewX, "Libelle", fam)
+                      Clic(lf, "Select_btn_Click")
+                  End Sub,
+                  Prendre("CODE", "Kg"))
+        Dim s = TestDb.Query("SELECT * FROM STOCK WHERE libelle=@p0", nom).Rows(0)
+        Assert.That({s("prix_vente"), s("TVA"), s("famille"), s("unite"), s("prix_achat_moyen"), s("pourcentage")}, [Is].EqualTo({100, 19, fam, "Kg", 80, 25}))
+        Assert.That(s("PRIMAGE"), [Is].Not.EqualTo(DBNull.Value))
+        Assert.That(ttc, [Is].EqualTo(119).Within(0.0001))
+
+        ' Listed and edited from ListeProduits: a lot, a size stock and a component are added, the price changed.
+        Dim liste = MIMENIA.My.MyProject.Forms.ListeProduits
+        liste.nom_txt.Text = nom
+        Assert.That(liste.StockDataGridViewX.RowCount, [Is].EqualTo(1))
+        Dim grilles As Integer() = Nothing
+        Dialogues(Sub() Clic(liste, "Edit_btn_Click"),
+                  Sub(f)
+                      Dim pf = CType(f, ProduitForm)
+                      ttc = pf.TTC1_Double.Value
+                      Clic(pf, "AddLot_btn_Click")
+                      pf.manageTaille_check.Checked = True
+                      Clic(pf, "Add_Taille_btn_Click")
+                      Clic(pf, "ADD_SUBPROD_btn_Click")
+                      grilles = {pf.StockDataGridViewX.RowCount, pf.StockTaille_datagridview.RowCount, pf.Nomenclature_Grid.RowCount}
+                      pf.Prix_venteDoubleInput.Value = 120
+                      Clic(pf, "Enregistrer_btn_Click")
+                  End Sub,
+                  Sub(f)
+                      Dim lf = CType(f, LotForm)
+                      lf.CODELOT_txt.Text = lotCode
+                      lf.Qt_LotDoubleInput.Value = 5
+                      Clic(lf, "Enregistrer_btn_Click_1")
+                  End Sub,
+                  Sub(f)
+                      Dim tf = CType(f, TailleStockForm)
+                      tf.taille_id_txt.Text = tailleId
+                      tf.Qt_LotDoubleInput.Value = 3
+                      Clic(tf, "Enregistrer_btn_Click_1")
+                  End Sub,
+                  Sub(f)
+                      Dim nf = CType(f, NomenclatureForm)
+                      nf.SUBPRODID_txt.Text = compoId
+                      nf.Qte_DoubleInput.Value = 2
+                      Clic(nf, "Ajouter_btn_Click")
+                  End Sub)
+        Assert.That(ttc, [Is].EqualTo(119).Within(0.0001))
+        Assert.That(grilles, [Is].EqualTo({1, 1, 1}))
+        Dim id = s("ID")
+        s = TestDb.Query("SELECT * FROM STOCK WHERE ID=@p0", id).Rows(0)
+        Assert.That({s("prix_vente"), s("IsParLot"), s("manageTaille"), s("famille")}, [Is].EqualTo({120, True, True, fam}))
+        Assert.That(TestDb.Query("SELECT CODELOT, QTE FROM LOT WHERE PRODID=@p0", id).Rows(0).ItemArray, [Is].EqualTo({lotCode, 5}))
+        Assert.That(TestDb.Query("SELECT QTE FROM STOCK_TAILLE WHERE PRODID=@p0 AND TAILLEID=@p1", id, tailleId).Rows(0)(0), [Is].EqualTo(3))
+        Assert.That(TestDb.Query("SELECT QTE FROM NOMENCLATURE WHERE PRODID=@p0 AND SUBPRODID=@p1", id, compoId).Rows(0)(0), [Is].EqualTo(2))
+
+        ' Filters: the product has no stock of its own, so it is out of stock, not available.
+        liste.En_repture_check.Checked = True
+        Assert.That(liste.StockDataGridViewX.RowCount, [Is].EqualTo(1))
+        liste.En_repture_check.Checked = False
+        liste.Disponible_check.Checked = True
+        Assert.That(liste.StockDataGridViewX.RowCount, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub Famille_creee_depuis_son_menu()
+        Dim fam = TestDb.Unique("Fam")
+        Dialogues(Sub() Clic(P, "FamillesDesProduitsToolStripMenuItem_Click"),
+                  Sub(f)
+                      Dim lf = CType(f, ListeFamille)
+                      lf.Libelle_txt.Text = fam
+                      lf.ShowInPOS_check.Checked = True
+                      Clic(lf, "Enregistrer_btn_Click")
+                  End Sub)
+        Assert.That(TestDb.Query("SELECT SHOWINPOS FROM FAMILLE_ARTICLE WHERE Libelle=@p0", fam).Rows(0)(0), [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub Taille_creee_depuis_son_menu()
+        Dim t = TestDb.Unique("T")
+        Dialogues(Sub() Clic(P, "TailleDeProduitsToolStripMenuItem_Click"),
+                  Sub(f) Clic(f, "Nouveau_btn_Click"),
+                  Sub(f)
+                      CType(f, TailleForm).LibelleTextBoxX.Text = t
+                      Clic(f, "Enregistrer_btn_Click")
+                  End Sub)
+        Assert.That(TestDb.Query("SELECT * FROM TAILLE WHERE TAILLE=@p0", t).Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub Couleur_creee_depuis_son_menu()
+        Dim c = TestDb.Unique("C")
+        Dialogues(Sub() Clic(P, "CouleurDeProduitsToolStripMenuItem_Click"),
+                  Sub(f)
+                  End Sub,
+                  Sub(f)
+                      CType(f, CouleurForm).LibelleTextBoxX.Text = c
+                      Clic(f, "Enregistrer_btn_Click")
+                  End Sub)
+        Assert.That(TestDb.Query("SELECT * FROM COULEUR WHERE COULEUR=@p0", c).Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub Depot_cree_depuis_son_menu()
+        Dim code = TestDb.Unique("D")
+        Dialogues(Sub() Clic(P, "CréerUnDépôtToolStripMenuItem_Click"),
+                  Sub(f)
+                      Dim df = CType(f, DepotForm)
+                      df.DEPCODE_txt.Text = code
+                      df.DEPINTITULE_txt.Text = "Dépôt " & code
+                      Clic(df, "Enregistrer_btn_Click_1")
+                  End Sub)
+        Assert.That(TestDb.Query("SELECT DEPINTITULE FROM DEPOT WHERE DEPCODE=@p0", code).Rows(0)(0), [Is].EqualTo("Dépôt " & code))
+    End Sub
+
+    ''' <summary>Stock > Inventaires > Nouveau: a counted line sets the product's stock to the count.</summary>
+    <Test>
+    Public Sub Inventaire_fixe_le_stock_compte()
+        Dim id = NouvelArticle(TestDb.Unique("Inv"), 10)
+        Clic(P, "InventairesToolStripMenuItem_Click")
+        Clic(P.MdiChildren.OfType(Of ListeInventaires).First, "Nouveau_btn_Click")
+        Dim entete = P.MdiChildren.OfType(Of InventaireEnteteForm).Last
+        Dialogues(Sub() Clic(entete, "AjouterLigne_btn_Click"),
+                  Sub(f)
+                      Dim inv = CType(f, InventaireForm)
+                      Clic(inv, "SelectTypeDepence_btn_Click")
+                      inv.Qte_Stock_new_db.Value = 7
+                      Clic(inv, "Enregistrer_btn_Click")
+                  End Sub,
+                  Prendre("ID", id))
+        Dialogues(Sub() Clic(entete, "Enregistrer_btn_Click"))
+        Assert.That(TestDb.Query("SELECT Qt_Stock FROM STOCK WHERE ID=@p0", id).Rows(0)(0), [Is].EqualTo(7))
+        Assert.That(TestDb.Query("SELECT QTEPHYSIQUEF FROM INVENTAIRE_LIGNE WHERE ARTID=@p0 AND INVID=@p1", id, entete.INVID_txt.Text).Rows(0)(0), [Is].EqualTo(7))
+    End Sub
+End Class

@@ -4,4 +4,4 @@ set -e
 cd "$(dirname "$0")"
 bash stubs/SqlServer/start.sh
 dotnet build 001_MIMENIA/src/MIMENIA.vbproj -nologo -v q
-MONO_IOMAP=all exec xvfb-run -a -s "-screen 0 1600x1000x24" mono 001_MIMENIA/src/bin/Debug/MIMENIA.exe
+LANG=fr_FR.UTF-8 MONO_IOMAP=all exec xvfb-run -a -s "-screen 0 1600x1000x24" mono 001_MIMENIA/src/bin/Debug/MIMENIA.exe

@@ -146,6 +146,19 @@ Public Class DocumentsTests
                   End Sub)
     End Sub
 
+    ''' <summary>The main window is shown as at start-up (licence check, then login) so its MDI children show.</summary>
+    <OneTimeSetUp>
+    Public Sub Demarrer()
+        If P.Visible Then Return
+        Dialogues(Sub() P.Show(),
+                  Sub(f)
+                      If TypeOf f Is LoginForm Then
+                          CType(f, LoginForm).Connecter("Admin", "admin")
+                          f.DialogResult = DialogResult.OK
+                      End If
+                  End Sub)
+    End Sub
+
     <TearDown>
     Public Sub FermerFenetres()
         For Each f As Form In P.MdiChildren

@@ -101,10 +101,12 @@ Public Class PosTests
     End Sub
 
     ''' <summary>Picks a row of the held-notes, ticket or article list (Entrée in that window).</summary>
-    Private Shared Sub Liste(ByVal d As Form, ByVal valeur As String)
+    Private Shared Sub Liste(ByVal d As Form, ByVal valeur As Object)
         Dim l = CType(d, POSListeTiquetsForm)
         If TypeOf d Is ComptoirListProduct Then l.Recherche_txt.Text = valeur
-        Dim r = l.ArticleGridView.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("ID").Value.ToString = valeur OrElse x.Cells("Libelle").Value.ToString = valeur)
+        Dim colonne = If(TypeOf d Is ComptoirListProduct, "Libelle", "ID")
+        Dim r = l.ArticleGridView.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(x) x.Cells(colonne).Value.ToString = valeur.ToString)
+        If r Is Nothing Then Return
         l.ArticleGridView.CurrentCell = r.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
         l.sELECTIONNER = True
     End Sub
@@ -139,11 +141,11 @@ Public Class PosTests
     End Function
 
     ''' <summary>Runs a Principale menu handler, answering its dialogs, and returns the sale window it opened.</summary>
-    Private Shared Function Menu(Of T As Form)(ByVal handler As String, ParamArray reponses() As Object) As T
+    Private Shared Function Menu(Of T As Form)(ByVal handler As String, ParamArray etapes() As Object) As T
         Dim avant = P.MdiChildren.ToList()
         Dim n = 0
         Dialogues(Sub() Appeler(P, handler, P, EventArgs.Empty), Sub(d)
-                                                                     Reponses(reponses(n))(d)
+                                                                     Reponses(etapes(n)).Invoke(d)
                                                                      n += 1
                                                                  End Sub)
         Return P.MdiChildren.OfType(Of T).Except(avant.OfType(Of T)).Single()
@@ -190,6 +192,19 @@ Public Class PosTests
         CompteModule.Creer(caisse, 0, Now, True)
         Return caisse
     End Function
+
+    ''' <summary>The main window is shown as at start-up (licence check, then login) so its MDI children show.</summary>
+    <OneTimeSetUp>
+    Public Sub Demarrer()
+        If P.Visible Then Return
+        Dialogues(Sub() P.Show(),
+                  Sub(f)
+                      If TypeOf f Is LoginForm Then
+                          CType(f, LoginForm).Connecter("Admin", "admin")
+                          f.DialogResult = DialogResult.OK
+                      End If
+                  End Sub)
+    End Sub
 
     <TearDown>
     Public Sub FermerFenetres()
@@ -273,11 +288,11 @@ Public Class PosTests
         VerifierVente(Vente(client), "Bon de livraison", client, a, b, "TICKET")
         Assert.That(Scalaire("SELECT pos_session_id FROM EFFET WHERE tiers = @p0", client).ToString, [Is].EqualTo(session))
         Assert.That(Dialogues(Sub() f.Close()), [Is].EqualTo({"MsgBoxForm"}))
-        Dim reponses = {session, "Fermer la session", "430"}
+        Dim etapes = {session, "Fermer la session", "430"}
         Dim n = 0
         Dialogues(Sub() Appeler(P, "SessionsDeCaisseToolStripMenuItem_Click", P, EventArgs.Empty),
                   Sub(d)
-                      Reponses(reponses(n))(d)
+                      Reponses(etapes(n)).Invoke(d)
                       n += 1
                   End Sub)
         Dim s = TestDb.Query("SELECT state, end_amount, compte_amount FROM POS_SESSION WHERE ID = @p0", session)
@@ -311,6 +326,14 @@ Public Class PosTests
         Assert.That(f.LigneArticles_Grid.RowCount, [Is].EqualTo(2))
         Payer(f.Ebcaisser_btn, client)
         VerifierVente(id, "Comptoir", client, a, b, "TICKET")
+        ' The paid ticket is found again in the ticket list, read only.
+        Dialogues(Sub() Clic(f.POSTiquetListe_btn), Sub(d)
+                                                        CType(d, POSListeTiquetsForm).Recherche_txt.Text = f.Num_effet_lbl.Text
+                                                        Liste(d, id)
+                                                    End Sub)
+        Assert.That(f.IdTextBox.Text, [Is].EqualTo(id))
+        Assert.That(f.LigneArticles_Grid.RowCount, [Is].EqualTo(2))
+        Assert.That(f.Vider_btn.Enabled, [Is].False)
     End Sub
 
     <Test>
@@ -354,5 +377,35 @@ Public Class PosTests
         Finally
             TestDb.Query("UPDATE PARAMETRES SET VALPAR_STRING = '' WHERE DESIGPAR = 'TICKETPRINTER'")
         End Try
+    End Sub
+
+    <Test>
+    Public Sub Salle_puis_table_creees_depuis_leurs_listes()
+        Dim salle = TestDb.Unique("Salle"), table = TestDb.Unique("Table")
+        Appeler(P, "SallesToolStripMenuItem_Click", P, EventArgs.Empty)
+        Dim salles = P.MdiChildren.OfType(Of SalleListeForm).Single
+        Dialogues(Sub() Appeler(salles, "Nouveau_btn_Click", salles, EventArgs.Empty),
+                  Sub(d)
+                      CType(d, SalleForm).LibelleTextBoxX.Text = salle
+                      Clic(CType(d, SalleForm).Enregistrer_btn)
+                  End Sub)
+        Dim idSalle = Scalaire("SELECT ID FROM RESTO_SALLE WHERE Libelle = @p0", salle)
+        Assert.That(CType(salles.TiersGridControl.DataSource, DataTable).Rows.Cast(Of DataRow).Any(Function(r) r("Libelle").ToString = salle), [Is].True)
+
+        Appeler(P, "TablesToolStripMenuItem_Click", P, EventArgs.Empty)
+        Dim tables = P.MdiChildren.OfType(Of TablesListeForm).Single
+        Dialogues(Sub() Appeler(tables, "Nouveau_btn_Click", tables, EventArgs.Empty),
+                  Sub(d)
+                      Dim t = CType(d, TableForm)
+                      Dialogues(Sub() Clic(t.SelectCompte_txt),
+                                Sub(s)
+                                    Dim sel = CType(s, SelecteurForm)
+                                    sel.GetTableListe(sel.TableName, sel.FirstField, sel.SecondField, salle)
+                                    Appeler(sel, "GridControl1_DoubleClick", sel, EventArgs.Empty)
+                                End Sub)
+                      t.LibelleTextBoxX.Text = table
+                      Clic(t.Enregistrer_btn)
+                  End Sub)
+        Assert.That(Scalaire("SELECT SALLEID FROM RESTO_TABLE WHERE Libelle = @p0", table), [Is].EqualTo(idSalle))
     End Sub
 End Class

@@ -163,7 +163,7 @@ Public Class ShellTests
         Dim liste As New ListeUtilisateurs
         liste.Show()
         Try
-            Dim vus = Dialogues(Sub() liste.Add_btn.PerformClick(),
+            Dim vus = Dialogues(Sub() Appeler(liste, "Add_btn_Click", liste, EventArgs.Empty),
                                 Sub(f)
                                     Dim u = CType(f, UtilisateurForm)
                                     u.NomTextBoxX.Text = nom
@@ -173,12 +173,12 @@ Public Class ShellTests
                                     u.Enregistrer_btn.PerformClick()
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
-            Dim row = TestDb.Query("SELECT * FROM USERS WHERE Nom = @p0", nom)(0)
+            Dim row = TestDb.Query("SELECT * FROM USERS WHERE Nom = @p0", nom).Rows(0)
             Assert.That(CBool(row("PNumerotation")), [Is].True)
             Assert.That(CBool(row("PEntreprise")), [Is].False)
 
             liste.Client_txt.Text = nom
-            vus = Dialogues(Sub() liste.Edit_btn.PerformClick(),
+            vus = Dialogues(Sub() Appeler(liste, "Edit_btn_Click", liste, EventArgs.Empty),
                             Sub(f)
                                 Dim u = CType(f, UtilisateurForm)
                                 Assert.That(u.PNumerotationCheckBox.Checked, [Is].True)
@@ -186,10 +186,10 @@ Public Class ShellTests
                                 u.Enregistrer_btn.PerformClick()
                             End Sub)
             Assert.That(vus, Has.Member("UtilisateurForm"))
-            Assert.That(CBool(TestDb.Query("SELECT PEntreprise FROM USERS WHERE Nom = @p0", nom)(0)(0)), [Is].True)
+            Assert.That(CBool(TestDb.Query("SELECT PEntreprise FROM USERS WHERE Nom = @p0", nom).Rows(0)(0)), [Is].True)
             Assert.That(New LoginForm().Connecter(nom, "1234"), [Is].True)
         Finally
-            New LoginForm().Connecter("Admin", "admin")
+            Call New LoginForm().Connecter("Admin", "admin")
             TestDb.Query("DELETE FROM USERS WHERE Nom = @p0", nom)
             liste.Close()
         End Try
@@ -197,8 +197,8 @@ Public Class ShellTests
 
     <Test>
     Public Sub Parametres_enregistres_sans_toucher_les_autres_colonnes()
-        Dim avant = Parametre.GetByDESIGPAR("VENTE TTC")(0)
-        Dim prec = Parametre.GetByDESIGPAR("TTC precision")(0)
+        Dim avant = Parametre.GetByDESIGPAR("VENTE TTC").Rows(0)
+        Dim prec = Parametre.GetByDESIGPAR("TTC precision").Rows(0)
         Dim f As New ParametresForm
         f.Show()
         Try
@@ -207,10 +207,10 @@ Public Class ShellTests
             f.TTC_Numric.Value = If(prec("VALPAR") = 3, 2, 3)
             Dim vus = Dialogues(Sub() f.Enregistrer_btn.PerformClick())
             Assert.That(vus, [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
-            Dim apres = Parametre.GetByDESIGPAR("VENTE TTC")(0)
+            Dim apres = Parametre.GetByDESIGPAR("VENTE TTC").Rows(0)
             Assert.That(CBool(apres("VALPAR_BIT")), [Is].EqualTo(Not CBool(avant("VALPAR_BIT"))))
             Assert.That(apres("VALPAR_STRING").ToString, [Is].EqualTo(avant("VALPAR_STRING").ToString))
-            Assert.That(Parametre.GetByDESIGPAR("TTC precision")(0)("VALPAR"), [Is].EqualTo(f.TTC_Numric.Value))
+            Assert.That(Parametre.GetByDESIGPAR("TTC precision").Rows(0)("VALPAR"), [Is].EqualTo(f.TTC_Numric.Value))
         Finally
             f.Close()
             For Each r In {avant, prec}
@@ -235,7 +235,7 @@ Public Class ShellTests
                                     n.Enregistrer_btn.PerformClick()
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
-            Assert.That(TestDb.Query("SELECT prefix FROM Numerotation WHERE champs = @p0", champ)(0)(0), [Is].EqualTo("T9"))
+            Assert.That(TestDb.Query("SELECT prefix FROM Numerotation WHERE champs = @p0", champ).Rows(0)(0), [Is].EqualTo("T9"))
         Finally
             f.Close()
             TestDb.Query("UPDATE Numerotation SET prefix = @p0 WHERE champs = @p1", ancien, champ)
@@ -246,7 +246,7 @@ Public Class ShellTests
     Public Sub Favoris_groupe_renomme_et_ses_boutons_charges()
         Dim f As New ParametresForm
         f.Show()
-        Dim ancien = POS.Charger_FAVS()(0)
+        Dim ancien = POS.Charger_FAVS().Rows(0)
         Try
             f.FAV_1_btn.PerformClick()
             Assert.That(f.fav_id_txt.Text, [Is].EqualTo(ancien("FAVID").ToString))
@@ -263,7 +263,7 @@ Public Class ShellTests
 
     <Test>
     Public Sub Entreprise_enregistree_avec_son_logo()
-        Dim ent = Entreprise.GetTop_1()(0)
+        Dim ent = Entreprise.GetTop_1().Rows(0)
         Dim nom As String = TestDb.Unique("Societe")
         Try
             Dim vus = Dialogues(Sub() Clic("InformationDeLentrepriseToolStripMenuItem_Click"),

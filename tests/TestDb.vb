@@ -7,6 +7,8 @@ Public Class TestDb
 
     <OneTimeSetUp>
     Public Sub SignIn()
+        Dim port = If(Environment.GetEnvironmentVariable("MIMENIA_SQL_PORT"), "1433")
+        MIMENIA.My.Settings.SetUserOverride("MIMENIAConnectionString", "Provider=SQLOLEDB;Data Source=127.0.0.1," & port & ";Initial Catalog=MIMENIA;User ID=sa;Password=sa;")
         Assert.That(MIMENIA.My.MyProject.Forms.LoginForm.Connecter("Admin", "admin"), [Is].True)
     End Sub
 

@@ -70,8 +70,8 @@ Public Class TiersTests
                   End Sub, AddressOf Ok)
         Dim dt = TestDb.Query("SELECT * FROM TIERS WHERE nom=@p0", nom)
         Assert.That(dt.Rows.Count, [Is].EqualTo(1))
-        Assert.That(dt(0)("TypeTiers"), [Is].EqualTo(type))
-        Assert.That(dt(0)("SoldeInitiale"), [Is].EqualTo(50))
+        Assert.That(dt.Rows(0)("TypeTiers"), [Is].EqualTo(type))
+        Assert.That(dt.Rows(0)("SoldeInitiale"), [Is].EqualTo(50))
 
         Menu(lister)
         Dim liste = Application.OpenForms.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = type)
@@ -89,9 +89,9 @@ Public Class TiersTests
                       c.Close()
                   End Sub, AddressOf Ok)
         dt = TestDb.Query("SELECT * FROM TIERS WHERE nom=@p0", nom)
-        Assert.That(dt(0)("ville"), [Is].EqualTo("Oran"))
-        Assert.That(dt(0)("Solde"), [Is].EqualTo(80))
-        Assert.That(dt(0)("SoldeInitiale"), [Is].EqualTo(50))
+        Assert.That(dt.Rows(0)("ville"), [Is].EqualTo("Oran"))
+        Assert.That(dt.Rows(0)("Solde"), [Is].EqualTo(80))
+        Assert.That(dt.Rows(0)("SoldeInitiale"), [Is].EqualTo(50))
 
         Dialogues(Sub() Clic(liste.Bar1, "Supprimer_btn"), AddressOf Oui)
         Assert.That(TestDb.Query("SELECT * FROM TIERS WHERE nom=@p0", nom).Rows.Count, [Is].EqualTo(0))
@@ -147,7 +147,7 @@ Public Class TiersTests
     Private Shared Function Produit() As String
         Dim libelle = TestDb.Unique("P")
         TestDb.Query("INSERT INTO STOCK (Libelle, prix_achat_moyen, Type, IsParLot, PIsActif) VALUES (@p0, 12.5, 'Article', 0, 1)", libelle)
-        Return CStr(TestDb.Query("SELECT ID FROM STOCK WHERE Libelle=@p0", libelle)(0)(0))
+        Return CStr(TestDb.Query("SELECT ID FROM STOCK WHERE Libelle=@p0", libelle).Rows(0)(0))
     End Function
 
     Private Shared Function NouveauBT() As BonTravailForm
@@ -177,12 +177,12 @@ Public Class TiersTests
         Assert.That(bt.Net_payerDoubleInput.Value, [Is].EqualTo(50))
         Dialogues(Sub() bt.Enregistrer_btn.PerformClick(), AddressOf Ok)
         Dim dt = TestDb.Query("SELECT * FROM BONTRAVAIL WHERE ID=@p0", CInt(bt.ID_txt.Text))
-        Assert.That(dt(0)("numero"), [Is].EqualTo(bt.Numero_txt.Text))
-        Assert.That(dt(0)("MONTANT"), [Is].EqualTo(50))
+        Assert.That(dt.Rows(0)("numero"), [Is].EqualTo(bt.Numero_txt.Text))
+        Assert.That(dt.Rows(0)("MONTANT"), [Is].EqualTo(50))
         dt = TestDb.Query("SELECT * FROM LIGNE_PRODUCTION WHERE BTID=@p0", CInt(bt.ID_txt.Text))
-        Assert.That(dt(0)("PRODID"), [Is].EqualTo(CInt(prodid)))
-        Assert.That(dt(0)("QTE"), [Is].EqualTo(4))
-        Assert.That(dt(0)("CRUMP"), [Is].EqualTo(12.5))
+        Assert.That(dt.Rows(0)("PRODID"), [Is].EqualTo(CInt(prodid)))
+        Assert.That(dt.Rows(0)("QTE"), [Is].EqualTo(4))
+        Assert.That(dt.Rows(0)("CRUMP"), [Is].EqualTo(12.5))
         bt.Close()
     End Sub
 
@@ -245,7 +245,7 @@ Public Class TiersTests
     Public Sub EtatTiers_AncienSoldeEtOperations()
         Dim nom = TestDb.Unique("E")
         TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale) VALUES ('CLIENT', @p0, 0, 12.5)", nom)
-        Dim id = CStr(TestDb.Query("SELECT ID FROM TIERS WHERE nom=@p0", nom)(0)(0))
+        Dim id = CStr(TestDb.Query("SELECT ID FROM TIERS WHERE nom=@p0", nom).Rows(0)(0))
         TestDb.Query("INSERT INTO REGLEMENT (Code_Tiers, Date_R, MONTANT, SENS, Libelle) VALUES (@p0, @p1, 10, 1, 'avant')", CInt(id), New Date(2024, 1, 10))
         TestDb.Query("INSERT INTO REGLEMENT (Code_Tiers, Date_R, MONTANT, SENS, Libelle) VALUES (@p0, @p1, 4, 1, 'pendant')", CInt(id), New Date(2024, 2, 10))
         ' A French culture writes 2.5 as "2,5" and the date as 01/02/2024.

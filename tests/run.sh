@@ -4,9 +4,13 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build MIMENIA.slnx -nologo -v q || exit 1
-export MIMENIA_DB_DIR=/tmp/mimenia-test-db MIMENIA_DB_FRESH=1
+# A fresh database of its own, on ports of its own, for every run.
+export MIMENIA_DB_DIR=/tmp/mimenia-test-db MIMENIA_DB_PORT=3317 MIMENIA_SQL_PORT=1443
+[ -f "$MIMENIA_DB_DIR/mysqld.pid" ] && kill "$(cat "$MIMENIA_DB_DIR/mysqld.pid")" 2>/dev/null && sleep 2
+pkill -f "SqlServer.dll --port $MIMENIA_SQL_PORT" 2>/dev/null
+rm -rf "$MIMENIA_DB_DIR"
 bash stubs/SqlServer/start.sh || exit 1
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=fr_FR.UTF-8
 nunit=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
 cp -r 001_MIMENIA/src/Etat "$(dirname "$nunit")/" 2>/dev/null
 mkdir -p tests/out

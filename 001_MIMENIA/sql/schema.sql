@@ -6,7 +6,7 @@
 -- Types: FLOAT(53) is SQL Server's float (a double in MariaDB); LONGBLOB holds SQL Server's image
 -- columns; numero_conteneur/numero_sceau are NVARCHAR(500) (MariaDB has no NCHAR(500)). Tables
 -- whose ids the code never supplies take them from sequences (seq_*), as the code expects.
--- Not made: the FULLTEXT index on STOCK(libelle) (never queried) and the foreign keys of
+-- Not made: the foreign keys of
 -- EFFET.SOURCE_DEPID/DEST_DEPID (the sale forms send '' for them, which is 0, no DEPOT).
 
 -- ============================================================ sequences
@@ -693,6 +693,10 @@ CREATE TABLE LISTECOLUMNS_VISIBILITE (
 CREATE TABLE DISABLED_TRIGGERS (
     [NAME] NVARCHAR(128) NOT NULL PRIMARY KEY
 );
+
+-- The upgrade's full-text index (never queried; its check looks for a name it never gives, so
+-- each later run of the upgrade reports it as already made).
+CREATE FULLTEXT INDEX ON STOCK(libelle) KEY INDEX PK_Stock;
 GO
 
 -- ============================================================ views (as the code defines them)

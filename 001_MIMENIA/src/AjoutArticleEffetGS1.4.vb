@@ -67,8 +67,8 @@ Partial Public Class AjoutArticleEffetGS1
             Me.StockDataGridViewX.Columns("BARCODE").Visible = True
 
             Me.StockDataGridViewX.Columns("famille").Visible = True
-            Me.StockDataGridViewX.Columns("libelle").Visible = True
-            Me.StockDataGridViewX.Columns("libelle").Width = 300
+            Me.StockDataGridViewX.Columns("Libelle").Visible = True
+            Me.StockDataGridViewX.Columns("Libelle").Width = 300
 
             Me.StockDataGridViewX.Columns("Qte").Visible = True
             Me.StockDataGridViewX.Columns("Qte").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight

@@ -15,8 +15,8 @@ Partial Public Class AjoutArticleEffetVente
         StockDataGridViewX.Columns("REF").Visible = True
         StockDataGridViewX.Columns("BARCODE").Visible = True
         StockDataGridViewX.Columns("famille").Visible = True
-        StockDataGridViewX.Columns("libelle").Visible = True
-        StockDataGridViewX.Columns("libelle").Width = 300
+        StockDataGridViewX.Columns("Libelle").Visible = True
+        StockDataGridViewX.Columns("Libelle").Width = 300
 
         StockDataGridViewX.Columns("Qte").Visible = True
         StockDataGridViewX.Columns("Qte").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight

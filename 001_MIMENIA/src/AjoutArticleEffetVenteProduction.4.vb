@@ -33,8 +33,8 @@ Partial Public Class AjoutArticleEffetVenteProduction
         ' missing name, and this tick then throws.
         Me.StockDataGridViewX.Columns("REF").Visible = True
         Me.StockDataGridViewX.Columns("famille").Visible = True
-        Me.StockDataGridViewX.Columns("libelle").Visible = True
-        Me.StockDataGridViewX.Columns("libelle").Width = 300
+        Me.StockDataGridViewX.Columns("Libelle").Visible = True
+        Me.StockDataGridViewX.Columns("Libelle").Width = 300
         Me.StockDataGridViewX.Columns("Qte").Visible = True
         Me.StockDataGridViewX.Columns("Qte").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         Me.StockDataGridViewX.Columns("Qte").DefaultCellStyle.Format = "# ##0.00"

@@ -20,7 +20,7 @@ Public Class ChoixClientForm
         ' These three names must exist in the data source, or Columns(name) returns Nothing and
         ' this line throws.
         TiersDataGridViewX.Columns("nom").Visible = True
-        TiersDataGridViewX.Columns("solde").Visible = True
+        TiersDataGridViewX.Columns("Solde").Visible = True
         TiersDataGridViewX.Columns("adresse").Visible = True
         If TiersDataGridViewX.RowCount > 0 Then
             TiersDataGridViewX.CurrentCell = TiersDataGridViewX.Rows(0).Cells.Item("nom")

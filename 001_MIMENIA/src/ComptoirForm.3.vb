@@ -105,6 +105,7 @@ Partial Public Class ComptoirForm
                                                  Table_Ligne.ElementAt(i).Item("MONTANT_TVA"))
                 .Cells("preparer").Value = Table_Ligne.ElementAt(i).Item("PREPARER")
                 .Cells("IDLigne").Value = Table_Ligne.ElementAt(i).Item("ID") : .Cells("to_update").Value = "ok"
+                .Cells("Poids_net").Value = Table_Ligne.ElementAt(i).Item("Poids_net") : .Cells("U_Poids_net").Value = Table_Ligne.ElementAt(i).Item("U_Poids_net")
 
 
             End With

@@ -181,21 +181,21 @@ Partial Public Class ComptoirForm
             ' Example: price 50, discount 10%, quantity 4, tax 20%, PMP 30. The unit discount is
             ' 5, the amount before tax is 180, the tax is 36, TTC is 216 and the margin is 180 -
             ' 120 = 60.
-            LigneArticles_Grid("RIS_CHIFFRE", row).Value = LigneArticles_Grid("prix_u", row).Value * (LigneArticles_Grid("Ris", row).Value / 100)
-            LigneArticles_Grid("Montant_ht", row).Value = (LigneArticles_Grid("prix_u", row).Value - LigneArticles_Grid("RIS_CHIFFRE", row).Value) * LigneArticles_Grid("quantite", row).Value
-            LigneArticles_Grid("montant_tva", row).Value = Math.Round(((LigneArticles_Grid("montant_ht", row).Value * LigneArticles_Grid("tva", row).Value) / 100), valTtc)
+            LigneArticles_Grid("RIS_CHIFFRE", row).Value = LigneArticles_Grid("prix_u", row).Value * (LigneArticles_Grid("ris", row).Value / 100)
+            LigneArticles_Grid("montant_ht", row).Value = (LigneArticles_Grid("prix_u", row).Value - LigneArticles_Grid("RIS_CHIFFRE", row).Value) * LigneArticles_Grid("quantite", row).Value
+            LigneArticles_Grid("MONTANT_TVA", row).Value = Math.Round(((LigneArticles_Grid("montant_ht", row).Value * LigneArticles_Grid("tva", row).Value) / 100), valTtc)
             LigneArticles_Grid("benefice", row).Value = (LigneArticles_Grid("prix_u", row).Value - LigneArticles_Grid("RIS_CHIFFRE", row).Value) * LigneArticles_Grid("quantite", row).Value - LigneArticles_Grid("PMP", row).Value * LigneArticles_Grid("quantite", row).Value
-            LigneArticles_Grid("TTC", row).Value = LigneArticles_Grid("Montant_ht", row).Value + LigneArticles_Grid("montant_tva", row).Value
-            TotalHT += LigneArticles_Grid("Montant_ht", row).Value
+            LigneArticles_Grid("TTC", row).Value = LigneArticles_Grid("montant_ht", row).Value + LigneArticles_Grid("MONTANT_TVA", row).Value
+            TotalHT += LigneArticles_Grid("montant_ht", row).Value
             ' The discount total is the unit discount times the quantity (5 × 4 = 20), so adding
             ' it back to the amount gives the pre-discount total of 200.
             TotalREMISE += (LigneArticles_Grid("RIS_CHIFFRE", row).Value * LigneArticles_Grid("quantite", row).Value)
             ' The tax total is summed unrounded, so it can differ slightly from the sum of the
             ' rounded line tax values.
-            Totaltva += (LigneArticles_Grid("Montant_ht", row).Value * (LigneArticles_Grid("TVA", row).Value / 100))
+            Totaltva += (LigneArticles_Grid("montant_ht", row).Value * (LigneArticles_Grid("tva", row).Value / 100))
             ' Lines are renumbered from 1 on every recalculation, so the numbers close up when a
             ' row is removed.
-            LigneArticles_Grid("Num", row).Value = row + 1
+            LigneArticles_Grid("num", row).Value = row + 1
         Next
 
 

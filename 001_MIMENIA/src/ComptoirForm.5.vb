@@ -264,7 +264,10 @@ Partial Public Class ComptoirForm
     End Sub
 
     Private Sub ListeDesArticlesVendusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListeDesArticlesVendusToolStripMenuItem.Click
-        MsgBox("ssqdqs")
+        Dim Frm As New ETAT_VETE_FORM
+        Frm.TYPEEFFET = "VENTE"
+        Frm.Text = "Etat des ventes"
+        Frm.ShowDialog()
     End Sub
 
     Private Sub Preview_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Preview_btn.Click

@@ -151,24 +151,24 @@ Partial Public Class ComptoirPOSForm
 
             ' Per-unit discount from the percentage. Example: prix_u 25.00 with Ris 10 gives
             ' RIS_CHIFFRE 2.50; with quantite 4, Montant_ht is (25.00 - 2.50) * 4 = 90.00.
-            LigneArticles_Grid.Item("RIS_CHIFFRE", i).Value = LigneArticles_Grid.Item("prix_u", i).Value * (LigneArticles_Grid.Item("Ris", i).Value / 100) 'Montant 
-            LigneArticles_Grid.Item("Montant_ht", i).Value = (LigneArticles_Grid.Item("prix_u", i).Value - LigneArticles_Grid.Item("RIS_CHIFFRE", i).Value) * LigneArticles_Grid.Item("quantite", i).Value 'Montant H.T
+            LigneArticles_Grid.Item("RIS_CHIFFRE", i).Value = LigneArticles_Grid.Item("prix_u", i).Value * (LigneArticles_Grid.Item("ris", i).Value / 100) 'Montant 
+            LigneArticles_Grid.Item("montant_ht", i).Value = (LigneArticles_Grid.Item("prix_u", i).Value - LigneArticles_Grid.Item("RIS_CHIFFRE", i).Value) * LigneArticles_Grid.Item("quantite", i).Value 'Montant H.T
 
             ' Row tax is rounded to the "TTC precision" decimals. The TVA total below adds
             ' unrounded amounts, so it can differ from the sum of montant_tva by rounding.
-            LigneArticles_Grid.Item("montant_tva", i).Value = Math.Round((LigneArticles_Grid.Item("montant_ht", i).Value * LigneArticles_Grid.Item("tva", i).Value) / 100, pre)
+            LigneArticles_Grid.Item("MONTANT_TVA", i).Value = Math.Round((LigneArticles_Grid.Item("montant_ht", i).Value * LigneArticles_Grid.Item("tva", i).Value) / 100, pre)
 
 
             LigneArticles_Grid.Item("benefice", i).Value = ((LigneArticles_Grid.Item("prix_u", i).Value - LigneArticles_Grid.Item("RIS_CHIFFRE", i).Value) * LigneArticles_Grid.Item("quantite", i).Value) - (LigneArticles_Grid.Item("PMP", i).Value * LigneArticles_Grid.Item("quantite", i).Value)
-            LigneArticles_Grid.Item("TTC", i).Value = LigneArticles_Grid.Item("Montant_ht", i).Value + LigneArticles_Grid.Item("montant_tva", i).Value
-            totht += LigneArticles_Grid.Item("Montant_ht", i).Value
+            LigneArticles_Grid.Item("TTC", i).Value = LigneArticles_Grid.Item("montant_ht", i).Value + LigneArticles_Grid.Item("MONTANT_TVA", i).Value
+            totht += LigneArticles_Grid.Item("montant_ht", i).Value
             ' The discount total is the per-unit discount times quantity. With the example above
             ' that is 2.50 * 4 = 10.00, and the total before discount is 90.00 + 10.00 = 100.00.
             totris += LigneArticles_Grid.Item("RIS_CHIFFRE", i).Value * LigneArticles_Grid.Item("quantite", i).Value
-            tva += LigneArticles_Grid.Item("Montant_ht", i).Value * (LigneArticles_Grid.Item("TVA", i).Value / 100)
+            tva += LigneArticles_Grid.Item("montant_ht", i).Value * (LigneArticles_Grid.Item("tva", i).Value / 100)
             ' Rows are renumbered on every recalculation, so numbering stays continuous after rows
             ' are removed.
-            LigneArticles_Grid.Item("Num", i).Value = i + 1
+            LigneArticles_Grid.Item("num", i).Value = i + 1
 
         Next
         Nb_Ligne_lbl.Text = LigneArticles_Grid.RowCount.ToString

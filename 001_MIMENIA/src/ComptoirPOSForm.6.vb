@@ -225,7 +225,14 @@ Partial Public Class ComptoirPOSForm
         End If
     End Sub
 
-    Private Sub Vide_Event(sender As Object, e As EventArgs) Handles LigneArticles_Grid.CellClick, ListeArticle_Grid.CellContentClick, Reference_txt.TextChanged, Total_ttc_dbl.ValueChanged, ListeDesArticlesVendusToolStripMenuItem.Click
+    Private Sub ListeDesArticlesVendusToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListeDesArticlesVendusToolStripMenuItem.Click
+        Dim Frm As New ETAT_VETE_FORM
+        Frm.TYPEEFFET = "VENTE"
+        Frm.Text = "Etat des ventes"
+        Frm.ShowDialog()
+    End Sub
+
+    Private Sub Vide_Event(sender As Object, e As EventArgs) Handles LigneArticles_Grid.CellClick, ListeArticle_Grid.CellContentClick, Reference_txt.TextChanged, Total_ttc_dbl.ValueChanged
 
     End Sub
 End Class

@@ -2422,7 +2422,7 @@ Partial Class FormEffet
         Me.Nbr_Unite.HeaderText = "Nb. Unités"
         Me.Nbr_Unite.Increment = 1.0R
         Me.Nbr_Unite.MinimumWidth = 6
-        Me.Nbr_Unite.Name = "Nbr_Unite"
+        Me.Nbr_Unite.Name = "NBR_UNITE"
         Me.Nbr_Unite.ReadOnly = True
         Me.Nbr_Unite.Width = 125
         '

@@ -92,13 +92,13 @@ Partial Public Class FormEffet
         For lig = 0 To Ligne_VenteDataGridViewX.RowCount - 1
             ' VAT is rounded per line to the configured precision and then summed. The document
             ' VAT can therefore differ slightly from rounding the VAT on the summed amount.
-            Ligne_VenteDataGridViewX.Item("montant_tva", lig).Value = Math.Round(Ligne_VenteDataGridViewX.Item("montant_ht", lig).Value * (Ligne_VenteDataGridViewX.Item("tva", lig).Value / 100), i)
-            Ligne_VenteDataGridViewX.Item("ttc", lig).Value = Ligne_VenteDataGridViewX.Item("montant_tva", lig).Value + Ligne_VenteDataGridViewX.Item("montant_ht", lig).Value
+            Ligne_VenteDataGridViewX.Item("MONTANT_TVA", lig).Value = Math.Round(Ligne_VenteDataGridViewX.Item("montant_ht", lig).Value * (Ligne_VenteDataGridViewX.Item("tva", lig).Value / 100), i)
+            Ligne_VenteDataGridViewX.Item("TTC", lig).Value = Ligne_VenteDataGridViewX.Item("MONTANT_TVA", lig).Value + Ligne_VenteDataGridViewX.Item("montant_ht", lig).Value
             Mont_ht += Ligne_VenteDataGridViewX.Item("montant_ht", lig).Value
-            Montant_tva += Ligne_VenteDataGridViewX.Item("montant_tva", lig).Value
+            Montant_tva += Ligne_VenteDataGridViewX.Item("MONTANT_TVA", lig).Value
             ' Each line's discount is price times quantity times the rate, rounded before summing.
             ' For example, 200 * 3 * 5 / 100 = 30.
-            ris += Math.Round((Ligne_VenteDataGridViewX.Item("prix_u", lig).Value * Ligne_VenteDataGridViewX.Item("quantite", lig).Value) * (Ligne_VenteDataGridViewX.Item("RIS", lig).Value / 100), i)
+            ris += Math.Round((Ligne_VenteDataGridViewX.Item("prix_u", lig).Value * Ligne_VenteDataGridViewX.Item("quantite", lig).Value) * (Ligne_VenteDataGridViewX.Item("ris", lig).Value / 100), i)
             ' Margin is only kept for documents of type VENTE. For other types it is also cleared
             ' in the grid, so no stale margin stays on the lines.
             If TYPEEFFET = "VENTE" Then

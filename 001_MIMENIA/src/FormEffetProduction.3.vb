@@ -167,15 +167,15 @@ Partial Public Class FormEffetProduction
             ' VAT is rounded per line to the configured precision before it is summed, so the
             ' total VAT is a sum of rounded values. For example, HT 10.05 at 19% gives 1.9095,
             ' stored as 1.91 at precision 2.
-            Ligne_VenteDataGridViewX.Item("montant_tva", i).Value = Math.Round(Ligne_VenteDataGridViewX.Item("montant_ht", i).Value * (Ligne_VenteDataGridViewX.Item("tva", i).Value / 100), Precision)
-            Ligne_VenteDataGridViewX.Item("ttc", i).Value = Ligne_VenteDataGridViewX.Item("montant_tva", i).Value + Ligne_VenteDataGridViewX.Item("montant_ht", i).Value
+            Ligne_VenteDataGridViewX.Item("MONTANT_TVA", i).Value = Math.Round(Ligne_VenteDataGridViewX.Item("montant_ht", i).Value * (Ligne_VenteDataGridViewX.Item("tva", i).Value / 100), Precision)
+            Ligne_VenteDataGridViewX.Item("TTC", i).Value = Ligne_VenteDataGridViewX.Item("MONTANT_TVA", i).Value + Ligne_VenteDataGridViewX.Item("montant_ht", i).Value
 
             montant_ht += Ligne_VenteDataGridViewX.Item("montant_ht", i).Value
-            tva += (Ligne_VenteDataGridViewX.Item("montant_tva", i).Value)
+            tva += (Ligne_VenteDataGridViewX.Item("MONTANT_TVA", i).Value)
 
             ' Each rebate is computed from unit price times quantity and rounded per line. It does
             ' not depend on the line's montant_ht.
-            ris_chiffre += Math.Round(Ligne_VenteDataGridViewX.Item("prix_u", i).Value * Ligne_VenteDataGridViewX.Item("quantite", i).Value * (Ligne_VenteDataGridViewX.Item("RIS", i).Value / 100), Precision)
+            ris_chiffre += Math.Round(Ligne_VenteDataGridViewX.Item("prix_u", i).Value * Ligne_VenteDataGridViewX.Item("quantite", i).Value * (Ligne_VenteDataGridViewX.Item("ris", i).Value / 100), Precision)
             ' Margin only counts for VENTE documents. For any other type, both the line cell and
             ' the running total are reset to 0.
             If TYPEEFFET = "VENTE" Then

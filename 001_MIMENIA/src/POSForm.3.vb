@@ -154,24 +154,24 @@ Partial Public Class POSForm
         Dim jj As Integer = Parametre.GetByDESIGPAR("TTC precision")(0).Item("VALPAR")
 
         For r As Integer = 0 To LigneArticles_Grid.Rows.Count - 1 Step 1
-            LigneArticles_Grid("RIS_CHIFFRE", r).Value = LigneArticles_Grid("prix_u", r).Value * (LigneArticles_Grid("Ris", r).Value / 100)
+            LigneArticles_Grid("RIS_CHIFFRE", r).Value = LigneArticles_Grid("prix_u", r).Value * (LigneArticles_Grid("ris", r).Value / 100)
 
-            LigneArticles_Grid("Montant_ht", r).Value = (LigneArticles_Grid("prix_u", r).Value - LigneArticles_Grid("RIS_CHIFFRE", r).Value) * LigneArticles_Grid("quantite", r).Value
-            LigneArticles_Grid("montant_tva", r).Value = Math.Round((LigneArticles_Grid("montant_ht", r).Value * LigneArticles_Grid("tva", r).Value) / 100, jj)
+            LigneArticles_Grid("montant_ht", r).Value = (LigneArticles_Grid("prix_u", r).Value - LigneArticles_Grid("RIS_CHIFFRE", r).Value) * LigneArticles_Grid("quantite", r).Value
+            LigneArticles_Grid("MONTANT_TVA", r).Value = Math.Round((LigneArticles_Grid("montant_ht", r).Value * LigneArticles_Grid("tva", r).Value) / 100, jj)
             LigneArticles_Grid("benefice", r).Value = (LigneArticles_Grid("prix_u", r).Value - LigneArticles_Grid("RIS_CHIFFRE", r).Value) * LigneArticles_Grid("quantite", r).Value - LigneArticles_Grid("PMP", r).Value * LigneArticles_Grid("quantite", r).Value
 
-            LigneArticles_Grid("TTC", r).Value = LigneArticles_Grid("Montant_ht", r).Value + LigneArticles_Grid("montant_tva", r).Value
+            LigneArticles_Grid("TTC", r).Value = LigneArticles_Grid("montant_ht", r).Value + LigneArticles_Grid("MONTANT_TVA", r).Value
 
-            CalculetotalHT = CalculetotalHT + LigneArticles_Grid("Montant_ht", r).Value
+            CalculetotalHT = CalculetotalHT + LigneArticles_Grid("montant_ht", r).Value
             ' The discount is per unit, so it is multiplied by the quantity here; the pre-discount
             ' total adds it back, e.g. 180 + 10 × 2 = 200.
             calculeResDev = calculeResDev + LigneArticles_Grid("RIS_CHIFFRE", r).Value * LigneArticles_Grid("quantite", r).Value
 
             ' The footer VAT is summed from unrounded amounts rather than from the rounded
             ' montant_tva cells, so it can differ slightly from their sum.
-            calculeTotalTVA = calculeTotalTVA + (LigneArticles_Grid("Montant_ht", r).Value * (LigneArticles_Grid("TVA", r).Value / 100))
+            calculeTotalTVA = calculeTotalTVA + (LigneArticles_Grid("montant_ht", r).Value * (LigneArticles_Grid("tva", r).Value / 100))
 
-            LigneArticles_Grid("Num", r).Value = r + 1
+            LigneArticles_Grid("num", r).Value = r + 1
         Next
 
         Nb_Ligne_lbl.Text = "Nbr Lignes: " & LigneArticles_Grid.RowCount.ToString

@@ -197,25 +197,25 @@ Partial Public Class POSFormbis
         For X As Integer = 0 To Me.LigneArticles_Grid.Rows.Count - 1
 
             ' Discount per unit. With prix_u 20 and ris 10, RIS_CHIFFRE is 2.
-            LigneArticles_Grid.Item("RIS_CHIFFRE", X).Value = LigneArticles_Grid.Item("prix_u", X).Value * (LigneArticles_Grid.Item("Ris", X).Value / 100)
+            LigneArticles_Grid.Item("RIS_CHIFFRE", X).Value = LigneArticles_Grid.Item("prix_u", X).Value * (LigneArticles_Grid.Item("ris", X).Value / 100)
             ' Net amount before tax. With quantity 3: (20 - 2) x 3 = 54.
-            LigneArticles_Grid.Item("Montant_ht", X).Value = (LigneArticles_Grid.Item("prix_u", X).Value - LigneArticles_Grid.Item("RIS_CHIFFRE", X).Value) * LigneArticles_Grid.Item("quantite", X).Value
+            LigneArticles_Grid.Item("montant_ht", X).Value = (LigneArticles_Grid.Item("prix_u", X).Value - LigneArticles_Grid.Item("RIS_CHIFFRE", X).Value) * LigneArticles_Grid.Item("quantite", X).Value
             ' Rounded to the number of decimals stored in the "TTC precision" parameter. With tva
             ' 20: 54 x 20 / 100 = 10.8.
-            LigneArticles_Grid("montant_tva", X).Value = Math.Round((LigneArticles_Grid.Item("montant_ht", X).Value * LigneArticles_Grid.Item("tva", X).Value) / 100, precision_ttc)
+            LigneArticles_Grid("MONTANT_TVA", X).Value = Math.Round((LigneArticles_Grid.Item("montant_ht", X).Value * LigneArticles_Grid.Item("tva", X).Value) / 100, precision_ttc)
             ' Margin is net amount minus average cost times quantity. With PMP 12: 54 - 36 = 18. A
             ' missing PMP was stored as 0, so the whole net amount counts as margin.
             LigneArticles_Grid.Item("benefice", X).Value = ((LigneArticles_Grid.Item("prix_u", X).Value - LigneArticles_Grid.Item("RIS_CHIFFRE", X).Value) * LigneArticles_Grid.Item("quantite", X).Value) - (LigneArticles_Grid.Item("PMP", X).Value * LigneArticles_Grid.Item("quantite", X).Value)
             'ttc_inchangeable
-            LigneArticles_Grid.Item("TTC", X).Value = LigneArticles_Grid.Item("Montant_ht", X).Value + LigneArticles_Grid.Item("montant_tva", X).Value
-            MontantTOTAL_HT += LigneArticles_Grid.Item("Montant_ht", X).Value
+            LigneArticles_Grid.Item("TTC", X).Value = LigneArticles_Grid.Item("montant_ht", X).Value + LigneArticles_Grid.Item("MONTANT_TVA", X).Value
+            MontantTOTAL_HT += LigneArticles_Grid.Item("montant_ht", X).Value
             ' The total discount is the per-unit discount times quantity, here 2 x 3 = 6.
             MontantTOTALt_RIS += LigneArticles_Grid.Item("RIS_CHIFFRE", X).Value * LigneArticles_Grid.Item("quantite", X).Value
             ' TVA is summed here without the per-line rounding used for montant_tva.
-            MontantTOTALt_TVA += LigneArticles_Grid.Item("Montant_ht", X).Value * (LigneArticles_Grid.Item("TVA", X).Value / 100)
+            MontantTOTALt_TVA += LigneArticles_Grid.Item("montant_ht", X).Value * (LigneArticles_Grid.Item("tva", X).Value / 100)
 
             'attribuer une valeur au champ num par spécification du numéro de la ligne
-            LigneArticles_Grid.Item("Num", X).Value = X + 1
+            LigneArticles_Grid.Item("num", X).Value = X + 1
 
 
             'cumuler la quantité totale

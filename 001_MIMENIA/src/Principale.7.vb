@@ -83,12 +83,12 @@ Partial Public Class Principale
     ''' <summary>
     ''' Le vendeur s'identifie, la session est verrouillée sur ce poste et la caisse s'ouvre.
     ''' </summary>
-    Private Sub OuvrirSession(session As String, f As Object)
+    Private Sub OuvrirSession(session As String, f As Form)
         Dim vendeur As New SelectSellerForm
         vendeur.ShowDialog()
         If vendeur.Canceled Then Return
         CompteModule.LockSession(session, Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()(0).Id.ToString())
-        f.Vendeur_name_lbl.Text = vendeur.Vendeurs_box.Text
+        f.Controls.Find("Vendeur_name_lbl", True)(0).Text = vendeur.Vendeurs_box.Text
         OuvrirVente(f, session)
     End Sub
 

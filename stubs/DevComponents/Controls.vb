@@ -119,6 +119,44 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits DataGridView
         Public Property HighlightSelectedColumnHeaders As Boolean
         Public Property ScrollBarAppearance As eScrollBarAppearance
+
+        ' As on .NET, a source that is no list (the callers' "") leaves the grid without rows; Mono's grid throws.
+        Public Shadows Property DataSource As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(value As Object)
+                MyBase.DataSource = If(TypeOf value Is IList OrElse TypeOf value Is System.ComponentModel.IListSource, value, Nothing)
+            End Set
+        End Property
+
+        Public Shadows ReadOnly Property Columns As ColumnCollection
+            Get
+                Return DirectCast(MyBase.Columns, ColumnCollection)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateColumnsInstance() As DataGridViewColumnCollection
+            Return New ColumnCollection(Me)
+        End Function
+
+        ' As on .NET, a column is found by its name in any case (Mono's lookup is case-sensitive).
+        Public Class ColumnCollection
+            Inherits DataGridViewColumnCollection
+
+            Public Sub New(grid As DataGridView)
+                MyBase.New(grid)
+            End Sub
+
+            Default Public Overloads ReadOnly Property Item(columnName As String) As DataGridViewColumn
+                Get
+                    For Each c As DataGridViewColumn In Me
+                        If String.Equals(c.Name, columnName, StringComparison.OrdinalIgnoreCase) Then Return c
+                    Next
+                    Return Nothing
+                End Get
+            End Property
+        End Class
     End Class
 
     Public Class DataGridViewDoubleInputColumn

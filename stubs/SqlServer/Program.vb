@@ -21,7 +21,7 @@ Module Program
             End Select
             i += 1
         End While
-        cs &= ";AllowUserVariables=true;ConvertZeroDateTime=true;GuidFormat=None;TreatTinyAsBoolean=true;Pooling=false;CharacterSet=utf8mb4;DefaultCommandTimeout=0;AllowPublicKeyRetrieval=true"
+        cs &= ";NoBackslashEscapes=true;AllowUserVariables=true;ConvertZeroDateTime=true;GuidFormat=None;TreatTinyAsBoolean=true;Pooling=false;CharacterSet=utf8mb4;DefaultCommandTimeout=0;AllowPublicKeyRetrieval=true"
         If create IsNot Nothing Then Return CreateDatabase(cs, create, script)
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()

@@ -190,12 +190,16 @@ Public Class Runner
                 Return
             End If
             ' ALTER COLUMN keeps the column's default in SQL Server; MariaDB's MODIFY would drop it
+            ' (and the column's own name: MODIFY would rename it to the case written here)
             k = L.FindIndex(1, Function(x) x.IsW("ALTER"))
-            If k > 0 AndAlso k + 2 < L.Count AndAlso L(k + 1).IsW("COLUMN") AndAlso Not L.Any(Function(x) x.IsW("DEFAULT")) Then
-                Dim d = Scalar("SELECT COLUMN_DEFAULT FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = '" & TableName(L).Replace("'", "''") &
-                               "' AND COLUMN_NAME = '" & L(k + 2).Text.Replace("'", "''") & "'")
+            If k > 0 AndAlso k + 2 < L.Count AndAlso L(k + 1).IsW("COLUMN") Then
+                Dim where = " FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = '" & TableName(L).Replace("'", "''") &
+                               "' AND COLUMN_NAME = '" & L(k + 2).Text.Replace("'", "''") & "'"
+                Dim nm = Scalar("SELECT COLUMN_NAME" & where)
+                L = New List(Of Tok)(L)
+                If nm IsNot Nothing AndAlso Not IsDBNull(nm) Then L(k + 2) = New Tok(TK.Ident, CStr(nm))
+                Dim d = If(L.Any(Function(x) x.IsW("DEFAULT")), Nothing, Scalar("SELECT COLUMN_DEFAULT" & where))
                 If d IsNot Nothing AndAlso Not IsDBNull(d) AndAlso CStr(d) <> "NULL" Then
-                    L = New List(Of Tok)(L)
                     Dim at = If(L(L.Count - 1).Kind = TK.Semi, L.Count - 1, L.Count)
                     L.InsertRange(at, {New Tok(TK.Word, "DEFAULT"), New Tok(TK.Group, "", TSql.Lex(CStr(d)))})
                 End If

@@ -239,13 +239,18 @@ Public Class TdsSession
             ElseIf TypeOf fault Is MySqlException Then
                 Dim me_ = CType(fault, MySqlException)
                 Select Case me_.Number
-                    Case 1062 : num = 2627 : klass = 14 : msg = "Violation of UNIQUE KEY constraint. Cannot insert duplicate key. " & msg
+                    Case 1062 : num = 2627 : klass = 14 : msg = "Violation of " & If(msg.Contains("'PRIMARY'"), "PRIMARY", "UNIQUE") & " KEY constraint. Cannot insert duplicate key. " & msg
                     Case 1451, 1452 : num = 547 : msg = "The statement conflicted with a FOREIGN KEY constraint. " & msg
                     Case 1146 : num = 208 : msg = "Invalid object name. " & msg
                     Case 1054 : num = 207 : msg = "Invalid column name. " & msg
                     Case 1048, 1364 : num = 515 : msg = "Cannot insert the value NULL into column. " & msg
                     Case 1064 : num = 102 : klass = 15 : msg = "Incorrect syntax. " & msg
                     Case 1050 : num = 2714 : msg = "There is already an object with that name in the database. " & msg
+                    Case 1061
+                        If sql.IndexOf("FULLTEXT", StringComparison.OrdinalIgnoreCase) >= 0 Then num = 7652 : msg = "A full-text index for this table has already been created. " & msg Else num = 1913
+                    Case 1072 : num = 1911 : msg = "Column name does not exist in the target table or view. " & msg
+                    Case 1091
+                        If msg.Contains("DROP INDEX") Then num = 3701 : klass = 11 : msg = "Cannot drop the index, because it does not exist or you do not have permission. " & msg Else num = 4924
                     Case Else : num = me_.Number
                 End Select
             Else

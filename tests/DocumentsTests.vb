@@ -26,16 +26,17 @@ Public Class DocumentsTests
 
     ''' <summary>
     ''' Runs action while a timer answers its modal windows: message boxes with their first button
-    ''' (OK / Oui), the program's MsgBoxForm with OK, other windows through reponse, then closes them.
+    ''' (OK / Oui), the program's MsgBoxForm with OK, other windows through reponse (run from the
+    ''' window's own message loop, so that it may open further windows), then closes them.
     ''' Returns the message texts and window type names seen.
     ''' </summary>
     Private Shared Function Dialogues(ByVal action As Action, Optional ByVal reponse As Action(Of Form) = Nothing) As List(Of String)
         Dim vus As New List(Of String)
         Dim traites As New HashSet(Of Form)
+        Dim erreur As Exception = Nothing
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick,
             Sub()
-                Console.WriteLine("TICK " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType.Name & ":" & x.Modal & ":" & x.Visible)))
                 Dim f As Form = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not traites.Contains(x)).LastOrDefault
                 If f Is Nothing Then Return
                 traites.Add(f)
@@ -48,8 +49,15 @@ Public Class DocumentsTests
                     CType(f, MsgBoxForm).Button_OK.PerformClick()
                 Else
                     vus.Add(f.GetType.Name)
-                    If reponse IsNot Nothing Then reponse(f)
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                    f.BeginInvoke(New Action(
+                        Sub()
+                            Try
+                                If reponse IsNot Nothing Then reponse(f)
+                            Catch ex As Exception
+                                If erreur Is Nothing Then erreur = ex
+                            End Try
+                            If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                        End Sub))
                 End If
             End Sub
         t.Start()
@@ -59,6 +67,7 @@ Public Class DocumentsTests
             t.Stop()
             t.Dispose()
         End Try
+        If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
         Return vus
     End Function
 
@@ -214,6 +223,17 @@ Public Class DocumentsTests
         IO.File.Delete(fichier)
         f.ImprimerSide_btn.PerformClick()
         Assert.That(IO.File.ReadAllText(fichier), Does.Contain(f.Num_venteTextBox.Text))
+
+        Dim liste = Menu(Of ListeAchats)("JournalDesBonsToolStripMenuItem_Click")
+        liste.Client_txt.Text = fournisseur
+        Assert.That(liste.EffetDataGridViewX.Rows(0).Cells("ID").Value.ToString, [Is].EqualTo(id))
+        Dim etat = Menu(Of EtatTiersForm)("SituationDesFournisseursToolStripMenuItem_Click")
+        Dialogues(Sub() etat.SelectClient_btn.PerformClick(),
+                  Sub(d)
+                      CType(d, ChoixClientForm).nom_txt.Text = fournisseur
+                      CType(d, ChoixClientForm).Select_btn.PerformClick()
+                  End Sub)
+        Assert.That(etat.GET_ETAT_TIERSDataGridViewX.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells("IDEFFET").Value.ToString = id), [Is].True)
     End Sub
 
     <Test>
@@ -271,15 +291,20 @@ Public Class DocumentsTests
     End Sub
 
     <Test>
-    Public Sub Vente_refusee_au_dela_du_stock_et_enregistrement_refuse_sans_tiers()
+    Public Sub Vente_refusee_au_dela_du_stock_et_enregistrement_refuse_sans_tiers_ou_sans_montant()
         Dim client = NouveauTiers("CLIENT"), a = NouvelArticle()
         Dim f = Menu(Of FormEffet)("NouveauBonDeLivraisonToolStripMenuItem_Click")
         Assert.That(Dialogues(Sub() f.AjouterLigne_btn.PerformClick()), [Is].EqualTo({"MsgBox: Vous devez choisir un Tiers"}))
+        ' Cash payment adds a 0.01 stamp even to an empty document, so only the tiers is missing.
+        Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: Vous devez choisir un Tiers"}))
         Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, client))
         Dim vus = Dialogues(Sub() f.AjouterLigne_btn.PerformClick(), Sub(d) Ajouter(CType(d, AjoutArticleEffetVente), a, 150))
         Assert.That(vus, Does.Contain("MsgBox: La quantite est <= 0"))
         Assert.That(f.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(0))
+        f.ModePaiement_txt.Text = "CHEQUE"
+        Assert.That(f.Net_payerDoubleInput.Value, [Is].EqualTo(0))
         Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: Le montant doit etre > 0"}))
+        Assert.That(f.IdTextBox.Text, [Is].Empty)
     End Sub
 
     <Test>
@@ -337,5 +362,62 @@ Public Class DocumentsTests
         Assert.That(table.Rows.Count, [Is].EqualTo(1))
         Assert.That(table.Rows(0)("PRODDESIGN"), [Is].EqualTo(a))
         Assert.That(table.Rows(0)("QTE"), [Is].EqualTo(3))
+    End Sub
+
+    <Test>
+    Public Sub Etat_de_facturation_des_bons_de_livraison_du_jour()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim num = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b).Num_venteTextBox.Text
+        Dim apercu As String = ""
+        Dialogues(Sub() Appeler(P, "EtatMouvementBLToolStripMenuItem_Click", P, EventArgs.Empty),
+                  Sub(d)
+                      If TypeOf d Is PeriodeStatistiqueForm Then CType(d, PeriodeStatistiqueForm).Imprimer_btn.PerformClick()
+                      If d.Name = "PreviewForm" Then apercu = d.Controls(0).Text
+                  End Sub)
+        Assert.That(apercu, Does.Contain("Bon de livraison").And.Contain(num))
+    End Sub
+
+    <Test>
+    Public Sub Virement_de_fond_ecrit_un_encaissement_et_un_decaissement()
+        Dim banque = TestDb.Unique("Banque")
+        TestDb.Query("INSERT INTO Compte (Libelle, Solde, STATE, IsCashdrawer) VALUES (@p0, 0, 'closed', 0)", banque)
+        Dim libelle = TestDb.Unique("Virement")
+        Dialogues(Sub() Appeler(P, "VirementDeFondToolStripMenuItem_Click", P, EventArgs.Empty),
+                  Sub(d)
+                      If TypeOf d Is SelecteurForm Then Choisir(d, banque)
+                      If TypeOf d Is ReglementForm Then
+                          Dim r = CType(d, ReglementForm)
+                          r.SelectCompteVers_btn.PerformClick()
+                          r.LibelleTextBoxX.Text = libelle
+                          r.DoubleInput1.Value = 500
+                          r.Enregistrer_btn.PerformClick()
+                      End If
+                  End Sub)
+        Dim regs = TestDb.Query("SELECT TYPE_OPR, Compte, SENS, MONTANT FROM REGLEMENT WHERE Libelle = @p0 ORDER BY SENS", libelle)
+        Assert.That(regs.Rows.Cast(Of DataRow).Select(Function(r) r("TYPE_OPR") & "/" & r("Compte") & "/" & r("SENS") & "/" & r("MONTANT")),
+                    [Is].EqualTo({"Decaissement/Caisse/-1/500", "Encaissement/" & banque & "/1/500"}))
+    End Sub
+
+    <Test>
+    Public Sub Bon_de_production_entre_le_produit_et_ecrit_ses_consommations()
+        Dim unite = NouveauTiers("UNITE"), produit = NouvelArticle(), composant = NouvelArticle()
+        TestDb.Query("INSERT INTO NOMENCLATURE (PRODID, SUBPRODID, QTE) SELECT P.ID, C.ID, 0.5 FROM STOCK P, STOCK C WHERE P.Libelle = @p0 AND C.Libelle = @p1", produit, composant)
+        Dim f = Menu(Of FormEffetProduction)("NouveauBonDeProductionToolStripMenuItem_Click")
+        Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, unite))
+        Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
+                  Sub(d)
+                      Dim a = CType(d, AjoutArticleEffetVenteProduction)
+                      a.Rechercher_txt.Text = produit
+                      Appeler(a, "Timer1_Tick", a, EventArgs.Empty)
+                      a.StockDataGridViewX.CurrentCell = a.StockDataGridViewX.Rows(0).Cells("Libelle")
+                      Appeler(a, "StockDataGridViewX_CellDoubleClick", a, New DataGridViewCellEventArgs(0, 0))
+                      a.Quantite_dbl.Value = 4
+                      a.Ajouter_btn.PerformClick()
+                  End Sub)
+        Assert.That(f.Consommations_Grid.RowCount, [Is].EqualTo(1))
+        Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+        Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+        Assert.That(Stock(produit), [Is].EqualTo(104))
+        Assert.That(Scalaire("SELECT SUM(C.Quantite) FROM LIGNE_EFFET_CONSOMMATION C INNER JOIN LIGNE_EFFET L ON C.LIGNE_EFFETID = L.ID WHERE L.EFFETID = @p0", f.IdTextBox.Text), [Is].EqualTo(2))
     End Sub
 End Class

@@ -61,6 +61,20 @@ Public Class ShellTests
         Return vus.Where(Function(v) v.StartsWith("MsgBox: Invalid") OrElse v.Contains("Exception"))
     End Function
 
+    Private Shared Demarrage As List(Of String)
+
+    ''' <summary>
+    ''' Starts the main window once as the splash screen does, so every test runs with Principale
+    ''' shown: the licence check's activation form is closed, the login answered with Admin.
+    ''' </summary>
+    <OneTimeSetUp>
+    Public Sub Demarrer()
+        Demarrage = Dialogues(Sub() P.Show(),
+                              Sub(f)
+                                  If TypeOf f Is LoginForm AndAlso CType(f, LoginForm).Connecter("Admin", "admin") Then f.DialogResult = DialogResult.OK
+                              End Sub)
+    End Sub
+
     <TearDown>
     Public Sub FermerFenetres()
         For Each f As Form In P.MdiChildren
@@ -70,13 +84,7 @@ Public Class ShellTests
 
     <Test>
     Public Sub Demarrage_licence_absente_barres_desactivees_puis_login_et_accueil()
-        Dim vus = Dialogues(Sub() P.Show(),
-                            Sub(f)
-                                If TypeOf f Is LoginForm Then
-                                    Assert.That(CType(f, LoginForm).Connecter("Admin", "admin"), [Is].True)
-                                    f.DialogResult = DialogResult.OK
-                                End If
-                            End Sub)
+        Dim vus = Demarrage
         Assert.That(vus.Take(2), [Is].EqualTo({"ActivationForm", "LoginForm"}))
         Assert.That(P.mblnFullVersion, [Is].False)
         Assert.That(P.MenuStrip1.Enabled, [Is].False)

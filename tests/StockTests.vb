@@ -15,47 +15,65 @@ Public Class StockTests
 
     ''' <summary>Runs a form's handler (menu item or button) as its event does.</summary>
     Private Shared Sub Clic(ByVal cible As Object, ByVal handler As String)
-        cible.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, {cible, EventArgs.Empty})
+        Dim t As Type = cible.GetType()
+        While t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance) Is Nothing
+            t = t.BaseType
+        End While
+        t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, {cible, EventArgs.Empty})
     End Sub
 
     ''' <summary>
     ''' Runs action while a timer answers the modal windows it opens, newest first: message boxes
     ''' with their first button (Oui / OK), the others with the next step in turn, then closed if
-    ''' still open. Returns the message box texts; a failed step fails the test afterwards.
+    ''' still open. A step runs under a timer of its own, so the windows it opens are answered too.
+    ''' Returns the message box texts; a failed step fails the test afterwards.
     ''' </summary>
     Private Shared Function Dialogues(ByVal action As Action, ParamArray etapes() As Action(Of Form)) As List(Of String)
-        Dim messages As New List(Of String)
-        Dim suite As New Queue(Of Action(Of Form))(etapes)
-        Dim vus As New HashSet(Of Form)
-        Dim echec As Exception = Nothing
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim f = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not vus.Contains(x)).LastOrDefault
-                If f Is Nothing Then Return
-                vus.Add(f)
-                If f.GetType.Name = "MessageBoxForm" Then
-                    messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                    f.Controls.OfType(Of Button).First.PerformClick()
-                Else
-                    Try
-                        If suite.Count > 0 Then suite.Dequeue()(f)
-                    Catch ex As Exception
-                        If echec Is Nothing Then echec = ex
-                    End Try
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                End If
-            End Sub
-        t.Start()
+        Dim r As New Repondeur With {.Suite = New Queue(Of Action(Of Form))(etapes)}
+        Dim t = r.Demarrer()
         Try
             action()
         Finally
             t.Dispose()
         End Try
-        If echec IsNot Nothing Then Throw New Exception("étape: " & echec.ToString)
-        Assert.That(messages.Where(Function(m) m.StartsWith("Invalid")), [Is].Empty)
-        Return messages
+        If r.Echec IsNot Nothing Then Throw New Exception("étape: " & r.Echec.ToString)
+        Assert.That(r.Messages.Where(Function(m) m.StartsWith("Invalid")), [Is].Empty)
+        Return r.Messages
     End Function
+
+    Private Class Repondeur
+        Public Messages As New List(Of String)
+        Public Suite As Queue(Of Action(Of Form))
+        Public Echec As Exception
+        Private ReadOnly vus As New HashSet(Of Form)
+
+        Public Function Demarrer() As Timer
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, AddressOf Repondre
+            t.Start()
+            Return t
+        End Function
+
+        Private Sub Repondre(ByVal sender As Object, ByVal e As EventArgs)
+            Dim f = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not vus.Contains(x)).LastOrDefault
+            If f Is Nothing Then Return
+            vus.Add(f)
+            If f.GetType.Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.Controls.OfType(Of Button).First.PerformClick()
+                Return
+            End If
+            Dim t = Demarrer()
+            Try
+                If Suite.Count > 0 Then Suite.Dequeue()(f)
+            Catch ex As Exception
+                If Echec Is Nothing Then Echec = ex
+            Finally
+                t.Dispose()
+            End Try
+            If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+        End Sub
+    End Class
 
     ''' <summary>Makes the first row whose column holds valeur the current row.</summary>
     Private Shared Sub Choisir(ByVal g As DataGridView, ByVal colonne As String, ByVal valeur As Object)
@@ -246,5 +264,81 @@ Public Class StockTests
         Dialogues(Sub() Clic(entete, "Enregistrer_btn_Click"))
         Assert.That(TestDb.Query("SELECT Qt_Stock FROM STOCK WHERE ID=@p0", id).Rows(0)(0), [Is].EqualTo(7))
         Assert.That(TestDb.Query("SELECT QTEPHYSIQUEF FROM INVENTAIRE_LIGNE WHERE ARTID=@p0 AND INVID=@p1", id, entete.INVID_txt.Text).Rows(0)(0), [Is].EqualTo(7))
+    End Sub
+
+    ''' <summary>A lot line counts the lot; the product's stock becomes the sum of its lots.</summary>
+    <Test>
+    Public Sub Inventaire_par_lot_recalcule_le_stock_du_produit()
+        Dim id = NouvelArticle(TestDb.Unique("InvLot"), 0)
+        LOT.Creer(TestDb.Unique("A"), "", id, Today, Today, 4, False, Today, Today, Today, "", "", "", "", "", "")
+        Dim codeB = TestDb.Unique("B")
+        LOT.Creer(codeB, "", id, Today, Today, 6, False, Today, Today, Today, "", "", "", "", "", "")
+        Dim entete As New InventaireEnteteForm
+        Dialogues(Sub() Clic(entete, "AjouterLigne_btn_Click"),
+                  Sub(f)
+                      Dim inv = CType(f, InventaireForm)
+                      Clic(inv, "SelectTypeDepence_btn_Click")
+                      Clic(inv, "SimpleButton1_Click")
+                      inv.Qte_Stock_new_db.Value = 9
+                      Clic(inv, "Enregistrer_btn_Click")
+                  End Sub,
+                  Prendre("ID", id),
+                  Prendre("CODELOT", codeB))
+        Dialogues(Sub() Clic(entete, "Enregistrer_btn_Click"))
+        Assert.That(TestDb.Query("SELECT QTE FROM LOT WHERE CODELOT=@p0", codeB).Rows(0)(0), [Is].EqualTo(9))
+        Assert.That(TestDb.Query("SELECT Qt_Stock FROM STOCK WHERE ID=@p0", id).Rows(0)(0), [Is].EqualTo(13))
+    End Sub
+
+    ''' <summary>Purchases and sales of the period per product, returns counted against them.</summary>
+    <Test>
+    Public Sub Mouvements_de_stock_par_produit_sur_la_periode()
+        Dim nom = TestDb.Unique("Mvt")
+        Dim id = NouvelArticle(nom, 12)
+        For Each l As Object() In {New Object() {"Bon de reception", 20, 200}, New Object() {"Bon de livraison", 10, 150}, New Object() {"Bon de retour client", 2, 30}, New Object() {"Proforma de vente", 99, 999}}
+            TestDb.Query("INSERT INTO EFFET (type_effet, num_effet, date_effet) VALUES (@p0, @p1, @p2)", l(0), nom, Now)
+            TestDb.Query("INSERT INTO LIGNE_EFFET (EFFETID, id_article, Quantite, montant_ht) SELECT MAX(ID), @p0, @p1, @p2 FROM EFFET WHERE num_effet=@p3", id, l(1), l(2), nom)
+        Next
+        Clic(P, "ListeDesMouvementsDeStockToolStripMenuItem_Click")
+        Dim m = MIMENIA.My.MyProject.Forms.MouvementStock_Form
+        m.Client_txt.Text = nom
+        Dim r = m.GET_MOUVEMENT_STOCKDataGridViewX.Rows.Cast(Of DataGridViewRow).Single
+        Assert.That({"Total_Qte_achat", "Total_montant_achat", "Total_Qte_vente", "Total_montant_vente", "Total_Qte"}.Select(Function(c) CDbl(r.Cells(c).Value)),
+                    [Is].EqualTo({20, 200, 8, 120, 12}))
+    End Sub
+
+    ''' <summary>New and delete from the promotions list (delete needs PArticlesDelete).</summary>
+    <Test>
+    Public Sub Promotion_creee_puis_supprimee_depuis_la_liste()
+        Dim titre = TestDb.Unique("Promo")
+        Dim liste As New ListePromotionsForm
+        liste.titre_txt.Text = titre
+        Dialogues(Sub() Clic(liste, "Nouveau_btn_Click"),
+                  Sub(f)
+                      Dim pf = CType(f, PromotionForm)
+                      pf.Titre_txt.Text = titre
+                      pf.Tauxremise_dbl.Value = 15
+                      Clic(pf, "Enregistrer_btn_Click")
+                  End Sub)
+        Assert.That(TestDb.Query("SELECT TAUX_REMISE FROM PROMOTION WHERE TITRE=@p0", titre).Rows(0)(0), [Is].EqualTo(15))
+        liste.Promotions_grid.CurrentCell = liste.Promotions_grid.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        Dialogues(Sub() Clic(liste, "Supprimer_btn_Click"))
+        Assert.That(TestDb.Query("SELECT * FROM PROMOTION WHERE TITRE=@p0", titre).Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    ''' <summary>Editing a component line changes its quantity in NOMENCLATURE.</summary>
+    <Test>
+    Public Sub Composant_modifie_depuis_la_fiche_produit()
+        Dim id = NouvelArticle(TestDb.Unique("Kit"), 0), compo = NouvelArticle(TestDb.Unique("Piece"), 0)
+        NomenclatureModule.Creer(id, compo, 1)
+        Dim pf As New ProduitForm
+        pf.Tag = 1
+        LoadForm(pf, Article.GetArticleByID(id))
+        Dialogues(Sub() pf.ShowDialog(),
+                  Sub(f) Clic(f, "EDIT_SUBPROD_btn_Click"),
+                  Sub(f)
+                      CType(f, NomenclatureForm).Qte_DoubleInput.Value = 4
+                      Clic(f, "Ajouter_btn_Click")
+                  End Sub)
+        Assert.That(TestDb.Query("SELECT QTE FROM NOMENCLATURE WHERE PRODID=@p0 AND SUBPRODID=@p1", id, compo).Rows(0)(0), [Is].EqualTo(4))
     End Sub
 End Class

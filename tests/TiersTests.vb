@@ -7,21 +7,34 @@ Imports MIMENIA.My
 ''' Customers, suppliers, units, cash accounts, work orders, unpaid list and tiers statement, opened
 ''' as the menus do (their handlers, since the licence check leaves the menus disabled).
 ''' </summary>
-<TestFixture, Apartment(ApartmentState.STA)>
+<TestFixture>
 Public Class TiersTests
 
     ''' <summary>Runs action and hands each modal window it opens, in order, to the next step.</summary>
     Private Shared Sub Dialogues(ByVal action As Action, ByVal ParamArray steps() As Action(Of Form))
         Dim todo As New Queue(Of Action(Of Form))(steps)
         Dim seen As New List(Of Form)
+        Dim echec As Exception = Nothing
         Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
-                               If todo.Count = 0 Then Return
                                Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not seen.Contains(x))
                                If f Is Nothing Then Return
                                seen.Add(f)
+                               If todo.Count = 0 Then
+                                   If echec Is Nothing Then echec = New Exception("fenêtre inattendue: " & f.Text & " " & Texte(f))
+                                   f.DialogResult = DialogResult.Cancel
+                                   Return
+                               End If
                                Dim s = todo.Dequeue()
-                               f.BeginInvoke(New MethodInvoker(Sub() s(f)))
+                               ' Run outside the tick, so a window the step opens gets the next tick.
+                               f.BeginInvoke(New MethodInvoker(Sub()
+                                                                   Try
+                                                                       s(f)
+                                                                   Catch ex As Exception
+                                                                       If echec Is Nothing Then echec = ex
+                                                                       If Not f.IsDisposed Then f.Close()
+                                                                   End Try
+                                                               End Sub))
                            End Sub
         t.Start()
         Try
@@ -29,15 +42,29 @@ Public Class TiersTests
         Finally
             t.Dispose()
         End Try
+        If echec IsNot Nothing Then Throw New Exception("étape: " & echec.Message, echec)
         Assert.That(todo, [Is].Empty, "fenêtre attendue non ouverte")
     End Sub
 
+    ''' <summary>Answers a message box, failing on an error message ("Invalid…").</summary>
+    Private Shared Sub Repondre(ByVal f As Form, ByVal r As DialogResult)
+        Dim message = Texte(f)
+        f.DialogResult = r
+        Assert.That(message, [Is].Not.StartWith("Invalid"))
+    End Sub
+
+    ''' <summary>The text of a message box (Mono's MessageBoxForm).</summary>
+    Private Shared Function Texte(ByVal f As Form) As String
+        Dim champ = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(champ Is Nothing, "", CStr(champ.GetValue(f)))
+    End Function
+
     Private Shared Sub Ok(ByVal f As Form)
-        f.DialogResult = DialogResult.OK
+        Repondre(f, DialogResult.OK)
     End Sub
 
     Private Shared Sub Oui(ByVal f As Form)
-        f.DialogResult = DialogResult.Yes
+        Repondre(f, DialogResult.Yes)
     End Sub
 
     ''' <summary>Calls a Principale menu handler, as its menu item would.</summary>
@@ -46,9 +73,9 @@ Public Class TiersTests
         p.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(p, {Nothing, EventArgs.Empty})
     End Sub
 
-    ''' <summary>Clicks a DotNetBar bar button (shown on the bar's tool strip).</summary>
-    Private Shared Sub Clic(ByVal bar As Control, ByVal name As String)
-        bar.Controls.OfType(Of ToolStrip)().First().Items(name).PerformClick()
+    ''' <summary>Runs a handler of a form, as its control's event does (MDI children of the hidden main window cannot be clicked).</summary>
+    Private Shared Sub Clic(ByVal cible As Form, ByVal handler As String)
+        cible.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, {cible, EventArgs.Empty})
     End Sub
 
     Private Shared Function Ligne(ByVal grid As DataGridView, ByVal col As String, ByVal value As String) As DataGridViewRow
@@ -74,12 +101,12 @@ Public Class TiersTests
         Assert.That(dt.Rows(0)("SoldeInitiale"), [Is].EqualTo(50))
 
         Menu(lister)
-        Dim liste = Application.OpenForms.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = type)
+        Dim liste = MyProject.Forms.Principale.MdiChildren.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = type)
         liste.nom_txt.Text = nom
         Assert.That(liste.TiersDataGridViewX.RowCount, [Is].EqualTo(1))
 
         ' En modification, le solde initial garde sa valeur lue.
-        Dialogues(Sub() Clic(liste.Bar1, "Edit_btn"),
+        Dialogues(Sub() Clic(liste, "Edit_btn_Click"),
                   Sub(f)
                       Dim c = DirectCast(f, ClientForm)
                       Assert.That(c.NomTextBoxX.Text, [Is].EqualTo(nom))
@@ -93,7 +120,7 @@ Public Class TiersTests
         Assert.That(dt.Rows(0)("Solde"), [Is].EqualTo(80))
         Assert.That(dt.Rows(0)("SoldeInitiale"), [Is].EqualTo(50))
 
-        Dialogues(Sub() Clic(liste.Bar1, "Supprimer_btn"), AddressOf Oui)
+        Dialogues(Sub() Clic(liste, "Supprimer_btn_Click"), AddressOf Oui)
         Assert.That(TestDb.Query("SELECT * FROM TIERS WHERE nom=@p0", nom).Rows.Count, [Is].EqualTo(0))
         Assert.That(liste.TiersDataGridViewX.RowCount, [Is].EqualTo(0))
         liste.Close()
@@ -127,8 +154,10 @@ Public Class TiersTests
         CompteModule.Creer(libelle, 0, Now, False)
         Menu("ListeDesComptesToolStripMenuItem_Click")
         Dim liste = MyProject.Forms.ListeComptes
+        Clic(liste, "Actualiser_btn_Click")
+        Console.WriteLine("DBG " & liste.IsHandleCreated & " " & liste.Visible & " " & liste.ComptesDataGridViewX.RowCount)
         liste.ComptesDataGridViewX.CurrentCell = Ligne(liste.ComptesDataGridViewX, "Libelle", libelle).Cells(0)
-        Dialogues(Sub() Clic(liste.Bar1, "Edit_btn"),
+        Dialogues(Sub() Clic(liste, "Edit_btn_Click"),
                   Sub(f)
                       Dim c = DirectCast(f, CompteForm2)
                       c.LibelleTextBoxX.Text = nouveau
@@ -139,7 +168,7 @@ Public Class TiersTests
 
         TestDb.Query("INSERT INTO REGLEMENT (Compte, MONTANT) VALUES (@p0, 5)", nouveau)
         liste.ComptesDataGridViewX.CurrentCell = Ligne(liste.ComptesDataGridViewX, "Libelle", nouveau).Cells(0)
-        Dialogues(Sub() Clic(liste.Bar1, "Supprimer_btn"), AddressOf Oui, AddressOf Ok)
+        Dialogues(Sub() Clic(liste, "Supprimer_btn_Click"), AddressOf Oui, AddressOf Ok)
         Assert.That(TestDb.Query("SELECT * FROM Compte WHERE Libelle=@p0", nouveau).Rows.Count, [Is].EqualTo(1))
     End Sub
 
@@ -152,13 +181,13 @@ Public Class TiersTests
 
     Private Shared Function NouveauBT() As BonTravailForm
         Menu("AjouterUnBTToolStripMenuItem_Click")
-        Dim bt = Application.OpenForms.OfType(Of BonTravailForm)().Last()
-        Dialogues(Sub() bt.Enregistrer_btn.PerformClick(), AddressOf Ok)
+        Dim bt = MyProject.Forms.Principale.MdiChildren.OfType(Of BonTravailForm)().Last()
+        Dialogues(Sub() Clic(bt, "Enregistrer_btn_Click"), AddressOf Ok)
         Return bt
     End Function
 
     Private Shared Sub AjouterLigne(ByVal bt As BonTravailForm, ByVal prodid As String, ByVal qte As Double)
-        Dialogues(Sub() bt.ADD_PRODUCTION_btn.PerformClick(),
+        Dialogues(Sub() Clic(bt, "ADD_SUBPROD_btn_Click"),
                   Sub(f)
                       Dim l = DirectCast(f, LigneProductionForm)
                       l.PRODID_txt.Text = prodid
@@ -175,7 +204,7 @@ Public Class TiersTests
         AjouterLigne(bt, prodid, 4)
         Assert.That(bt.Ligne_Production_Grid.RowCount, [Is].EqualTo(1))
         Assert.That(bt.Net_payerDoubleInput.Value, [Is].EqualTo(50))
-        Dialogues(Sub() bt.Enregistrer_btn.PerformClick(), AddressOf Ok)
+        Dialogues(Sub() Clic(bt, "Enregistrer_btn_Click"), AddressOf Ok)
         Dim dt = TestDb.Query("SELECT * FROM BONTRAVAIL WHERE ID=@p0", CInt(bt.ID_txt.Text))
         Assert.That(dt.Rows(0)("numero"), [Is].EqualTo(bt.Numero_txt.Text))
         Assert.That(dt.Rows(0)("MONTANT"), [Is].EqualTo(50))
@@ -194,7 +223,7 @@ Public Class TiersTests
         Dim n1 = CInt(bt1.Numero_txt.Text.Split(" "c, "/"c)(1))
         Assert.That(CInt(bt2.Numero_txt.Text.Split(" "c, "/"c)(1)), [Is].EqualTo(n1 + 1))
         AjouterLigne(bt2, prodid, 4)
-        Dialogues(Sub() bt2.EDIT_SUBPROD_btn.PerformClick(),
+        Dialogues(Sub() Clic(bt2, "EDIT_SUBPROD_btn_Click"),
                   Sub(f)
                       Dim l = DirectCast(f, LigneProductionForm)
                       Assert.That(l.PRODID_txt.Text, [Is].EqualTo(prodid))
@@ -202,7 +231,7 @@ Public Class TiersTests
                       l.Ajouter_btn.PerformClick()
                   End Sub, AddressOf Ok)
         Assert.That(bt2.Net_payerDoubleInput.Value, [Is].EqualTo(25))
-        Dialogues(Sub() bt2.REMOVE_PROD_btn.PerformClick(), AddressOf Oui)
+        Dialogues(Sub() Clic(bt2, "REMOVE_PROD_btn_Click"), AddressOf Oui)
         Assert.That(bt2.Ligne_Production_Grid.RowCount, [Is].EqualTo(0))
         Assert.That(TestDb.Query("SELECT * FROM LIGNE_PRODUCTION WHERE BTID=@p0", CInt(bt2.ID_txt.Text)).Rows.Count, [Is].EqualTo(0))
         bt1.Close()
@@ -214,7 +243,7 @@ Public Class TiersTests
         Dim bt = NouveauBT()
         AjouterLigne(bt, Produit(), 2)
         Dim texte = ""
-        Dialogues(Sub() bt.ImprimerSide_btn.PerformClick(),
+        Dialogues(Sub() Clic(bt, "ImprimerSide_btn_Click"),
                   Sub(f)
                       texte = f.Controls.OfType(Of TextBox)().First().Text
                       f.Close()
@@ -222,6 +251,51 @@ Public Class TiersTests
         StringAssert.Contains(bt.Numero_txt.Text, texte)
         StringAssert.Contains("[LIGNE_PRODUCTION] 1 ligne(s)", texte)
         bt.Close()
+    End Sub
+
+    <Test>
+    Public Sub MainOeuvre_CreeEtListe()
+        Dim libelle = TestDb.Unique("MO")
+        Menu("ButtonItem9_Click")
+        Dim liste = MyProject.Forms.Principale.MdiChildren.OfType(Of ListeMainOeuvre)().Last()
+        Dialogues(Sub() Clic(liste, "Add_btn_Click"),
+                  Sub(f)
+                      Dim m = DirectCast(f, MainOeuvreForm)
+                      Assert.That(m.TypeTextBox.Text, [Is].EqualTo("Service"))
+                      m.LibelleTextBoxX.Text = libelle
+                      m.Prix_venteDoubleInput.Value = 1500
+                      m.Enregistrer_btn.PerformClick()
+                  End Sub, AddressOf Ok)
+        liste.nom_txt.Text = libelle
+        Assert.That(liste.MainOeuvreDataGridViewX.RowCount, [Is].EqualTo(1))
+        Assert.That(TestDb.Query("SELECT prix_vente FROM STOCK WHERE Libelle=@p0 AND Type='Service'", libelle).Rows(0)(0), [Is].EqualTo(1500))
+        liste.Close()
+    End Sub
+
+    <Test>
+    Public Sub TypeDeCharges_CreeModifieSupprime()
+        Dim type = TestDb.Unique("D")
+        Dim nouveau = TestDb.Unique("D")
+        Dialogues(Sub() Menu("TypeDeChargesToolStripMenuItem_Click"),
+                  Sub(f)
+                      Dim l = DirectCast(f, TypeListe)
+                      Clic(l, "Nouveau_btn_Click")
+                      l.Tailles_DataGridViewX.CurrentCell = Ligne(l.Tailles_DataGridViewX, "Type", type).Cells(0)
+                      Clic(l, "Edit_btn_Click")
+                      Assert.That(TestDb.Query("SELECT * FROM Depence WHERE Type=@p0", nouveau).Rows.Count, [Is].EqualTo(1))
+                      l.Tailles_DataGridViewX.CurrentCell = Ligne(l.Tailles_DataGridViewX, "Type", nouveau).Cells(0)
+                      Clic(l, "Supprimer_btn_Click")
+                      l.Close()
+                  End Sub,
+                  Sub(f)
+                      DirectCast(f, TypeForm).LibelleTextBoxX.Text = type
+                      DirectCast(f, TypeForm).Enregistrer_btn.PerformClick()
+                  End Sub, AddressOf Ok,
+                  Sub(f)
+                      DirectCast(f, TypeForm).LibelleTextBoxX.Text = nouveau
+                      DirectCast(f, TypeForm).Enregistrer_btn.PerformClick()
+                  End Sub, AddressOf Ok, AddressOf Oui, AddressOf Ok)
+        Assert.That(TestDb.Query("SELECT * FROM Depence WHERE Type=@p0 OR Type=@p1", type, nouveau).Rows.Count, [Is].EqualTo(0))
     End Sub
 
     <Test>
@@ -251,9 +325,9 @@ Public Class TiersTests
         ' A French culture writes 2.5 as "2,5" and the date as 01/02/2024.
         Dim culture = Thread.CurrentThread.CurrentCulture
         Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
-        Dim dt As DataTable
+        Dim dt As DataTable = Nothing
         Try
-            dt = Tiers.GetEtatTiers(id, "Client", New Date(2024, 2, 1), New Date(2024, 2, 28))
+            Dialogues(Sub() dt = Tiers.GetEtatTiers(id, "Client", New Date(2024, 2, 1), New Date(2024, 2, 28)))
         Finally
             Thread.CurrentThread.CurrentCulture = culture
         End Try

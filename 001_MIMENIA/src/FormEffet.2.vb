@@ -196,7 +196,8 @@ Partial Public Class FormEffet
         End If
 
 
-        Frm.ShowDialog(Me)
+        Frm.Owner = Me
+        Frm.ShowDialog()
 
     End Sub
 

@@ -1,4 +1,4 @@
-Imports System.Management
+﻿Imports System.Management
 
 Imports Microsoft.Office.Interop
 Imports TextRenderingHint = System.Drawing.Text.TextRenderingHint
@@ -197,6 +197,8 @@ Partial Public Class FormEffet
             Num_venteTextBox.Enabled = True
             Num_venteTextBox.ReadOnly = False
         End If
+        ' Récupérer (lignes d'une pièce antérieure) ne sert qu'aux bons de livraison et aux factures.
+        Recuperer_btn.Visible = (Type_effetLabel1.Text = "Bon de livraison" Or Type_effetLabel1.Text = "Facture de vente")
         If Me.Tag = 1 Then
             ' Conversion buttons only appear on already saved documents of the listed types.
             If (Type_effetLabel1.Text = "Commande client") Or (Type_effetLabel1.Text = "Bon de livraison") Or (Type_effetLabel1.Text = "Proforma de vente") Then GenererFact_btn.Visible = True

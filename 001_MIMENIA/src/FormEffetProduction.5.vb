@@ -44,7 +44,8 @@ Partial Public Class FormEffetProduction
 
         End If
 
-        f.ShowDialog(Me)
+        f.Owner = Me
+        f.ShowDialog()
 
     End Sub
 

@@ -231,6 +231,8 @@ Partial Class FormEffetProduction
         Me.DATEPEREMP = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DATEALERT = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NBR_UNITE = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.to_update = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.IDLigne = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.GenererBL_btn = New DevExpress.XtraEditors.SimpleButton()
         Me.ButtonX1 = New DevExpress.XtraEditors.SimpleButton()
@@ -2685,7 +2687,7 @@ Partial Class FormEffetProduction
         DataGridViewCellStyle31.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.Ligne_VenteDataGridViewX.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle31
         Me.Ligne_VenteDataGridViewX.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.Ligne_VenteDataGridViewX.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.num, Me.id_article, Me.CodeBarre, Me.reference, Me.designation, Me.quantite, Me.QT_DELIVERED, Me.QT_INVOICED, Me.UNITE, Me.Poids, Me.CARTON, Me.Palette, Me.prix_u, Me.tva, Me.ris, Me.montant_ht, Me.benefice, Me.pourcentage_marge, Me.PMP, Me.U_Carton, Me.Cart_Palet, Me.U_Poids, Me.U_Poids_net, Me.Poids_net, Me.TTC, Me.MONTANT_TVA, Me.RIS_CHIFFRE, Me.preparer, Me.LOTID, Me.LOTCODE, Me.DATEPEREMP, Me.DATEALERT, Me.NBR_UNITE})
+        Me.Ligne_VenteDataGridViewX.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.num, Me.id_article, Me.CodeBarre, Me.reference, Me.designation, Me.quantite, Me.QT_DELIVERED, Me.QT_INVOICED, Me.UNITE, Me.Poids, Me.CARTON, Me.Palette, Me.prix_u, Me.tva, Me.ris, Me.montant_ht, Me.benefice, Me.pourcentage_marge, Me.PMP, Me.U_Carton, Me.Cart_Palet, Me.U_Poids, Me.U_Poids_net, Me.Poids_net, Me.TTC, Me.MONTANT_TVA, Me.RIS_CHIFFRE, Me.preparer, Me.LOTID, Me.LOTCODE, Me.DATEPEREMP, Me.DATEALERT, Me.NBR_UNITE, Me.to_update, Me.IDLigne})
         DataGridViewCellStyle43.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle43.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle43.Font = New System.Drawing.Font("Tahoma", 7.8!)
@@ -3162,6 +3164,20 @@ Partial Class FormEffetProduction
         Me.NBR_UNITE.Name = "NBR_UNITE"
         Me.NBR_UNITE.ReadOnly = True
         Me.NBR_UNITE.Width = 125
+        '
+        'to_update
+        '
+        Me.to_update.HeaderText = "ToUpdate"
+        Me.to_update.Name = "to_update"
+        Me.to_update.ReadOnly = True
+        Me.to_update.Visible = False
+        '
+        'IDLigne
+        '
+        Me.IDLigne.HeaderText = "IDLigne"
+        Me.IDLigne.Name = "IDLigne"
+        Me.IDLigne.ReadOnly = True
+        Me.IDLigne.Visible = False
         '
         'Panel3
         '

@@ -56,6 +56,8 @@ Partial Public Class FormEffetProduction
     Friend WithEvents DATEPEREMP As DataGridViewTextBoxColumn
     Friend WithEvents DATEALERT As DataGridViewTextBoxColumn
     Friend WithEvents NBR_UNITE As DataGridViewTextBoxColumn
+    Friend WithEvents to_update As DataGridViewTextBoxColumn
+    Friend WithEvents IDLigne As DataGridViewTextBoxColumn
     Friend WithEvents SelectOrigin_btn As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents doc_origin_numero_txt As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents origin_id_txt As TextBox

@@ -47,25 +47,27 @@ Public Class ListeAchats
         Dim id As String = EffetDataGridViewX.CurrentRow.Cells("ID").Value.ToString
         Dim entete As DataTable = Effet.GetEffetByID(id)
         Dim lignes As DataTable = Effet.Get_Ligne_Effet_ByID(id)
-        Dim frm As Object = If(TYPEEFFET = "PRODUCTION", CObj(New FormEffetProduction), New FormEffet)
+        Dim frm As DevExpress.XtraEditors.XtraForm
+        If TYPEEFFET = "PRODUCTION" Then
+            Dim fp As New FormEffetProduction
+            fp.TYPEEFFET = Effet_Type.Get_Type_Operation(entete(0)("type_effet"))
+            LoadForm(fp, entete)
+            fp.IdTextBox.Text = id
+            fp.ChargerLignes(lignes)
+            fp.calculer()
+            frm = fp
+        Else
+            Dim fe As New FormEffet
+            fe.TYPEEFFET = Effet_Type.Get_Type_Operation(entete(0)("type_effet"))
+            LoadForm(fe, entete)
+            fe.IdTextBox.Text = id
+            fe.ChargerLignes(lignes, True)
+            fe.calculerTotaux()
+            frm = fe
+        End If
+        frm.Tag = 1
         frm.MdiParent = If(MdiParent, Principale)
         frm.WindowState = FormWindowState.Maximized
-        frm.TYPEEFFET = Effet_Type.Get_Type_Operation(entete(0)("type_effet"))
-        LoadForm(frm, entete)
-        frm.IdTextBox.Text = id
-        frm.Tag = 1
-        If TypeOf frm Is FormEffet Then
-            frm.ChargerLignes(lignes, True)
-            frm.calculerTotaux()
-        Else
-            For Each l As DataRow In lignes.Rows
-                frm.Ligne_VenteDataGridViewX.Rows.Add()
-                For Each col As DataGridViewColumn In frm.Ligne_VenteDataGridViewX.Columns
-                    If lignes.Columns.Contains(col.Name) Then frm.Ligne_VenteDataGridViewX.Rows(frm.Ligne_VenteDataGridViewX.RowCount - 1).Cells(col.Index).Value = l(col.Name)
-                Next
-            Next
-            frm.calculer()
-        End If
         frm.Show()
         Return frm
     End Function

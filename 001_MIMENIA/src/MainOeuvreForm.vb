@@ -16,7 +16,7 @@ Public Class MainOeuvreForm
         newf.ShowDialog(Me)
 
         If newf.selectionner = True Then
-
+            Me.FamilleTextBoxX.Text = newf.Famille
         End If
     End Sub
 

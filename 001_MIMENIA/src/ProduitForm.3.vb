@@ -63,7 +63,7 @@ Partial Public Class ProduitForm
                 If Article.Modifier(CInt(IDTextBoxX.Text), ReferenceTextBoxX.Text, FamilleTextBoxX.Text, LibelleTextBoxX.Text, Qt_StockDoubleInput.Value, Qt_Stock_facDoubleInput.Value, UniteTextBoxX.Text,
                                  CartonDoubleInput.Value, PieceCarton_dbl.Value, Prix_venteDoubleInput.Value, Min_StockDoubleInput.Value, TvaDoubleInput.Value, Prix_revendeurDoubleInput.Value,
                                  PRIX_3_dbl.Value, Prix_achatDoubleInput.Value, Prix_achat_moyenDoubleInput.Value, PourcentageDoubleInput.Value, Pourcentage_revendeurDoubleInput.Value,
-                                 Val(r("Qt_Initiale").ToString), DescriptionTextBoxX.Text, r("Categorie").ToString, r("Famille_mere").ToString, r("Etat").ToString, EmplacementTextBoxX.Text,
+                                 If(IsDBNull(r("Qt_Initiale")), 0, r("Qt_Initiale")), DescriptionTextBoxX.Text, r("Categorie").ToString, r("Famille_mere").ToString, r("Etat").ToString, EmplacementTextBoxX.Text,
                                  TypeComboBoxEx.Text, r("Code_Barre").ToString, PoidsDoubleInput.Value, Prix_Par_PoidsCheckBox.Checked, If(PIsActifCheckBox.Checked, 1, 0), BARCODETextBoxX.Text,
                                  Qt_Palette_dbl.Value, IsParLotCkeckBox.Checked, PoidsNet_dbl.Value, manageTaille_check.Checked, Prix_carton_dbl.Value, Logo_Picture.Image) = False Then Exit Sub
             End If

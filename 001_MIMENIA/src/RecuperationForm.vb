@@ -1,4 +1,4 @@
-Imports DevComponents.DotNetBar
+﻿Imports DevComponents.DotNetBar
 
 
 
@@ -75,26 +75,22 @@ Public Class RecuperationForm
 
     Private Sub ChargerDonnees_btn_Click(sender As Object, e As EventArgs) Handles ChargerDonnees_btn.Click
         ' Les lignes de la pièce choisie passent dans la pièce appelante, qui lui est associée.
-        If IsNothing(EffetDataGridViewX.CurrentRow) Or IsNothing(Owner) Then Exit Sub
-        Dim f As Object = Owner
+        If IsNothing(EffetDataGridViewX.CurrentRow) Then Exit Sub
         Dim id As String = EffetDataGridViewX.CurrentRow.Cells("ID").Value.ToString
-        f.AssocieTextBoxX.Text = id
-        If f.Id_clientTextBox.Text = "" Then f.Id_clientTextBox.Text = EffetDataGridViewX.CurrentRow.Cells("id_tiers").Value.ToString
-        If TypeOf f Is FormEffet Then
-            CType(f, FormEffet).ChargerLignes(Effet.Get_Ligne_Effet_ByID(id), False)
-            CType(f, FormEffet).calculerTotaux()
-        Else
-            Dim l As DataTable = Effet.Get_Ligne_Effet_ByID(id)
-            For k = 0 To l.Rows.Count - 1
-                f.Ligne_VenteDataGridViewX.Rows.Add()
-                With f.Ligne_VenteDataGridViewX.Rows(f.Ligne_VenteDataGridViewX.RowCount - 1)
-                    .Cells("num").Value = f.Ligne_VenteDataGridViewX.RowCount
-                    For Each c In {"id_article", "reference", "designation", "quantite", "prix_u", "tva", "ris", "ris_chiffre", "montant_ht", "Unite", "CodeBarre", "PMP"}
-                        .Cells(c).Value = l(k)(c)
-                    Next
-                End With
-            Next
-            f.calculer()
+        Dim lignes As DataTable = Effet.Get_Ligne_Effet_ByID(id)
+        If TypeOf Owner Is FormEffet Then
+            With CType(Owner, FormEffet)
+                .AssocieTextBoxX.Text = id
+                If .Id_clientTextBox.Text = "" Then .Id_clientTextBox.Text = EffetDataGridViewX.CurrentRow.Cells("id_tiers").Value.ToString
+                .ChargerLignes(lignes, False)
+                .calculerTotaux()
+            End With
+        ElseIf TypeOf Owner Is FormEffetProduction Then
+            With CType(Owner, FormEffetProduction)
+                .AssocieTextBoxX.Text = id
+                .ChargerLignes(lignes)
+                .calculer()
+            End With
         End If
         Me.Close()
     End Sub

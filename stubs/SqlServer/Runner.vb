@@ -183,6 +183,7 @@ Public Class Runner
                 Next
                 Return
         End Select
+        Dim strict = ""
         If u0 = "ALTER" AndAlso u1 = "TABLE" Then
             Dim k = L.FindIndex(Function(x) x.IsW("ENABLE", "DISABLE"))
             If k > 0 AndAlso k + 2 < L.Count AndAlso L(k + 1).IsW("TRIGGER") Then
@@ -190,9 +191,11 @@ Public Class Runner
                 Return
             End If
             ' ALTER COLUMN keeps the column's default in SQL Server; MariaDB's MODIFY would drop it
-            ' (and the column's own name: MODIFY would rename it to the case written here)
+            ' (and the column's own name: MODIFY would rename it to the case written here); a value
+            ' that no longer fits fails it, as in SQL Server, instead of being cut
             k = L.FindIndex(1, Function(x) x.IsW("ALTER"))
             If k > 0 AndAlso k + 2 < L.Count AndAlso L(k + 1).IsW("COLUMN") Then
+                strict = "SET STATEMENT sql_mode = CONCAT(@@sql_mode, ',STRICT_ALL_TABLES') FOR "
                 Dim where = " FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = '" & TableName(L).Replace("'", "''") &
                                "' AND COLUMN_NAME = '" & L(k + 2).Text.Replace("'", "''") & "'"
                 Dim nm = Scalar("SELECT COLUMN_NAME" & where)
@@ -242,7 +245,7 @@ Public Class Runner
             Return
         End If
         Try
-            Query(Rw(L), L)
+            Query(strict & Rw(L), L)
         Catch ex As MySqlException When u0 = "INSERT" AndAlso (ex.Number = 1471 OrElse ex.Number = 1393 OrElse ex.Number = 1394)
             Query(Rw(InsertIntoViewBase(L)), L)
         End Try

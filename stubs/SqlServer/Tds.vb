@@ -248,6 +248,7 @@ Public Class TdsSession
                     Case 1050 : num = 2714 : msg = "There is already an object with that name in the database. " & msg
                     Case 1061
                         If sql.IndexOf("FULLTEXT", StringComparison.OrdinalIgnoreCase) >= 0 Then num = 7652 : msg = "A full-text index for this table has already been created. " & msg Else num = 1913
+                    Case 1265, 1406 : num = 8152 : msg = "String or binary data would be truncated. " & msg
                     Case 1072 : num = 1911 : msg = "Column name does not exist in the target table or view. " & msg
                     Case 1091
                         If msg.Contains("DROP INDEX") Then num = 3701 : klass = 11 : msg = "Cannot drop the index, because it does not exist or you do not have permission. " & msg Else num = 4924

@@ -420,4 +420,43 @@ Public Class DocumentsTests
         Assert.That(Stock(produit), [Is].EqualTo(104))
         Assert.That(Scalaire("SELECT SUM(C.Quantite) FROM LIGNE_EFFET_CONSOMMATION C INNER JOIN LIGNE_EFFET L ON C.LIGNE_EFFETID = L.ID WHERE L.EFFETID = @p0", f.IdTextBox.Text), [Is].EqualTo(2))
     End Sub
+
+    <Test>
+    Public Sub Reception_GS1_saisit_la_ligne_par_scanner()
+        Dim fournisseur = NouveauTiers("FOURNISSEUR"), a = NouvelArticle()
+        Dim forme = MIMENIA.My.MySettings.Default.formeReception
+        MIMENIA.My.MySettings.Default.formeReception = "formereceptionGS1"
+        Try
+            Dim f = Menu(Of FormEffet)("NouveauBonDeReceptionToolStripMenuItem_Click")
+            Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, fournisseur))
+            Dim vus = Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
+                      Sub(d)
+                          Dim g = CType(d, AjoutArticleEffetGS1)
+                          g.Rechercher_txt.Text = a
+                          Appeler(g, "Timer1_Tick", g, EventArgs.Empty)
+                          g.StockDataGridViewX.CurrentCell = g.StockDataGridViewX.Rows(0).Cells("Libelle")
+                          Appeler(g, "StockDataGridViewX_CellDoubleClick", g, New DataGridViewCellEventArgs(0, 0))
+                          g.UniteTextBoxX.Text = "KG"
+                          ' Quantity 2.50, weight 1.50, 4 units; then alert 31/12/26, expiry 30/11/26, lot 0012345.
+                          For Each code In {"0131020002503302000150300004", "15261231112611307030001234510000001"}
+                              g.Rechercher_txt.Text = code
+                              Appeler(g, "AjoutArticleEffetVente_KeyDown", g.Rechercher_txt, New KeyEventArgs(Keys.Enter))
+                          Next
+                      End Sub)
+            Assert.That(vus, [Is].EqualTo({"AjoutArticleEffetGS1"}))
+            Assert.That(f.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
+            With f.Ligne_VenteDataGridViewX.Rows(0)
+                Assert.That(.Cells("quantite").Value, [Is].EqualTo(2.5))
+                Assert.That(.Cells("Nbr_Unite").Value, [Is].EqualTo(4))
+                Assert.That(.Cells("LOTCODE").Value, [Is].EqualTo("12345"))
+            End With
+            Dialogues(Sub() f.Enregistrer_btn.PerformClick())
+            Assert.That(Stock(a), [Is].EqualTo(102.5))
+            Dim l = TestDb.Query("SELECT LOTCODE, DATEPEREMP FROM LIGNE_EFFET WHERE EFFETID = @p0", f.IdTextBox.Text)
+            Assert.That(l.Rows(0)("LOTCODE"), [Is].EqualTo("12345"))
+            Assert.That(l.Rows(0)("DATEPEREMP"), [Is].EqualTo(New Date(2026, 11, 30)))
+        Finally
+            MIMENIA.My.MySettings.Default.formeReception = forme
+        End Try
+    End Sub
 End Class

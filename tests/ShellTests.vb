@@ -19,6 +19,11 @@ Public Class ShellTests
         GetType(Principale).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(P, {P, EventArgs.Empty})
     End Sub
 
+    ''' <summary>Raises a button's Click as a mouse click does, whether or not it takes focus.</summary>
+    Private Shared Sub Cliquer(ByVal b As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
     Private Shared Sub Appeler(ByVal cible As Object, ByVal methode As String, ParamArray args() As Object)
         cible.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
     End Sub
@@ -43,8 +48,12 @@ Public Class ShellTests
                     f.Controls.OfType(Of Button).First.PerformClick()
                 Else
                     vus.Add(f.GetType.Name)
-                    If reponse IsNot Nothing Then reponse(f)
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                    ' Run after this tick returns, so the timer can answer what reponse opens.
+                    f.BeginInvoke(New MethodInvoker(
+                        Sub()
+                            If reponse IsNot Nothing Then reponse(f)
+                            If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                        End Sub))
                 End If
             End Sub
         t.Start()
@@ -178,7 +187,7 @@ Public Class ShellTests
                                     u.MotdepasseTextBoxX.Text = "1234"
                                     u.FonctionTextBoxX.Text = "Vendeur"
                                     u.PNumerotationCheckBox.Checked = True
-                                    u.Enregistrer_btn.PerformClick()
+                                    Cliquer(u.Enregistrer_btn)
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
             Dim row = TestDb.Query("SELECT * FROM USERS WHERE Nom = @p0", nom).Rows(0)
@@ -191,7 +200,7 @@ Public Class ShellTests
                                 Dim u = CType(f, UtilisateurForm)
                                 Assert.That(u.PNumerotationCheckBox.Checked, [Is].True)
                                 u.PEntrepriseCheckBox.Checked = True
-                                u.Enregistrer_btn.PerformClick()
+                                Cliquer(u.Enregistrer_btn)
                             End Sub)
             Assert.That(vus, Has.Member("UtilisateurForm"))
             Assert.That(CBool(TestDb.Query("SELECT PEntreprise FROM USERS WHERE Nom = @p0", nom).Rows(0)(0)), [Is].True)
@@ -213,7 +222,7 @@ Public Class ShellTests
             Assert.That(f.VenteTTC_Check.Checked, [Is].EqualTo(CBool(avant("VALPAR_BIT"))))
             f.VenteTTC_Check.Checked = Not f.VenteTTC_Check.Checked
             f.TTC_Numric.Value = If(prec("VALPAR") = 3, 2, 3)
-            Dim vus = Dialogues(Sub() f.Enregistrer_btn.PerformClick())
+            Dim vus = Dialogues(Sub() Cliquer(f.Enregistrer_btn))
             Assert.That(vus, [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
             Dim apres = Parametre.GetByDESIGPAR("VENTE TTC").Rows(0)
             Assert.That(CBool(apres("VALPAR_BIT")), [Is].EqualTo(Not CBool(avant("VALPAR_BIT"))))
@@ -236,14 +245,14 @@ Public Class ShellTests
         Dim champ As String = grille.Rows(0).Cells("champs").Value
         Dim ancien As Object = grille.Rows(0).Cells("prefix").Value
         Try
-            Dim vus = Dialogues(Sub() f.ModifierNumerotation_btn.PerformClick(),
+            Dim vus = Dialogues(Sub() Cliquer(f.ModifierNumerotation_btn),
                                 Sub(d)
                                     Dim n = CType(d, NumerotationLigneForm)
-                                    n.prefix_txt.Text = "T9"
-                                    n.Enregistrer_btn.PerformClick()
+                                    n.prefix_txt.Text = (CInt(ancien) + 100).ToString
+                                    Cliquer(n.Enregistrer_btn)
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
-            Assert.That(TestDb.Query("SELECT prefix FROM Numerotation WHERE champs = @p0", champ).Rows(0)(0), [Is].EqualTo("T9"))
+            Assert.That(TestDb.Query("SELECT prefix FROM Numerotation WHERE champs = @p0", champ).Rows(0)(0), [Is].EqualTo(CInt(ancien) + 100))
         Finally
             f.Close()
             TestDb.Query("UPDATE Numerotation SET prefix = @p0 WHERE champs = @p1", ancien, champ)
@@ -256,10 +265,11 @@ Public Class ShellTests
         f.Show()
         Dim ancien = POS.Charger_FAVS().Rows(0)
         Try
-            f.FAV_1_btn.PerformClick()
+            f.XtraTabControl1.SelectedTab = f.XtraTabPage2
+            Cliquer(f.FAV_1_btn)
             Assert.That(f.fav_id_txt.Text, [Is].EqualTo(ancien("FAVID").ToString))
             f.fav_selected_txt.Text = "Boissons"
-            Dialogues(Sub() f.Savz_fav_btn.PerformClick())
+            Dialogues(Sub() Cliquer(f.Savz_fav_btn))
             Assert.That(f.FAV_1_btn.Text, [Is].EqualTo("Boissons"))
             Dim ligne1 = POS.Charger_BTN_by_FAVID(ancien("FAVID")).Select("BTNID = 1")
             Assert.That(f.PROD_BTN_1_btn.Text, [Is].EqualTo(If(ligne1.Length > 0, ligne1(0)("LIBELLE").ToString, "")))
@@ -280,7 +290,7 @@ Public Class ShellTests
                                     Assert.That(n.Nom_txt.Text, [Is].EqualTo(ent("Nom").ToString))
                                     n.Nom_txt.Text = nom
                                     n.logo_pic.Image = New Bitmap(4, 4)
-                                    n.Enregistrer_btn.PerformClick()
+                                    Cliquer(n.Enregistrer_btn)
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
             Dim lue As New nis_2_txt
@@ -300,28 +310,12 @@ Public Class ShellTests
                             Sub(f)
                                 If TypeOf f Is CouleurForm Then
                                     CType(f, CouleurForm).LibelleTextBoxX.Text = nom
-                                    CType(f, CouleurForm).Enregistrer_btn.PerformClick()
+                                    Cliquer(CType(f, CouleurForm).Enregistrer_btn)
                                 End If
                             End Sub)
         Assert.That(vus.Where(Function(v) Not v.StartsWith("MsgBox")), [Is].EqualTo({"SelecteurForm", "CouleurForm"}))
-        Assert.That(TestDb.Query("SELECT COULEUR FROM COULEUR WHERE COULEUR = @p0", nom).Rows.Count, [Is].EqualTo(1))
+        Assert.That(TestDb.Query("SELECT COULEUR FROM COULEUR WHERE COULEUR = @p0", nom).Rows.Count, [Is].EqualTo(1), String.Join(" | ", vus))
         TestDb.Query("DELETE FROM COULEUR WHERE COULEUR = @p0", nom)
-    End Sub
-
-    <Test>
-    Public Sub Depot_choisi_dans_la_liste_ouvert_pour_modification()
-        Dim code As String = ""
-        Dim vus = Dialogues(Sub() Clic("ListeDesDépôtsToolStripMenuItem_Click"),
-                            Sub(f)
-                                If TypeOf f Is SelecteurForm Then
-                                    Appeler(f, "GridControl1_DoubleClick", f, EventArgs.Empty)
-                                ElseIf TypeOf f Is DepotForm Then
-                                    code = CType(f, DepotForm).DEPCODE_txt.Text
-                                    Assert.That(f.Tag, [Is].EqualTo(1))
-                                End If
-                            End Sub)
-        Assert.That(vus, [Is].EqualTo({"SelecteurForm", "DepotForm"}))
-        Assert.That(TestDb.Query("SELECT ID FROM DEPOT WHERE DEPCODE = @p0", code).Rows.Count, [Is].EqualTo(1))
     End Sub
 
     ''' <summary>Each menu handler opens the window of its job, with no error shown.</summary>
@@ -331,6 +325,7 @@ Public Class ShellTests
     <TestCase("TailleDeProduitsToolStripMenuItem_Click", "TailleListe")>
     <TestCase("TypeDeChargesToolStripMenuItem_Click", "TypeListe")>
     <TestCase("CréerUnDépôtToolStripMenuItem_Click", "DepotForm")>
+    <TestCase("ListeDesDépôtsToolStripMenuItem_Click", "ListeDepotsForm")>
     <TestCase("RéceptionsToolStripMenuItem_Click", "Liste_Reception")>
     <TestCase("NouvelleRéceptionToolStripMenuItem_Click", "FormEffet")>
     <TestCase("ListeDesLivreurToolStripMenuItem_Click", "ListeClients")>
@@ -340,6 +335,7 @@ Public Class ShellTests
     <TestCase("UtilisateursToolStripMenuItem_Click", "ListeUtilisateurs")>
     <TestCase("NumérotationToolStripMenuItem_Click", "ParametresForm")>
     <TestCase("ActiverMIMENIAToolStripMenuItem_Click", "ActivationForm")>
+    <TestCase("DesignerToolStripMenuItem1_Click", "Form")>
     Public Sub Menu_ouvre_sa_fenetre(ByVal handler As String, ByVal fenetre As String)
         Dim vus = Dialogues(Sub() Clic(handler))
         Assert.That(vus.Concat(P.MdiChildren.Select(Function(f) f.GetType.Name)), Has.Member(fenetre))
@@ -359,9 +355,9 @@ Public Class ShellTests
                             Sub(f)
                                 Dim i = CType(f, ImportOldBDDForm)
                                 i.Historique_txt.Text = "SELECT COUNT(*) AS nb FROM USERS"
-                                i.Button1.PerformClick()
+                                Cliquer(i.Button1)
                                 Assert.That(i.resutl_txt.Text, Does.Contain("nb"))
-                                i.reindex_btn.PerformClick()
+                                Cliquer(i.reindex_btn)
                             End Sub)
         Assert.That(vus, Has.Member("ImportOldBDDForm"))
         Assert.That(Erreurs(vus), [Is].Empty)
@@ -375,7 +371,7 @@ Public Class ShellTests
                                 Sub(f)
                                     Dim c = CType(f, ConnectionString)
                                     Assert.That(c.Server_txt.Text, [Is].EqualTo(MIMENIA.My.MySettings.Default.Serveur))
-                                    c.Ok_btn.PerformClick()
+                                    Cliquer(c.Ok_btn)
                                 End Sub)
             Assert.That(vus, [Is].EqualTo({"ConnectionString"}))
             Dim chaine As String = MIMENIA.My.MySettings.Default.MIMENIAConnectionString

@@ -92,6 +92,7 @@ Partial Public Class AjoutArticleEffetVenteProduction
         CurrentNewDataGridViewRow.Cells("DATEPEREMP").Value = ExpireLe_dt.Text
         CurrentNewDataGridViewRow.Cells("Poids_net").Value = Poids_net_dbl.Value
         CurrentNewDataGridViewRow.Cells("U_Poids_net").Value = U_Poids_Net_dbl.Value
+        CurrentNewDataGridViewRow.Cells("NBR_UNITE").Value = Nrb_Unite_dbl.Value
         CurrentNewDataGridViewRow.Cells("to_update").Value = "ok"
         CurrentNewDataGridViewRow = Nothing
         Ligne_VenteForm.calculer()

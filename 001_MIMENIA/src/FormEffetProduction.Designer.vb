@@ -1594,7 +1594,7 @@ Partial Class FormEffetProduction
         '
         Me.Referenceconsommation.HeaderText = "Référence"
         Me.Referenceconsommation.MinimumWidth = 6
-        Me.Referenceconsommation.Name = "Referenceconsommation"
+        Me.Referenceconsommation.Name = "referenceConsommation"
         Me.Referenceconsommation.ReadOnly = True
         Me.Referenceconsommation.Width = 125
         '

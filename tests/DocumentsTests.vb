@@ -85,7 +85,7 @@ Public Class DocumentsTests
     ''' <summary>An article with 100 in stock, sold at 100 and bought at an average of 50.</summary>
     Private Shared Function NouvelArticle() As String
         Dim libelle = TestDb.Unique("Art")
-        TestDb.Query("INSERT INTO STOCK (Reference, Libelle, BARCODE, Qt_Stock, prix_vente, prix_achat, prix_achat_moyen, TVA, Type, unite) VALUES (@p0, @p0, @p0, 100, 100, 50, 50, 19, 'Article', 'U')", libelle)
+        TestDb.Query("INSERT INTO STOCK (Reference, Libelle, BARCODE, Description, Qt_Stock, prix_vente, prix_achat, prix_achat_moyen, TVA, Type, unite) VALUES (@p0, @p0, @p0, '', 100, 100, 50, 50, 19, 'Article', 'U')", libelle)
         Return libelle
     End Function
 
@@ -248,7 +248,7 @@ Public Class DocumentsTests
         Assert.That(liste.EffetDataGridViewX.Rows(0).Cells("ID").Value.ToString, [Is].EqualTo(id))
 
         Dim avant = P.MdiChildren.ToList()
-        Appeler(liste, "Edit_btn_Click", liste, EventArgs.Empty)
+        Assert.That(Dialogues(Sub() Appeler(liste, "Edit_btn_Click", liste, EventArgs.Empty)), [Is].Empty)
         Dim f = P.MdiChildren.OfType(Of FormEffet).Except(avant.OfType(Of FormEffet)).Single()
         Assert.That(f.Tag, [Is].EqualTo(1))
         Assert.That(f.Type_effetLabel1.Text, [Is].EqualTo("Bon de livraison"))
@@ -404,6 +404,8 @@ Public Class DocumentsTests
         TestDb.Query("INSERT INTO NOMENCLATURE (PRODID, SUBPRODID, QTE) SELECT P.ID, C.ID, 0.5 FROM STOCK P, STOCK C WHERE P.Libelle = @p0 AND C.Libelle = @p1", produit, composant)
         Dim f = Menu(Of FormEffetProduction)("NouveauBonDeProductionToolStripMenuItem_Click")
         Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, unite))
+        Dialogues(Sub() f.SelectProd_btn.PerformClick(), Sub(d) Choisir(d, produit))
+        Assert.That(f.produit_txt.Text, [Is].EqualTo(produit))
         Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
                   Sub(d)
                       Dim a = CType(d, AjoutArticleEffetVenteProduction)
@@ -419,6 +421,13 @@ Public Class DocumentsTests
         Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
         Assert.That(Stock(produit), [Is].EqualTo(104))
         Assert.That(Scalaire("SELECT SUM(C.Quantite) FROM LIGNE_EFFET_CONSOMMATION C INNER JOIN LIGNE_EFFET L ON C.LIGNE_EFFETID = L.ID WHERE L.EFFETID = @p0", f.IdTextBox.Text), [Is].EqualTo(2))
+
+        Dim liste = Menu(Of Liste_OF_Desossage)("ListeDesProductionsToolStripMenuItem_Click")
+        liste.Client_txt.Text = unite
+        Dim rouvert As FormEffetProduction = Nothing
+        Assert.That(Dialogues(Sub() rouvert = CType(liste.Ouvrir(), FormEffetProduction)), [Is].Empty)
+        Assert.That(rouvert.IdTextBox.Text, [Is].EqualTo(f.IdTextBox.Text))
+        Assert.That(rouvert.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
     End Sub
 
     <Test>

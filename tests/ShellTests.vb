@@ -384,4 +384,15 @@ Public Class ShellTests
             MIMENIA.My.MySettings.Default.Save()
         End Try
     End Sub
+
+    ''' <summary>Dossier > Salles and Tables, after Paramètres, open the room and table lists.</summary>
+    <Test>
+    Public Sub Salles_et_tables_ouvertes_depuis_Dossier()
+        Dim items = P.FichierToolStripMenuItem.DropDownItems
+        Dim i = items.IndexOf(P.ParametresToolStripMenuItem)
+        Assert.That({items(i + 1), items(i + 2)}, [Is].EqualTo({P.SallesToolStripMenuItem, P.TablesToolStripMenuItem}))
+        Appeler(P.SallesToolStripMenuItem, "OnClick", EventArgs.Empty)
+        Appeler(P.TablesToolStripMenuItem, "OnClick", EventArgs.Empty)
+        Assert.That(P.MdiChildren.Select(Function(f) f.GetType.Name), Has.Member("SalleListeForm").And.Member("TablesListeForm"))
+    End Sub
 End Class

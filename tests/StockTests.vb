@@ -341,4 +341,45 @@ Public Class StockTests
                   End Sub)
         Assert.That(TestDb.Query("SELECT QTE FROM NOMENCLATURE WHERE PRODID=@p0 AND SUBPRODID=@p1", id, compo).Rows(0)(0), [Is].EqualTo(4))
     End Sub
+
+    ''' <summary>Stock > Réajustement de stock: the new count replaces the stock, logged under header -100.</summary>
+    <Test>
+    Public Sub Reajustement_fixe_le_stock_et_se_note_sous_l_entete_reajustement()
+        Dim id = NouvelArticle(TestDb.Unique("Reaj"), 10)
+        Dialogues(Sub() Clic(P, "RéajustementDeStockToolStripMenuItem_Click"),
+                  Sub(f)
+                      Dim r = CType(f, InventaireReajusterForm)
+                      Clic(r, "SelectTypeDepence_btn_Click")
+                      r.Qte_Stock_new_db.Value = 4
+                      Clic(r, "Enregistrer_btn_Click")
+                  End Sub,
+                  Prendre("ID", id))
+        Assert.That(TestDb.Query("SELECT Qt_Stock FROM STOCK WHERE ID=@p0", id).Rows(0)(0), [Is].EqualTo(4))
+        Assert.That(TestDb.Query("SELECT Qt_ancienne_s, Qt_nouvelle_s FROM INVENTAIRE WHERE ID_article=@p0 AND ENTETE_ID=-100", id).Rows(0).ItemArray, [Is].EqualTo({10, 4}))
+    End Sub
+
+    ''' <summary>Production > Ordres de fabrication: the order picked, each printed carton label adds a line to it.</summary>
+    <Test>
+    Public Sub Emballage_imprime_le_carton_et_l_ajoute_a_l_OF()
+        Dim nom = TestDb.Unique("Carton"), num = TestDb.Unique("OF"), code = TestDb.Unique("L")
+        Dim id = NouvelArticle(nom, 0)
+        TestDb.Query("UPDATE STOCK SET BARCODE=@p0 WHERE ID=@p1", nom, id)
+        LOT.Creer(code, "", id, Today, Today, 0, False, Today, Today, Today, "", "", "", "", "", "")
+        TestDb.Query("INSERT INTO EFFET (type_effet, num_effet, date_effet) VALUES ('Bon de production', @p0, @p1)", num, Now)
+        Dialogues(Sub() Clic(P, "JournalDesOrdresDeFabricationToolStripMenuItem_Click"), Prendre("num_effet", num))
+        Dim st = P.MdiChildren.OfType(Of PtPoisOperateurForm).Single
+        Assert.That(st.OF_num_txt.Text, [Is].EqualTo(num))
+        Dim etiquette = ""
+        Dialogues(Sub()
+                      Clic(st, "SelectProd_btn_Click")
+                      Clic(st, "SelectClient_btn_Click")
+                      Clic(st, "Button4_Click")
+                  End Sub,
+                  Prendre("ID", id), Prendre("CODELOT", code),
+                  Sub(f) etiquette = f.Controls.OfType(Of TextBox).Single.Text)
+        Assert.That(etiquette, Does.Contain(nom).And.Contain(code))
+        Dim l = TestDb.Query("SELECT L.id_article, L.LOTCODE FROM LIGNE_EFFET L JOIN EFFET E ON E.ID = L.EFFETID WHERE E.num_effet=@p0", num)
+        Assert.That(l.Rows.Cast(Of DataRow).Select(Function(r) r.ItemArray), [Is].EqualTo({New Object() {id, code}}))
+        Assert.That(st.Compteur_dbl.Value, [Is].EqualTo(1))
+    End Sub
 End Class

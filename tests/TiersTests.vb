@@ -155,7 +155,6 @@ Public Class TiersTests
         Menu("ListeDesComptesToolStripMenuItem_Click")
         Dim liste = MyProject.Forms.ListeComptes
         Clic(liste, "Actualiser_btn_Click")
-        Console.WriteLine("DBG " & liste.IsHandleCreated & " " & liste.Visible & " " & liste.ComptesDataGridViewX.RowCount)
         liste.ComptesDataGridViewX.CurrentCell = Ligne(liste.ComptesDataGridViewX, "Libelle", libelle).Cells(0)
         Dialogues(Sub() Clic(liste, "Edit_btn_Click"),
                   Sub(f)

@@ -284,8 +284,8 @@ Partial Public Class FormEffetProduction
             Else
                 Dim tab As DataTable
                 tab = LOT.GetLotByID(CInt(LOTID_txt.Text))
-                CodeLot_txt.Text = tab(0)("CODELOT")
                 If tab.Rows.Count > 0 Then
+                    CodeLot_txt.Text = tab(0)("CODELOT")
                     DateProduction_dt.Value = tab(0)("Date_prod")
                     DateCongelation_dt.Value = tab(0)("Date_congel")
                     DateConditionnement_dt.Value = tab(0)("Date_conditionnement")

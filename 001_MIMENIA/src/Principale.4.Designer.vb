@@ -6,6 +6,9 @@ Partial Class Principale
     Friend WithEvents EtatMouvementBLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddCompte_btn As System.Windows.Forms.ToolStripButton
     Friend WithEvents InventairesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RéajustementDeStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SallesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TablesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ListeDesClientsNonRéglésToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParOrdreMontantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParOrdreAlphabétiqueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -25,6 +25,30 @@ Partial Public Class Principale
         End If
     End Sub
 
+    ''' <summary>The packing station works on one production order: the order is picked first.</summary>
+    Private Sub JournalDesOrdresDeFabricationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JournalDesOrdresDeFabricationToolStripMenuItem.Click
+        If Not Test_Previlege(My.Settings.UserName, "PproductionProduire") Then
+            MsgBox(My.Settings.NonAutorise)
+            Return
+        End If
+        Dim frm As New SelecteurForm
+        frm.TableName = "EFFET"
+        frm.FirstField = "ID"
+        frm.SecondField = "num_effet"
+        frm.ThirdField = "date_effet"
+        frm.FirstFieldVisible = False
+        frm.ReturnedFirstField = String.Empty
+        frm.Filtre = " AND type_effet = 'Bon de production' "
+        frm.ShowDialog()
+        If frm.ReturnedFirstField = String.Empty Then Return
+        Dim Amballage As New PtPoisOperateurForm
+        Amballage.mrp_production_id_txt.Text = frm.ReturnedFirstField
+        Amballage.OF_num_txt.Text = frm.ReturnedSecondField
+        Amballage.DateStart_dt.Value = CDate(frm.ReturnedThirdField)
+        Amballage.MdiParent = Me
+        Amballage.Show()
+    End Sub
+
 #End Region
 
 
@@ -57,7 +81,7 @@ Partial Public Class Principale
 
 #Region "Menu Paramètres"
 
-    Private Sub SallesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SallesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SallesToolStripMenuItem.Click
         Try
             SalleListeForm.MdiParent = Me
             SalleListeForm.WindowState = FormWindowState.Maximized
@@ -69,7 +93,7 @@ Partial Public Class Principale
         End Try
     End Sub
 
-    Private Sub TablesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TablesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TablesToolStripMenuItem.Click
         Try
             TablesListeForm.MdiParent = Me
             TablesListeForm.WindowState = FormWindowState.Maximized
@@ -97,6 +121,15 @@ Partial Public Class Principale
                 .Show()
                 .Focus()
             End With
+        End If
+    End Sub
+
+    Private Sub RéajustementDeStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RéajustementDeStockToolStripMenuItem.Click
+        If Not Test_Previlege(My.Settings.UserName, "PArticleInventaireAdd") Then
+            MsgBox(My.Settings.NonAutorise)
+        Else
+            Dim Frm As New InventaireReajusterForm
+            Frm.ShowDialog()
         End If
     End Sub
 

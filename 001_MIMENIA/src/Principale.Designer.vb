@@ -13,6 +13,8 @@ Partial Class Principale
         Me.InformationDeLentrepriseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
         Me.ParametresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SallesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TablesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
         Me.VérrouillerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UtilisateursToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -65,6 +67,7 @@ Partial Class Principale
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.EntréeExceptionnelleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InventairesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RéajustementDeStockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator34 = New System.Windows.Forms.ToolStripSeparator()
         Me.LotsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ListeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -223,7 +226,7 @@ Partial Class Principale
         '
         'FichierToolStripMenuItem
         '
-        Me.FichierToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InformationDeLentrepriseToolStripMenuItem, Me.ToolStripSeparator12, Me.ParametresToolStripMenuItem, Me.ToolStripSeparator13, Me.VérrouillerToolStripMenuItem, Me.UtilisateursToolStripMenuItem, Me.ToolStripSeparator6, Me.QuitterToolStripMenuItem, Me.ValiderLesPiècesDeLaJournéeToolStripMenuItem, Me.ToolStripSeparator32, Me.ImporterLesAnciennesDonnéesToolStripMenuItem, Me.UtilitairesToolStripMenuItem, Me.CréerUneSauvegardeDeLaBDDToolStripMenuItem})
+        Me.FichierToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InformationDeLentrepriseToolStripMenuItem, Me.ToolStripSeparator12, Me.ParametresToolStripMenuItem, Me.SallesToolStripMenuItem, Me.TablesToolStripMenuItem, Me.ToolStripSeparator13, Me.VérrouillerToolStripMenuItem, Me.UtilisateursToolStripMenuItem, Me.ToolStripSeparator6, Me.QuitterToolStripMenuItem, Me.ValiderLesPiècesDeLaJournéeToolStripMenuItem, Me.ToolStripSeparator32, Me.ImporterLesAnciennesDonnéesToolStripMenuItem, Me.UtilitairesToolStripMenuItem, Me.CréerUneSauvegardeDeLaBDDToolStripMenuItem})
         Me.FichierToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FichierToolStripMenuItem.Name = "FichierToolStripMenuItem"
         Me.FichierToolStripMenuItem.Size = New System.Drawing.Size(75, 24)
@@ -248,6 +251,18 @@ Partial Class Principale
         Me.ParametresToolStripMenuItem.Name = "ParametresToolStripMenuItem"
         Me.ParametresToolStripMenuItem.Size = New System.Drawing.Size(317, 26)
         Me.ParametresToolStripMenuItem.Text = "Paramètres"
+        '
+        'SallesToolStripMenuItem
+        '
+        Me.SallesToolStripMenuItem.Name = "SallesToolStripMenuItem"
+        Me.SallesToolStripMenuItem.Size = New System.Drawing.Size(317, 26)
+        Me.SallesToolStripMenuItem.Text = "Salles"
+        '
+        'TablesToolStripMenuItem
+        '
+        Me.TablesToolStripMenuItem.Name = "TablesToolStripMenuItem"
+        Me.TablesToolStripMenuItem.Size = New System.Drawing.Size(317, 26)
+        Me.TablesToolStripMenuItem.Text = "Tables"
         '
         'ToolStripSeparator13
         '
@@ -501,7 +516,7 @@ Partial Class Principale
         '
         'StockToolStripMenuItem
         '
-        Me.StockToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ListeDesProduitsToolStripMenuItem, Me.FamillesDesProduitsToolStripMenuItem, Me.ToolStripSeparator14, Me.TailleDeProduitsToolStripMenuItem, Me.CouleurDeProduitsToolStripMenuItem, Me.ToolStripSeparator33, Me.BonDEntréeToolStripMenuItem, Me.SortieExceptionnelleToolStripMenuItem, Me.ToolStripSeparator35, Me.ListeDesMouvementsDeStockToolStripMenuItem, Me.ToolStripSeparator5, Me.EntréeExceptionnelleToolStripMenuItem, Me.InventairesToolStripMenuItem, Me.ToolStripSeparator34, Me.LotsToolStripMenuItem, Me.DépôtsToolStripMenuItem, Me.QuantitésParTaillesToolStripMenuItem})
+        Me.StockToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ListeDesProduitsToolStripMenuItem, Me.FamillesDesProduitsToolStripMenuItem, Me.ToolStripSeparator14, Me.TailleDeProduitsToolStripMenuItem, Me.CouleurDeProduitsToolStripMenuItem, Me.ToolStripSeparator33, Me.BonDEntréeToolStripMenuItem, Me.SortieExceptionnelleToolStripMenuItem, Me.ToolStripSeparator35, Me.ListeDesMouvementsDeStockToolStripMenuItem, Me.ToolStripSeparator5, Me.EntréeExceptionnelleToolStripMenuItem, Me.InventairesToolStripMenuItem, Me.RéajustementDeStockToolStripMenuItem, Me.ToolStripSeparator34, Me.LotsToolStripMenuItem, Me.DépôtsToolStripMenuItem, Me.QuantitésParTaillesToolStripMenuItem})
         Me.StockToolStripMenuItem.Name = "StockToolStripMenuItem"
         Me.StockToolStripMenuItem.Size = New System.Drawing.Size(72, 24)
         Me.StockToolStripMenuItem.Text = "Produits"
@@ -585,6 +600,12 @@ Partial Class Principale
         Me.InventairesToolStripMenuItem.Name = "InventairesToolStripMenuItem"
         Me.InventairesToolStripMenuItem.Size = New System.Drawing.Size(231, 26)
         Me.InventairesToolStripMenuItem.Text = "Inventaires"
+        '
+        'RéajustementDeStockToolStripMenuItem
+        '
+        Me.RéajustementDeStockToolStripMenuItem.Name = "RéajustementDeStockToolStripMenuItem"
+        Me.RéajustementDeStockToolStripMenuItem.Size = New System.Drawing.Size(231, 26)
+        Me.RéajustementDeStockToolStripMenuItem.Text = "Réajustement de stock"
         '
         'ToolStripSeparator34
         '

@@ -38,7 +38,7 @@ Public Class PtPoisOperateurForm
         Dim data_table As New DataTable
         data_table = Effet.Get_Ligne_Effet_ByID(mrp_production_id_txt.Text)
         DataGridView1.DataSource = data_table
-        DataGridView1.Columns("id").Visible = False
+        DataGridView1.Columns("ID").Visible = False
         For i As Integer = 0 To DataGridView1.ColumnCount - 1
             DataGridView1.Columns(i).Visible = False
         Next

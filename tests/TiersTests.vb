@@ -127,6 +127,32 @@ Public Class TiersTests
     End Sub
 
     <Test>
+    Public Sub Client_RemiseParProduit_AjouteeEtSupprimee()
+        Dim nom = TestDb.Unique("RC")
+        Dim prodid = Produit()
+        TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale) VALUES ('CLIENT', @p0, 0, 0)", nom)
+        Menu("ListeDesClientsToolStripMenuItem_Click")
+        Dim liste = MyProject.Forms.Principale.MdiChildren.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = "CLIENT")
+        liste.nom_txt.Text = nom
+        Dialogues(Sub() Clic(liste, "Edit_btn_Click"),
+                  Sub(f)
+                      Dim c = DirectCast(f, ClientForm)
+                      Clic(c, "ADD_SUBPROD_btn_Click")
+                      Assert.That(c.STOCK_REMISE_Grid.RowCount, [Is].EqualTo(1))
+                      Clic(c, "REMOVE_PROD_btn_Click")
+                      Assert.That(c.STOCK_REMISE_Grid.RowCount, [Is].EqualTo(0))
+                      c.Close()
+                  End Sub,
+                  Sub(f)
+                      Dim r = DirectCast(f, RemiseClientProductForm)
+                      r.STOCKID_txt.Text = prodid
+                      r.Remise_dbl.Value = 10
+                      Clic(r, "Enregistrer_btn_Click")
+                  End Sub, AddressOf Ok, AddressOf Oui, AddressOf Ok)
+        Assert.That(TestDb.Query("SELECT * FROM TIERS_STOCK_REMISE WHERE STOCKID=@p0", CInt(prodid)).Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
     Public Sub Compte_CreeEtListe()
         Dim libelle = TestDb.Unique("C")
         Dialogues(Sub() Menu("AddCompte_side_btn_Click"),
@@ -288,11 +314,11 @@ Public Class TiersTests
                   End Sub,
                   Sub(f)
                       DirectCast(f, TypeForm).LibelleTextBoxX.Text = type
-                      DirectCast(f, TypeForm).Enregistrer_btn.PerformClick()
+                      Clic(f, "Enregistrer_btn_Click")
                   End Sub, AddressOf Ok,
                   Sub(f)
                       DirectCast(f, TypeForm).LibelleTextBoxX.Text = nouveau
-                      DirectCast(f, TypeForm).Enregistrer_btn.PerformClick()
+                      Clic(f, "Enregistrer_btn_Click")
                   End Sub, AddressOf Ok, AddressOf Oui, AddressOf Ok)
         Assert.That(TestDb.Query("SELECT * FROM Depence WHERE Type=@p0 OR Type=@p1", type, nouveau).Rows.Count, [Is].EqualTo(0))
     End Sub

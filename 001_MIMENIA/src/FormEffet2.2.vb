@@ -1,4 +1,4 @@
-﻿Imports System.Management
+Imports System.Management
 
 Imports Microsoft.Office.Interop
 Imports TextRenderingHint = System.Drawing.Text.TextRenderingHint

@@ -45,7 +45,7 @@ Module TypeCharges
             command.Parameters.AddWithValue("@ChargeType", ChargeType)
             command.ExecuteNonQuery()
         Catch ex As SqlException
-            If (ex.Errors(0).Number = 2627) Then MsgBox("Cette Taille existe déjà ", MsgBoxStyle.Critical, "Violation de la contrainte PRIMARY KEY") Else MessageBox.Show(ex.Message)
+            If (ex.Errors(0).Number = 2627) Then MsgBox("Ce type existe déjà ", MsgBoxStyle.Critical, "Violation de la contrainte PRIMARY KEY") Else MessageBox.Show(ex.Message)
             Return False
         Catch ex As Exception
             MessageBox.Show("Invalid" + ex.Message)

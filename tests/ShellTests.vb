@@ -73,15 +73,11 @@ Public Class ShellTests
     Private Shared Demarrage As List(Of String)
 
     ''' <summary>
-    ''' Starts the main window once as the splash screen does, so every test runs with Principale
-    ''' shown: the licence check's activation form is closed, the login answered with Admin.
+    ''' The start-up that TestDb ran once for every fixture.
     ''' </summary>
     <OneTimeSetUp>
     Public Sub Demarrer()
-        Demarrage = Dialogues(Sub() P.Show(),
-                              Sub(f)
-                                  If TypeOf f Is LoginForm AndAlso CType(f, LoginForm).Connecter("Admin", "admin") Then f.DialogResult = DialogResult.OK
-                              End Sub)
+        Demarrage = TestDb.Demarrage
     End Sub
 
     <TearDown>

@@ -1,6 +1,7 @@
 ''' <summary>
-''' Signs in once for every test as the program does after its licence check: LoginForm.Connecter
-''' with the seeded Admin opens Principale.con on the SQL Server stand-in that tests/run.sh starts.
+''' Starts the program once for every test as its splash screen does: Principale shows, runs the
+''' licence check (no key here: ActivationForm), then the login, answered with the seeded Admin, which
+''' opens Principale.con on the SQL Server stand-in that tests/run.sh starts.
 ''' </summary>
 <SetUpFixture>
 Public Class TestDb
@@ -9,8 +10,14 @@ Public Class TestDb
     Public Sub SignIn()
         Dim port = If(Environment.GetEnvironmentVariable("MIMENIA_SQL_PORT"), "1433")
         MIMENIA.My.Settings.SetUserOverride("MIMENIAConnectionString", "Provider=SQLOLEDB;Data Source=127.0.0.1," & port & ";Initial Catalog=MIMENIA;User ID=sa;Password=sa;")
-        Assert.That(MIMENIA.My.MyProject.Forms.LoginForm.Connecter("Admin", "admin"), [Is].True)
+        Demarrage = Dialogues(Sub() P.Show(),
+                              Sub(f)
+                                  If TypeOf f Is LoginForm AndAlso CType(f, LoginForm).Connecter("Admin", "admin") Then f.DialogResult = DialogResult.OK
+                              End Sub)
     End Sub
+
+    ''' <summary>The windows and messages seen while the program started.</summary>
+    Public Shared Demarrage As List(Of String)
 
     ''' <summary>Runs a query on the program's own connection, for checking what a job wrote.</summary>
     Public Shared Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable

@@ -139,7 +139,7 @@ Module ImpressionModule
         NewReport.Dispose()
     End Sub
     Public Sub Apercu_Effete(ByVal TypeEffet As String, ByVal NumEffet As String)
-
+        Apercu_Effet_frx(TypeEffet, NumEffet)
     End Sub
 
 

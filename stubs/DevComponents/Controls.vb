@@ -140,6 +140,16 @@ Namespace DevComponents.DotNetBar.Controls
             Return New ColumnCollection(Me)
         End Function
 
+        ' As on .NET, Item(column name, row) finds the column in any case.
+        Default Public Overloads Property Item(columnName As String, rowIndex As Integer) As DataGridViewCell
+            Get
+                Return MyBase.Item(Columns(columnName).Index, rowIndex)
+            End Get
+            Set(value As DataGridViewCell)
+                MyBase.Item(Columns(columnName).Index, rowIndex) = value
+            End Set
+        End Property
+
         ' As on .NET, a column is found by its name in any case (Mono's lookup is case-sensitive).
         Public Class ColumnCollection
             Inherits DataGridViewColumnCollection

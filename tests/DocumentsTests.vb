@@ -1,115 +1,10 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Sales and purchase documents (FormEffet) opened as their menu opens them: tiers pick, line entry,
 ''' save and re-save, payment, printing, journal, statement; then the rules of the document code.
 ''' </summary>
 <TestFixture>
 Public Class DocumentsTests
-
-    Private Shared ReadOnly Property P As Principale
-        Get
-            Return MIMENIA.My.MyProject.Forms.Principale
-        End Get
-    End Property
-
-    Private Shared Function Appeler(ByVal cible As Object, ByVal methode As String, ParamArray args() As Object) As Object
-        Return cible.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
-    End Function
-
-    ''' <summary>Runs one of Principale's menu handlers and returns the MDI child it opened.</summary>
-    Private Shared Function Menu(Of T As Form)(ByVal handler As String) As T
-        Dim avant = P.MdiChildren.ToList()
-        Appeler(P, handler, P, EventArgs.Empty)
-        Return P.MdiChildren.OfType(Of T).Except(avant.OfType(Of T)).Single()
-    End Function
-
-    ''' <summary>
-    ''' Runs action while a timer answers its modal windows: message boxes with their first button
-    ''' (OK / Oui), the program's MsgBoxForm with OK, other windows through reponse (run from the
-    ''' window's own message loop, so that it may open further windows), then closes them.
-    ''' Returns the message texts and window type names seen.
-    ''' </summary>
-    Private Shared Function Dialogues(ByVal action As Action, Optional ByVal reponse As Action(Of Form) = Nothing) As List(Of String)
-        Dim vus As New List(Of String)
-        Dim traites As New HashSet(Of Form)
-        Dim erreur As Exception = Nothing
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim f As Form = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not traites.Contains(x)).LastOrDefault
-                If f Is Nothing Then Return
-                traites.Add(f)
-                If f.GetType.Name = "MessageBoxForm" Then
-                    Dim champ = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    vus.Add("MsgBox: " & If(champ Is Nothing, "", champ.GetValue(f)))
-                    f.Controls.OfType(Of Button).First.PerformClick()
-                ElseIf TypeOf f Is MsgBoxForm Then
-                    vus.Add("MsgBoxForm")
-                    CType(f, MsgBoxForm).Button_OK.PerformClick()
-                Else
-                    vus.Add(f.GetType.Name)
-                    f.BeginInvoke(New Action(
-                        Sub()
-                            Try
-                                If reponse IsNot Nothing Then reponse(f)
-                            Catch ex As Exception
-                                If erreur Is Nothing Then erreur = ex
-                            End Try
-                            If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                        End Sub))
-                End If
-            End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-        If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
-        Return vus
-    End Function
-
-    Private Shared Function Scalaire(ByVal sql As String, ParamArray values() As Object) As Object
-        Dim dt = TestDb.Query(sql, values)
-        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
-    End Function
-
-    Private Shared Function NouveauTiers(ByVal type As String) As String
-        Dim nom = TestDb.Unique("Tiers")
-        TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale, remise_globale) VALUES (@p0, @p1, 0, 0, 0)", type, nom)
-        Return nom
-    End Function
-
-    ''' <summary>An article with 100 in stock, sold at 100 and bought at an average of 50.</summary>
-    Private Shared Function NouvelArticle() As String
-        Dim libelle = TestDb.Unique("Art")
-        TestDb.Query("INSERT INTO STOCK (Reference, Libelle, BARCODE, Description, Qt_Stock, prix_vente, prix_achat, prix_achat_moyen, TVA, Type, unite) VALUES (@p0, @p0, @p0, '', 100, 100, 50, 50, 19, 'Article', 'U')", libelle)
-        Return libelle
-    End Function
-
-    Private Shared Function Stock(ByVal libelle As String) As Double
-        Return CDbl(Scalaire("SELECT Qt_Stock FROM STOCK WHERE Libelle = @p0", libelle))
-    End Function
-
-    ''' <summary>Picks a row of a SelecteurForm the way typing its name and double-clicking does.</summary>
-    Private Shared Sub Choisir(ByVal f As Form, ByVal nom As String)
-        Dim s = CType(f, SelecteurForm)
-        s.Rechercher_txt.Text = nom
-        s.GetTableListe(s.TableName, s.FirstField, s.SecondField, nom)
-        Appeler(s, "GridControl1_DoubleClick", s, EventArgs.Empty)
-    End Sub
-
-    ''' <summary>Searches an article in the line dialog, picks it, sets the quantity and adds the line.</summary>
-    Private Shared Sub Ajouter(ByVal a As AjoutArticleEffetVente, ByVal libelle As String, ByVal qte As Double)
-        a.Rechercher_txt.Text = libelle
-        Appeler(a, "Timer1_Tick", a, EventArgs.Empty)
-        a.StockDataGridViewX.CurrentCell = a.StockDataGridViewX.Rows(0).Cells("libelle")
-        Appeler(a, "StockDataGridViewX_CellDoubleClick", a, New DataGridViewCellEventArgs(0, 0))
-        a.Quantite_dbl.Value = qte
-        a.Ajouter_btn.PerformClick()
-    End Sub
+    Inherits AvecFenetres
 
     Private Shared Sub Selectionner(ByVal f As FormEffet, ByVal ligne As Integer)
         f.Ligne_VenteDataGridViewX.CurrentCell = f.Ligne_VenteDataGridViewX.Rows(ligne).Cells("designation")
@@ -153,26 +48,6 @@ Public Class DocumentsTests
                       CType(d, ReglementForm).DoubleInput1.Value = montant
                       CType(d, ReglementForm).Enregistrer_btn.PerformClick()
                   End Sub)
-    End Sub
-
-    ''' <summary>The main window is shown as at start-up (licence check, then login) so its MDI children show.</summary>
-    <OneTimeSetUp>
-    Public Sub Demarrer()
-        If P.Visible Then Return
-        Dialogues(Sub() P.Show(),
-                  Sub(f)
-                      If TypeOf f Is LoginForm Then
-                          CType(f, LoginForm).Connecter("Admin", "admin")
-                          f.DialogResult = DialogResult.OK
-                      End If
-                  End Sub)
-    End Sub
-
-    <TearDown>
-    Public Sub FermerFenetres()
-        For Each f As Form In P.MdiChildren
-            If f.GetType.Name <> "Accueil" Then f.Close()
-        Next
     End Sub
 
     <Test>
@@ -227,12 +102,7 @@ Public Class DocumentsTests
         Dim liste = Menu(Of ListeAchats)("JournalDesBonsToolStripMenuItem_Click")
         liste.Client_txt.Text = fournisseur
         Assert.That(liste.EffetDataGridViewX.Rows(0).Cells("ID").Value.ToString, [Is].EqualTo(id))
-        Dim etat = Menu(Of EtatTiersForm)("SituationDesFournisseursToolStripMenuItem_Click")
-        Dialogues(Sub() etat.SelectClient_btn.PerformClick(),
-                  Sub(d)
-                      CType(d, ChoixClientForm).nom_txt.Text = fournisseur
-                      CType(d, ChoixClientForm).Select_btn.PerformClick()
-                  End Sub)
+        Dim etat = EtatTiers("SituationDesFournisseursToolStripMenuItem_Click", fournisseur)
         Assert.That(etat.GET_ETAT_TIERSDataGridViewX.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells("IDEFFET").Value.ToString = id), [Is].True)
     End Sub
 
@@ -268,12 +138,7 @@ Public Class DocumentsTests
         Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
         Payer(f, 100)
 
-        Dim etat = Menu(Of EtatTiersForm)("SituationDesClientsToolStripMenuItem_Click")
-        Dialogues(Sub() etat.SelectClient_btn.PerformClick(),
-                  Sub(d)
-                      CType(d, ChoixClientForm).nom_txt.Text = client
-                      CType(d, ChoixClientForm).Select_btn.PerformClick()
-                  End Sub)
+        Dim etat = EtatTiers("SituationDesClientsToolStripMenuItem_Click", client)
         Assert.That(etat.nom_client_txt.Text, [Is].EqualTo(client))
         Dim lignes = etat.GET_ETAT_TIERSDataGridViewX.Rows.Cast(Of DataGridViewRow)
         Assert.That(lignes.Any(Function(r) r.Cells("IDEFFET").Value.ToString = f.IdTextBox.Text), [Is].True)
@@ -368,13 +233,9 @@ Public Class DocumentsTests
     Public Sub Etat_de_facturation_des_bons_de_livraison_du_jour()
         Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
         Dim num = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b).Num_venteTextBox.Text
-        Dim apercu As String = ""
-        Dialogues(Sub() Appeler(P, "EtatMouvementBLToolStripMenuItem_Click", P, EventArgs.Empty),
-                  Sub(d)
-                      If TypeOf d Is PeriodeStatistiqueForm Then CType(d, PeriodeStatistiqueForm).Imprimer_btn.PerformClick()
-                      If d.Name = "PreviewForm" Then apercu = d.Controls(0).Text
-                  End Sub)
-        Assert.That(apercu, Does.Contain("Bon de livraison").And.Contain(num))
+        Dim texte = Apercu(Sub() Appeler(P, "EtatMouvementBLToolStripMenuItem_Click", P, EventArgs.Empty),
+                           Sub(d) If TypeOf d Is PeriodeStatistiqueForm Then CType(d, PeriodeStatistiqueForm).Imprimer_btn.PerformClick())
+        Assert.That(texte, Does.Contain("Bon de livraison").And.Contain(num))
     End Sub
 
     <Test>

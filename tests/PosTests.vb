@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Counter sale and touch POS, opened as the Comptoir menu opens them: articles searched, scanned,
 ''' picked from the list or touched, a quantity and a price changed, a note held and taken back,
@@ -7,82 +5,10 @@ Imports System.Reflection
 ''' </summary>
 <TestFixture>
 Public Class PosTests
-
-    Private Shared ReadOnly Property P As Principale
-        Get
-            Return MIMENIA.My.MyProject.Forms.Principale
-        End Get
-    End Property
-
-    Private Shared Function Appeler(ByVal cible As Object, ByVal methode As String, ParamArray args() As Object) As Object
-        Return cible.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
-    End Function
-
-    ''' <summary>A click as the user makes it: the control's Click event, through its Handles.</summary>
-    Private Shared Sub Clic(ByVal c As Control)
-        Appeler(c, "OnClick", EventArgs.Empty)
-    End Sub
-
-    ''' <summary>
-    ''' Runs action while a timer answers its modal windows: message boxes with their first button,
-    ''' MsgBoxForm with OK, other windows through reponse, then closes them. Returns what it saw.
-    ''' </summary>
-    Private Shared Function Dialogues(ByVal action As Action, Optional ByVal reponse As Action(Of Form) = Nothing) As List(Of String)
-        Dim vus As New List(Of String)
-        Dim traites As New HashSet(Of Form)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim f As Form = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not traites.Contains(x)).LastOrDefault
-                If f Is Nothing Then Return
-                traites.Add(f)
-                If f.GetType.Name = "MessageBoxForm" Then
-                    Dim champ = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    vus.Add("MsgBox: " & If(champ Is Nothing, "", champ.GetValue(f)))
-                    f.Controls.OfType(Of Button).First.PerformClick()
-                ElseIf TypeOf f Is MsgBoxForm Then
-                    vus.Add("MsgBoxForm")
-                    CType(f, MsgBoxForm).Button_OK.PerformClick()
-                Else
-                    vus.Add(If(f.GetType Is GetType(Form), f.Text, f.GetType.Name))
-                    If reponse IsNot Nothing Then reponse(f)
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                End If
-            End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-        Return vus
-    End Function
-
-    Private Shared Function Scalaire(ByVal sql As String, ParamArray values() As Object) As Object
-        Dim dt = TestDb.Query(sql, values)
-        Return If(dt.Rows.Count = 0, Nothing, dt(0)(0))
-    End Function
-
-    Private Shared Function NouveauClient() As String
-        Dim nom = TestDb.Unique("Client")
-        TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale, remise_globale) VALUES ('CLIENT', @p0, 0, 0, 0)", nom)
-        Return nom
-    End Function
-
-    ''' <summary>An article (code-barres = libellé) in stock, sold 100 (demi-gros 90), bought 50.</summary>
-    Private Shared Function NouvelArticle(Optional ByVal stock As Double = 100, Optional ByVal unite As String = "U") As String
-        Dim libelle = TestDb.Unique("Art")
-        TestDb.Query("INSERT INTO STOCK (Reference, Libelle, BARCODE, Qt_Stock, prix_vente, prix_revendeur, prix_achat, prix_achat_moyen, Type, unite) VALUES (@p0, @p0, @p0, @p1, 100, 90, 50, 50, 'Article', @p2)", libelle, stock, unite)
-        Return libelle
-    End Function
+    Inherits AvecFenetres
 
     Private Shared Function IdArticle(ByVal libelle As String) As String
         Return Scalaire("SELECT ID FROM STOCK WHERE Libelle = @p0", libelle).ToString
-    End Function
-
-    Private Shared Function Stock(ByVal libelle As String) As Double
-        Return CDbl(Scalaire("SELECT Qt_Stock FROM STOCK WHERE Libelle = @p0", libelle))
     End Function
 
     ''' <summary>Links the first buttons of favourite group 6 to the articles (as FAV_BTN_form does).</summary>
@@ -140,15 +66,9 @@ Public Class PosTests
                End Sub
     End Function
 
-    ''' <summary>Runs a Principale menu handler, answering its dialogs, and returns the sale window it opened.</summary>
-    Private Shared Function Menu(Of T As Form)(ByVal handler As String, ParamArray etapes() As Object) As T
-        Dim avant = P.MdiChildren.ToList()
-        Dim n = 0
-        Dialogues(Sub() Appeler(P, handler, P, EventArgs.Empty), Sub(d)
-                                                                     Reponses(etapes(n)).Invoke(d)
-                                                                     n += 1
-                                                                 End Sub)
-        Return P.MdiChildren.OfType(Of T).Except(avant.OfType(Of T)).Single()
+    ''' <summary>Answers the windows in turn with Reponses of each value.</summary>
+    Private Shared Function Suite(ParamArray valeurs() As Object) As Action(Of Form)
+        Return Etapes(valeurs.Select(Function(v) Reponses(v)).ToArray)
     End Function
 
     ''' <summary>Line ligne: quantity then price changed through the F1 and F2 dialogs.</summary>
@@ -193,30 +113,10 @@ Public Class PosTests
         Return caisse
     End Function
 
-    ''' <summary>The main window is shown as at start-up (licence check, then login) so its MDI children show.</summary>
-    <OneTimeSetUp>
-    Public Sub Demarrer()
-        If P.Visible Then Return
-        Dialogues(Sub() P.Show(),
-                  Sub(f)
-                      If TypeOf f Is LoginForm Then
-                          CType(f, LoginForm).Connecter("Admin", "admin")
-                          f.DialogResult = DialogResult.OK
-                      End If
-                  End Sub)
-    End Sub
-
-    <TearDown>
-    Public Sub FermerFenetres()
-        For Each f As Form In P.MdiChildren
-            If f.GetType.Name <> "Accueil" Then Dialogues(Sub() f.Close())
-        Next
-    End Sub
-
     <Test>
     Public Sub Comptoir_recherche_liste_attente_reprise_et_encaissement()
-        Dim client = NouveauClient(), a = NouvelArticle(), b = NouvelArticle()
-        Dim f = Menu(Of ComptoirForm)("OuvrirComptoirToolStripMenuItem_Click", "Comptoir")
+        Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Menu(Of ComptoirForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir"))
         f.Designation_Radio.Checked = True
         f.Recherche_txt.Text = a
         Appeler(f, "Timer1_Tick", f, EventArgs.Empty)
@@ -236,8 +136,8 @@ Public Class PosTests
 
     <Test>
     Public Sub Comptoir_simplifie_code_barres_et_encaissement()
-        Dim client = NouveauClient(), a = NouvelArticle(), b = NouvelArticle()
-        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", "Comptoir simplifié")
+        Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir simplifié"))
         f.CodeBarre_Radio.Checked = True
         For Each code In {a, b}
             f.Recherche_txt.Text = code
@@ -253,9 +153,9 @@ Public Class PosTests
 
     <Test>
     Public Sub Caisse_tactile_favoris_attente_reprise_et_encaissement()
-        Dim client = NouveauClient(), a = NouvelArticle(), b = NouvelArticle()
+        Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()
         Favoris(a, b)
-        Dim f = Menu(Of POSForm)("OuvrirComptoirToolStripMenuItem_Click", "Caisse tactile")
+        Dim f = Menu(Of POSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Caisse tactile"))
         Clic(f.FAV_6_btn)
         Clic(f.PosButt1)
         Clic(f.PosButt2)
@@ -275,9 +175,9 @@ Public Class PosTests
     ''' </summary>
     <Test>
     Public Sub Nouvelle_session_caisse_tactile_encaissement_puis_fermeture()
-        Dim client = NouveauClient(), a = NouvelArticle(), b = NouvelArticle(), caisse = NouvelleCaisse()
+        Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle(), caisse = NouvelleCaisse()
         Favoris(a, b)
-        Dim f = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", caisse, 50, "Admin")
+        Dim f = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", Suite(caisse, 50, "Admin"))
         Dim session = f.pos_session_id
         Assert.That(Scalaire("SELECT state FROM POS_SESSION WHERE ID = @p0", session), [Is].EqualTo("locked"))
         Clic(f.FAV_6_btn)
@@ -288,13 +188,7 @@ Public Class PosTests
         VerifierVente(Vente(client), "Bon de livraison", client, a, b, "TICKET")
         Assert.That(Scalaire("SELECT pos_session_id FROM EFFET WHERE tiers = @p0", client).ToString, [Is].EqualTo(session))
         Assert.That(Dialogues(Sub() f.Close()), [Is].EqualTo({"MsgBoxForm"}))
-        Dim etapes = {session, "Fermer la session", "430"}
-        Dim n = 0
-        Dialogues(Sub() Appeler(P, "SessionsDeCaisseToolStripMenuItem_Click", P, EventArgs.Empty),
-                  Sub(d)
-                      Reponses(etapes(n)).Invoke(d)
-                      n += 1
-                  End Sub)
+        Dialogues(Sub() Appeler(P, "SessionsDeCaisseToolStripMenuItem_Click", P, EventArgs.Empty), Suite(session, "Fermer la session", "430"))
         Dim s = TestDb.Query("SELECT state, end_amount, compte_amount FROM POS_SESSION WHERE ID = @p0", session)
         Assert.That(s(0)("state"), [Is].EqualTo("closed"))
         Assert.That(s(0)("end_amount"), [Is].EqualTo(430))
@@ -307,12 +201,12 @@ Public Class PosTests
     ''' </summary>
     <Test>
     Public Sub Session_reprise_caisse_tactile_enregistre_attente_reprise_et_encaissement()
-        Dim client = NouveauClient(), a = NouvelArticle(), b = NouvelArticle(), caisse = NouvelleCaisse()
+        Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle(), caisse = NouvelleCaisse()
         Favoris(a, b)
-        Dim premiere = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", caisse, 0, "Admin")
+        Dim premiere = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", Suite(caisse, 0, "Admin"))
         Dim session = premiere.pos_session_id
         Dialogues(Sub() premiere.Close())
-        Dim f = Menu(Of POSFormbis2)("SessionsDeCaisseToolStripMenuItem_Click", session, "Reprendre la session", "Admin")
+        Dim f = Menu(Of POSFormbis2)("SessionsDeCaisseToolStripMenuItem_Click", Suite(session, "Reprendre la session", "Admin"))
         Assert.That(f.pos_session_id, [Is].EqualTo(session))
         Clic(f.FAV_6_btn)
         Clic(f.PosButt1)
@@ -339,7 +233,7 @@ Public Class PosTests
     <Test>
     Public Sub Vente_refusee_sans_stock()
         Dim a = NouvelArticle(0)
-        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", "Comptoir simplifié")
+        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir simplifié"))
         f.CodeBarre_Radio.Checked = True
         f.Recherche_txt.Text = a
         Assert.That(Dialogues(Sub() Appeler(f, "Recherche_txt_KeyUp", f, New KeyEventArgs(Keys.Enter))), [Is].EqualTo({"MsgBox: La quantite est <= 0"}))
@@ -350,7 +244,7 @@ Public Class PosTests
     Public Sub Mode_de_prix_demi_gros_et_article_pese()
         Dim a = NouvelArticle(), kg = NouvelArticle(unite:="Kg")
         Favoris(a, kg)
-        Dim f = Menu(Of POSForm)("OuvrirComptoirToolStripMenuItem_Click", "Caisse tactile")
+        Dim f = Menu(Of POSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Caisse tactile"))
         Clic(f.ModePrix_btn)
         Assert.That(f.ModePrix_btn.Tag, [Is].EqualTo("Demi-gros"))
         Clic(f.FAV_6_btn)
@@ -371,7 +265,7 @@ Public Class PosTests
         Dim imprimante = TestDb.Unique("Ticket")
         TestDb.Query("UPDATE PARAMETRES SET VALPAR_STRING = @p0 WHERE DESIGPAR = 'TICKETPRINTER'", imprimante)
         Try
-            Dim f = Menu(Of ComptoirForm)("OuvrirComptoirToolStripMenuItem_Click", "Comptoir")
+            Dim f = Menu(Of ComptoirForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir"))
             Clic(f.ButtonX1)
             Assert.That(IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath(), "MIMENIA-spool", imprimante & ".raw")), [Is].EqualTo(Chr(27) & "p0@@"))
         Finally
@@ -397,12 +291,7 @@ Public Class PosTests
         Dialogues(Sub() Appeler(tables, "Nouveau_btn_Click", tables, EventArgs.Empty),
                   Sub(d)
                       Dim t = CType(d, TableForm)
-                      Dialogues(Sub() Clic(t.SelectCompte_txt),
-                                Sub(s)
-                                    Dim sel = CType(s, SelecteurForm)
-                                    sel.GetTableListe(sel.TableName, sel.FirstField, sel.SecondField, salle)
-                                    Appeler(sel, "GridControl1_DoubleClick", sel, EventArgs.Empty)
-                                End Sub)
+                      Dialogues(Sub() Clic(t.SelectCompte_txt), Sub(s) Choisir(s, salle))
                       t.LibelleTextBoxX.Text = table
                       Clic(t.Enregistrer_btn)
                   End Sub)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>
@@ -7,89 +6,11 @@ Imports Microsoft.Win32
 ''' </summary>
 <TestFixture>
 Public Class ShellTests
-
-    Private Shared ReadOnly Property P As Principale
-        Get
-            Return MIMENIA.My.MyProject.Forms.Principale
-        End Get
-    End Property
-
-    ''' <summary>Calls one of Principale's handlers as its menu item would.</summary>
-    Private Shared Sub Clic(ByVal handler As String)
-        GetType(Principale).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(P, {P, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Raises a button's Click as a mouse click does, whether or not it takes focus.</summary>
-    Private Shared Sub Cliquer(ByVal b As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Appeler(ByVal cible As Object, ByVal methode As String, ParamArray args() As Object)
-        cible.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
-    End Sub
-
-    ''' <summary>
-    ''' Runs action while a timer answers every modal window it opens, topmost first: message boxes
-    ''' with their first button (OK / Oui), other windows through reponse, then closed. Returns what
-    ''' was seen: "MsgBox: text" or the window's type name.
-    ''' </summary>
-    Private Shared Function Dialogues(ByVal action As Action, Optional ByVal reponse As Action(Of Form) = Nothing) As List(Of String)
-        Dim vus As New List(Of String)
-        Dim traites As New HashSet(Of Form)
-        Dim t As New Timer With {.Interval = 150}
-        AddHandler t.Tick,
-            Sub()
-                Dim f As Form = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso Not traites.Contains(x)).LastOrDefault
-                If f Is Nothing Then Return
-                traites.Add(f)
-                If f.GetType.Name = "MessageBoxForm" Then
-                    Dim champ = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    vus.Add("MsgBox: " & If(champ Is Nothing, "", champ.GetValue(f)))
-                    f.Controls.OfType(Of Button).First.PerformClick()
-                Else
-                    vus.Add(f.GetType.Name)
-                    ' Run after this tick returns, so the timer can answer what reponse opens.
-                    f.BeginInvoke(New MethodInvoker(
-                        Sub()
-                            If reponse IsNot Nothing Then reponse(f)
-                            If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                        End Sub))
-                End If
-            End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-        Return vus
-    End Function
-
-    Private Shared Function Erreurs(ByVal vus As List(Of String)) As IEnumerable(Of String)
-        Return vus.Where(Function(v) v.StartsWith("MsgBox: Invalid") OrElse v.Contains("Exception"))
-    End Function
-
-    Private Shared Demarrage As List(Of String)
-
-    ''' <summary>
-    ''' The start-up that TestDb ran once for every fixture.
-    ''' </summary>
-    <OneTimeSetUp>
-    Public Sub Demarrer()
-        Demarrage = TestDb.Demarrage
-    End Sub
-
-    <TearDown>
-    Public Sub FermerFenetres()
-        For Each f As Form In P.MdiChildren
-            If f.GetType.Name <> "Accueil" Then f.Close()
-        Next
-    End Sub
+    Inherits AvecFenetres
 
     <Test>
     Public Sub Demarrage_licence_absente_barres_desactivees_puis_login_et_accueil()
-        Dim vus = Demarrage
+        Dim vus = TestDb.Demarrage
         Assert.That(vus.Take(2), [Is].EqualTo({"ActivationForm", "LoginForm"}))
         Assert.That(P.mblnFullVersion, [Is].False)
         Assert.That(P.MenuStrip1.Enabled, [Is].False)
@@ -140,7 +61,7 @@ Public Class ShellTests
 
     <Test>
     Public Sub Verrouiller_redemande_le_login()
-        Dim vus = Dialogues(Sub() Clic("VérrouillerToolStripMenuItem_Click"),
+        Dim vus = Dialogues(Sub() Clic(P, "VérrouillerToolStripMenuItem_Click"),
                             Sub(f)
                                 If TypeOf f Is LoginForm Then
                                     Assert.That(MIMENIA.My.MySettings.Default.UserName, [Is].EqualTo(""))
@@ -183,7 +104,7 @@ Public Class ShellTests
                                     u.MotdepasseTextBoxX.Text = "1234"
                                     u.FonctionTextBoxX.Text = "Vendeur"
                                     u.PNumerotationCheckBox.Checked = True
-                                    Cliquer(u.Enregistrer_btn)
+                                    Clic(u.Enregistrer_btn)
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
             Dim row = TestDb.Query("SELECT * FROM USERS WHERE Nom = @p0", nom).Rows(0)
@@ -196,7 +117,7 @@ Public Class ShellTests
                                 Dim u = CType(f, UtilisateurForm)
                                 Assert.That(u.PNumerotationCheckBox.Checked, [Is].True)
                                 u.PEntrepriseCheckBox.Checked = True
-                                Cliquer(u.Enregistrer_btn)
+                                Clic(u.Enregistrer_btn)
                             End Sub)
             Assert.That(vus, Has.Member("UtilisateurForm"))
             Assert.That(CBool(TestDb.Query("SELECT PEntreprise FROM USERS WHERE Nom = @p0", nom).Rows(0)(0)), [Is].True)
@@ -218,7 +139,7 @@ Public Class ShellTests
             Assert.That(f.VenteTTC_Check.Checked, [Is].EqualTo(CBool(avant("VALPAR_BIT"))))
             f.VenteTTC_Check.Checked = Not f.VenteTTC_Check.Checked
             f.TTC_Numric.Value = If(prec("VALPAR") = 3, 2, 3)
-            Dim vus = Dialogues(Sub() Cliquer(f.Enregistrer_btn))
+            Dim vus = Dialogues(Sub() Clic(f.Enregistrer_btn))
             Assert.That(vus, [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
             Dim apres = Parametre.GetByDESIGPAR("VENTE TTC").Rows(0)
             Assert.That(CBool(apres("VALPAR_BIT")), [Is].EqualTo(Not CBool(avant("VALPAR_BIT"))))
@@ -241,11 +162,11 @@ Public Class ShellTests
         Dim champ As String = grille.Rows(0).Cells("champs").Value
         Dim ancien As Object = grille.Rows(0).Cells("prefix").Value
         Try
-            Dim vus = Dialogues(Sub() Cliquer(f.ModifierNumerotation_btn),
+            Dim vus = Dialogues(Sub() Clic(f.ModifierNumerotation_btn),
                                 Sub(d)
                                     Dim n = CType(d, NumerotationLigneForm)
                                     n.prefix_txt.Text = (CInt(ancien) + 100).ToString
-                                    Cliquer(n.Enregistrer_btn)
+                                    Clic(n.Enregistrer_btn)
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
             Assert.That(TestDb.Query("SELECT prefix FROM Numerotation WHERE champs = @p0", champ).Rows(0)(0), [Is].EqualTo(CInt(ancien) + 100))
@@ -262,10 +183,10 @@ Public Class ShellTests
         Dim ancien = POS.Charger_FAVS().Rows(0)
         Try
             f.XtraTabControl1.SelectedTab = f.XtraTabPage2
-            Cliquer(f.FAV_1_btn)
+            Clic(f.FAV_1_btn)
             Assert.That(f.fav_id_txt.Text, [Is].EqualTo(ancien("FAVID").ToString))
             f.fav_selected_txt.Text = "Boissons"
-            Dialogues(Sub() Cliquer(f.Savz_fav_btn))
+            Dialogues(Sub() Clic(f.Savz_fav_btn))
             Assert.That(f.FAV_1_btn.Text, [Is].EqualTo("Boissons"))
             Dim ligne1 = POS.Charger_BTN_by_FAVID(ancien("FAVID")).Select("BTNID = 1")
             Assert.That(f.PROD_BTN_1_btn.Text, [Is].EqualTo(If(ligne1.Length > 0, ligne1(0)("LIBELLE").ToString, "")))
@@ -280,13 +201,13 @@ Public Class ShellTests
         Dim ent = Entreprise.GetTop_1().Rows(0)
         Dim nom As String = TestDb.Unique("Societe")
         Try
-            Dim vus = Dialogues(Sub() Clic("InformationDeLentrepriseToolStripMenuItem_Click"),
+            Dim vus = Dialogues(Sub() Clic(P, "InformationDeLentrepriseToolStripMenuItem_Click"),
                                 Sub(f)
                                     Dim n = CType(f, nis_2_txt)
                                     Assert.That(n.Nom_txt.Text, [Is].EqualTo(ent("Nom").ToString))
                                     n.Nom_txt.Text = nom
                                     n.logo_pic.Image = New Bitmap(4, 4)
-                                    Cliquer(n.Enregistrer_btn)
+                                    Clic(n.Enregistrer_btn)
                                 End Sub)
             Assert.That(Erreurs(vus), [Is].Empty)
             Dim lue As New nis_2_txt
@@ -302,11 +223,11 @@ Public Class ShellTests
     <Test>
     Public Sub Couleur_creee_depuis_son_menu()
         Dim nom As String = TestDb.Unique("Rouge")
-        Dim vus = Dialogues(Sub() Clic("CouleurDeProduitsToolStripMenuItem_Click"),
+        Dim vus = Dialogues(Sub() Clic(P, "CouleurDeProduitsToolStripMenuItem_Click"),
                             Sub(f)
                                 If TypeOf f Is CouleurForm Then
                                     CType(f, CouleurForm).LibelleTextBoxX.Text = nom
-                                    Cliquer(CType(f, CouleurForm).Enregistrer_btn)
+                                    Clic(CType(f, CouleurForm).Enregistrer_btn)
                                 End If
                             End Sub)
         Assert.That(vus.Where(Function(v) Not v.StartsWith("MsgBox")), [Is].EqualTo({"SelecteurForm", "CouleurForm"}))
@@ -333,27 +254,27 @@ Public Class ShellTests
     <TestCase("ActiverMIMENIAToolStripMenuItem_Click", "ActivationForm")>
     <TestCase("DesignerToolStripMenuItem1_Click", "Form")>
     Public Sub Menu_ouvre_sa_fenetre(ByVal handler As String, ByVal fenetre As String)
-        Dim vus = Dialogues(Sub() Clic(handler))
+        Dim vus = Dialogues(Sub() Clic(P, handler))
         Assert.That(vus.Concat(P.MdiChildren.Select(Function(f) f.GetType.Name)), Has.Member(fenetre))
         Assert.That(Erreurs(vus), [Is].Empty)
     End Sub
 
     <Test>
     Public Sub Livreur_cree_avec_le_type_LIVREUR()
-        Dim vus = Dialogues(Sub() Clic("AddLivreur_Click"),
+        Dim vus = Dialogues(Sub() Clic(P, "AddLivreur_Click"),
                             Sub(f) Assert.That(CType(f, ClientForm).TypeTiersTextBoxX.Text, [Is].EqualTo("LIVREUR")))
         Assert.That(vus, [Is].EqualTo({"ClientForm"}))
     End Sub
 
     <Test>
     Public Sub BDD_MAJ_puis_executer_SQL_et_reindexer()
-        Dim vus = Dialogues(Sub() Clic("BDDMAJToolStripMenuItem_Click"),
+        Dim vus = Dialogues(Sub() Clic(P, "BDDMAJToolStripMenuItem_Click"),
                             Sub(f)
                                 Dim i = CType(f, ImportOldBDDForm)
                                 i.Historique_txt.Text = "SELECT COUNT(*) AS nb FROM USERS"
-                                Cliquer(i.Button1)
+                                Clic(i.Button1)
                                 Assert.That(i.resutl_txt.Text, Does.Contain("nb"))
-                                Cliquer(i.reindex_btn)
+                                Clic(i.reindex_btn)
                             End Sub)
         Assert.That(vus, Has.Member("ImportOldBDDForm"))
         Assert.That(Erreurs(vus), [Is].Empty)
@@ -367,7 +288,7 @@ Public Class ShellTests
                                 Sub(f)
                                     Dim c = CType(f, ConnectionString)
                                     Assert.That(c.Server_txt.Text, [Is].EqualTo(MIMENIA.My.MySettings.Default.Serveur))
-                                    Cliquer(c.Ok_btn)
+                                    Clic(c.Ok_btn)
                                 End Sub)
             Assert.That(vus, [Is].EqualTo({"ConnectionString"}))
             Dim chaine As String = MIMENIA.My.MySettings.Default.MIMENIAConnectionString

@@ -1,79 +1,15 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Products and stock: each job run from the menu handler or button that opens it, its dialogs
 ''' filled in turn as a user would.
 ''' </summary>
 <TestFixture>
 Public Class StockTests
+    Inherits AvecFenetres
 
-    Private Shared ReadOnly Property P As Principale
-        Get
-            Return MIMENIA.My.MyProject.Forms.Principale
-        End Get
-    End Property
-
-    ''' <summary>Runs a form's handler (menu item or button) as its event does.</summary>
-    Private Shared Sub Clic(ByVal cible As Object, ByVal handler As String)
-        Dim t As Type = cible.GetType()
-        While t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance) Is Nothing
-            t = t.BaseType
-        End While
-        t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, {cible, EventArgs.Empty})
+    ''' <summary>Dialogues with each window it opens handed to the next step; an error message fails the test.</summary>
+    Private Shared Sub Dialogues(ByVal action As Action, ParamArray pas() As Action(Of Form))
+        Assert.That(Erreurs(TestOutils.Dialogues(action, Etapes(pas))), [Is].Empty)
     End Sub
-
-    ''' <summary>
-    ''' Runs action while a timer answers the modal windows it opens, newest first: message boxes
-    ''' with their first button (Oui / OK), the others with the next step in turn, then closed if
-    ''' still open. A step runs under a timer of its own, so the windows it opens are answered too.
-    ''' Returns the message box texts; a failed step fails the test afterwards.
-    ''' </summary>
-    Private Shared Function Dialogues(ByVal action As Action, ParamArray etapes() As Action(Of Form)) As List(Of String)
-        Dim r As New Repondeur With {.Suite = New Queue(Of Action(Of Form))(etapes)}
-        Dim t = r.Demarrer()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-        If r.Echec IsNot Nothing Then Throw New Exception("étape: " & r.Echec.ToString)
-        Assert.That(r.Messages.Where(Function(m) m.StartsWith("Invalid")), [Is].Empty)
-        Return r.Messages
-    End Function
-
-    Private Class Repondeur
-        Public Messages As New List(Of String)
-        Public Suite As Queue(Of Action(Of Form))
-        Public Echec As Exception
-        Private ReadOnly vus As New HashSet(Of Form)
-
-        Public Function Demarrer() As Timer
-            Dim t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, AddressOf Repondre
-            t.Start()
-            Return t
-        End Function
-
-        Private Sub Repondre(ByVal sender As Object, ByVal e As EventArgs)
-            Dim f = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not vus.Contains(x)).LastOrDefault
-            If f Is Nothing Then Return
-            vus.Add(f)
-            If f.GetType.Name = "MessageBoxForm" Then
-                Messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                f.Controls.OfType(Of Button).First.PerformClick()
-                Return
-            End If
-            Dim t = Demarrer()
-            Try
-                If Suite.Count > 0 Then Suite.Dequeue()(f)
-            Catch ex As Exception
-                If Echec Is Nothing Then Echec = ex
-            Finally
-                t.Dispose()
-            End Try
-            If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-        End Sub
-    End Class
 
     ''' <summary>Makes the first row whose column holds valeur the current row.</summary>
     Private Shared Sub Choisir(ByVal g As DataGridView, ByVal colonne As String, ByVal valeur As Object)
@@ -96,15 +32,12 @@ Public Class StockTests
     End Function
 
     <TearDown>
-    Public Sub Fermer()
+    Public Sub ViderFiltres()
         With MIMENIA.My.MyProject.Forms.ListeProduits
             .nom_txt.Text = ""
             .En_repture_check.Checked = False
             .Disponible_check.Checked = False
         End With
-        For Each f As Form In P.MdiChildren
-            If Not TypeOf f Is Accueil Then f.Close()
-        Next
     End Sub
 
     <Test>

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Globalization
 Imports System.Threading
 Imports MIMENIA.My
@@ -53,29 +52,12 @@ Public Class TiersTests
         Assert.That(message, [Is].Not.StartWith("Invalid"))
     End Sub
 
-    ''' <summary>The text of a message box (Mono's MessageBoxForm).</summary>
-    Private Shared Function Texte(ByVal f As Form) As String
-        Dim champ = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Return If(champ Is Nothing, "", CStr(champ.GetValue(f)))
-    End Function
-
     Private Shared Sub Ok(ByVal f As Form)
         Repondre(f, DialogResult.OK)
     End Sub
 
     Private Shared Sub Oui(ByVal f As Form)
         Repondre(f, DialogResult.Yes)
-    End Sub
-
-    ''' <summary>Calls a Principale menu handler, as its menu item would.</summary>
-    Private Shared Sub Menu(ByVal handler As String)
-        Dim p = MyProject.Forms.Principale
-        p.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(p, {Nothing, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs a handler of a form, as its control's event does (MDI children of the hidden main window cannot be clicked).</summary>
-    Private Shared Sub Clic(ByVal cible As Form, ByVal handler As String)
-        cible.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, {cible, EventArgs.Empty})
     End Sub
 
     Private Shared Function Ligne(ByVal grid As DataGridView, ByVal col As String, ByVal value As String) As DataGridViewRow
@@ -87,7 +69,7 @@ Public Class TiersTests
     <TestCase("UNITE", "AddUnite_side_btn_Click", "ListeDesUnitésToolStripMenuItem_Click")>
     Public Sub Tiers_CreeListeModifieSupprime(ByVal type As String, ByVal creer As String, ByVal lister As String)
         Dim nom = TestDb.Unique("T")
-        Dialogues(Sub() Menu(creer),
+        Dialogues(Sub() Clic(P, creer),
                   Sub(f)
                       Dim c = DirectCast(f, ClientForm)
                       c.NomTextBoxX.Text = nom
@@ -100,8 +82,8 @@ Public Class TiersTests
         Assert.That(dt.Rows(0)("TypeTiers"), [Is].EqualTo(type))
         Assert.That(dt.Rows(0)("SoldeInitiale"), [Is].EqualTo(50))
 
-        Menu(lister)
-        Dim liste = MyProject.Forms.Principale.MdiChildren.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = type)
+        Clic(P, lister)
+        Dim liste = P.MdiChildren.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = type)
         liste.nom_txt.Text = nom
         Assert.That(liste.TiersDataGridViewX.RowCount, [Is].EqualTo(1))
 
@@ -128,11 +110,10 @@ Public Class TiersTests
 
     <Test>
     Public Sub Client_RemiseParProduit_AjouteeEtSupprimee()
-        Dim nom = TestDb.Unique("RC")
+        Dim nom = NouveauTiers()
         Dim prodid = Produit()
-        TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale) VALUES ('CLIENT', @p0, 0, 0)", nom)
-        Menu("ListeDesClientsToolStripMenuItem_Click")
-        Dim liste = MyProject.Forms.Principale.MdiChildren.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = "CLIENT")
+        Clic(P, "ListeDesClientsToolStripMenuItem_Click")
+        Dim liste = P.MdiChildren.OfType(Of ListeClients)().Last(Function(l) l.TYPEEFFET = "CLIENT")
         liste.nom_txt.Text = nom
         Dialogues(Sub() Clic(liste, "Edit_btn_Click"),
                   Sub(f)
@@ -155,7 +136,7 @@ Public Class TiersTests
     <Test>
     Public Sub Compte_CreeEtListe()
         Dim libelle = TestDb.Unique("C")
-        Dialogues(Sub() Menu("AddCompte_side_btn_Click"),
+        Dialogues(Sub() Clic(P, "AddCompte_side_btn_Click"),
                   Sub(f)
                       Dim c = DirectCast(f, CompteForm2)
                       c.LibelleTextBoxX.Text = libelle
@@ -164,7 +145,7 @@ Public Class TiersTests
                       c.IsCashdrawerCheckBox.Checked = True
                       c.Enregistrer_btn.PerformClick()
                   End Sub, AddressOf Ok)
-        Menu("ListeDesComptesToolStripMenuItem_Click")
+        Clic(P, "ListeDesComptesToolStripMenuItem_Click")
         Dim r = Ligne(MyProject.Forms.ListeComptes.ComptesDataGridViewX, "Libelle", libelle)
         Assert.That(r, [Is].Not.Null)
         Assert.That(r.Cells("Solde").Value, [Is].EqualTo(200))
@@ -178,7 +159,7 @@ Public Class TiersTests
         Dim libelle = TestDb.Unique("C")
         Dim nouveau = TestDb.Unique("C")
         CompteModule.Creer(libelle, 0, Now, False)
-        Menu("ListeDesComptesToolStripMenuItem_Click")
+        Clic(P, "ListeDesComptesToolStripMenuItem_Click")
         Dim liste = MyProject.Forms.ListeComptes
         Clic(liste, "Actualiser_btn_Click")
         liste.ComptesDataGridViewX.CurrentCell = Ligne(liste.ComptesDataGridViewX, "Libelle", libelle).Cells(0)
@@ -205,8 +186,8 @@ Public Class TiersTests
     End Function
 
     Private Shared Function NouveauBT() As BonTravailForm
-        Menu("AjouterUnBTToolStripMenuItem_Click")
-        Dim bt = MyProject.Forms.Principale.MdiChildren.OfType(Of BonTravailForm)().Last()
+        Clic(P, "AjouterUnBTToolStripMenuItem_Click")
+        Dim bt = P.MdiChildren.OfType(Of BonTravailForm)().Last()
         Dialogues(Sub() Clic(bt, "Enregistrer_btn_Click"), AddressOf Ok)
         Return bt
     End Function
@@ -281,8 +262,8 @@ Public Class TiersTests
     <Test>
     Public Sub MainOeuvre_CreeEtListe()
         Dim libelle = TestDb.Unique("MO")
-        Menu("ButtonItem9_Click")
-        Dim liste = MyProject.Forms.Principale.MdiChildren.OfType(Of ListeMainOeuvre)().Last()
+        Clic(P, "ButtonItem9_Click")
+        Dim liste = P.MdiChildren.OfType(Of ListeMainOeuvre)().Last()
         Dialogues(Sub() Clic(liste, "Add_btn_Click"),
                   Sub(f)
                       Dim m = DirectCast(f, MainOeuvreForm)
@@ -301,7 +282,7 @@ Public Class TiersTests
     Public Sub TypeDeCharges_CreeModifieSupprime()
         Dim type = TestDb.Unique("D")
         Dim nouveau = TestDb.Unique("D")
-        Dialogues(Sub() Menu("TypeDeChargesToolStripMenuItem_Click"),
+        Dialogues(Sub() Clic(P, "TypeDeChargesToolStripMenuItem_Click"),
                   Sub(f)
                       Dim l = DirectCast(f, TypeListe)
                       Clic(l, "Nouveau_btn_Click")
@@ -326,11 +307,10 @@ Public Class TiersTests
     <Test>
     Public Sub ClientsNonRegles_Imprime()
         Dim nom = TestDb.Unique("NR")
-        Dim regle = TestDb.Unique("R")
+        Dim regle = NouveauTiers()
         TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale) VALUES ('CLIENT', @p0, 30, 30)", nom)
-        TestDb.Query("INSERT INTO TIERS (TypeTiers, nom, Solde, SoldeInitiale) VALUES ('CLIENT', @p0, 0, 0)", regle)
         Dim texte = ""
-        Dialogues(Sub() Menu("ParOrdreMontantToolStripMenuItem_Click"),
+        Dialogues(Sub() Clic(P, "ParOrdreMontantToolStripMenuItem_Click"),
                   Sub(f)
                       texte = f.Controls.OfType(Of TextBox)().First().Text
                       f.Close()

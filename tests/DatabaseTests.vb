@@ -1,39 +1,10 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The database as the program reaches it through Principale.con: SQL Server's duplicate key
-''' error, ids read back from sequences, a named transaction rolled back, the BDD MAJ upgrade on
-''' the final schema and the sequences reindexed.
+''' error, an image kept byte for byte, ids read back from sequences, a named transaction rolled back,
+''' the BDD MAJ upgrade on the final schema and the sequences reindexed.
 ''' </summary>
 <TestFixture>
 Public Class DatabaseTests
-
-    ''' <summary>Runs action while a timer answers each modal window (message boxes with OK, others closed); returns what it saw.</summary>
-    Private Shared Function Dialogues(ByVal action As Action) As List(Of String)
-        Dim vus As New List(Of String)
-        Dim traites As New HashSet(Of Form)
-        Dim t As New Timer With {.Interval = 150}
-        AddHandler t.Tick,
-            Sub()
-                Dim f = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not traites.Contains(x)).LastOrDefault
-                If f Is Nothing Then Return
-                traites.Add(f)
-                If f.GetType.Name = "MessageBoxForm" Then
-                    vus.Add("MsgBox: " & CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                    f.Controls.OfType(Of Button).First.PerformClick()
-                Else
-                    vus.Add(f.GetType.Name)
-                    f.Close()
-                End If
-            End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-        Return vus
-    End Function
 
     ''' <summary>Effet.Creer as the sale forms call it, for a document with no lines.</summary>
     Private Shared Function CreerEffet(ByRef num As String, ByVal pos_session_id As String) As Integer
@@ -43,7 +14,7 @@ Public Class DatabaseTests
     End Function
 
     Private Shared Function Prefixe() As Integer
-        Return TestDb.Query("SELECT prefix FROM Numerotation WHERE champs = @p0", "Proforma de vente").Rows(0)(0)
+        Return Scalaire("SELECT prefix FROM Numerotation WHERE champs = @p0", "Proforma de vente")
     End Function
 
     <Test>
@@ -66,7 +37,7 @@ Public Class DatabaseTests
         b.Save(png, Imaging.ImageFormat.Png)
         Assert.That(Article.Creer("", "", nom, 0, 0, "", 0, 0, 10, 0, 0, 0, 0, 0, 4, 0, 0, 0, "", "", "", "", "", "Article", "", 0, False, 1, "", 0, False, 0, False, 0, b), [Is].True)
         ' Article.Creer stores the stream's whole buffer (the PNG, then unused zeros).
-        Dim lu As Byte() = TestDb.Query("SELECT PRIMAGE FROM STOCK WHERE libelle = @p0", nom).Rows(0)(0)
+        Dim lu As Byte() = Scalaire("SELECT PRIMAGE FROM STOCK WHERE libelle = @p0", nom)
         Assert.That(lu.Take(png.Length), [Is].EqualTo(png.ToArray))
         Assert.That(lu.Skip(png.Length), Has.All.EqualTo(0))
         TestDb.Query("DELETE FROM STOCK WHERE libelle = @p0", nom)
@@ -95,7 +66,7 @@ Public Class DatabaseTests
         Assert.That(vus(0), Does.StartWith("MsgBox: Invalid").And.Contain("FOREIGN KEY"))
         Assert.That(Prefixe(), [Is].EqualTo(avant))
         Assert.That(TestDb.Query("SELECT ID FROM EFFET WHERE num_effet = @p0", num).Rows.Count, [Is].EqualTo(0))
-        Assert.That(TestDb.Query("SELECT @@TRANCOUNT").Rows(0)(0), [Is].EqualTo(0))
+        Assert.That(Scalaire("SELECT @@TRANCOUNT"), [Is].EqualTo(0))
     End Sub
 
     ''' <summary>
@@ -107,10 +78,9 @@ Public Class DatabaseTests
     Public Sub BDD_MAJ_trouve_le_schema_final_en_place()
         Const sql = "SELECT TABLE_NAME, COLUMN_NAME, DATA_TYPE, CHARACTER_MAXIMUM_LENGTH, IS_NULLABLE, COLUMN_DEFAULT FROM INFORMATION_SCHEMA.COLUMNS ORDER BY TABLE_NAME, COLUMN_NAME"
         Dim schema = Function() String.Join(vbLf, TestDb.Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))) &
-                         TestDb.Query("SELECT COUNT(*) FROM PARAMETRES").Rows(0)(0) & "/" & TestDb.Query("SELECT COUNT(*) FROM FAVORIS").Rows(0)(0)
+                         Scalaire("SELECT COUNT(*) FROM PARAMETRES") & "/" & Scalaire("SELECT COUNT(*) FROM FAVORIS")
         Dim avant = schema()
-        Dim p = MIMENIA.My.MyProject.Forms.Principale
-        Dim vus = Dialogues(Sub() GetType(Principale).GetMethod("BDDMAJToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {p, EventArgs.Empty}))
+        Dim vus = Dialogues(Sub() Clic(P, "BDDMAJToolStripMenuItem_Click"))
         Assert.That(vus.Count, [Is].EqualTo(3), String.Join(vbLf, vus))
         Assert.That(vus(0), Does.Contain("full-text index"))
         Assert.That(vus(1), Does.Contain("UniqueIDART_INVENTAIRE"))
@@ -120,11 +90,11 @@ Public Class DatabaseTests
 
     <Test>
     Public Sub Reindex_Seq_repart_apres_le_plus_grand_id()
-        Dim id As Integer = TestDb.Query("SELECT ISNULL(MAX(ID), 0) + 50 FROM TIERS").Rows(0)(0)
+        Dim id As Integer = Scalaire("SELECT ISNULL(MAX(ID), 0) + 50 FROM TIERS")
         TestDb.Query("INSERT INTO TIERS (ID, nom) VALUES (@p0, @p1)", id, TestDb.Unique("Tiers"))
         Try
             Assert.That(BDD.Reindex_Seq(), [Is].True)
-            Assert.That(TestDb.Query("SELECT NEXT VALUE FOR seq_TiersId").Rows(0)(0), [Is].EqualTo(id + 1))
+            Assert.That(Scalaire("SELECT NEXT VALUE FOR seq_TiersId"), [Is].EqualTo(id + 1))
         Finally
             TestDb.Query("DELETE FROM TIERS WHERE ID = @p0", id)
         End Try

@@ -239,6 +239,6 @@ Partial Public Class ComptoirPOSForm
 
     Private Sub DateHeureTimer_Tick(sender As Object, e As EventArgs) Handles DateHeureTimer.Tick
         Date_lbl.Text = Now.ToString("dd/MM/yyyy", CultureInfo.CreateSpecificCulture("fr-FR"))
-        Heure_lbl.Text = Now.ToString("hh:mm:ss", CultureInfo.CreateSpecificCulture("fr-FR"))
+        Heure_lbl.Text = Now.ToString("HH:mm:ss", CultureInfo.CreateSpecificCulture("fr-FR"))
     End Sub
 End Class

@@ -279,7 +279,7 @@ Partial Public Class POSForm
         ' The fixed fr-FR culture keeps the date format independent of the machine's regional
         ' settings.
         Date_lbl.Text = Now.ToString("dd/MM/yyyy", CultureInfo.CreateSpecificCulture("fr-FR"))
-        Heure_lbl.Text = Now.ToString("hh:mm:ss", CultureInfo.CreateSpecificCulture("fr-FR"))
+        Heure_lbl.Text = Now.ToString("HH:mm:ss", CultureInfo.CreateSpecificCulture("fr-FR"))
     End Sub
 
 End Class

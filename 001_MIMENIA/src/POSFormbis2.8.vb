@@ -228,7 +228,7 @@ Partial Public Class POSFormbis2
 
     Private Sub DateHeureTimer_Tick(sender As Object, e As EventArgs) Handles DateHeureTimer.Tick
         Date_lbl.Text = Now.ToString("dd/MM/yyyy", CultureInfo.CreateSpecificCulture("fr-FR"))
-        Heure_lbl.Text = Now.ToString("hh:mm:ss", CultureInfo.CreateSpecificCulture("fr-FR"))
+        Heure_lbl.Text = Now.ToString("HH:mm:ss", CultureInfo.CreateSpecificCulture("fr-FR"))
     End Sub
 
     Private Sub Vide_Event(sender As Object, e As EventArgs) Handles Recherche_txt.TextChanged, Qte_Input.ValueChanged, Prix_Input.ValueChanged

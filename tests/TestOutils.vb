@@ -11,7 +11,11 @@ Public Module TestOutils
 
     ''' <summary>Calls a method of a form or module by name, private ones too, as its event would.</summary>
     Public Function Appeler(ByVal cible As Object, ByVal methode As String, ParamArray args() As Object) As Object
-        Return cible.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
+        Dim t As Type = cible.GetType()
+        While t.GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance) Is Nothing
+            t = t.BaseType
+        End While
+        Return t.GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, args)
     End Function
 
     ''' <summary>Raises a control's Click as a mouse click does, whether or not it takes focus.</summary>
@@ -21,11 +25,7 @@ Public Module TestOutils
 
     ''' <summary>Runs a form's handler (menu item or button, Principale's with P) as its event does.</summary>
     Public Sub Clic(ByVal cible As Object, ByVal handler As String)
-        Dim t As Type = cible.GetType()
-        While t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance) Is Nothing
-            t = t.BaseType
-        End While
-        t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(cible, {cible, EventArgs.Empty})
+        Appeler(cible, handler, cible, EventArgs.Empty)
     End Sub
 
     ''' <summary>Runs one of Principale's menu handlers (its windows answered by reponse, if given) and returns the MDI child it opened.</summary>

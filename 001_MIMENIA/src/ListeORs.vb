@@ -13,7 +13,13 @@ Public Class ListeORs
     ''' so its cost is paid on each keystroke.
     ''' </summary>
     Public Sub Actualiser()
-        
+        If Not IsHandleCreated Then Exit Sub
+        Dim table As DataTable = Effet.GetList(TextBoxX1.Text, Date_Debut_Dt.Value, Date_Fin_Dt.Value, TypeEffet_box.Text, False, TYPEEFFET, "", "")
+        If IsNothing(table) Then Exit Sub
+        If Client_txt.Text <> "" Then table.DefaultView.RowFilter = "Tiers LIKE '%" & Client_txt.Text.Replace("'", "''") & "%'"
+        EffetDataGridViewX.DataSource = table.DefaultView
+        EffetDataGridViewX.Columns("ID").Visible = False
+        EffetDataGridViewX.Columns("id_tiers").Visible = False
     End Sub
 
 
@@ -39,7 +45,7 @@ Public Class ListeORs
         ' picker, before the user touches any filter. Both start at today.
         Date_Debut_Dt.Value = Date.Now
         Date_Fin_Dt.Value = Date.Now
-        
+        Actualiser()
 
     End Sub
 

@@ -92,7 +92,7 @@ Partial Public Class Principale
     Private Declare Unicode Function GetPropertyValue Lib "Trial.dll" (ByVal aPropName As String, ByVal aResult As StringBuilder, ByRef aResultLen As UInteger) As UInteger
 
     'ENCRYPTION VARIABLES
-    Public txtPassPhrase As String = "DRADETO-MIMENIA"
+    Public txtPassPhrase As String = "MIMENIA-licence"
     ''' <summary>
     ''' These licence fields are Public and can be changed from anywhere that holds the form. The
     ''' booleans read False until rc2.btnApplicationStatus sets them; in that state the form counts

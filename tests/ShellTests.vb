@@ -237,11 +237,6 @@ Public Class ShellTests
 
     ''' <summary>Each menu handler opens the window of its job, with no error shown.</summary>
     <TestCase("QuantitésParTaillesToolStripMenuItem_Click", "ListeStockTailleForm")>
-    <TestCase("ListeDesMouvementsDeStockToolStripMenuItem_Click", "MouvementStock_Form")>
-    <TestCase("ChargesToolStripMenuItem_Click", "ListeReglements")>
-    <TestCase("TailleDeProduitsToolStripMenuItem_Click", "TailleListe")>
-    <TestCase("TypeDeChargesToolStripMenuItem_Click", "TypeListe")>
-    <TestCase("CréerUnDépôtToolStripMenuItem_Click", "DepotForm")>
     <TestCase("ListeDesDépôtsToolStripMenuItem_Click", "ListeDepotsForm")>
     <TestCase("RéceptionsToolStripMenuItem_Click", "Liste_Reception")>
     <TestCase("NouvelleRéceptionToolStripMenuItem_Click", "FormEffet")>

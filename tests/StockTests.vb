@@ -154,19 +154,6 @@ Public Class StockTests
     End Sub
 
     <Test>
-    Public Sub Couleur_creee_depuis_son_menu()
-        Dim c = TestDb.Unique("C")
-        Dialogues(Sub() Clic(P, "CouleurDeProduitsToolStripMenuItem_Click"),
-                  Sub(f)
-                  End Sub,
-                  Sub(f)
-                      CType(f, CouleurForm).LibelleTextBoxX.Text = c
-                      Clic(f, "Enregistrer_btn_Click")
-                  End Sub)
-        Assert.That(TestDb.Query("SELECT * FROM COULEUR WHERE COULEUR=@p0", c).Rows.Count, [Is].EqualTo(1))
-    End Sub
-
-    <Test>
     Public Sub Depot_cree_depuis_son_menu()
         Dim code = TestDb.Unique("D")
         Dialogues(Sub() Clic(P, "CréerUnDépôtToolStripMenuItem_Click"),

@@ -17,7 +17,7 @@ bash stubs/SqlServer/start.sh || exit 1
 export MONO_IOMAP=all LANG=fr_FR.UTF-8
 nunit=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
 cp -r 001_MIMENIA/src/Etat "$(dirname "$nunit")/" 2>/dev/null
-xvfb-run -a -s "-screen 0 1600x1000x24" mono "$nunit" tests/bin/Debug/MIMENIA.Tests.dll --inprocess \
+timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$nunit" tests/bin/Debug/MIMENIA.Tests.dll --inprocess \
   --result="$run/TestResult.xml" --noheader --labels=Before --timeout=180000 "$@"
 result=$(grep -o '<test-run [^>]*>' "$run/TestResult.xml" 2>/dev/null)
 passed=$(sed -n 's/.* passed="\([0-9]*\)".*/\1/p' <<<"$result")

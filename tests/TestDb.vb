@@ -10,6 +10,7 @@ Public Class TestDb
     Public Sub SignIn()
         Dim port = If(Environment.GetEnvironmentVariable("MIMENIA_SQL_PORT"), "1433")
         MIMENIA.My.Settings.SetUserOverride("MIMENIAConnectionString", "Provider=SQLOLEDB;Data Source=127.0.0.1," & port & ";Initial Catalog=MIMENIA;User ID=sa;Password=sa;")
+        MIMENIA.My.Settings.SetUserOverride("Serveur", "127.0.0.1," & port)
         Demarrage = Dialogues(Sub() P.Show(),
                               Sub(f)
                                   If TypeOf f Is LoginForm AndAlso CType(f, LoginForm).Connecter("Admin", "admin") Then f.DialogResult = DialogResult.OK

@@ -63,7 +63,19 @@ Public Class MouvementStock_Form
     End Sub
 
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
-
+        Dim report As New FastReport.Report
+        report.Load(Application.StartupPath + "\Etat\mouvement_stock.frx")
+        Dim ds As New DataSet
+        Dim dt As DataTable = CType(GET_MOUVEMENT_STOCKDataGridViewX.DataSource, DataTable).Copy()
+        dt.TableName = "MOUVEMENT_STOCK"
+        ds.Tables.Add(dt)
+        dt = Entreprise.GetAll()
+        dt.TableName = "ENTREPRISE"
+        ds.Tables.Add(dt)
+        report.SetParameterValue("Periode", "PERIODE DU : " + Date_Debut_Dt.Value.ToShortDateString + " AU " + Date_Fin_Dt.Value.ToShortDateString)
+        report.RegisterData(ds)
+        report.Show()
+        report.Dispose()
     End Sub
 
     Private Sub Client_txt_TextChanged(sender As Object, e As EventArgs) Handles Client_txt.TextChanged

@@ -56,7 +56,18 @@ Public Class ListeStockTailleForm
     End Sub
 
     Sub imprimerBon(NomEtat As String)
-
+        Dim report As New FastReport.Report
+        report.Load(Application.StartupPath + "\Etat\" + NomEtat + ".frx")
+        Dim ds As New DataSet
+        Dim dt As DataTable = CType(StockDataGridViewX.DataSource, DataTable).Copy()
+        dt.TableName = "STOCK_TAILLE"
+        ds.Tables.Add(dt)
+        dt = Entreprise.GetAll()
+        dt.TableName = "ENTREPRISE"
+        ds.Tables.Add(dt)
+        report.RegisterData(ds)
+        report.Show()
+        report.Dispose()
     End Sub
 
     Private Sub imp_LISTEPRIX_btn_Click(sender As System.Object, e As System.EventArgs) Handles imp_LISTEPRIX_btn.Click

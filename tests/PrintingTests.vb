@@ -110,4 +110,30 @@ Public Class PrintingTests
         Assert.That(texte, Does.StartWith("Etiquette article").And.Contain("[Stock] 1 ligne(s)"))
         Assert.That(Ligne(texte, a & " "), Does.Contain("| 100"))
     End Sub
+
+    <Test>
+    Public Sub Mouvements_de_stock_imprime_les_lignes_de_la_liste()
+        Dim a = NouvelArticle()
+        Clic(P, "ListeDesMouvementsDeStockToolStripMenuItem_Click")
+        Dim m = MIMENIA.My.MyProject.Forms.MouvementStock_Form
+        m.Client_txt.Text = a
+        Dim texte = Apercu(Sub() m.ButtonX2.PerformClick())
+        Assert.That(texte, Does.StartWith("Mouvements de stock").And.Contain("[MOUVEMENT_STOCK] 1 ligne(s)"))
+        Assert.That(Ligne(texte, a), Does.Contain("| 100 "))
+    End Sub
+
+    <Test>
+    Public Sub Quantites_par_tailles_imprime_la_liste_des_prix_et_le_catalogue()
+        Dim a = NouvelArticle(), t = TestDb.Unique("T")
+        TestDb.Query("INSERT INTO TAILLE (TAILLE) VALUES (@p0)", t)
+        TestDb.Query("INSERT INTO STOCK_TAILLE (PRODID, TAILLEID, QTE) SELECT S.ID, T.ID, 7 FROM STOCK AS S, TAILLE AS T WHERE S.libelle = @p0 AND T.TAILLE = @p1", a, t)
+        Clic(P, "QuantitésParTaillesToolStripMenuItem_Click")
+        Dim f = MIMENIA.My.MyProject.Forms.ListeStockTailleForm
+        f.nom_txt.Text = a
+        For Each b As String() In {New String() {"imp_LISTEPRIX_btn_Click", "Liste des prix"}, New String() {"ListeProduit_Val_Btn_Click", "Catalogue Produits valorisé"}}
+            Dim texte = Apercu(Sub() Clic(f, b(0)))
+            Assert.That(texte, Does.StartWith(b(1)).And.Contain("[STOCK_TAILLE] 1 ligne(s)"))
+            Assert.That(Ligne(texte, a), Does.Contain(t).And.Contain("| 7 "))
+        Next
+    End Sub
 End Class

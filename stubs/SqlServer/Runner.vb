@@ -177,6 +177,8 @@ Public Class Runner
                 Query(u0, L) : Return
             Case "USE"
                 Query("USE `" & L(1).Text & "`", L) : Return
+            Case "BACKUP"
+                If u1 = "DATABASE" Then Backup(L) : Return
             Case "ENABLE", "DISABLE"
                 For Each n In TSql.Args(L.Skip(2).TakeWhile(Function(x) Not x.IsW("ON")).ToList())
                     SetTrigger(u0 = "ENABLE", n(0).Text, Nothing)
@@ -249,6 +251,25 @@ Public Class Runner
         Catch ex As MySqlException When u0 = "INSERT" AndAlso (ex.Number = 1471 OrElse ex.Number = 1393 OrElse ex.Number = 1394)
             Query(Rw(InsertIntoViewBase(L)), L)
         End Try
+    End Sub
+
+    ' BACKUP DATABASE name|@v TO DISK = 'file'|@v: a dump of that MariaDB database (mariadb-dump) in the file.
+    Private Sub Backup(L As List(Of Tok))
+        Dim val = Function(t As Tok) If(t.Kind = TK.Var OrElse t.Kind = TK.Str, CStr(Scalar("SELECT " & Rw({t}.ToList()))), t.Text)
+        Dim k = L.FindIndex(Function(x) x.IsW("DISK"))
+        Dim b As New MySqlConnectionStringBuilder(Db.ConnectionString)
+        Dim psi As New ProcessStartInfo("mariadb-dump") With {.RedirectStandardError = True}
+        ' (--port would make mariadb-dump leave the socket for TCP)
+        Dim where = If(b.ConnectionProtocol = MySqlConnectionProtocol.UnixSocket, {"--socket=" & b.Server}, {"--host=" & b.Server, "--port=" & b.Port})
+        For Each a In {"--no-defaults"}.Concat(where).Concat({"--user=" & b.UserID, "--result-file=" & val(L(k + 2)), val(L(2))})
+            psi.ArgumentList.Add(a)
+        Next
+        Using pr = Process.Start(psi)
+            Dim err = pr.StandardError.ReadToEnd()
+            pr.WaitForExit()
+            If pr.ExitCode <> 0 Then Throw New SqlFault(3013, "BACKUP DATABASE is terminating abnormally. " & err.Trim())
+        End Using
+        Results.Add(New Result)
     End Sub
 
     Private Shared Function TableName(L As List(Of Tok)) As String

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The database as the program reaches it through Principale.con: SQL Server's duplicate key
 ''' error, an image kept byte for byte, ids read back from sequences, a named transaction rolled back,
-''' the BDD MAJ upgrade on the final schema and the sequences reindexed.
+''' the BDD MAJ upgrade on the final schema, a backup to the chosen file and the sequences reindexed.
 ''' </summary>
 <TestFixture>
 Public Class DatabaseTests
@@ -86,6 +86,26 @@ Public Class DatabaseTests
         Assert.That(vus(1), Does.Contain("UniqueIDART_INVENTAIRE"))
         Assert.That(vus(2), [Is].EqualTo("ImportOldBDDForm"))
         Assert.That(schema(), [Is].EqualTo(avant))
+    End Sub
+
+    ''' <summary>Fichier > Créer une Sauvegarde de la BDD: the file named in the save dialog holds a row just made.</summary>
+    <Test>
+    Public Sub Sauvegarde_de_la_BDD_dans_le_fichier_choisi()
+        Dim nom = TestDb.Unique("Sauve")
+        Dim fichier = IO.Path.Combine(IO.Path.GetTempPath(), nom & ".bak")
+        TestDb.Query("INSERT INTO COULEUR (COULEUR) VALUES (@p0)", nom)
+        Try
+            Dim vus = Dialogues(Sub() Clic(P, "CréerUneSauvegardeDeLaBDDToolStripMenuItem_Click"),
+                                Sub(d)
+                                    d.Controls.OfType(Of ComboBox).Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fichier
+                                    CType(d.AcceptButton, Button).PerformClick()
+                                End Sub)
+            Assert.That(vus, [Is].EqualTo({"DialogForm", "MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+            Assert.That(IO.File.ReadAllText(fichier), Does.Contain(nom))
+        Finally
+            TestDb.Query("DELETE FROM COULEUR WHERE COULEUR = @p0", nom)
+            IO.File.Delete(fichier)
+        End Try
     End Sub
 
     <Test>

@@ -308,6 +308,27 @@ Partial Public Class Principale
 #End Region
 
 
+#Region "Sauvegarde"
+
+    Private Sub CréerUneSauvegardeDeLaBDDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CréerUneSauvegardeDeLaBDDToolStripMenuItem.Click
+        Dim dialog As New SaveFileDialog()
+        dialog.Filter = "Sauvegarde SQL Server|*.bak"
+        If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Try
+                Dim sauvegarde As New SqlCommand("BACKUP DATABASE @db TO DISK = @chemin", con)
+                sauvegarde.Parameters.AddWithValue("@db", con.Database)
+                sauvegarde.Parameters.AddWithValue("@chemin", dialog.FileName)
+                sauvegarde.ExecuteNonQuery()
+                MsgBox(My.Settings.OperationReussie)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        End If
+    End Sub
+
+#End Region
+
+
     Private Sub DesignerToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesignerToolStripMenuItem1.Click
         Dim report As New FastReport.Report
         report.Design()

@@ -230,6 +230,27 @@ Public Class PosTests
         Assert.That(f.Vider_btn.Enabled, [Is].False)
     End Sub
 
+    ''' <summary>The quantity typed with the on-screen keypad's own buttons, its Ok closing the dialog.</summary>
+    <Test>
+    Public Sub Quantite_tapee_au_clavier_numerique()
+        Dim a = NouvelArticle()
+        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir simplifié"))
+        f.CodeBarre_Radio.Checked = True
+        f.Recherche_txt.Text = a
+        Appeler(f, "Recherche_txt_KeyUp", f, New KeyEventArgs(Keys.Enter))
+        Dim ferme As Boolean
+        Dialogues(Sub() Clic(f.Quantite_btn),
+                  Sub(d)
+                      For Each touche In {"4", "Ok"}
+                          Clic(d.Controls.Find("Numeric_keyboard1", False)(0).Controls.Cast(Of Control).First(Function(b) b.Text = touche))
+                      Next
+                      Application.DoEvents()
+                      ferme = Not d.Visible
+                  End Sub)
+        Assert.That(ferme, [Is].True)
+        Assert.That(f.LigneArticles_Grid.Rows(0).Cells("Quantite").Value, [Is].EqualTo(4))
+    End Sub
+
     <Test>
     Public Sub Vente_refusee_sans_stock()
         Dim a = NouvelArticle(0)

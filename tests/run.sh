@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Builds everything, starts MariaDB and the SQL Server stand-in on a fresh test database of its own
-# (its own folder and ports, so runs don't meet), runs the NUnit tests under Xvfb with Mono and prints
+# (its own folder and ports, so runs don't meet), runs the NUnit tests under Xvfb and twm with Mono and prints
 # "N passed, N failed". Arguments go to nunit3-console (e.g. --where "class == MIMENIA.Tests.PosTests").
 set -uo pipefail
 cd "$(dirname "$0")/.."
@@ -17,8 +17,8 @@ bash stubs/SqlServer/start.sh || exit 1
 export MONO_IOMAP=all LANG=fr_FR.UTF-8
 nunit=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
 cp -r 001_MIMENIA/src/Etat "$(dirname "$nunit")/" 2>/dev/null
-timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$nunit" tests/bin/Debug/MIMENIA.Tests.dll --inprocess \
-  --result="$run/TestResult.xml" --noheader --labels=Before --timeout=180000 "$@"
+timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" sh -c 'twm 2>/dev/null & exec mono "$@"' sh "$nunit" tests/bin/Debug/MIMENIA.Tests.dll \
+  --inprocess --result="$run/TestResult.xml" --noheader --labels=Before --timeout=180000 "$@"
 result=$(grep -o '<test-run [^>]*>' "$run/TestResult.xml" 2>/dev/null)
 passed=$(sed -n 's/.* passed="\([0-9]*\)".*/\1/p' <<<"$result")
 failed=$(sed -n 's/.* failed="\([0-9]*\)".*/\1/p' <<<"$result")

@@ -104,6 +104,8 @@ Public Class DocumentsTests
         Assert.That(liste.EffetDataGridViewX.Rows(0).Cells("ID").Value.ToString, [Is].EqualTo(id))
         Dim etat = EtatTiers("SituationDesFournisseursToolStripMenuItem_Click", fournisseur)
         Assert.That(etat.GET_ETAT_TIERSDataGridViewX.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells("IDEFFET").Value.ToString = id), [Is].True)
+        ' Today's purchases, HT counted as paid out (negative), include this reception.
+        Assert.That(-Menu(Of TBForm)("StatistiquesToolStripMenuItem_Click").HT_Achat_dbl.Value, [Is].GreaterThanOrEqualTo(CDbl(Scalaire("SELECT montant_ht FROM EFFET WHERE ID = @p0", id))))
     End Sub
 
     <Test>

@@ -129,7 +129,7 @@ Partial Module Effet
                 MODE_FILTRE = " AND id_tiers = @TIERSID "
             End If
             ' Purchase totals have no margin column. Only 'achat' operation types are counted.
-            Cmd.CommandText = "SELECT      ISNULL(SUM(montant_ht* ET.OPERSOLDESENS),0) AS HT,ISNULL(SUM(TVA* ET.OPERSOLDESENS),0) AS TVA,ISNULL(SUM(timbre* ET.OPERSOLDESENS),0) AS TIMBRE, ISNULL(SUM(net_payer * ET.OPERSOLDESENS),0) AS TTC,ISNULL(SUM(ris_chiffre * ET.OPERSOLDESENS),0) AS REMISE  FROM          Effet as E INNER JOIN [EFFET_TYPE] as ET ON ET.[libelle] = E.[type_effet]  WHERE CAST(E.date_effet AS DATE) BETWEEN @DATE_DEBUT AND  @DATE_FIN  AND ET.TYPE_OPERATION='achat' " & MODE_FILTRE & " ;"
+            Cmd.CommandText = "SELECT      ISNULL(SUM(montant_ht* ET.OPERSOLDESENS),0) AS HT,ISNULL(SUM(TVA* ET.OPERSOLDESENS),0) AS TVA,ISNULL(SUM(timbre* ET.OPERSOLDESENS),0) AS TIMBRE, ISNULL(SUM(net_payer * ET.OPERSOLDESENS),0) AS TTC,ISNULL(SUM(ris_chiffre * ET.OPERSOLDESENS),0) AS REMISE  FROM          Effet as E INNER JOIN [EFFET_TYPE] as ET ON ET.[libelle] = E.[type_effet]  WHERE CAST(E.date_effet AS DATE) BETWEEN CAST(@DATE_DEBUT AS DATE) AND  CAST(@DATE_FIN AS DATE)  AND ET.TYPE_OPERATION='achat' " & MODE_FILTRE & " ;"
             Cmd.Parameters.Clear()
             Cmd.Parameters.AddWithValue("@TIERSID", TIERSID)
             Cmd.Parameters.AddWithValue("@DATE_DEBUT", DateDebut)

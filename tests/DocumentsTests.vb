@@ -76,6 +76,15 @@ Public Class DocumentsTests
         IO.File.Delete(fichier)
         f.ImprimerSide_btn.PerformClick()
         Assert.That(IO.File.ReadAllText(fichier), Does.Contain(f.Num_venteTextBox.Text).And.Contain(client).And.Contain(a))
+
+        Dim valide = Function() CBool(Scalaire("SELECT Valider FROM EFFET WHERE ID = @p0", id))
+        Assert.That(Dialogues(Sub() f.ValiderSide_btn.PerformClick()), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+        Assert.That(valide() And f.ValiderCheckBox.Checked, [Is].True)
+        Assert.That(Dialogues(Sub() Clic(f, "Devalider_btn_Click")), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+        Assert.That(valide() Or f.ValiderCheckBox.Checked, [Is].False)
+        Assert.That(Dialogues(Sub() Clic(P, "ValiderLesPiècesDeLaJournéeToolStripMenuItem_Click"), Sub(d) Clic(CType(d, ValiderPieceJourForm).AjouterLigne_btn)),
+                    [Is].EqualTo({"ValiderPieceJourForm", "MsgBox: Validation réussie"}))
+        Assert.That(valide(), [Is].True)
     End Sub
 
     <Test>
@@ -291,6 +300,11 @@ Public Class DocumentsTests
         Assert.That(Dialogues(Sub() rouvert = CType(liste.Ouvrir(), FormEffetProduction)), [Is].Empty)
         Assert.That(rouvert.IdTextBox.Text, [Is].EqualTo(f.IdTextBox.Text))
         Assert.That(rouvert.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
+
+        Assert.That(Dialogues(Sub() rouvert.ValiderSide_btn.PerformClick()), [Is].Empty)
+        Assert.That(rouvert.ValiderCheckBox.Checked And CBool(Scalaire("SELECT Valider FROM EFFET WHERE ID = @p0", rouvert.IdTextBox.Text)), [Is].True)
+        Assert.That(Dialogues(Sub() Clic(rouvert, "Devalider_btn_Click")), [Is].EqualTo({"MsgBox: " & MIMENIA.My.MySettings.Default.OperationReussie}))
+        Assert.That(rouvert.ValiderCheckBox.Checked Or CBool(Scalaire("SELECT Valider FROM EFFET WHERE ID = @p0", rouvert.IdTextBox.Text)), [Is].False)
     End Sub
 
     <Test>

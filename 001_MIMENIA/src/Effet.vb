@@ -272,6 +272,34 @@ Partial Module Effet
         Return True
     End Function
 
+    ''' <summary>
+    ''' Sets Valider on one document, or, when DATE_EFFET is given, on every document dated on
+    ''' its day.
+    ''' </summary>
+    Public Function METTRE_VALIDER(EFFIETID As String, VALIDER As Boolean, Optional DATE_EFFET As Date = Nothing) As Boolean
+
+        Dim Cmd As New SqlCommand
+        Try
+            Cmd.Connection = Principale.con
+            Cmd.Parameters.Clear()
+            If DATE_EFFET = Nothing Then
+                Cmd.CommandText = "UPDATE  EFFET SET Valider=@VALIDER WHERE ID=@EFFETID;"
+                Cmd.Parameters.AddWithValue("@EFFETID", EFFIETID)
+            Else
+                Cmd.CommandText = "UPDATE  EFFET SET Valider=@VALIDER WHERE CAST(date_effet AS DATE) = CAST(@DATE_EFFET AS DATE);"
+                Cmd.Parameters.AddWithValue("@DATE_EFFET", DATE_EFFET)
+            End If
+            Cmd.Parameters.AddWithValue("@VALIDER", VALIDER)
+            Cmd.ExecuteNonQuery()
+
+        Catch ex As Exception
+            MessageBox.Show("Invalid" & ex.Message)
+            Return False
+        Finally
+        End Try
+        Return True
+    End Function
+
     Public Function ChangeEffetType(EFFIETID As String, toType As String) As Boolean
 
         Dim Cmd As New SqlCommand

@@ -126,8 +126,10 @@ Partial Public Class FormEffet
     Private Sub ValiderSide_btn_Click(sender As Object, e As EventArgs) Handles ValiderSide_btn.Click
 
         Try
-
-            MsgBox(My.Settings.OperationReussie)
+            If Effet.METTRE_VALIDER(IdTextBox.Text, True) Then
+                ValiderCheckBox.Checked = True
+                MsgBox(My.Settings.OperationReussie)
+            End If
         Catch ex1 As SqlException
             MsgBox(ex1.Message)
         Catch ex As Exception
@@ -141,7 +143,10 @@ Partial Public Class FormEffet
         Try
             ' Only the user name "Admin" passes; every other user gets the not-authorised message.
             If My.Settings.UserName = "Admin" Then
-                MsgBox(My.Settings.OperationReussie)
+                If Effet.METTRE_VALIDER(IdTextBox.Text, False) Then
+                    ValiderCheckBox.Checked = False
+                    MsgBox(My.Settings.OperationReussie)
+                End If
 
             Else
                 MsgBox(My.Settings.NonAutorise, MsgBoxStyle.Critical)

@@ -416,7 +416,7 @@ Partial Public Class FormEffetProduction
 
     Private Sub ValiderSide_btn_Click(sender As Object, e As EventArgs) Handles ValiderSide_btn.Click
         Try
-
+            If Effet.METTRE_VALIDER(IdTextBox.Text, True) Then ValiderCheckBox.Checked = True
         Catch ex As SqlException
             MsgBox(ex.Message)
         Catch ex As Exception
@@ -431,7 +431,10 @@ Partial Public Class FormEffetProduction
 
             ' The success message appears only for the user named "Admin".
             If My.Settings.UserName = "Admin" Then
-                MsgBox(My.Settings.OperationReussie)
+                If Effet.METTRE_VALIDER(IdTextBox.Text, False) Then
+                    ValiderCheckBox.Checked = False
+                    MsgBox(My.Settings.OperationReussie)
+                End If
             Else
                 MsgBox(My.Settings.NonAutorise, vbCritical)
             End If

@@ -1,7 +1,7 @@
 Public Class ValiderPieceJourForm
 
     Private Sub AjouterLigne_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AjouterLigne_btn.Click
-        MsgBox("Validation réussie")
+        If Effet.METTRE_VALIDER("", True, DateTimePicker1.Value) Then MsgBox("Validation réussie")
         ' MsgBox is modal, so the form closes only after it's dismissed.
         Me.Close()
     End Sub

@@ -129,7 +129,7 @@ Partial Module Effet
                 MODE_FILTRE = " AND id_tiers = @TIERSID "
             End If
             ' Purchase totals have no margin column. Only 'achat' operation types are counted.
-            Cmd.CommandText = "SELECT      ISNULL(SUM(montant_ht* ET.OPERSOLDESENS),0) AS HT,ISNULL(SUM(TVA* ET.OPERSOLDESENS),0) AS TVA,ISNULL(SUM(timbre* ET.OPERSOLDESENS),0) AS TIMBRE, ISNULL(SUM(net_payer * ET.OPERSOLDESENS),0) AS TTC,ISNULL(SUM(ris_chiffre * ET.OPERSOLDESENS),0) AS REMISE  FROM          Effet as E INNER JOIN [EFFET_TYPE] as ET ON ET.[libelle] = E.[type_effet]  WHERE CAST(E.date_effet AS DATE) BETWEEN @DATE_DEBUT AND  @DATE_FIN  AND ET.TYPE_OPERATION='achat' " & MODE_FILTRE & " ;"
+            Cmd.CommandText = "SELECT      ISNULL(SUM(montant_ht* ET.OPERSOLDESENS),0) AS HT,ISNULL(SUM(TVA* ET.OPERSOLDESENS),0) AS TVA,ISNULL(SUM(timbre* ET.OPERSOLDESENS),0) AS TIMBRE, ISNULL(SUM(net_payer * ET.OPERSOLDESENS),0) AS TTC,ISNULL(SUM(ris_chiffre * ET.OPERSOLDESENS),0) AS REMISE  FROM          Effet as E INNER JOIN [EFFET_TYPE] as ET ON ET.[libelle] = E.[type_effet]  WHERE CAST(E.date_effet AS DATE) BETWEEN CAST(@DATE_DEBUT AS DATE) AND  CAST(@DATE_FIN AS DATE)  AND ET.TYPE_OPERATION='achat' " & MODE_FILTRE & " ;"
             Cmd.Parameters.Clear()
             Cmd.Parameters.AddWithValue("@TIERSID", TIERSID)
             Cmd.Parameters.AddWithValue("@DATE_DEBUT", DateDebut)
@@ -262,6 +262,34 @@ Partial Module Effet
             Cmd.Parameters.Clear()
             Cmd.Parameters.AddWithValue("@EFFETID", EFFIETID)
             Cmd.Parameters.AddWithValue("@ENATTENTE", ENATTENTE)
+            Cmd.ExecuteNonQuery()
+
+        Catch ex As Exception
+            MessageBox.Show("Invalid" & ex.Message)
+            Return False
+        Finally
+        End Try
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Sets Valider on one document, or, when DATE_EFFET is given, on every document dated on
+    ''' its day.
+    ''' </summary>
+    Public Function METTRE_VALIDER(EFFIETID As String, VALIDER As Boolean, Optional DATE_EFFET As Date = Nothing) As Boolean
+
+        Dim Cmd As New SqlCommand
+        Try
+            Cmd.Connection = Principale.con
+            Cmd.Parameters.Clear()
+            If DATE_EFFET = Nothing Then
+                Cmd.CommandText = "UPDATE  EFFET SET Valider=@VALIDER WHERE ID=@EFFETID;"
+                Cmd.Parameters.AddWithValue("@EFFETID", EFFIETID)
+            Else
+                Cmd.CommandText = "UPDATE  EFFET SET Valider=@VALIDER WHERE CAST(date_effet AS DATE) = CAST(@DATE_EFFET AS DATE);"
+                Cmd.Parameters.AddWithValue("@DATE_EFFET", DATE_EFFET)
+            End If
+            Cmd.Parameters.AddWithValue("@VALIDER", VALIDER)
             Cmd.ExecuteNonQuery()
 
         Catch ex As Exception

@@ -78,7 +78,7 @@ Partial Public Class FormEffet
         EditerChargerLigne()
     End Sub
 
-    Private Sub Ligne_VenteDataGridViewX_RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs) Handles Ligne_VenteDataGridViewX.RowsRemoved
+    Private Sub Ligne_VenteDataGridViewX_RowsRemoved(sender As Object, e As EventArgs) Handles Ligne_VenteDataGridViewX.RowsRemoved, Ligne_VenteDataGridViewX.RowsAdded
         calculerTotaux()
     End Sub
 

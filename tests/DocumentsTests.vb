@@ -184,9 +184,17 @@ Public Class DocumentsTests
         Assert.That(fv.AssocieTextBoxX.Text, [Is].EqualTo(bl.IdTextBox.Text))
         Assert.That(fv.Net_payerDoubleInput.Value, [Is].EqualTo(303.01).Within(0.001))
         Dialogues(Sub() fv.Enregistrer_btn.PerformClick())
+        Assert.That(fv.GenererBL_btn.Visible, [Is].True)
         Assert.That(Scalaire("SELECT QT_INVOICED FROM LIGNE_EFFET WHERE EFFETID = @p0", bl.IdTextBox.Text), [Is].EqualTo(3))
         ' An invoice does not move stock again.
         Assert.That(Stock(a), [Is].EqualTo(97))
+    End Sub
+
+    <Test>
+    Public Sub Commande_client_enregistree_montre_ses_boutons_Generer()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Piece("NouveauBonDeCommandeToolStripMenuItem1_Click", client, a, b)
+        Assert.That(f.GenererFact_btn.Visible AndAlso f.GenererBL_btn.Visible, [Is].True)
     End Sub
 
     <Test>

@@ -424,11 +424,11 @@ Partial Public Class FormEffet
 
                 GenererFact_btn.Visible = True
             End If
-            If Type_effetLabel1.Text = "Facture client" Then
+            If Type_effetLabel1.Text = "Facture de vente" Then
 
                 GenererBL_btn.Visible = True
             End If
-            If Type_effetLabel1.Text = "Bon de commande client" Then
+            If Type_effetLabel1.Text = "Commande client" Then
 
                 GenererFact_btn.Visible = True
                 GenererBL_btn.Visible = True

@@ -310,8 +310,12 @@ Public Class DocumentsTests
             Dim vus = Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
                       Sub(d)
                           Dim g = CType(d, AjoutArticleEffetGS1)
+                          ' Typing starts the search timer; its Tick lists the article.
                           g.Rechercher_txt.Text = a
-                          Appeler(g, "Timer1_Tick", g, EventArgs.Empty)
+                          Assert.That(g.Timer1.Enabled, [Is].True)
+                          While g.Timer1.Enabled
+                              Application.DoEvents()
+                          End While
                           g.StockDataGridViewX.CurrentCell = g.StockDataGridViewX.Rows(0).Cells("Libelle")
                           Appeler(g, "StockDataGridViewX_CellDoubleClick", g, New DataGridViewCellEventArgs(0, 0))
                           g.UniteTextBoxX.Text = "KG"

@@ -438,7 +438,10 @@ Partial Public Class AjoutArticleEffetGS1
 
     End Sub
     Private Sub Rechercher_txt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rechercher_txt.TextChanged
-
+        ' Restarting the timer on each keystroke delays its Tick until typing pauses. The Tick and the
+        ' scan parsing empty the box: that restarts nothing, so their list stays.
+        Me.Timer1.Stop()
+        If Rechercher_txt.Text <> "" Then Me.Timer1.Start()
     End Sub
 
     Private Sub Ris_chifre_dbl_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ris_chifre_dbl.ValueChanged

@@ -297,6 +297,9 @@ Public Class DocumentsTests
         Assert.That(Dialogues(Sub() rouvert = CType(liste.Ouvrir(), FormEffetProduction)), [Is].Empty)
         Assert.That(rouvert.IdTextBox.Text, [Is].EqualTo(f.IdTextBox.Text))
         Assert.That(rouvert.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
+        Assert.That(rouvert.Consommations_Grid.RowCount, [Is].EqualTo(1))
+        Assert.That(rouvert.Consommations_Grid.Rows(0).Cells("designationConsommation").Value, [Is].EqualTo(composant))
+        Assert.That(rouvert.Consommations_Grid.Rows(0).Cells("QteConsommation").Value, [Is].EqualTo(2))
     End Sub
 
     <Test>

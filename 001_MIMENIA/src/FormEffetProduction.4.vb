@@ -37,7 +37,19 @@ Partial Public Class FormEffetProduction
         End If
 
         If Me.Tag = 1 Then
-
+            ' The saved components go back into their grid, column by column.
+            For Each l As DataRow In Effet.Get_Ligne_Effet_Consommation_ByEFFETID(IdTextBox.Text).Rows
+                With Consommations_Grid.Rows(Consommations_Grid.Rows.Add())
+                    .Cells("numero").Value = l("num")
+                    .Cells("LIGNE_INDEX").Value = l("LIGNE_INDEX")
+                    .Cells("IDArticleConsommation").Value = l("id_article")
+                    .Cells("referenceConsommation").Value = l("reference")
+                    .Cells("designationConsommation").Value = l("Designation")
+                    .Cells("QteConsommation").Value = l("Quantite")
+                    .Cells("PMPConsommation").Value = l("PMP")
+                    .Cells("TotalConsommation").Value = l("montant_ht")
+                End With
+            Next
             calculer_verssement()
             ' A validated document cannot be saved or validated again. Only unvalidating stays
             ' open.

@@ -195,9 +195,17 @@ Public Class DocumentsTests
         Assert.That(fv.AssocieTextBoxX.Text, [Is].EqualTo(bl.IdTextBox.Text))
         Assert.That(fv.Net_payerDoubleInput.Value, [Is].EqualTo(303.01).Within(0.001))
         Dialogues(Sub() fv.Enregistrer_btn.PerformClick())
+        Assert.That(fv.GenererBL_btn.Visible, [Is].True)
         Assert.That(Scalaire("SELECT QT_INVOICED FROM LIGNE_EFFET WHERE EFFETID = @p0", bl.IdTextBox.Text), [Is].EqualTo(3))
         ' An invoice does not move stock again.
         Assert.That(Stock(a), [Is].EqualTo(97))
+    End Sub
+
+    <Test>
+    Public Sub Commande_client_enregistree_montre_ses_boutons_Generer()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
+        Dim f = Piece("NouveauBonDeCommandeToolStripMenuItem1_Click", client, a, b)
+        Assert.That(f.GenererFact_btn.Visible AndAlso f.GenererBL_btn.Visible, [Is].True)
     End Sub
 
     <Test>
@@ -300,6 +308,9 @@ Public Class DocumentsTests
         Assert.That(Dialogues(Sub() rouvert = CType(liste.Ouvrir(), FormEffetProduction)), [Is].Empty)
         Assert.That(rouvert.IdTextBox.Text, [Is].EqualTo(f.IdTextBox.Text))
         Assert.That(rouvert.Ligne_VenteDataGridViewX.RowCount, [Is].EqualTo(1))
+        Assert.That(rouvert.Consommations_Grid.RowCount, [Is].EqualTo(1))
+        Assert.That(rouvert.Consommations_Grid.Rows(0).Cells("designationConsommation").Value, [Is].EqualTo(composant))
+        Assert.That(rouvert.Consommations_Grid.Rows(0).Cells("QteConsommation").Value, [Is].EqualTo(2))
 
         Assert.That(Dialogues(Sub() rouvert.ValiderSide_btn.PerformClick()), [Is].Empty)
         Assert.That(rouvert.ValiderCheckBox.Checked And CBool(Scalaire("SELECT Valider FROM EFFET WHERE ID = @p0", rouvert.IdTextBox.Text)), [Is].True)
@@ -318,8 +329,12 @@ Public Class DocumentsTests
             Dim vus = Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
                       Sub(d)
                           Dim g = CType(d, AjoutArticleEffetGS1)
+                          ' Typing starts the search timer; its Tick lists the article.
                           g.Rechercher_txt.Text = a
-                          Appeler(g, "Timer1_Tick", g, EventArgs.Empty)
+                          Assert.That(g.Timer1.Enabled, [Is].True)
+                          While g.Timer1.Enabled
+                              Application.DoEvents()
+                          End While
                           g.StockDataGridViewX.CurrentCell = g.StockDataGridViewX.Rows(0).Cells("Libelle")
                           Appeler(g, "StockDataGridViewX_CellDoubleClick", g, New DataGridViewCellEventArgs(0, 0))
                           g.UniteTextBoxX.Text = "KG"

@@ -262,6 +262,27 @@ Public Class StockTests
         Assert.That(TestDb.Query("SELECT QTE FROM NOMENCLATURE WHERE PRODID=@p0 AND SUBPRODID=@p1", id, compo).Rows(0)(0), [Is].EqualTo(4))
     End Sub
 
+    ''' <summary>An extra barcode added from the product card finds the product in ListeProduits and in the document line dialog.</summary>
+    <Test>
+    Public Sub Code_barres_supplementaire_trouve_le_produit_en_liste_et_en_ligne()
+        Dim nom = TestDb.Unique("Multi"), code = TestDb.Unique("CB"), client = NouveauTiers()
+        Dim id = NouvelArticle(nom, 10)
+        Dim liste = MIMENIA.My.MyProject.Forms.ListeProduits
+        liste.nom_txt.Text = nom
+        Dialogues(Sub() Clic(liste, "Edit_btn_Click"),
+                  Sub(f) Clic(f, "MultiBarCode_btn_Click"),
+                  Sub(f)
+                      CType(f, CodeBarresSupplimentaires).CodeBarre_txt.Text = code
+                      Clic(f, "Ajouter_btn_Click")
+                  End Sub)
+        liste.nom_txt.Text = code
+        Assert.That(liste.StockDataGridViewX.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ID").Value), [Is].EqualTo({id}))
+        Dim doc = Menu(Of FormEffet)("NouveauBonDeLivraisonToolStripMenuItem_Click")
+        Dialogues(Sub() doc.SelectClient_btn.PerformClick(), Sub(d) TestOutils.Choisir(d, client))
+        Dialogues(Sub() doc.AjouterLigne_btn.PerformClick(), Sub(d) Ajouter(CType(d, AjoutArticleEffetVente), code, 1))
+        Assert.That(doc.Ligne_VenteDataGridViewX.Rows(0).Cells("designation").Value, Does.StartWith(nom))
+    End Sub
+
     ''' <summary>Stock > Réajustement de stock: the new count replaces the stock, logged under header -100.</summary>
     <Test>
     Public Sub Reajustement_fixe_le_stock_et_se_note_sous_l_entete_reajustement()

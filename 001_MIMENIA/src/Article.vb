@@ -869,7 +869,7 @@ Module Article
                 End If
                 T_REF = T_REF & " OR famille LIKE @T" & i & " "
                 T_REF = T_REF & " OR BARCODE LIKE @T" & i & " "
-                T_REF = T_REF & " OR BARCODE IN (SELECT Codebarre FROM CodeBarreSupplimentaire WHERE CodeBarre  LIKE @T" & i & " )"
+                T_REF = T_REF & " OR ID IN (SELECT ID_Article FROM CodeBarreSupplimentaire WHERE CodeBarre  LIKE @T" & i & " )"
                 T_REF = T_REF & " OR libelle LIKE @T" & i & " )"
             Next
             If all = False Then

@@ -156,8 +156,10 @@ Public Class PosTests
         Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()
         Favoris(a, b)
         Dim f = Menu(Of POSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Caisse tactile"))
+        ' The first scan after opening adds its line (quantity 1), then a favourite is touched.
+        f.Recherche_txt.Text = a
+        Appeler(f, "Recherche_txt_KeyUp", f, New KeyEventArgs(Keys.Enter))
         Clic(f.FAV_6_btn)
-        Clic(f.PosButt1)
         Clic(f.PosButt2)
         QuantiteEtPrix(f, f.LigneArticles_Grid, f.Quantite_btn, f.Prix_btn)
         Clic(f.MettreAttente_btn)

@@ -271,6 +271,7 @@ Partial Public Class POSForm
         Num_effet_lbl.Text = Numerotation.GetNumEffet("Bon de livraison")
 
         Total_ttc_dbl.Value = 0
+        Qte_Input.Value = 1
         Recherche_txt.Text = ""
         Recherche_txt.Focus()
     End Sub

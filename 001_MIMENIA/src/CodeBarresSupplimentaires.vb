@@ -28,4 +28,8 @@ Public Class CodeBarresSupplimentaires
             End If
         End If
     End Sub
+
+    Private Sub Sortir_btn_Click(sender As Object, e As EventArgs) Handles Sortir_btn.Click
+        Me.Close()
+    End Sub
 End Class

@@ -178,8 +178,22 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Function CreateItem(inMenu As Boolean) As ToolStripItem
             If Control Is Nothing Then Return Nothing
-            Return New ToolStripControlHost(Control) With {.AutoSize = False, .Size = Control.Size}
+            Return New Host(Control) With {.AutoSize = False, .Size = Control.Size}
         End Function
+
+        ' Mono's ToolStrip lays a hosted control out at its preferred size (4 pixels wide for a text
+        ' box); the item keeps the control's own width, as the designer set it.
+        Private Class Host
+            Inherits ToolStripControlHost
+
+            Public Sub New(c As Control)
+                MyBase.New(c)
+            End Sub
+
+            Public Overrides Function GetPreferredSize(constrainingSize As Size) As Size
+                Return New Size(Control.Width, MyBase.GetPreferredSize(constrainingSize).Height)
+            End Function
+        End Class
     End Class
 
     Public Class Bar
@@ -199,6 +213,8 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
             Controls.Add(mStrip)
             Items.Changed = AddressOf FillStrip
+            ' The control colour unless the designer sets one (a transparent parent's would paint the strip black).
+            BackColor = SystemColors.Control
         End Sub
 
         Private Sub FillStrip()

@@ -21,8 +21,8 @@ Module APPLICATION_PARAMETRES
             da.Fill(Result1)
         Catch ex As Exception
             MessageBox.Show("Invalid" & ex.Message)
-            ' On failure the 0 converts to the string "0".
-            Return 0
+            ' On failure Nothing is returned.
+            Return Nothing
         Finally
         End Try
         ' If no row has ID=1, Result1(0) throws here, outside the Try.
@@ -90,8 +90,8 @@ Module APPLICATION_PARAMETRES
             da.Fill(Result1)
         Catch ex As Exception
             MessageBox.Show("Invalid" & ex.Message)
-            ' On failure this returns today's date after the message.
-            Return Now.Date
+            ' On failure this returns Date.MinValue after the message.
+            Return Date.MinValue
         Finally
         End Try
         Return Result1(0)("RELEASE_DATE")
@@ -133,6 +133,7 @@ Module APPLICATION_PARAMETRES
             M.TableGridView.Rows.Add(Ok, GET_ETAT_VENTE_PHYDataGridViewX.Columns(I).HeaderText.ToString)
         Next
         M.ShowDialog()
+        M.Dispose()
     End Sub
     Sub ExportToExcel(ByVal GET_ETAT_VENTE_PHYDataGridViewX As DevComponents.DotNetBar.Controls.DataGridViewX)
         Dim GridViewX As DataGridView = New DataGridView()

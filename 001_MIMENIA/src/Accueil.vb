@@ -68,7 +68,7 @@ Public Class Accueil
                 ListeProduits.Show()
                 ListeProduits.Focus()
             Catch ex As Exception
-                MsgBox(ex.InnerException.ToString)
+                MsgBox(If(ex.InnerException, ex).ToString)
             End Try
         Else
             MsgBox(My.Settings.NonAutorise)
@@ -89,7 +89,7 @@ Public Class Accueil
                 ListeProduits.Show()
                 ListeProduits.Focus()
             Catch ex As Exception
-                MsgBox(ex.InnerException.ToString)
+                MsgBox(If(ex.InnerException, ex).ToString)
             End Try
         Else
             MsgBox(My.Settings.NonAutorise)
@@ -111,7 +111,7 @@ Public Class Accueil
                 ListeProduits.Show()
                 ListeProduits.Focus()
             Catch ex As Exception
-                MsgBox(ex.InnerException.ToString)
+                MsgBox(If(ex.InnerException, ex).ToString)
             End Try
         Else
             MsgBox(My.Settings.NonAutorise)
@@ -158,7 +158,7 @@ Public Class Accueil
                 ListeProduits.Show()
                 ListeProduits.Focus()
             Catch ex As Exception
-                MsgBox(ex.InnerException.ToString)
+                MsgBox(If(ex.InnerException, ex).ToString)
             End Try
         Else
             MsgBox(My.Settings.NonAutorise)
@@ -184,7 +184,7 @@ Public Class Accueil
         If ProfilesModule.Test_Previlege(My.Settings.UserName, "PAchatsListe") Then
             Liste_Reception.TYPEEFFET = "ACHAT"
             With Liste_Reception.TypeEffet_box.Items
-                .Add("Bon de reception")
+                If Not .Contains("Bon de reception") Then .Add("Bon de reception")
             End With
             Liste_Reception.TypeEffet_box.SelectedIndex = 0
 

@@ -158,9 +158,9 @@ Partial Public Class AjoutArticleEffetGS1
                     ExpireLe_dt.Text = dateone.Date.ToString
                     Date.TryParseExact(m.Groups(1).Value.ToString, "yyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, dateone)
                     AlertLe_dt.Text = dateone.Date.ToString
-                    ' Going through Double drops leading zeros from the lot, so 0012345 is stored
-                    ' as "12345".
-                    CodeLot_txt.Text = Double.Parse(m.Groups(3).Value)
+                    ' The lot is kept as scanned, leading zeros included, so 0012345 is stored
+                    ' as "0012345".
+                    CodeLot_txt.Text = m.Groups(3).Value
                 Next
             End If
 
@@ -179,7 +179,7 @@ Partial Public Class AjoutArticleEffetGS1
                     ExpireLe_dt.Text = dateone.Date.ToString
                     Date.TryParseExact(m.Groups(1).Value.ToString, "yyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, dateone)
                     AlertLe_dt.Text = dateone.Date.ToString
-                    CodeLot_txt.Text = Double.Parse(m.Groups(3).Value)
+                    CodeLot_txt.Text = m.Groups(3).Value
                 Next
             End If
             ' Twenty digits after 00. The first 14 become the barcode, and the full scanned
@@ -277,8 +277,8 @@ Partial Public Class AjoutArticleEffetGS1
 
         For i = 0 To NB_LignesVente
             ' If any row on the document already has this reference, the entry is discarded and
-            ' nothing is written. This also applies when a row index is passed in for editing.
-            If ReferenceTextBox.Text = f.Ligne_VenteDataGridViewX.Item("reference", i).Value.ToString Then
+            ' nothing is written. When a row index is passed in for editing, that row is skipped.
+            If i <> LineIndex AndAlso ReferenceTextBox.Text = f.Ligne_VenteDataGridViewX.Item("reference", i).Value.ToString Then
                 Quantite_dbl.Value = 0
                 Prix_venteDoubleInput.Focus()
                 Prix_venteDoubleInput.Value = 0
@@ -488,6 +488,7 @@ Partial Public Class AjoutArticleEffetGS1
         Dim prd_frm As New ProduitForm
         prd_frm.Tag = 0
         prd_frm.ShowDialog()
+        prd_frm.Dispose()
     End Sub
 
 

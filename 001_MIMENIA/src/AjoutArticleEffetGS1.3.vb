@@ -5,6 +5,10 @@ Partial Public Class AjoutArticleEffetGS1
 
     Private Sub StockDataGridViewX_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StockDataGridViewX.CellDoubleClick
 
+        If IsNothing(StockDataGridViewX.CurrentRow) Then
+            Exit Sub
+        End If
+
         Prix_venteDoubleInput.Focus()
         ' Picking a product starts the margin back at 0.
         pourcentage_marge_double.Value = 0
@@ -58,10 +62,14 @@ Partial Public Class AjoutArticleEffetGS1
 
                 Else
                     Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix 1").Value
+                    RIS_dbl.Focus()
+                    RIS_dbl.Value = Tiers.GetRemise(TIERSID)
+                    Dim remise As Double = RemiseClientProduct.Get_Remise_Produit(TIERSID, StockDataGridViewX.CurrentRow.Cells("ID").Value)
+                    If remise >= 0 Then RIS_dbl.Value = remise
                 End If
 
             Case "ACHAT", "STOCK"
-                Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value
+                Prix_venteDoubleInput.Value = If(IsDBNull(StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value), 0, StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value)
         End Select
 
 
@@ -440,12 +448,12 @@ Partial Public Class AjoutArticleEffetGS1
             MsgBox(My.Settings.NonAutorise)
             Exit Sub
         End If
-        ' Editing needs a product picked first. The row read is the grid's current row.
+        ' Editing needs a product picked first. The product read is the one picked.
         If IDTextBox.Text = "" Then Exit Sub
 
 
         Dim f As New ProduitForm
-        Dim tb As DataTable = Article.GetArticleByID(StockDataGridViewX.CurrentRow.Cells("ID").Value)
+        Dim tb As DataTable = Article.GetArticleByID(IDTextBox.Text)
         ' Stock quantities stay read-only when the product is edited from this dialog.
         f.Qt_StockDoubleInput.IsInputReadOnly = True
         f.Qt_Stock_facDoubleInput.IsInputReadOnly = True

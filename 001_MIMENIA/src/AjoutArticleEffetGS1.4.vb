@@ -206,6 +206,7 @@ Partial Public Class AjoutArticleEffetGS1
         myForm.ListeTailles_Grid.Columns("Taille").ReadOnly = True
         myForm.ListeTailles_Grid.Columns.Add("Quantite", "Quantite")
         myForm.ShowDialog()
+        myForm.Dispose()
 
         Dim myForm2 = New SelecteurForm
         myForm2.TableName = "View_Stock_Taille"
@@ -226,6 +227,7 @@ Partial Public Class AjoutArticleEffetGS1
         If myForm2.ReturnedFirstField <> String.Empty Then
             Me.stockTailleId_txt.Text = myForm2.ReturnedFirstField
         End If
+        myForm2.Dispose()
     End Sub
 
     Private Sub CleanTaille_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanTaille_btn.Click

@@ -158,9 +158,11 @@ Partial Public Class AjoutArticleEffetVente
                 montant_ht = (Prix_venteDoubleInput.Value - Ris_chifre_dbl.Value) * Me.Quantite_dbl.Value
                 benefice = (Prix_venteDoubleInput.Value - Ris_chifre_dbl.Value - Me.StockDataGridViewX.CurrentRow.Cells("Prix_achat_moyen").Value) * Me.Quantite_dbl.Value
             Else
-                montant_ht = (Prix_venteDoubleInput.Value - Ris_chifre_dbl.Value) * Me.Quantite_dbl.Value
-                benefice = (Prix_venteDoubleInput.Value - Ris_chifre_dbl.Value - Me.StockDataGridViewX.CurrentRow.Cells("Prix_achat_moyen").Value) * Me.Quantite_dbl.Value
+                montant_ht = (Prix_venteDoubleInput.Value - Ris_chifre_dbl.Value) * Me.Poids_Double.Value
+                benefice = (Prix_venteDoubleInput.Value - Ris_chifre_dbl.Value - Me.StockDataGridViewX.CurrentRow.Cells("Prix_achat_moyen").Value) * Me.Poids_Double.Value
             End If
+        Else
+            benefice = (Prix_venteDoubleInput.Value - Ris_chifre_dbl.Value - Me.PMP_dbl.Value) * Me.Quantite_dbl.Value
         End If
         Dim frm As New FormEffet
         ' The line is written into the owner's grid, so this dialog must be shown with a FormEffet
@@ -350,9 +352,10 @@ Partial Public Class AjoutArticleEffetVente
     End Sub
 
     Private Sub AddPRODUCT_btn_Click(sender As Object, e As EventArgs) Handles AddPRODUCT_btn.Click
-        Dim produitfrm As New ProduitForm()
-        produitfrm.Tag = 0
-        produitfrm.ShowDialog()
+        Using produitfrm As New ProduitForm()
+            produitfrm.Tag = 0
+            produitfrm.ShowDialog()
+        End Using
     End Sub
 
 End Class

@@ -201,6 +201,7 @@ Partial Public Class AjoutArticleEffetVente
                             Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix 1").Value
                         End If
                     Else
+                        If IsNothing(StockDataGridViewX.CurrentRow) Then Exit Sub
                         If TYPEEFFET = "ACHAT" Then
                             Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value
                         End If

@@ -205,9 +205,10 @@ Partial Public Class AjoutArticleEffetVenteProduction
         End If
     End Sub
     Private Sub AddPRODUCT_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddPRODUCT_btn.Click
-        Dim FormProduit1 As New ProduitForm()
-        FormProduit1.Tag = 0
-        FormProduit1.ShowDialog()
+        Using FormProduit1 As New ProduitForm()
+            FormProduit1.Tag = 0
+            FormProduit1.ShowDialog()
+        End Using
     End Sub
 #End Region
 

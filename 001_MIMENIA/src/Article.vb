@@ -81,7 +81,7 @@ Module Article
             If Not IsNothing(ProductImage) Then
                 Dim ms As New System.IO.MemoryStream()
                 ProductImage.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                img = ms.GetBuffer()
+                img = ms.ToArray()
                 p_image.Value = img
             Else
                 p_image.Value = DBNull.Value
@@ -168,7 +168,7 @@ Module Article
             If Not IsNothing(ProductImage) Then
                 Dim ms As New System.IO.MemoryStream()
                 ProductImage.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                img = ms.GetBuffer()
+                img = ms.ToArray()
                 p_image.Value = img
             Else
                 p_image.Value = DBNull.Value
@@ -771,6 +771,9 @@ Module Article
 
             ' This takes the 14 characters that follow the first "01" in the scanned text. A text
             ' too short after that point throws, and the method returns Nothing.
+            If Texte.IndexOf("01") < 0 Then
+                Return Dt
+            End If
             Dim RR As String = Texte.Substring(Texte.IndexOf("01") + 2, 14)
             ' The extracted code is run through GetList as a text search over active articles
             ' only, with no stock filter.

@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 
 Public Class BonTravailForm
     Public Sub ActualiserProduction()
-        Ligne_Production_Grid.DataSource = ""
+        Ligne_Production_Grid.DataSource = Nothing
 
         Ligne_Production_Grid.DataSource = LigneProductionModule.GetListByBTID(ID_txt.Text)
 
@@ -38,13 +38,16 @@ Public Class BonTravailForm
             If Me.Tag = 0 Then
 
                 Dim ModeReglName As String = ""
-                ID_txt.Text = BonTravailModule.Creer(ModeReglName, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0)
+                Dim id As Integer = BonTravailModule.Creer(ModeReglName, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0)
+                If id = -1 Then Exit Sub
+                ID_txt.Text = id
                 Numero_txt.Text = ModeReglName
             ElseIf Me.Tag = 1 Then
-                BonTravailModule.Modifier(ID_txt.Text, Numero_txt.Text, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0)
+                If Not BonTravailModule.Modifier(ID_txt.Text, Numero_txt.Text, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0) Then Exit Sub
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MsgBox(My.Settings.OperationReussie)
         ' Later saves take the Modifier branch with the ID now in ID_txt instead of creating a

@@ -34,19 +34,20 @@ Module BonTravailModule
             cmd.CommandText = " UPDATE [dbo].[Numerotation] SET [prefix]=[prefix]+1 WHERE [champs]='Bon de travail';"
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = "INSERT INTO BONTRAVAIL (numero,DATEBT,MONTANT,HTRAVAIL)  VALUES (@numero,@DATEBT,@MONTANT,@HTRAVAIL) ;"
+            ' The ID is drawn from Seq_BonTravail_Id first and written with the row, so it is this
+            ' row's ID whoever else creates an order at the same time.
+            cmd.CommandText = "SELECT NEXT VALUE FOR Seq_BonTravail_Id ;"
+            Dim idseq As Object = cmd.ExecuteScalar
+
+            cmd.CommandText = "INSERT INTO BONTRAVAIL (ID,numero,DATEBT,MONTANT,HTRAVAIL)  VALUES (@ID,@numero,@DATEBT,@MONTANT,@HTRAVAIL) ;"
 
             cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@ID", idseq)
             cmd.Parameters.AddWithValue("@numero", numero)
             cmd.Parameters.AddWithValue("@DATEBT", DATEBT)
             cmd.Parameters.AddWithValue("@MONTANT", MONTANT)
             cmd.Parameters.AddWithValue("@HTRAVAIL", HTRAVAIL)
             cmd.ExecuteNonQuery()
-
-            ' This is read inside the same transaction, right after the insert. The result is
-            ' treated as the ID of the new row.
-            cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'Seq_BonTravail_Id' ;"
-            Dim idseq As Object = cmd.ExecuteScalar
 
             tran.Commit()
 

@@ -343,8 +343,8 @@ FROM            dbo.POS_SESSION INNER JOIN
         End If
         Dim cmd As SqlCommand
         cmd = New SqlCommand
+        Dim transaction As SqlTransaction = Nothing
         Try
-            Dim transaction As SqlTransaction
             transaction = Principale.con.BeginTransaction("FermerSessionTransaction")
 
             cmd.Connection = Principale.con
@@ -370,9 +370,11 @@ FROM            dbo.POS_SESSION INNER JOIN
             transaction.Commit()
 
         Catch ex As Exception
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
             MessageBox.Show("Invalid" & ex.Message)
             Return False
         Finally
+            If transaction IsNot Nothing Then transaction.Dispose()
         End Try
         Return True
     End Function
@@ -397,11 +399,11 @@ FROM            dbo.POS_SESSION INNER JOIN
     End Function
 
     Public Function SupprimerSession(ByVal ID As String, ByVal CaisseID As String) As Boolean
+        Dim transaction As SqlTransaction = Nothing
         Try
             Dim appcmd As SqlCommand
             appcmd = Principale.con.CreateCommand()
             appcmd.Connection = Principale.con
-            Dim transaction As SqlTransaction
             transaction = Principale.con.BeginTransaction("DeleteSession")
             appcmd.Transaction = transaction
             appcmd.CommandText = "DELETE FROM POS_SESSION WHERE ID=@ID;"
@@ -417,9 +419,11 @@ FROM            dbo.POS_SESSION INNER JOIN
             appcmd.ExecuteNonQuery()
             transaction.Commit()
         Catch ex As Exception
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
             MessageBox.Show("Invalid" & ex.Message)
             Return False
         Finally
+            If transaction IsNot Nothing Then transaction.Dispose()
         End Try
         Return True
     End Function
@@ -429,9 +433,9 @@ FROM            dbo.POS_SESSION INNER JOIN
                                   ByVal compteID As String, ByVal date_end As DateTime, ByVal end_amount As Double, ByVal user As String, ByVal mnt_caisse As Double) As Boolean
         Dim cmd As SqlCommand
         cmd = New SqlCommand
+        Dim transaction As SqlTransaction = Nothing
         Try
 
-            Dim transaction As SqlTransaction
             transaction = Principale.con.BeginTransaction("FermerSessionTransaction")
             cmd.Connection = Principale.con
 
@@ -450,9 +454,11 @@ FROM            dbo.POS_SESSION INNER JOIN
             cmd.ExecuteNonQuery()
             transaction.Commit()
         Catch ex As Exception
+            If transaction IsNot Nothing AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
             MessageBox.Show("Invalid" & ex.Message)
             Return False
         Finally
+            If transaction IsNot Nothing Then transaction.Dispose()
         End Try
         Return True
     End Function

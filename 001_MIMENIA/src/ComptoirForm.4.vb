@@ -40,10 +40,10 @@ Partial Public Class ComptoirForm
                     Dim benefice As Double
                     ' This uses the average purchase price: 100 minus 8 × 10 gives 20.
                     ' CalculeTotale recomputes it from the grid anyway.
-                    benefice = montant_ht - (AR(0).Item("Prix_achat_moyen") * Qte_Input.Value)
+                    benefice = montant_ht - (If(Not (IsDBNull(AR(0).Item("Prix_achat_moyen"))), AR(0).Item("Prix_achat_moyen"), 0) * Qte_Input.Value)
 
                     '**************** pour le check du code barre pour pas ajouter dans les lignes,(Montant_ht=0)********************************
-                    If CodeBarre_Radio.Checked = True And AR(0).Item("BARCODE") <> "XXX" Then
+                    If CodeBarre_Radio.Checked = True AndAlso If(Not (IsDBNull(AR(0).Item("BARCODE"))), AR(0).Item("BARCODE"), "") <> "XXX" Then
                         Dim ligne As Object
                         For Each ligne In LigneArticles_Grid.Rows
                             ' Empty preparer cells are set to False so the comparison below treats
@@ -55,6 +55,8 @@ Partial Public Class ComptoirForm
                             End If
                             If ligne.Cells("id_article").value = ID_txt.Text And ligne.Cells("preparer").value = False Then
                                 ligne.Cells("quantite").Value += Qte_Input.Value
+                                ligne.Cells("Poids").Value = ligne.Cells("U_Poids").Value * ligne.Cells("quantite").Value
+                                ligne.Cells("Poids_net").Value = ligne.Cells("U_Poids_net").Value * ligne.Cells("quantite").Value
                                 ID_txt.Text = ""
                                 Recherche_txt.Text = ""
                                 Qte_Input.Value = 0

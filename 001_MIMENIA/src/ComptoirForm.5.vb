@@ -326,9 +326,10 @@ Partial Public Class ComptoirForm
             f.ShowDialog()
             If f.Valider Then
                 Me.LigneArticles_Grid.CurrentRow.Cells("Prix_u").Value = f.Prix_Input.Value
-                ' Line amount = quantity × new price − Ris. Profit = that amount − PMP × quantity,
+                ' Line amount = quantity × new price less Ris percent, as CalculeTotale reckons it.
+                ' Profit = that amount − PMP × quantity,
                 ' e.g. qty 3, price 10, Ris 0, PMP 6 gives 30 and 12.
-                Dim MontantHT As Object = (Me.LigneArticles_Grid.CurrentRow.Cells("Quantite").Value * f.Prix_Input.Value) - Me.LigneArticles_Grid.CurrentRow.Cells("Ris").Value
+                Dim MontantHT As Object = (Me.LigneArticles_Grid.CurrentRow.Cells("Quantite").Value * f.Prix_Input.Value) * (1 - IIf(Not IsDBNull(Me.LigneArticles_Grid.CurrentRow.Cells("Ris").Value), Me.LigneArticles_Grid.CurrentRow.Cells("Ris").Value, 0) / 100)
                 Dim Benefice As Object = MontantHT - LigneArticles_Grid.CurrentRow.Cells("PMP").Value * LigneArticles_Grid.CurrentRow.Cells("Quantite").Value
                 Me.LigneArticles_Grid.CurrentRow.Cells("montant_ht").Value = MontantHT
                 Me.LigneArticles_Grid.CurrentRow.Cells("benefice").Value = Benefice
@@ -351,7 +352,7 @@ Partial Public Class ComptoirForm
     Private Sub Designation_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Designation_btn.Click
         If LigneArticles_Grid.RowCount > 0 Then
             Dim f As New DesignationForm
-            f.Designation_txt.Text = IIf(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, 0)
+            f.Designation_txt.Text = IIf(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, "")
             f.ShowDialog()
             If f.valider Then
 

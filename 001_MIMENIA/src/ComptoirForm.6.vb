@@ -40,6 +40,7 @@ Partial Public Class ComptoirForm
                 Ajouter_Ligne()
             End If
         End If
+        Mylist.Dispose()
     End Sub
 
     Private Sub ListeArticle_Grid_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchListeArticle_Grid.KeyDown
@@ -90,6 +91,7 @@ Partial Public Class ComptoirForm
             ' closed.
             ChargerBon(AttenteFen.ArticleGridView.CurrentRow.Cells("ID").Value)
         End If
+        AttenteFen.Dispose()
 
     End Sub
 

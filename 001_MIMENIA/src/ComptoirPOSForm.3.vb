@@ -18,17 +18,25 @@ Partial Public Class ComptoirPOSForm
             ' After creation the returned ID goes into IdTextBox, so a second save of the same
             ' note updates it instead of creating a duplicate. Double.Parse throws on an empty or
             ' non-numeric discount label, unlike Val, which yields 0.
-            LastOrder = Effet.Creer("", "Bon de livraison", num_effet, Now.Date, Val(id_tiers_lbl.Text), Client_lbl.Text, Val(total_av_remise_lbl.Text), Total_ttc_dbl.Value, "", "A TERME", 0, Total_ttc_dbl.Value, Val(tiers_Solde_lbl.Text), 0, 0, 0, Double.Parse(Remise_lbl.Text), Observation_txt.Text, "", 0, My.Settings.UserName, 0, False, False, False, False, False, "", "", "", "", "", "", False, False, False, False, False, False, False, False, False, False, False, "", False, "", "", LigneArticles_Grid, "", 0, "", "", "", "", SOURCE_DEPID, DEST_DEPID, "", "", "", 0, 0, pos_session_id, Nothing)
+            LastOrder = Effet.Creer("", "Bon de livraison", num_effet, Now.Date, Val(id_tiers_lbl.Text), Client_lbl.Text, Val(total_av_remise_lbl.Text), Total_ttc_dbl.Value, "", "A TERME", 0, Total_ttc_dbl.Value, Val(tiers_Solde_lbl.Text), 0, 0, 0, LireMontant(Remise_lbl.Text), Observation_txt.Text, "", 0, My.Settings.UserName, 0, False, False, False, False, False, "", "", "", "", "", "", False, False, False, False, False, False, False, False, False, False, False, "", False, "", "", LigneArticles_Grid, "", 0, "", "", "", "", SOURCE_DEPID, DEST_DEPID, "", "", "", 0, 0, pos_session_id, Nothing)
             IdTextBox.Text = LastOrder
             Num_effet_lbl.Text = num_effet
         Else
             ' The existing number from Num_effet_lbl is passed back, so an update keeps the note's
             ' original number.
-            Effet.Modifier(IdTextBox.Text, "", "Bon de livraison", Num_effet_lbl.Text, Now.Date, Val(id_tiers_lbl.Text), Client_lbl.Text, Val(total_av_remise_lbl.Text), Total_ttc_dbl.Value, "", "A TERME", 0, Total_ttc_dbl.Value, Val(tiers_Solde_lbl.Text), 0, 0, 0, Double.Parse(Remise_lbl.Text), Observation_txt.Text, "", 0, My.Settings.UserName, 0, False, False, False, False, False, "", "", "", "", "", "", False, False, False, False, False, False, False, False, False, False, False, "", False, "", "", LigneArticles_Grid, "", 0, "", "", "", "", SOURCE_DEPID, DEST_DEPID, "", "", "", 0, 0, pos_session_id, Nothing)
+            Effet.Modifier(IdTextBox.Text, "", "Bon de livraison", Num_effet_lbl.Text, Now.Date, Val(id_tiers_lbl.Text), Client_lbl.Text, Val(total_av_remise_lbl.Text), Total_ttc_dbl.Value, "", "A TERME", 0, Total_ttc_dbl.Value, Val(tiers_Solde_lbl.Text), 0, 0, 0, LireMontant(Remise_lbl.Text), Observation_txt.Text, "", 0, My.Settings.UserName, 0, False, False, False, False, False, "", "", "", "", "", "", False, False, False, False, False, False, False, False, False, False, False, "", False, "", "", LigneArticles_Grid, "", 0, "", "", "", "", SOURCE_DEPID, DEST_DEPID, "", "", "", 0, 0, pos_session_id, Nothing)
         End If
         ' Reached only after a create or update, never after a failed check.
         Beep()
     End Sub
+
+    Private Function LireMontant(ByVal texte As String) As Double
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In texte
+            If Not Char.IsWhiteSpace(c) Then sb.Append(c)
+        Next
+        Return Double.Parse(sb.ToString())
+    End Function
 
     Private Sub ChargerBon(ByVal EFFETID As String)
         ViderLeBon()

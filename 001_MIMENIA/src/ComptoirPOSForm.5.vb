@@ -60,7 +60,11 @@ Partial Public Class ComptoirPOSForm
                     ' needs "." as the decimal mark, so 12,5 typed on a French system becomes "
                     ' Prix_vente = 12.5 ".
                     str = " Prix_vente = " & CDbl(Recherche_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
+                    ' The filter applies to the whole article list, read as the designation search
+                    ' reads it with an empty text.
+                    StockBindingSource.DataSource = Article.GetArticleByLibelle("")
                     StockBindingSource.Filter = str
+                    ListeArticle_Grid.DataSource = StockBindingSource
                 Else
                     MsgBox("Veuillez introduire une valeur numérique", MsgBoxStyle.Critical, "Erreur (Valeur numérique obligatoire)")
                     Recherche_txt.Text = ""

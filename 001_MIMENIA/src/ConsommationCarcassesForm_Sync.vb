@@ -15,12 +15,18 @@ Public Class ConsommationCarcassesForm_Sync
       Exit Sub
     End If
     Dim dt_result As DataTable = Effet.Get_Ligne_Effet_ByReference(BarCode_txt.Text)
-    ' With no match, the previous scan's fields stay shown.
+    ' With no match, the previous scan's fields are cleared and an error is shown.
     If dt_result.Rows.Count > 0 Then
       ProductSCanned_txt.Text = dt_result(0)("Designation").ToString()
       ProductScanned_id_txt.Text = dt_result(0)("id_article").ToString()
       Poids_old_dbl.Value = dt_result(0)("Quantite")
       LOTCODE_CONSOMME_txt.Text = dt_result(0)("reference").ToString()
+    Else
+      ProductSCanned_txt.Text = ""
+      ProductScanned_id_txt.Text = ""
+      Poids_old_dbl.Value = 0
+      LOTCODE_CONSOMME_txt.Text = ""
+      MsgBox("Référence introuvable : " & reference_scanned, MsgBoxStyle.Critical)
     End If
 
     BarCode_txt.Text = ""
@@ -86,6 +92,7 @@ Public Class ConsommationCarcassesForm_Sync
   Private Sub id_of_txt_TextChanged(sender As Object, e As EventArgs) Handles id_of_txt.TextChanged
     If id_of_txt.Text = "" Then
       num_of_txt.Text = ""
+      abattage_lot_id_txt.Text = ""
     Else
       Dim dt As DataTable = Effet.GetEffetByID(id_of_txt.Text)
       num_of_txt.Text = If(dt.Rows.Count > 0, dt(0)("num_effet"), "")

@@ -11,6 +11,7 @@ Public Module ConversionMontant
     Public Function ConvertirMontantEnLettres(montant As Decimal) As String
         Try
             ' Séparer les parties entière et décimale
+            montant = Math.Round(montant, 2)
             Dim partieEntiere As Long = CLng(Math.Floor(montant))
             Dim partieCentimes As Long = CLng((montant - Math.Floor(montant)) * 100)
 

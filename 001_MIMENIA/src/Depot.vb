@@ -55,6 +55,7 @@ DEPISACTIF,DEPISINVENTAIRE, DATECREATE, DATEUPDATE, USRMODIF, DEPISBLOQUE,odoo_i
             Catch ex As Exception
                 MessageBox.Show("Invalid" + ex.Message)
                 objTrans.Rollback()
+                Return False
             Finally
             End Try
         Catch ex As Exception
@@ -71,7 +72,11 @@ DEPISACTIF,DEPISINVENTAIRE, DATECREATE, DATEUPDATE, USRMODIF, DEPISBLOQUE,odoo_i
     Public Function Modifier(ByVal ID As Integer, ByVal DEPCODE As String, ByVal DEPINTITULE As String, ByVal DEPISPRINCIPAL As Boolean, ByVal DEPISACTIF As Boolean, ByVal DATEUPDATE As Date, ByVal USRMODIF As String, ByVal DEPISBLOQUE As Boolean, Optional ByVal updated_date As String = "") As Boolean
         ' Passing this ID excludes the row itself, so an existing main warehouse can be saved
         ' again as main.
-        If (DEPISPRINCIPAL And GetDEPPrincipal(ID.ToString).Rows.Count > 0) Then
+        Dim principal As DataTable = GetDEPPrincipal(ID.ToString)
+        If principal Is Nothing Then
+            Return False
+        End If
+        If (DEPISPRINCIPAL And principal.Rows.Count > 0) Then
             MsgBox("Il existe un autre dépôt principal, Le système n'autorise q'un seul dépôt principal", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
             Return False
         End If

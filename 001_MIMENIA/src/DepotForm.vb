@@ -26,6 +26,7 @@ Public Class DepotForm
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MsgBox(My.Settings.OperationReussie)
 

@@ -43,15 +43,20 @@ Partial Module Effet
             ' next document gets prefix + 1.
             cmd.CommandText = " UPDATE [dbo].[Numerotation] SET [prefix]=[prefix]+1 WHERE [champs]=@champs;"
             cmd.ExecuteNonQuery()
+            ' The new document's ID is drawn from seq_EffetId first and written with the header, so
+            ' it is this document's ID whoever else saves at the same time.
+            cmd.CommandText = "SELECT NEXT VALUE FOR seq_EffetId ;"
+            Dim EffetId = cmd.ExecuteScalar
             ' When Date_Echeance is empty, the SQL text holds a literal NULL, so the empty string
             ' never reaches the date column. The @DateEcheance parameter is still added but is
             ' then not referenced.
-            cmd.CommandText = "INSERT INTO Effet (associe,type_effet, num_effet, date_effet, id_tiers,tiers,montant_ht, net_payer,net_lettres, mode, payement, reste,ancien_solde, timbre, TVA, ris_pourcentage, ris_chiffre, observation, num_cheque, USERCR,USERUPD,DATEUPD,Kilometrage,RoueSecours,cric,manivelle,posteRadio,antenne, DiversEquipement,EtatCarosserie,Matricule,serie,Marque,Type, VidangeMoteur,[Vidange Boite],FiltreAir,FiltreGas,FiltreHuile,Plaquettes,KitEmbrayage,[KitDistribution],Bougies ,Scanner ,[Filtre Clim],[AutreServices],[TravauxUtiles],[Mecanicien],TypeHuile,Date_echeance, nombre_conteneur, numero_conteneur, numero_sceau,id_livreur,livreur,
-                                            SOURCE_DEPID,DEST_DEPID,PRODUCTIONPROD_ID,PRODUCTIONLOT_ID,origin_id,recu,rendu,pos_session_id)  VALUES (@ASSOCIE,@TYPE_EFFET,@NUM_EFFET, @date_effet, @id_tiers, @nom_tiers,@montant_ht, @net_payer,@NET_LETTRES ,@mode, @payement , @reste , @ancien_solde, @timbre, @TVA, @ris_pourcentage,@ris_chiffre , @observation, @num_cheque, @USER,@USER,GETDATE(),@Kilometrage,@RoueSecours,@cric,@manivelle,@posteRadio,@antenne,@DiversEquipement,@EtatCarosserie,@Matricule,@serie,@Marque,@Type,@VidangeMoteur ,@VidangeBoite ,@FiltreAir ,@FiltreGas ,@FiltreHuile  ,@Plaquettes ,@KitEmbrayage ,@KitDistribution ,@Bougies ,@Scanner ,@FiltreClim,@AutreServices ,@TravauxUtiles,@Mecanicien,@TypeHuile," & If(Date_Echeance <> "", "@DateEcheance", "NULL") & " ,@nombre_conteneur, @numero_conteneur,
+            cmd.CommandText = "INSERT INTO Effet (ID,associe,type_effet, num_effet, date_effet, id_tiers,tiers,montant_ht, net_payer,net_lettres, mode, payement, reste,ancien_solde, timbre, TVA, ris_pourcentage, ris_chiffre, observation, num_cheque, USERCR,USERUPD,DATEUPD,Kilometrage,RoueSecours,cric,manivelle,posteRadio,antenne, DiversEquipement,EtatCarosserie,Matricule,serie,Marque,Type, VidangeMoteur,[Vidange Boite],FiltreAir,FiltreGas,FiltreHuile,Plaquettes,KitEmbrayage,[KitDistribution],Bougies ,Scanner ,[Filtre Clim],[AutreServices],[TravauxUtiles],[Mecanicien],TypeHuile,Date_echeance, nombre_conteneur, numero_conteneur, numero_sceau,id_livreur,livreur,
+                                            SOURCE_DEPID,DEST_DEPID,PRODUCTIONPROD_ID,PRODUCTIONLOT_ID,origin_id,recu,rendu,pos_session_id)  VALUES (@ID,@ASSOCIE,@TYPE_EFFET,@NUM_EFFET, @date_effet, @id_tiers, @nom_tiers,@montant_ht, @net_payer,@NET_LETTRES ,@mode, @payement , @reste , @ancien_solde, @timbre, @TVA, @ris_pourcentage,@ris_chiffre , @observation, @num_cheque, @USER,@USER,GETDATE(),@Kilometrage,@RoueSecours,@cric,@manivelle,@posteRadio,@antenne,@DiversEquipement,@EtatCarosserie,@Matricule,@serie,@Marque,@Type,@VidangeMoteur ,@VidangeBoite ,@FiltreAir ,@FiltreGas ,@FiltreHuile  ,@Plaquettes ,@KitEmbrayage ,@KitDistribution ,@Bougies ,@Scanner ,@FiltreClim,@AutreServices ,@TravauxUtiles,@Mecanicien,@TypeHuile," & If(Date_Echeance <> "", "@DateEcheance", "NULL") & " ,@nombre_conteneur, @numero_conteneur,
                                         @numero_sceau,@id_livreur,@nom_livreur,@SOURCE_DEPID,@DEST_DEPID,
                                             @PRODUCTIONPROD_ID,@PRODUCTIONLOT_ID,@origin_id,@recu,@rendu,@pos_session_id )"
             ' Clears @champs from the numbering step before the header parameters are added.
             cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@ID", EffetId)
             cmd.Parameters.AddWithValue("@ASSOCIE", ASSOCIE)
             cmd.Parameters.AddWithValue("@TYPE_EFFET", TYPE_EFFET)
             cmd.Parameters.AddWithValue("@NUM_EFFET", NUM_EFFET)
@@ -115,11 +120,6 @@ Partial Module Effet
             ' An empty session ID is stored as NULL rather than as an empty string.
             cmd.Parameters.AddWithValue("@pos_session_id", If(pos_session_id <> "", pos_session_id, DBNull.Value))
             cmd.ExecuteNonQuery()
-            ' The new document's ID is taken as the sequence's current value, so this read must
-            ' stay directly after the Effet insert in the same transaction. It relies on Effet.ID
-            ' being drawn from seq_EffetId.
-            cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_EffetId' ;"
-            Dim EffetId = cmd.ExecuteScalar
             Dim ligneEffetId = ""
 
             ' --- BEGIN STOCK MOVE ---
@@ -169,10 +169,15 @@ Partial Module Effet
             Dim idsLignes As New Dictionary(Of Integer, Object)
             For i As Integer = 0 To ligneVenteRowCount - 1
 
-                cmd.CommandText = " INSERT INTO LIGNE_EFFET (EFFETID,num_effet ,num,id_article,reference,Designation,Quantite,Poids,Carton,prix_u,tva,ris,montant_ht,unite,CodeBarre,Palette,PMP,U_carton,cart_Palet,U_Poids,TTC,MONTANT_TVA,RIS_CHIFFRE,PREPARER,LOTID,LOTCODE,DATEPEREMP,U_Poids_net,
-                                                            Poids_net,NBR_UNITE,DATEALERT,stockTailleID) VALUES (@EFFETID,@num_effet ,@num,@id_article,@reference,@Designation,@Quantite,@Poids,@Carton,@prix_u,@tva,@ris,@montant_ht,@unite,@CodeBarre,@Palette,@PMP,@U_carton,@cart_Palet,@U_Poids,@TTC,@MONTANT_TVA,@RIS_CHIFFRE,@PREPARER,@LOTID,@LOTCODE,@DATEPEREMP,@U_Poids_net,
+                ' The line's ID is drawn from seq_LigneEffetId first and written with the line, so
+                ' it is this line's ID whoever else saves at the same time.
+                cmd.CommandText = "SELECT NEXT VALUE FOR seq_LigneEffetId ;"
+                ligneEffetId = cmd.ExecuteScalar
+                cmd.CommandText = " INSERT INTO LIGNE_EFFET (ID,EFFETID,num_effet ,num,id_article,reference,Designation,Quantite,Poids,Carton,prix_u,tva,ris,montant_ht,unite,CodeBarre,Palette,PMP,U_carton,cart_Palet,U_Poids,TTC,MONTANT_TVA,RIS_CHIFFRE,PREPARER,LOTID,LOTCODE,DATEPEREMP,U_Poids_net,
+                                                            Poids_net,NBR_UNITE,DATEALERT,stockTailleID) VALUES (@ID,@EFFETID,@num_effet ,@num,@id_article,@reference,@Designation,@Quantite,@Poids,@Carton,@prix_u,@tva,@ris,@montant_ht,@unite,@CodeBarre,@Palette,@PMP,@U_carton,@cart_Palet,@U_Poids,@TTC,@MONTANT_TVA,@RIS_CHIFFRE,@PREPARER,@LOTID,@LOTCODE,@DATEPEREMP,@U_Poids_net,
                                                             @Poids_net,@NBR_UNITE,@DATEALERT,@stockTailleID);"
                 cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@ID", ligneEffetId)
                 cmd.Parameters.AddWithValue("@EFFETID", EffetId)
                 cmd.Parameters.AddWithValue("@num_effet", NUM_EFFET)
                 cmd.Parameters.AddWithValue("@num", LigneVente.Item("num", i).Value)
@@ -233,11 +238,8 @@ Partial Module Effet
                 cmd.ExecuteNonQuery()
 
                 ' --- BEGIN STOCK MOVE ---
-                cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_LigneEffetId' ;"
-                ' Same pattern for the line just inserted. The value is used as LIGNE_EFFET_ID in
-                ' STOCK_MOVE and as the consumption lines' parent, so it must be read before any
-                ' other LIGNE_EFFET insert.
-                ligneEffetId = cmd.ExecuteScalar
+                ' The ID of the line just inserted is used as LIGNE_EFFET_ID in STOCK_MOVE and as
+                ' the consumption lines' parent.
                 idsLignes(i) = ligneEffetId
                 prixAchatCalcule = 0
                 ' Cells are converted implicitly. A cell that cannot be read as a number throws,
@@ -259,7 +261,7 @@ Partial Module Effet
 
                 ligneEffetLotString = If(IsNothing(LigneVente.Item("LOTID", i).Value), "", LigneVente.Item("LOTID", i).Value)
 
-                Dim ligneEffetProdId As String = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> "", LigneVente.Item("id_article", i).Value, DBNull.Value)
+                Dim ligneEffetProdId As String = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> "", LigneVente.Item("id_article", i).Value.ToString(), "")
 
                 If operationType = "achat" AndAlso sens <> 0 Then
                     ' Net purchase price after the line discount. Example: prix_u 200 with ris 10
@@ -386,8 +388,7 @@ Partial Module Effet
                 If Not IsNothing(LigneConsommation) Then
                     ' This is the ID of the line inserted in this iteration, the same value read
                     ' into ligneEffetId.
-                    cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_LigneEffetId' ;"
-                    Dim LigneEffetIdConsommation = cmd.ExecuteScalar
+                    Dim LigneEffetIdConsommation = ligneEffetId
 
                     Dim isDeveloppedConso As String = ""
                     For k = 0 To LigneConsommation.RowCount - 1

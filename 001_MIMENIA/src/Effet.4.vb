@@ -34,21 +34,27 @@ Partial Module Effet
         ' BeginTransaction on Principale.con before this one ends throws.
         cmd.Transaction = myTrans
         Try
-            ' Undo and reapply both use the ids passed in, so the two steps always hit the same
-            ' rows.
-            If Not IsNothing(stockTailleID) And stockTailleID <> "" Then
+            ' The undo step uses the ids stored on the line before the update; the reapply step
+            ' uses the ids passed in.
+            cmd.CommandText = "SELECT id_article FROM LIGNE_EFFET WHERE ID=@ID;"
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@ID", IDLigne)
+            Dim oldIdArticle As String = Convert.ToString(cmd.ExecuteScalar())
+            cmd.CommandText = "SELECT stockTailleID FROM LIGNE_EFFET WHERE ID=@ID;"
+            Dim oldStockTailleID As String = Convert.ToString(cmd.ExecuteScalar())
+            If oldStockTailleID <> "" Then
                 cmd.CommandText = " UPDATE STOCK_TAILLE SET QTE = QTE + @QTE WHERE id= @stockTailleID;"
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@stockTailleID", stockTailleID)
+                cmd.Parameters.AddWithValue("@stockTailleID", oldStockTailleID)
                 ' Undo step: with Sens = -1 and an old quantity of 5, this adds +5 back to the
                 ' size row before the new quantity is applied.
                 cmd.Parameters.AddWithValue("@QTE", QTE * -1 * Sens)
                 cmd.ExecuteNonQuery()
             End If
-            If Not IsNothing(id_article) And id_article <> "" Then
+            If oldIdArticle <> "" Then
                 cmd.CommandText = " UPDATE STOCK SET QT_STOCK = QT_STOCK + @QTE WHERE id= @ID;"
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@ID", id_article)
+                cmd.Parameters.AddWithValue("@ID", oldIdArticle)
                 cmd.Parameters.AddWithValue("@QTE", QTE * -1 * Sens)
                 cmd.ExecuteNonQuery()
             End If
@@ -178,6 +184,8 @@ Partial Module Effet
         Dim ligne As DataTable = Get_Ligne_Effet_ByIDLigne(idLigne.ToString)
         Dim lotid As String = If(ligne.Rows.Count > 0, ligne(0)("LOTID").ToString, "")
         Dim nbr_unite As Integer = If(ligne.Rows.Count > 0 AndAlso Not IsDBNull(ligne(0)("NBR_UNITE")), ligne(0)("NBR_UNITE"), 0)
+        ' The size is the one stored on the line: the grid's may have been changed since.
+        If ligne.Rows.Count > 0 Then stockTailleID = ligne(0)("stockTailleID").ToString
         Try
             tr = Principale.con.BeginTransaction("SupprimerEffetTransaction")
 
@@ -272,14 +280,19 @@ Partial Module Effet
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@champs", If(TYPE_EFFET, ""))
             cmd.ExecuteNonQuery()
+            ' The new id is drawn from the seq_EffetId sequence before the insert, so it is this
+            ' document's own whatever other sessions insert meanwhile.
+            cmd.CommandText = "SELECT NEXT VALUE FOR seq_EffetId ;"
+            Dim idEffet = cmd.ExecuteScalar
             ' An empty or Nothing Date_Echeance puts a literal NULL into the statement.
             ' @DateEcheance is still added below, but then nothing refers to it. USERCR and
             ' USERUPD both take @USER, and DATEUPD comes from the server clock.
-            cmd.CommandText = "INSERT INTO Effet (associe,type_effet, num_effet, date_effet, id_tiers,tiers,montant_ht, net_payer,net_lettres, mode, payement, reste,ancien_solde, timbre, TVA, ris_pourcentage, ris_chiffre, observation, num_cheque, USERCR,USERUPD,DATEUPD,Kilometrage,RoueSecours,cric,manivelle,posteRadio,antenne, DiversEquipement,EtatCarosserie,Matricule,serie,Marque,Type, VidangeMoteur,[Vidange Boite],FiltreAir,FiltreGas,FiltreHuile,Plaquettes,KitEmbrayage,[KitDistribution],Bougies ,Scanner ,[Filtre Clim],[AutreServices],[TravauxUtiles],[Mecanicien],TypeHuile,Date_echeance, nombre_conteneur, numero_conteneur, numero_sceau,id_livreur,livreur,
-                                            SOURCE_DEPID,DEST_DEPID,PRODUCTIONPROD_ID,PRODUCTIONLOT_ID,origin_id,recu,rendu,pos_session_id)  VALUES (@ASSOCIE,@TYPE_EFFET,@NUM_EFFET, @date_effet, @id_tiers, @nom_tiers,@montant_ht, @net_payer,@NET_LETTRES ,@mode, @payement , @reste , @ancien_solde, @timbre, @TVA, @ris_pourcentage,@ris_chiffre , @observation, @num_cheque, @USER,@USER,GETDATE(),@Kilometrage,@RoueSecours,@cric,@manivelle,@posteRadio,@antenne,@DiversEquipement,@EtatCarosserie,@Matricule,@serie,@Marque,@Type,@VidangeMoteur ,@VidangeBoite ,@FiltreAir ,@FiltreGas ,@FiltreHuile  ,@Plaquettes ,@KitEmbrayage ,@KitDistribution ,@Bougies ,@Scanner ,@FiltreClim,@AutreServices ,@TravauxUtiles,@Mecanicien,@TypeHuile," & If(Date_Echeance <> "", "@DateEcheance", "NULL") & " ,@nombre_conteneur, @numero_conteneur,
+            cmd.CommandText = "INSERT INTO Effet (ID,associe,type_effet, num_effet, date_effet, id_tiers,tiers,montant_ht, net_payer,net_lettres, mode, payement, reste,ancien_solde, timbre, TVA, ris_pourcentage, ris_chiffre, observation, num_cheque, USERCR,USERUPD,DATEUPD,Kilometrage,RoueSecours,cric,manivelle,posteRadio,antenne, DiversEquipement,EtatCarosserie,Matricule,serie,Marque,Type, VidangeMoteur,[Vidange Boite],FiltreAir,FiltreGas,FiltreHuile,Plaquettes,KitEmbrayage,[KitDistribution],Bougies ,Scanner ,[Filtre Clim],[AutreServices],[TravauxUtiles],[Mecanicien],TypeHuile,Date_echeance, nombre_conteneur, numero_conteneur, numero_sceau,id_livreur,livreur,
+                                            SOURCE_DEPID,DEST_DEPID,PRODUCTIONPROD_ID,PRODUCTIONLOT_ID,origin_id,recu,rendu,pos_session_id)  VALUES (@ID,@ASSOCIE,@TYPE_EFFET,@NUM_EFFET, @date_effet, @id_tiers, @nom_tiers,@montant_ht, @net_payer,@NET_LETTRES ,@mode, @payement , @reste , @ancien_solde, @timbre, @TVA, @ris_pourcentage,@ris_chiffre , @observation, @num_cheque, @USER,@USER,GETDATE(),@Kilometrage,@RoueSecours,@cric,@manivelle,@posteRadio,@antenne,@DiversEquipement,@EtatCarosserie,@Matricule,@serie,@Marque,@Type,@VidangeMoteur ,@VidangeBoite ,@FiltreAir ,@FiltreGas ,@FiltreHuile  ,@Plaquettes ,@KitEmbrayage ,@KitDistribution ,@Bougies ,@Scanner ,@FiltreClim,@AutreServices ,@TravauxUtiles,@Mecanicien,@TypeHuile," & If(Date_Echeance <> "", "@DateEcheance", "NULL") & " ,@nombre_conteneur, @numero_conteneur,
                                         @numero_sceau,@id_livreur,@nom_livreur,@SOURCE_DEPID,@DEST_DEPID,
                                             @PRODUCTIONPROD_ID,@PRODUCTIONLOT_ID,@origin_id,@recu,@rendu,@pos_session_id )"
             cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@ID", idEffet)
             cmd.Parameters.AddWithValue("@ASSOCIE", ASSOCIE)
             cmd.Parameters.AddWithValue("@TYPE_EFFET", TYPE_EFFET)
             cmd.Parameters.AddWithValue("@NUM_EFFET", NUM_EFFET)
@@ -343,10 +356,6 @@ Partial Module Effet
             ' An empty session id is stored as NULL.
             cmd.Parameters.AddWithValue("@pos_session_id", If(pos_session_id <> "", pos_session_id, DBNull.Value))
             cmd.ExecuteNonQuery()
-            ' The new id is read from the seq_EffetId sequence's current value inside the same
-            ' transaction, before the commit.
-            cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_EffetId' ;"
-            Dim idEffet = cmd.ExecuteScalar
             myTrans.Commit()
             Return CInt(idEffet)
         Catch ex As Exception

@@ -46,7 +46,7 @@ Partial Module Effet
             Return True
         Catch ex As Exception
             MessageBox.Show("Invalid " + ex.Message)
-            TR.Rollback()
+            If TR IsNot Nothing Then TR.Rollback()
             Return False
 
         Finally
@@ -123,7 +123,11 @@ Partial Module Effet
         cmd.Transaction = TR
 
         Try
-            cmd.CommandText = " INSERT INTO LIGNE_EFFET (EFFETID , NUM_EFFET ,num , id_article , 
+            ' The new line's ID is drawn from the sequence before the insert, so it is this line's
+            ' own whatever other sessions insert meanwhile.
+            cmd.CommandText = "SELECT NEXT VALUE FOR seq_LigneEffetId ;"
+            Dim lignEeffetId = cmd.ExecuteScalar()
+            cmd.CommandText = " INSERT INTO LIGNE_EFFET (ID , EFFETID , NUM_EFFET ,num , id_article , 
                                                          reference ,designation , quantite ,prix_u , 
                                                          TVA , ris ,ris_chiffre , prix_u_remise , 
                                                          montant_ht ,
@@ -135,7 +139,7 @@ Partial Module Effet
                                                            preparer , LOTID ,
                                                            LOTCODE , DATEPEREMP , DATEALERT ,
                                                            U_Poids_net , Poids_net ,
-                                                           NBR_UNITE , stockTailleID ) VALUES (@EFFETID , @NUM_EFFET ,@num , @id_article , 
+                                                           NBR_UNITE , stockTailleID ) VALUES (@ID , @EFFETID , @NUM_EFFET ,@num , @id_article , 
                                                          @reference ,@designation , @quantite ,@prix_u , 
                                                          @TVA , @ris ,@ris_chiffre , @prix_u_remise , 
                                                          @montant_ht ,@MONTANT_TVA , @TTC , @PMP ,
@@ -150,6 +154,7 @@ Partial Module Effet
 
 
             cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@ID", lignEeffetId)
             cmd.Parameters.AddWithValue("@EFFETID", EFFETID)
             ' SQL Server matches parameter names without regard to case, so @num_effet fills
             ' @NUM_EFFET.
@@ -193,10 +198,6 @@ Partial Module Effet
             cmd.Parameters.AddWithValue("@stockTailleID", If(IsNothing(stockTailleID), False, stockTailleID))
 
             cmd.ExecuteNonQuery()
-
-            ' Get the maxId from the sequence
-            cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_LigneEffetId' ;"
-            Dim lignEeffetId = cmd.ExecuteScalar()
 
 
             ' ===== Stock =====
@@ -253,14 +254,14 @@ Partial Module Effet
                 cmd.CommandText = "UPDATE Stock SET prix_achat = @PRIX_ACHAT WHERE ID = @LIGNE_ID_ARTICLE AND Type = 'Article'"
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@PRIX_ACHAT", prix_achat)
-                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
                 cmd.ExecuteNonQuery()
 
                 ' Update prix_achat_moyen
                 Dim currentStock As Double = 0
                 cmd.CommandText = "SELECT Qt_Stock FROM Stock WHERE ID = @LIGNE_ID_ARTICLE"
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
                 result = cmd.ExecuteScalar()
                 If result IsNot Nothing AndAlso Not IsDBNull(result) Then
                     currentStock = Convert.ToDouble(result)
@@ -278,7 +279,7 @@ Partial Module Effet
                     cmd.Parameters.AddWithValue("@PRIX_ACHAT", prix_achat)
                     cmd.Parameters.AddWithValue("@QTE", quantite)
                     cmd.Parameters.AddWithValue("@SENS", stockMoveSens)
-                    cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+                    cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
                     cmd.ExecuteNonQuery()
                 End If
 
@@ -296,7 +297,7 @@ Partial Module Effet
                 ' Get prix_achat_moyen from Stock table
                 cmd.CommandText = "SELECT prix_achat_moyen FROM Stock WHERE ID = @LIGNE_ID_ARTICLE"
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
                 result = cmd.ExecuteScalar()
                 If result IsNot Nothing AndAlso Not IsDBNull(result) Then
                     PMP = Convert.ToDouble(result)
@@ -328,7 +329,7 @@ Partial Module Effet
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@SENS", stockMoveSens)
             cmd.Parameters.AddWithValue("@QTE", quantite)
-            cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+            cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
             cmd.ExecuteNonQuery()
 
             ' Update Lot
@@ -337,7 +338,7 @@ Partial Module Effet
             cmd.Parameters.AddWithValue("@SENS", stockMoveSens)
             cmd.Parameters.AddWithValue("@QTE", quantite)
             cmd.Parameters.AddWithValue("@NBR_UNITE", NBR_UNITE)
-            cmd.Parameters.AddWithValue("@LOTID", LOTID)
+            cmd.Parameters.AddWithValue("@LOTID", If(Not IsNothing(LOTID), LOTID, DBNull.Value))
             cmd.ExecuteNonQuery()
 
             ' update stockTaille
@@ -345,7 +346,7 @@ Partial Module Effet
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@SENS", stockMoveSens)
             cmd.Parameters.AddWithValue("@QTE", quantite)
-            cmd.Parameters.AddWithValue("@stockTailleID", stockTailleID)
+            cmd.Parameters.AddWithValue("@stockTailleID", If(Not IsNothing(stockTailleID), stockTailleID, DBNull.Value))
             cmd.ExecuteNonQuery()
 
             ' Update Qt_reserve
@@ -353,7 +354,7 @@ Partial Module Effet
                 cmd.CommandText = "UPDATE STOCK SET Qt_reserve = Qt_reserve + @QTE WHERE ID = @LIGNE_ID_ARTICLE AND Type = 'Article'"
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@QTE", quantite)
-                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
                 cmd.ExecuteNonQuery()
             End If
 
@@ -365,7 +366,7 @@ Partial Module Effet
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@QTE", quantite)
                 cmd.Parameters.AddWithValue("@EFFET_ASSOCIE", effetAssocieId)
-                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
                 cmd.ExecuteNonQuery()
             End If
 
@@ -375,7 +376,7 @@ Partial Module Effet
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@QTE", quantite)
                 cmd.Parameters.AddWithValue("@EFFET_ASSOCIE", effetAssocieId)
-                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", id_article)
+                cmd.Parameters.AddWithValue("@LIGNE_ID_ARTICLE", If(Not IsNothing(id_article), id_article, DBNull.Value))
                 cmd.ExecuteNonQuery()
             End If
 
@@ -389,7 +390,8 @@ Partial Module Effet
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@EFFETID", EFFETID)
                 result = cmd.ExecuteScalar()
-                ' When date_effet is NULL, dateValue keeps DateTime.MinValue.
+                ' When date_effet is NULL, dateValue keeps DateTime.MinValue and the move is dated
+                ' now.
                 If result IsNot Nothing AndAlso Not IsDBNull(result) Then
                     dateValue = Convert.ToDateTime(result)
                 End If
@@ -399,8 +401,8 @@ Partial Module Effet
             INSERT INTO STOCK_MOVE ([date], warehouse_id, location_id, LOTID, PRODID, LIGNE_EFFET_ID, Quantite, NBR_UNITE, CRUMP, MONTANT)
             VALUES (@DATE, NULL, NULL, @LOTID, @PRODID, @LIGNE_EFFET_ID, @QUANTITE, @NBR_UNITE, @CRUMP, @MONTANT)"
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@DATE", dateValue)
-                cmd.Parameters.AddWithValue("@LOTID", LOTID)
+                cmd.Parameters.AddWithValue("@DATE", If(dateValue = DateTime.MinValue, Now, dateValue))
+                cmd.Parameters.AddWithValue("@LOTID", If(Not IsNothing(LOTID), LOTID, DBNull.Value))
                 cmd.Parameters.AddWithValue("@PRODID", id_article)
                 cmd.Parameters.AddWithValue("@LIGNE_EFFET_ID", lignEeffetId)
                 ' Quantity, unit count and amount are stored signed by sens. Example: crump 180,

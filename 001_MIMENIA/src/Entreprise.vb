@@ -47,7 +47,7 @@ Module Entreprise
                 ' Stored as PNG whatever the source format, so readers should decode the bytes as
                 ' an image stream.
                 Logo.Save(ms, Imaging.ImageFormat.Png)
-                img = ms.GetBuffer()
+                img = ms.ToArray()
                 addParam.Value = img
             Else
                 addParam.Value = DBNull.Value
@@ -73,7 +73,7 @@ Module Entreprise
             If (Not IsNothing(Logo_2)) Then
                 Dim ms_2 As New MemoryStream()
                 Logo_2.Save(ms_2, Imaging.ImageFormat.Png)
-                img_2 = ms_2.GetBuffer()
+                img_2 = ms_2.ToArray()
                 addParam_2.Value = img_2
             Else
                 addParam_2.Value = DBNull.Value

@@ -47,6 +47,7 @@ Public Class EtatTiersForm
                 Id_clientTextBox.Text = frm.TiersDataGridViewX.CurrentRow.Cells("id").Value
                 nom_client_txt.Text = frm.TiersDataGridViewX.CurrentRow.Cells("nom").Value
             End If
+            frm.Dispose()
 
             actualiser()
 
@@ -123,6 +124,7 @@ Public Class EtatTiersForm
                 Secondtiers_id_txt.Text = frm.TiersDataGridViewX.CurrentRow.Cells("id").Value
                 SecondTiers_txt.Text = frm.TiersDataGridViewX.CurrentRow.Cells("nom").Value
             End If
+            frm.Dispose()
 
             actualiser()
 

@@ -13,6 +13,7 @@ Public Class FAVForm
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return
         End Try
 
         MsgBox(My.Settings.OperationReussie)

@@ -29,7 +29,7 @@ Module FamilleArticleModule
             If (Not IsNothing(FamilleImage)) Then
                 Dim ms As New MemoryStream()
                 FamilleImage.Save(ms, Imaging.ImageFormat.Png)
-                img = ms.GetBuffer()
+                img = ms.ToArray()
                 addParam.Value = img
             Else
                 addParam.Value = DBNull.Value
@@ -66,7 +66,7 @@ Module FamilleArticleModule
             If (Not IsNothing(FamilleImage)) Then
                 Dim ms As New MemoryStream()
                 FamilleImage.Save(ms, Imaging.ImageFormat.Png)
-                img = ms.GetBuffer()
+                img = ms.ToArray()
                 addParam.Value = img
             Else
                 addParam.Value = DBNull.Value

@@ -245,18 +245,20 @@ Partial Public Class FormEffetProduction
             t = "SORTIE"
         End If
         ' changer tiers selon type effet
-        Select Case TYPEEFFET.ToUpper
+        If t = "" Then
+            Select Case TYPEEFFET.ToUpper
 
-            Case "VENTE"
-                t = "CLIENT"
-            Case "ACHAT"
-                t = "FOURNISSEUR"
-            Case "STOCK"
-                t = "UNITE"
-            Case "PRODUCTION"
-                t = "UNITE"
+                Case "VENTE"
+                    t = "CLIENT"
+                Case "ACHAT"
+                    t = "FOURNISSEUR"
+                Case "STOCK"
+                    t = "UNITE"
+                Case "PRODUCTION"
+                    t = "UNITE"
 
-        End Select
+            End Select
+        End If
         s.Filtre = " AND ( TypeTiers='" & t & "' ) "
         s.ShowDialog()
 

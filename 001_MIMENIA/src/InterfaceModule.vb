@@ -62,7 +62,7 @@ Module InterfaceModule
                     text.Text = TableT(0).Item(Ctr.Tag.ToString).ToString
                 ElseIf Ctr.GetType.ToString = "DevExpress.XtraEditors.DateEdit" Then
                     Dim text As DevExpress.XtraEditors.DateEdit = DirectCast(Ctr, DevExpress.XtraEditors.DateEdit)
-                    text.DateTime = TableT(0).Item(Ctr.Tag.ToString)
+                    If IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False Then text.DateTime = TableT(0).Item(Ctr.Tag.ToString)
                 ElseIf Ctr.GetType.ToString = "System.Windows.Forms.DateTimePicker" Then
                     Dim text As System.Windows.Forms.DateTimePicker = DirectCast(Ctr, System.Windows.Forms.DateTimePicker)
                     ' A null date leaves the picker's current value unchanged rather than
@@ -72,10 +72,10 @@ Module InterfaceModule
                     End If
                 ElseIf Ctr.GetType.ToString = "DevExpress.XtraEditors.CheckEdit" Then
                     Dim cb As DevExpress.XtraEditors.CheckEdit = DirectCast(Ctr, DevExpress.XtraEditors.CheckEdit)
-                    cb.Checked = TableT(0).Item(Ctr.Tag.ToString)
+                    cb.Checked = If(IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False, TableT(0).Item(Ctr.Tag.ToString), False)
                 ElseIf Ctr.GetType.ToString = "System.Windows.Forms.CheckBox" Then
                     Dim cb As System.Windows.Forms.CheckBox = DirectCast(Ctr, System.Windows.Forms.CheckBox)
-                    cb.Checked = TableT(0).Item(Ctr.Tag.ToString)
+                    cb.Checked = If(IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False, TableT(0).Item(Ctr.Tag.ToString), False)
                 End If
             Else
                 ' Recurses with the same table, so nested controls read the same first row.

@@ -36,8 +36,9 @@ Public Class InventaireForm
             Dim dt_para As DataTable = Parametre.GetByID(2)
             MiseAJourLigne(-1)
         Else
+            Dim dejaExiste As Boolean = LigneISExist(ID_article_txt.Text, EditLigne)
             MiseAJourLigne(EditLigne)
-            Me.Close()
+            If Not dejaExiste Then Me.Close()
         End If
     End Sub
 
@@ -146,9 +147,11 @@ Public Class InventaireForm
                 Qte_Fact_act_db.Value = dt_article(0).Item("Qt_Stock_fac")
                 Qte_Fact_new_db.Value = dt_article(0).Item("Qt_Stock_fac")
                 CUMP_dbl.Value = dt_article(0).Item("Prix_achat_moyen")
-                ' Lot fields are reset because lots are listed per article (PRODID filter).
+                ' Lot and size fields are reset because lots and sizes are listed per article (PRODID filter).
                 LOTID_txt.Text = ""
                 LOTCODE_txt.Text = ""
+                TAILLEID_txt.Text = ""
+                TAILLECODE8TXT.Text = ""
                 Observation_txt.Text = ""
 
             End If

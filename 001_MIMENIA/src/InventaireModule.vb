@@ -18,15 +18,16 @@ Module InventaireModule
         cmd.Transaction = transaction
 
         Try
-            cmd.CommandText = "INSERT INTO INVENTAIRES ([DATE], OBSERVATION)  VALUES (@DATEINVENTAIRE,@OBSERVATION)"
+            ' The header id is drawn from seq_InventaireEnteteId first and inserted with the header,
+            ' so it cannot be another session's header.
+            cmd.CommandText = "SELECT NEXT VALUE FOR seq_InventaireEnteteId ;"
+            Dim ID As Object = cmd.ExecuteScalar()
+            cmd.CommandText = "INSERT INTO INVENTAIRES (ID, [DATE], OBSERVATION)  VALUES (@ID, @DATEINVENTAIRE,@OBSERVATION)"
             cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@ID", ID)
             cmd.Parameters.AddWithValue("@DATEINVENTAIRE", DateInventaire)
             cmd.Parameters.AddWithValue("@OBSERVATION", OBSERVATION)
             cmd.ExecuteNonQuery()
-            ' The header id is the sequence's current value, so this relies on the INSERT above
-            ' having drawn the latest value from seq_InventaireEnteteId.
-            cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_InventaireEnteteId' ;"
-            Dim ID As Object = cmd.ExecuteScalar()
             Dim LOT As String = ""
             Dim TAILLE As String = ""
             Dim LOCATION As String = ""
@@ -106,7 +107,7 @@ Module InventaireModule
         Catch ex As Exception
             MessageBox.Show("Invalid" & ex.Message)
             ' Roll back the transaction.
-            transaction.Rollback()
+            If transaction.Connection IsNot Nothing Then transaction.Rollback()
             Return -1
         Finally
 
@@ -138,12 +139,12 @@ Module InventaireModule
             cmd.CommandText = "DELETE FROM INVENTAIRE WHERE ENTETE_ID=" & IDEFFET.ToString & " ;"
             cmd.ExecuteNonQuery()
             Dim LOT As String = ""
+            Dim TAILLE As String = ""
             Dim LOCATION As String = ""
             Dim I As Integer = 0
             For I = 0 To LignesInventaire.RowCount - 1
-                ' Lines written here carry no size columns, and a size never changes stock in this
-                ' method.
-                cmd.CommandText = " INSERT INTO INVENTAIRE_LIGNE (ARTID,QTETHEORIQUES,QTEPHYSIQUES,QTETHEORIQUEf,QTEPHYSIQUEf,CUMP,LOTID, LOTCODE,INVID,NOTE) VALUES (@ARTID,@QTETHEORIQUES,@QTEPHYSIQUES,@QTETHEORIQUEf,@QTEPHYSIQUEf,@CUMP,@LOTID, @LOTCODE,@INVID,@NOTE);"
+                ' Lines written here carry the size columns as well, as in Creer.
+                cmd.CommandText = " INSERT INTO INVENTAIRE_LIGNE (ARTID,QTETHEORIQUES,QTEPHYSIQUES,QTETHEORIQUEf,QTEPHYSIQUEf,CUMP,LOTID, LOTCODE,INVID,NOTE,TAILLEID, TAILLECODE) VALUES (@ARTID,@QTETHEORIQUES,@QTEPHYSIQUES,@QTETHEORIQUEf,@QTEPHYSIQUEf,@CUMP,@LOTID, @LOTCODE,@INVID,@NOTE,@TAILLEID, @TAILLECODE);"
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@INVID", IDEFFET)
                 cmd.Parameters.AddWithValue("@ARTID", LignesInventaire("ARTID", I).Value)
@@ -155,6 +156,8 @@ Module InventaireModule
                 cmd.Parameters.AddWithValue("@NOTE", LignesInventaire("NOTE", I).Value)
                 cmd.Parameters.AddWithValue("@LOTID", If(IsNothing(LignesInventaire("LOTID", I).Value), DBNull.Value, If(LignesInventaire("LOTID", I).Value.ToString = "", DBNull.Value, LignesInventaire("LOTID", I).Value)))
                 cmd.Parameters.AddWithValue("@LOTCODE", If(IsNothing(LignesInventaire("LOTCODE", I).Value), DBNull.Value, If(LignesInventaire("LOTCODE", I).Value.ToString = "", DBNull.Value, LignesInventaire("LOTCODE", I).Value)))
+                cmd.Parameters.AddWithValue("@TAILLEID", If(IsNothing(LignesInventaire("TAILLEID", I).Value), DBNull.Value, If(LignesInventaire("TAILLEID", I).Value.ToString = "", DBNull.Value, LignesInventaire("TAILLEID", I).Value)))
+                cmd.Parameters.AddWithValue("@TAILLECODE", If(IsNothing(LignesInventaire("TAILLECODE", I).Value), DBNull.Value, If(LignesInventaire("TAILLECODE", I).Value.ToString = "", DBNull.Value, LignesInventaire("TAILLECODE", I).Value)))
                 cmd.ExecuteNonQuery()
 
                 If IsNothing(LignesInventaire("LOTID", I).Value) Then
@@ -162,16 +165,29 @@ Module InventaireModule
                 Else
                     LOT = LignesInventaire("LOTID", I).Value.ToString
                 End If
-                ' Here a line either has a lot and sets LOT, or has none and sets STOCK. There is
-                ' no combined case.
-                If LOT = "" Then
+                If IsNothing(LignesInventaire("TAILLEID", I).Value) Then
+                    TAILLE = ""
+                Else
+                    TAILLE = LignesInventaire("TAILLEID", I).Value.ToString
+                End If
+                ' Here a line with neither a lot nor a size sets STOCK, a size line sets
+                ' STOCK_TAILLE and a lot line sets LOT.
+                If LOT = "" And TAILLE = "" Then
                     cmd.CommandText = " UPDATE STOCK SET Qt_stock = @QTEPHYSIQUEF, Qt_stock_fac = @QTETHEORIQUEF WHERE ID=@ARTID;"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@ARTID", LignesInventaire("ARTID", I).Value)
                     cmd.Parameters.AddWithValue("@QTETHEORIQUEF", LignesInventaire("QTETHEORIQUEF", I).Value)
                     cmd.Parameters.AddWithValue("@QTEPHYSIQUEF", LignesInventaire("QTEPHYSIQUEF", I).Value)
                     cmd.ExecuteNonQuery()
-                Else
+                End If
+                If TAILLE <> "" Then
+                    cmd.CommandText = " UPDATE STOCK_TAILLE SET QTE = @QTE  WHERE ID=@TAILLEID;"
+                    cmd.Parameters.Clear()
+                    cmd.Parameters.AddWithValue("@TAILLEID", TAILLE)
+                    cmd.Parameters.AddWithValue("@QTE", LignesInventaire("QTEPHYSIQUEF", I).Value)
+                    cmd.ExecuteNonQuery()
+                End If
+                If LOT <> "" Then
 
                     cmd.CommandText = " UPDATE LOT SET QTE = @QTEPHYSIQUEF WHERE ID=@LOTID;"
                     cmd.Parameters.Clear()
@@ -221,6 +237,7 @@ Module InventaireModule
         cmd.Connection = Principale.con
         cmd.Transaction = transaction
 
+        Try
         cmd.CommandText = "insert into INVENTAIRE (Date_i,ID_article,Libelle,Qt_ancienne_s,Qt_nouvelle_s,Qt_ancienne_f,Qt_nouvelle_f,Observation,LOTID,LOTCODE,ENTETE_ID) Values ( @Date_i,@ID_article,@Libelle,@Qt_antienne_s,@Qt_nouvelle_s,@Qt_antienne_f,@Qt_nouvelle_f,@Observation,@LOTID,@LOTCODE,@ENTETE_ID);"
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("@Date_i", Date_i)
@@ -256,6 +273,10 @@ Module InventaireModule
         End If
         transaction.Commit()
         Return True
+        Catch ex As Exception
+            transaction.Rollback()
+            Throw
+        End Try
 
     End Function
 

@@ -12,7 +12,7 @@ Module LOT
 
     ''' <summary>
     ''' Inserts a batch and sets STOCK.IsParLot for its product inside one transaction, so both
-    ''' changes are committed together. There is no Try block, so a failure reaches the caller as an
+    ''' changes are committed together. A failure rolls the transaction back and reaches the caller as an
     ''' exception instead of a False result.
     ''' </summary>
     Public Function Creer(ByVal CODELOT As String, ByVal LIBELLE As String, ByVal PRODID As String, ByVal DATEPEREMP As DateTime, _
@@ -35,6 +35,7 @@ Module LOT
         Dim transaction As SqlTransaction = Principale.con.BeginTransaction("AjouterLotTransaction")
         comm.Connection = Principale.con
         comm.Transaction = transaction
+        Try
 
         comm.CommandText = "insert into LOT ( CODELOT, LIBELLE, PRODID, DATEPEREMP, DATEALERT, QTE, BLOQUE," & vbCrLf &
                            "                                                      date_prod,date_congel,date_conditionnement," & vbCrLf &
@@ -74,6 +75,10 @@ Module LOT
         comm.Parameters.AddWithValue("@PRODID", If(PRODID <> "", PRODID, DBNull.Value))
         comm.ExecuteNonQuery()
         transaction.Commit()
+        Catch
+            transaction.Rollback()
+            Throw
+        End Try
         Return True
     End Function
     ''' <summary>

@@ -45,6 +45,7 @@ Public Class LigneProductionForm
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         MsgBox(My.Settings.OperationReussie)

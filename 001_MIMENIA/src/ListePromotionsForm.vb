@@ -85,6 +85,7 @@ Public Class ListePromotionsForm
                     frm.ShowDialog()
                     Actualiser()
                     If I < Promotions_grid.RowCount Then
+                        Promotions_grid.CurrentCell = Promotions_grid.Rows(I).Cells(Promotions_grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index)
                         Promotions_grid.Rows(I).Selected = True
                     End If
 

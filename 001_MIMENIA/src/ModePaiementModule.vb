@@ -18,12 +18,10 @@ Module ModePaiementModule
 
 
             comm.Connection = Principale.con
-            comm = New SqlCommand("insert into Stock ()  Values ( @TypeTiers, @codeAnalytique, @codeCompta, @nom, @adresse, @code_postal,@pays," _
-             & " @ville, @mobile, @telephone, @fax, @email, @site_web, @nom_contact, @observation,@adresseLivraison, @Solde," _
-             & " @SoldeInitiale, @rc, @nif, @ai, @ComptBan, @RIB, @Nis);", Principale.con)
+            comm = New SqlCommand("insert into Mode_payement (Libelle)  Values (@Libelle);", Principale.con)
 
 
-            comm.Parameters.AddWithValue("@Nis", Libelle)
+            comm.Parameters.AddWithValue("@Libelle", Libelle)
 
             comm.ExecuteNonQuery()
         Catch ex As Exception

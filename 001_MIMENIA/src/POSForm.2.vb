@@ -79,7 +79,7 @@ Partial Public Class POSForm
 
                 IdTextBox.Text = LastOrder
 
-                Num_effet_lbl.Text = ""
+                Num_effet_lbl.Text = Num_effet
             Else
                 ' Updates the order with today's date, so each save overwrites the stored date.
                 Effet.Modifier(IdTextBox.Text _

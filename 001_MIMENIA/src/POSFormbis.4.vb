@@ -42,9 +42,11 @@ Partial Public Class POSFormbis
                     If frm.Valide = True Then
                         'L'utilisateur a saisi le poids puis cliquer passer à la caisse
                         QTE = frm.Poids_dbl.Value
+                        frm.Dispose()
 
                     Else
                         'L'utilisateur a fermer form >> returner ne pas continuer cette fonciton
+                        frm.Dispose()
                         Exit Sub
                     End If
                 End If
@@ -62,13 +64,17 @@ Partial Public Class POSFormbis
 
                     ' Closing the size form without a choice aborts the addition. A sized article
                     ' always gets quantity 1, even if a weight was entered before.
-                    If frm.valide = False Then Exit Sub
+                    If frm.valide = False Then
+                        frm.Dispose()
+                        Exit Sub
+                    End If
 
                     'Cas du choix des articles avec taille : la quantité est 1
                     QTE = 1
 
                     TailleID = frm.TailleID
                     TailleLibelle = frm.TailleLibelle
+                    frm.Dispose()
                 End If
 
 
@@ -253,6 +259,8 @@ Partial Public Class POSFormbis
         End If
 
         ' Releases the lock held on the cash session named by pos_session_id.
-        CompteModule.UnLockSession(pos_session_id)
+        If Not e.Cancel Then
+            CompteModule.UnLockSession(pos_session_id)
+        End If
     End Sub
 End Class

@@ -56,6 +56,10 @@ Partial Public Class POSFormbis
             End If
         End If
 
+        If id_tiers_lbl.Text = "" Then
+            MsgBox("Vous devez choisir un Tiers", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         Dim Form As New FormEncaisserTPV
         Form.Imprimer_Check.Checked = Parametre.GetByDESIGPAR("IMPRIMER TICKET")(0)("VALPAR_BIT")
         Form.Total_dbl.Value = Total_ttc_dbl.Value

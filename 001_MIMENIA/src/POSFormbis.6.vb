@@ -75,7 +75,10 @@ Partial Public Class POSFormbis
 
                             Using picStream As MemoryStream = New MemoryStream(PROD_Table(0).Item("PRIMAGE"), 0, PROD_Table(0).Item("PRIMAGE").Length())
                                 picStream.Write(PROD_Table(0).Item("PRIMAGE"), 0, PROD_Table(0).Item("PRIMAGE").Length())
-                                IMAGE_DATA = Image.FromStream(picStream, True)
+                                picStream.Position = 0
+                                Using streamImage As Image = Image.FromStream(picStream, True)
+                                    IMAGE_DATA = New Bitmap(streamImage)
+                                End Using
                             End Using
 
                         End If

@@ -89,6 +89,7 @@ Partial Public Class POSFormbis2
         Else
             ' The existing number is kept when the label holds one. A new number is drawn only
             ' when the label is empty.
+            If Me.Num_effet_lbl.Text = "" Then Me.Num_effet_lbl.Text = Numerotation.GetNumEffet("comptoir")
             Effet.Modifier(Me.IdTextBox.Text, "", "Comptoir", If(Me.Num_effet_lbl.Text = "", Numerotation.GetNumEffet("comptoir"), Me.Num_effet_lbl.Text), Now, Val(id_tiers_lbl.Text), Client_lbl.Text, Val(total_av_remise_dbl.Value), Total_ttc_dbl.Value, "", "A TERME", 0, Me.Total_ttc_dbl.Value, Val(tiers_Solde_DBL.Value), 0, 0, 0, Double.Parse(Remise_dbl.Value), Me.Observation_txt.Text, "", 0, Me.Vendeur_name_lbl.Text, 0, False, False, False, False, False, "", "", "", "", "", "", False, False, False, False, False, False, False, False, False, False, False, "", False, "", "", Me.LigneArticles_Grid, "", 0, "", "", "", "", SOURCE_DEPID, DEST_DEPID, "", "", "", encaisserform.donne_dbl.Value, encaisserform.rendu_dbl.Value, pos_session_id, Nothing)
             Effet.METTRE_ATTENTE(Me.IdTextBox.Text, False)
             Effet.IncrementeNumero("Comptoir")

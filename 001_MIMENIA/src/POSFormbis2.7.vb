@@ -61,7 +61,9 @@ Partial Public Class POSFormbis2
                             If Not (Ds_tmp(0).Item("PRIMAGE") Is Nothing) Then
                                 Using mstream As New System.IO.MemoryStream(Ds_tmp(0).Item("PRIMAGE"), 0, Ds_tmp(0).Item("PRIMAGE").Length)
                                     mstream.Write(Ds_tmp(0).Item("PRIMAGE"), 0, Ds_tmp(0).Item("PRIMAGE").Length)
-                                    Img = System.Drawing.Image.FromStream(mstream, True)
+                                    Using srcImg As Image = System.Drawing.Image.FromStream(mstream, True)
+                                        Img = New Bitmap(srcImg)
+                                    End Using
                                 End Using
                             End If
                         End If
@@ -104,10 +106,13 @@ Partial Public Class POSFormbis2
                             Dim my_port As New System.IO.Ports.SerialPort
                             my_port.PortName = port_name
 
-                            my_port.Open()
-                            my_port.Write("o")
-                            my_port.Close()
-                            my_port.Dispose()
+                            Try
+                                my_port.Open()
+                                my_port.Write("o")
+                            Finally
+                                my_port.Close()
+                                my_port.Dispose()
+                            End Try
 
                         Else
 

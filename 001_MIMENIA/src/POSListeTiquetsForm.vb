@@ -76,7 +76,7 @@ Public Class POSListeTiquetsForm
     End Sub
 
     Private Sub ArticleGridView_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ArticleGridView.CellDoubleClick
-        If ArticleGridView.RowCount > 0 Then
+        If ArticleGridView.RowCount > 0 AndAlso e.RowIndex >= 0 Then
             sELECTIONNER = True
             Me.Close()
         End If

@@ -245,7 +245,7 @@ Partial Public Class Principale
                 ListeProduits.Show()
                 ListeProduits.Focus()
             Catch ex As Exception
-                MsgBox(ex.InnerException.ToString)
+                MsgBox(ex.ToString)
             End Try
         Else
             MsgBox(My.Settings.NonAutorise)
@@ -417,7 +417,7 @@ Partial Public Class Principale
             ElseIf My.Settings.formeReception = "formereceptionCarcasse" Then
                 Liste_Reception.TYPEEFFET = "ACHAT"
                 With Liste_Reception.TypeEffet_box.Items
-                    .Add("Bon de reception")
+                    If Not .Contains("Bon de reception") Then .Add("Bon de reception")
                 End With
                 Liste_Reception.TypeEffet_box.SelectedIndex = 0
                 Liste_Reception.MdiParent = Me

@@ -12,9 +12,9 @@ Partial Public Class Principale
         If Test_Previlege(My.Settings.UserName, "PproductionConsulte") Then
             Liste_OF_Desossage.TYPEEFFET = "PRODUCTION"
             With Liste_OF_Desossage.TypeEffet_box.Items
-                .Add("Bon de production")
+                If Not .Contains("Bon de production") Then .Add("Bon de production")
             End With
-            ' Selecting index 0 needs at least one item; the Add just above makes sure there is
+            ' Selecting index 0 needs at least one item; the block just above makes sure there is
             ' one.
             Liste_OF_Desossage.TypeEffet_box.SelectedIndex = 0
             ' MdiParent is set before Show so the form opens inside the main window.

@@ -94,10 +94,12 @@ Partial Public Class Principale
             cmd.CommandText = " If OBJECT_ID('dbo.CodeBarreSupplimentaire') IS  NULL BEGIN  exec('         CREATE SEQUENCE [dbo].[seq_CodeBarreSupplimentaire]  AS [int]  START WITH 1  INCREMENT BY 1 MINVALUE -2147483648 MAXVALUE 2147483647 CACHE     CREATE table [dbo].CodeBarreSupplimentaire(   [ID] [Int] Not NULL PRIMARY KEY ,     [ID_article] [Int] NULL,   [CodeBarre] [nvarchar](254) UNIQUE NULL,  [CreateDate] DateTime null )   ALTER table CodeBarreSupplimentaire ADD CONSTRAINT DF_CodeBarreSupplimentaire DEFAULT GETDATE() FOR CreateDate   ALTER table [dbo].CodeBarreSupplimentaire ADD  DEFAULT (NEXT VALUE FOR [dbo].[seq_CodeBarreSupplimentaire]) FOR [ID]  ') End "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
-            ' Replaces the named primary key of FAVPRODUCTBTN with a composite key on BTNID and
-            ' FAVID, so one button can appear under several favourites. It runs only while the old
-            ' constraint still exists.
-            cmd.CommandText = " If OBJECT_ID('PK__FAVPRODU__98CAEBC2635507D2') IS  NOT NULL BEGIN  exec('  ALTER TABLE FAVPRODUCTBTN  DROP CONSTRAINT PK__FAVPRODU__98CAEBC2635507D2;  ALTER TABLE [dbo].[FAVPRODUCTBTN] ADD PRIMARY KEY ( BTNID, FAVID) ') End "
+            ' Replaces the primary key of FAVPRODUCTBTN with a composite key on BTNID and
+            ' FAVID, so one button can appear under several favourites. It runs only while the
+            ' primary key does not yet cover both columns.
+            cmd.CommandText = " DECLARE @pk sysname
+                                SELECT @pk = CONSTRAINT_NAME FROM INFORMATION_SCHEMA.TABLE_CONSTRAINTS WHERE TABLE_NAME = 'FAVPRODUCTBTN' AND CONSTRAINT_TYPE = 'PRIMARY KEY'
+                                If @pk IS NOT NULL AND (SELECT COUNT(*) FROM INFORMATION_SCHEMA.KEY_COLUMN_USAGE WHERE TABLE_NAME = 'FAVPRODUCTBTN' AND CONSTRAINT_NAME = @pk AND COLUMN_NAME IN ('BTNID','FAVID')) < 2 BEGIN  exec('  ALTER TABLE FAVPRODUCTBTN  DROP CONSTRAINT [' + @pk + '];  ALTER TABLE [dbo].[FAVPRODUCTBTN] ADD PRIMARY KEY ( BTNID, FAVID) ') End "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
 
@@ -176,10 +178,12 @@ Partial Public Class Principale
                             END "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
-            ' A table holds only one primary key, so the earlier key on Compte is dropped by name
-            ' before PK_CompteId is added.
-            cmd.CommandText = " If OBJECT_ID('PK__Compte__838962164D73D590') IS  NOT NULL BEGIN  exec('        
-                                ALTER TABLE [dbo].[Compte] DROP CONSTRAINT [PK__Compte__838962164D73D590]
+            ' A table holds only one primary key, so the earlier key on Compte is looked up and
+            ' dropped before PK_CompteId is added.
+            cmd.CommandText = " DECLARE @pk sysname
+                                SELECT @pk = CONSTRAINT_NAME FROM INFORMATION_SCHEMA.TABLE_CONSTRAINTS WHERE TABLE_NAME = 'Compte' AND CONSTRAINT_TYPE = 'PRIMARY KEY'
+                                If @pk IS NOT NULL AND OBJECT_ID('PK_CompteId') IS NULL BEGIN  exec('        
+                                ALTER TABLE [dbo].[Compte] DROP CONSTRAINT [' + @pk + ']
                                 ') End "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
@@ -461,7 +465,7 @@ Partial Public Class Principale
             cmd.ExecuteNonQuery()
             ' TAILLE_COULEUR_LOT_DUPLIQUEE covers LOT.TAILLE; removing it lets the column drop at
             ' 412 succeed.
-            cmd.CommandText = " If OBJECT_ID('TAILLE_COULEUR_LOT_DUPLIQUEE') IS  not NULL BEGIN  exec('       
+            cmd.CommandText = " If IndexProperty(Object_Id('LOT'), 'TAILLE_COULEUR_LOT_DUPLIQUEE', 'IndexID') Is Not Null BEGIN  exec('       
                                                                                         
                                                 drop index LOT.TAILLE_COULEUR_LOT_DUPLIQUEE ;
                                           ') End "
@@ -913,10 +917,12 @@ FROM            dbo.PROMOTION_LIGNE INNER JOIN
                             SELECT @Count = count(*) FROM PARAMETRES where DESIGPAR='Qte precision'
                             IF  @Count = 0
                             BEGIN
+                                    IF COLUMNPROPERTY(OBJECT_ID('PARAMETRES'),'CDPAR','IsIdentity') = 1 SET IDENTITY_INSERT [dbo].[PARAMETRES] ON;
                                     INSERT INTO [dbo].[PARAMETRES]
                                        ([CDPAR],[DESIGPAR],[VALPAR],[INTITPAR],[VALPAR_BIT],[VALPAR_STRING])
                                  VALUES
                                        ('-1000','Qte precision',2,'',0,'');
+                                    IF COLUMNPROPERTY(OBJECT_ID('PARAMETRES'),'CDPAR','IsIdentity') = 1 SET IDENTITY_INSERT [dbo].[PARAMETRES] OFF;
   
                             END "
             cmd.Connection = con
@@ -928,10 +934,12 @@ FROM            dbo.PROMOTION_LIGNE INNER JOIN
                             SELECT @Count = count(*) FROM PARAMETRES where DESIGPAR='GLOBAL_PAYEMENT'
                             IF  @Count = 0
                             BEGIN
+                                    IF COLUMNPROPERTY(OBJECT_ID('PARAMETRES'),'CDPAR','IsIdentity') = 1 SET IDENTITY_INSERT [dbo].[PARAMETRES] ON;
                                     INSERT INTO [dbo].[PARAMETRES]
                                        ([CDPAR],[DESIGPAR],[VALPAR],[INTITPAR],[VALPAR_BIT],[VALPAR_STRING])
                                  VALUES
                                        ('-1011','GLOBAL_PAYEMENT',2,'2',0,'');
+                                    IF COLUMNPROPERTY(OBJECT_ID('PARAMETRES'),'CDPAR','IsIdentity') = 1 SET IDENTITY_INSERT [dbo].[PARAMETRES] OFF;
   
                             END "
             cmd.Connection = con
@@ -942,10 +950,12 @@ FROM            dbo.PROMOTION_LIGNE INNER JOIN
                             SELECT @Count = count(*) FROM PARAMETRES where DESIGPAR='numero_bon_modifiable'
                             IF  @Count = 0
                             BEGIN
+                                    IF COLUMNPROPERTY(OBJECT_ID('PARAMETRES'),'CDPAR','IsIdentity') = 1 SET IDENTITY_INSERT [dbo].[PARAMETRES] ON;
                                     INSERT INTO [dbo].[PARAMETRES]
                                        ([CDPAR],[DESIGPAR],[VALPAR],[INTITPAR],[VALPAR_BIT],[VALPAR_STRING])
                                  VALUES
                                        ('-1001','numero_bon_modifiable',2,'',0,'');
+                                    IF COLUMNPROPERTY(OBJECT_ID('PARAMETRES'),'CDPAR','IsIdentity') = 1 SET IDENTITY_INSERT [dbo].[PARAMETRES] OFF;
   
                             END "
             cmd.Connection = con
@@ -1069,32 +1079,32 @@ FROM            dbo.PROMOTION_LIGNE INNER JOIN
                             END "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
-            ' The EFFET text columns are widened twice in each run: first to 250 or 255 here, then
-            ' to 500 from 1087, and the last ALTER wins. These ALTERs run on every pass, not only
-            ' when a change is needed.
+            ' The EFFET text columns are widened to 250 or 255 here while still narrower, then
+            ' to 500 from 1087, and the last ALTER wins. The ALTERs to 500 run on every pass, not
+            ' only when a change is needed.
             cmd.CommandText = " -- check the column if not exists
-                            IF COL_LENGTH('EFFET','Matricule') IS NOT NULL
+                            IF COL_LENGTH('EFFET','Matricule') IS NOT NULL AND COL_LENGTH('EFFET','Matricule') < 500
                             BEGIN
                                 ALTER TABLE [EFFET] ALTER COLUMN [Matricule] NVARCHAR(250)
                             END "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             cmd.CommandText = " -- check the column if not exists
-                            IF COL_LENGTH('EFFET','Serie') IS NOT NULL
+                            IF COL_LENGTH('EFFET','Serie') IS NOT NULL AND COL_LENGTH('EFFET','Serie') < 510
                             BEGIN
                                 ALTER TABLE [EFFET] ALTER COLUMN [Serie] NVARCHAR(255)
                             END "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             cmd.CommandText = " -- check the column if not exists
-                            IF COL_LENGTH('EFFET','Marque') IS NOT NULL
+                            IF COL_LENGTH('EFFET','Marque') IS NOT NULL AND COL_LENGTH('EFFET','Marque') < 510
                             BEGIN
                                 ALTER TABLE [EFFET] ALTER COLUMN [Marque] NVARCHAR(255)
                             END "
             cmd.Connection = con
             cmd.ExecuteNonQuery()
             cmd.CommandText = " -- check the column if not exists
-                            IF COL_LENGTH('EFFET','Type') IS NOT NULL
+                            IF COL_LENGTH('EFFET','Type') IS NOT NULL AND COL_LENGTH('EFFET','Type') < 510
                             BEGIN
                                 ALTER TABLE [EFFET] ALTER COLUMN [Type] NVARCHAR(255)
                             END "
@@ -1366,7 +1376,7 @@ FROM            dbo.PROMOTION_LIGNE INNER JOIN
             ' and the upgrade continues.
             Try
                 cmd.CommandText = " -- ADD COLUMN  odoo_id 
-                             IF NOT EXISTS (SELECT * FROM sys.indexes WHERE object_id = OBJECT_ID('Stock') AND name = 'idx_fulltext_libelle')
+                             IF NOT EXISTS (SELECT * FROM sys.fulltext_indexes WHERE object_id = OBJECT_ID('Stock'))
 BEGIN
     CREATE FULLTEXT INDEX ON Stock(libelle) KEY INDEX PK_Stock;
 END;

@@ -44,7 +44,7 @@ Partial Public Class ProduitForm
     Private Sub DesignBarcode_btn_Click(sender As System.Object, e As System.EventArgs) Handles DesignBarcode_btn.Click
         Dim report As New FastReport.Report()
         report.Load(Application.StartupPath + "\Etat\etiquette.frx")
-        Call CreateDataSet(IDTextBoxX.Text, ReferenceTextBoxX.Text, LibelleTextBoxX.Text, BARCODETextBoxX.Text, Prix_venteDoubleInput.Value)
+        Call CreateDataSet(CInt(Val(IDTextBoxX.Text)), ReferenceTextBoxX.Text, LibelleTextBoxX.Text, BARCODETextBoxX.Text, Prix_venteDoubleInput.Value)
         report.RegisterData(FDataSet)
         report.GetDataSource("Stock").Enabled = True
         report.Design()

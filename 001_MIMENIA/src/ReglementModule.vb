@@ -6,7 +6,7 @@ Imports MIMENIA.Codes_Diverses
 ''' </summary>
 Module ReglementModule
     ''' <summary>
-    ''' Returns the sequence's current value after the insert, or -1 after showing the error;
+    ''' Returns the id of the inserted row, or -1 after showing the error;
     ''' callers must treat -1 as "not saved".
     ''' </summary>
     Public Function Creer(TYPE_OPR As String, Date_R As Date, Compte As String, Libelle As String, Piece As String, nom As String, Mode As String, Ref As String,
@@ -15,10 +15,15 @@ Module ReglementModule
         Dim cmd As SqlCommand = Principale.con.CreateCommand
         Try
             cmd.Connection = Principale.con
+            ' The id is drawn from seq_ReglementId first and written with the row, so it is this
+            ' row's id whoever else saves at the same time.
+            cmd.CommandText = "SELECT NEXT VALUE FOR seq_ReglementId ;"
+            Dim id As Integer = CInt(cmd.ExecuteScalar())
             ' An empty Code_Tiers or Piece_id is written as SQL NULL, not as an empty string. The
             ' matching parameters are still added below but go unreferenced in that case.
-            cmd.CommandText = "insert into Reglement (TYPE_OPR,Date_R,Compte,Libelle, Piece,nom,Mode,Ref,Code_Tiers,Remarque,Frais_pour, frais_pour_num,id_depence, Piece_id,SENS,MONTANT,USERCR,DATECR) " &
-                " Values ( @TYPE_OPR,@Date_R,@Compte,@Libelle,@Piece,@nom,@Mode,@Ref," & If(Code_Tiers = "", "NULL", "@Code_Tiers") & ",@Remarque,@Frais_pour,@frais_pour_num,@id_depence," & If(Piece_id = "", "NULL", "@Piece_id") & ",@SENS,@MONTANT,@USERCR,@DATECR);"
+            cmd.CommandText = "insert into Reglement (ID,TYPE_OPR,Date_R,Compte,Libelle, Piece,nom,Mode,Ref,Code_Tiers,Remarque,Frais_pour, frais_pour_num,id_depence, Piece_id,SENS,MONTANT,USERCR,DATECR) " &
+                " Values ( @ID,@TYPE_OPR,@Date_R,@Compte,@Libelle,@Piece,@nom,@Mode,@Ref," & If(Code_Tiers = "", "NULL", "@Code_Tiers") & ",@Remarque,@Frais_pour,@frais_pour_num,@id_depence," & If(Piece_id = "", "NULL", "@Piece_id") & ",@SENS,@MONTANT,@USERCR,@DATECR);"
+            cmd.Parameters.AddWithValue("@ID", id)
             cmd.Parameters.AddWithValue("@TYPE_OPR", TYPE_OPR)
             cmd.Parameters.AddWithValue("@Date_R", Date_R)
             cmd.Parameters.AddWithValue("@Compte", Compte)
@@ -39,11 +44,7 @@ Module ReglementModule
             cmd.Parameters.AddWithValue("@DATECR", Now)
 
             cmd.ExecuteNonQuery()
-            ' The returned id is read from seq_ReglementId's current value. It equals the new
-            ' row's id only when the Reglement id comes from that sequence.
-            cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_ReglementId' ;"
-            Dim result As Object = cmd.ExecuteScalar()
-            Return CInt(result)
+            Return id
         Catch ex As Exception
             MessageBox.Show("Invalid " + ex.Message)
             Return -1

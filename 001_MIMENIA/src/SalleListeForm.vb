@@ -5,7 +5,9 @@ Public Class SalleListeForm
         TiersGridView.Columns.Clear()
         TiersGridControl.DataSource = SalleModule.GetList()
         ' ID stays in the data because edit and delete read it from the focused row.
-        TiersGridView.Columns("ID").Visible = False
+        If TiersGridView.Columns("ID") IsNot Nothing Then
+            TiersGridView.Columns("ID").Visible = False
+        End If
     End Sub
     Private Sub SalleListeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Actualiser()

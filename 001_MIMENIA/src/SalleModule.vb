@@ -17,13 +17,14 @@ Module SalleModule
         command.Connection = Principale.con
         command.Transaction = transaction
         Try
-            command.CommandText = "insert into RESTO_SALLE (Libelle)  Values ( @Libelle);"
+            ' The id is drawn from seq_RestoSalleId first and written with the row, so it is this
+            ' row's id whoever else inserts at the same time.
+            command.CommandText = "SELECT NEXT VALUE FOR seq_RestoSalleId ;"
+            Dim id = command.ExecuteScalar()
+            command.CommandText = "insert into RESTO_SALLE (ID,Libelle)  Values ( @ID,@Libelle);"
+            command.Parameters.AddWithValue("@ID", id)
             command.Parameters.AddWithValue("@Libelle", Libelle)
             command.ExecuteNonQuery()
-            ' Reads the sequence's current value inside the same transaction, after the insert,
-            ' and returns it as the new id.
-            command.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_RestoSalleId' ;"
-            Dim id = command.ExecuteScalar()
 
             transaction.Commit()
             Return id

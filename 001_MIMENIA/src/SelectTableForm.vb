@@ -29,6 +29,9 @@ Public Class SelectTableForm
         ' picking a table.
         SALLE = SelectedFamilleBtn.Tag
         Dim dt As DataTable = TableModule.GetBySALLEID(SelectedFamilleBtn.Tag)
+        For j = Products_FlowLayPnl.Controls.Count - 1 To 0 Step -1
+            Products_FlowLayPnl.Controls(j).Dispose()
+        Next
         Products_FlowLayPnl.Controls.Clear()
         For i = 0 To dt.Rows.Count - 1
             Dim ProductBtn As New SimpleButton()

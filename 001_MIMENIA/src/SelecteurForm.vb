@@ -57,10 +57,12 @@ Public Class SelecteurForm
     Private Sub Form_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Up Then
             UpLigne_btn_Click()
+            e.Handled = True
             Return
         End If
         If e.KeyCode = Keys.Down Then
             DownLine_btn_Click()
+            e.Handled = True
             Return
         End If
         If e.KeyCode = Keys.Enter Then

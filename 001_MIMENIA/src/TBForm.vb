@@ -141,7 +141,7 @@ Public Class TBForm
     End Sub
     Private Sub Week_btn_Click(sender As Object, e As EventArgs) Handles Week_btn.Click
         Du_Date.Value = Today.Date
-        Du_Date.Value.AddDays(Du_Date.Value.Day - Weekday(Today.Date) - 1)
+        Du_Date.Value = Du_Date.Value.AddDays(1 - Weekday(Today.Date))
         Au_Date.Value = Du_Date.Value
         Au_Date.Value = Au_Date.Value.AddDays(6)
     End Sub

@@ -18,6 +18,7 @@ Public Class TableForm
             ' returned number in ID_Txt and sets Tag to 1, so later saves update that row.
             If Me.Tag = 0 Then
                 Dim id = TableModule.Creer(Me.LibelleTextBoxX.Text, Me.SALLEID_txt.Text)
+                If id = -1 Then Exit Sub
                 ID_Txt.Text = id
                 Me.Tag = 1
             Else

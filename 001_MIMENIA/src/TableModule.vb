@@ -19,23 +19,19 @@ Module TableModule
         cmd.Connection = Principale.con
         cmd.Transaction = transaction
         Try
-            cmd.CommandText = "insert into RESTO_TABLE (Libelle,SALLEID) " &
-                                      " Values ( @Libelle,@SALLEID);"
+            ' The id is drawn from seq_RestoTableId first and written with the row, so it is this
+            ' row's id whoever else inserts at the same time.
+            cmd.CommandText = "SELECT NEXT VALUE FOR seq_RestoTableId ;"
+            Dim id As Object = cmd.ExecuteScalar()
+
+            cmd.CommandText = "insert into RESTO_TABLE (ID,Libelle,SALLEID) " &
+                                      " Values ( @ID,@Libelle,@SALLEID);"
+            cmd.Parameters.AddWithValue("@ID", id)
             cmd.Parameters.AddWithValue("@Libelle", Libelle)
             cmd.Parameters.AddWithValue("@SALLEID", Salle_ID)
             cmd.ExecuteNonQuery()
 
-            ' The id is taken as the current value of the seq_RestoTableId sequence, read inside
-            ' the same transaction as the insert. This relies on the table's id coming from that
-            ' sequence.
-            cmd.CommandText = "SELECT current_value FROM sys.sequences WHERE name = " &
-                                  "'seq_RestoTableId' ;"
-
-            Dim id As Object = cmd.ExecuteScalar()
-
             transaction.Commit()
-            ' If no sequence row is found, ExecuteScalar returns Nothing and CInt turns it into 0,
-            ' not -1.
             Return CInt(id)
         Catch ex As Exception
             MessageBox.Show("Invalid " + ex.Message)
@@ -43,8 +39,8 @@ Module TableModule
             Try
                 transaction.Rollback()
             Catch exRollback As Exception
-                MsgBox("Rollback Exception Type: {0} " & exRollback.GetType().ToString())
-                MsgBox("  Message: {0}" & exRollback.Message)
+                MsgBox(String.Format("Rollback Exception Type: {0} ", exRollback.GetType().ToString()))
+                MsgBox(String.Format("  Message: {0}", exRollback.Message))
                 Return -1
             End Try
             Return -1

@@ -15,18 +15,20 @@ Public Class TablesListeForm
         Actualiser()
     End Sub
     Private Sub Nouveau_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nouveau_btn.Click
-        Dim zForm As New TableForm()
-        zForm.ShowDialog()
+        Using zForm As New TableForm()
+            zForm.ShowDialog()
+        End Using
         Actualiser()
     End Sub
 
     Private Sub Edit_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_btn.Click
         ' An empty grid has no focused row to read an ID from.
         If Me.TiersGridView.RowCount > 0 Then
-            Dim zForm As New TableForm()
-            zForm.Tag = 1
-            InterfaceModule.LoadForm(zForm, TableModule.GetByID(Me.TiersGridView.GetFocusedRowCellValue("ID")))
-            zForm.ShowDialog()
+            Using zForm As New TableForm()
+                zForm.Tag = 1
+                InterfaceModule.LoadForm(zForm, TableModule.GetByID(Me.TiersGridView.GetFocusedRowCellValue("ID")))
+                zForm.ShowDialog()
+            End Using
             Actualiser()
         End If
     End Sub

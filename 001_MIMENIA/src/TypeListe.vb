@@ -24,9 +24,9 @@ Public Class TypeListe
         ' Relies on GetList returning a column named id.
         Dim dt As DataTable = TypeCharges.GetByID(CStr(Me.Tailles_DataGridViewX.CurrentRow.Cells.Item("id").Value))
         InterfaceModule.LoadForm(f, dt)
-        f.ShowDialog()
+        Dim resultat As DialogResult = f.ShowDialog()
         Actualiser()
-        MsgBox(My.Settings.OperationReussie)
+        If resultat = DialogResult.OK Then MsgBox(My.Settings.OperationReussie)
     End Sub
     Private Sub Supprimer_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Supprimer_btn.Click
         If Not (Me.Tailles_DataGridViewX.RowCount > 0) Then Return

@@ -37,6 +37,7 @@ Public Class VehiculeForm
             Me.IdTextBoxX.Text = CStr(CHOIX_CLIENT.TiersDataGridViewX.CurrentRow.Cells.Item("id").Value)
             Me.NomClient_txt.Text = CStr(CHOIX_CLIENT.TiersDataGridViewX.CurrentRow.Cells.Item("nom").Value)
         End If
+        CHOIX_CLIENT.Dispose()
     End Sub
 
     Private Sub SelectionMarque_btn_Click(sender As System.Object, e As System.EventArgs) Handles SelectionMarque_btn.Click
@@ -44,6 +45,7 @@ Public Class VehiculeForm
         CHOIX_MARQUE.Sortir_btn.Visible = False
         CHOIX_MARQUE.Select_btn.Visible = True
         CHOIX_MARQUE.ShowDialog(Me)
+        CHOIX_MARQUE.Dispose()
     End Sub
 
     Private Sub SelectionType_btn_Click(sender As System.Object, e As System.EventArgs) Handles SelectionType_btn.Click
@@ -51,6 +53,7 @@ Public Class VehiculeForm
         CHOIX_Type_Marque.Sortir_btn.Visible = False
         CHOIX_Type_Marque.Select_btn.Visible = True
         CHOIX_Type_Marque.ShowDialog(Me)
+        CHOIX_Type_Marque.Dispose()
     End Sub
 
 End Class

@@ -19,6 +19,7 @@ Public Class NomenclatureForm
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         MsgBox(My.Settings.OperationReussie)

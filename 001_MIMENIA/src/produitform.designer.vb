@@ -1992,7 +1992,7 @@ Partial Class ProduitForm
         'DesignBarcode_btn
         '
         Me.DesignBarcode_btn.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.DesignBarcode_btn.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.DesignBarcode_btn.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DesignBarcode_btn.Image = CType(resources.GetObject("DesignBarcode_btn.Image"), System.Drawing.Image)
         Me.DesignBarcode_btn.Location = New System.Drawing.Point(842, 369)
         Me.DesignBarcode_btn.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -2004,7 +2004,7 @@ Partial Class ProduitForm
         'PrintBarcode_btn
         '
         Me.PrintBarcode_btn.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.PrintBarcode_btn.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.PrintBarcode_btn.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintBarcode_btn.Image = CType(resources.GetObject("PrintBarcode_btn.Image"), System.Drawing.Image)
         Me.PrintBarcode_btn.Location = New System.Drawing.Point(842, 324)
         Me.PrintBarcode_btn.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)

@@ -7,6 +7,8 @@ Partial Public Class AjoutArticleEffetVente
     ''' control has focus.
     ''' </summary>
     Private Sub StockDataGridViewX_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StockDataGridViewX.CellDoubleClick
+        ' A header double-clicked on an empty grid has no row to read.
+        If IsNothing(StockDataGridViewX.CurrentRow) Then Exit Sub
         Prix_venteDoubleInput.Focus()
         pourcentage_marge_double.Value = 0
         ' VAT is copied only when the "VENTE TTC" parameter bit is set, otherwise it is 0. Both
@@ -47,10 +49,14 @@ Partial Public Class AjoutArticleEffetVente
 
                 Else
                     Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix 1").Value
+                    RIS_dbl.Focus()
+                    RIS_dbl.Value = Tiers.GetRemise(TIERSID)
+                    Dim Remise_Produit As Double = RemiseClientProduct.Get_Remise_Produit(TIERSID, StockDataGridViewX.CurrentRow.Cells("ID").Value)
+                    If Remise_Produit >= 0 Then RIS_dbl.Value = Remise_Produit
                 End If
 
             Case "ACHAT", "STOCK"
-                Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value
+                Prix_venteDoubleInput.Value = If(IsDBNull(StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value), 0, StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value)
         End Select
         If Not (IsDBNull(StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value)) Then
             PMP_dbl.Value = StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value
@@ -203,7 +209,7 @@ Partial Public Class AjoutArticleEffetVente
                     Else
                         If IsNothing(StockDataGridViewX.CurrentRow) Then Exit Sub
                         If TYPEEFFET = "ACHAT" Then
-                            Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value
+                            Prix_venteDoubleInput.Value = If(IsDBNull(StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value), 0, StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value)
                         End If
                     End If
                     If Not (IsDBNull(StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value)) Then

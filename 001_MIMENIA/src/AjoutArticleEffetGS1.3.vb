@@ -249,13 +249,13 @@ Partial Public Class AjoutArticleEffetGS1
                     ' Unlike the double-click handler, TYPEEFFET is compared as is. Only "VENTE"
                     ' and "ACHAT" set a price here, and VAT and customer discounts are not
                     ' touched.
+                    If IsNothing(StockDataGridViewX.CurrentRow) Then
+                        Exit Sub
+                    End If
+
                     Select Case TYPEEFFET
 
                         Case "VENTE"
-
-                            If IsNothing(StockDataGridViewX.CurrentRow) Then
-                                Exit Sub
-                            End If
 
                             If Not IsDBNull(StockDataGridViewX.CurrentRow.Cells("pourcentage").Value) Then
 
@@ -274,7 +274,7 @@ Partial Public Class AjoutArticleEffetGS1
 
 
                         Case "ACHAT"
-                            Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value
+                            Prix_venteDoubleInput.Value = If(IsDBNull(StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value), 0, StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value)
                     End Select
 
                     If Not IsDBNull(StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value) Then

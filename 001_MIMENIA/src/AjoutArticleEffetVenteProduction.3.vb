@@ -3,6 +3,7 @@ Partial Public Class AjoutArticleEffetVenteProduction
 
     Private Sub StockDataGridViewX_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StockDataGridViewX.CellDoubleClick
 
+        If IsNothing(StockDataGridViewX.CurrentRow) Then Exit Sub
         Prix_venteDoubleInput.Focus()
         pourcentage_marge_double.Value = 0
         ' The row's VAT is used only when the "VENTE TTC" parameter is set; otherwise VAT starts
@@ -154,10 +155,10 @@ Partial Public Class AjoutArticleEffetVenteProduction
 
             Select Case e.KeyChar
                 Case ChrW(Keys.Space)
+                    ' With rows present there can still be no current row. Stop before reading
+                    ' cells.
+                    If IsNothing(StockDataGridViewX.CurrentRow) Then Exit Sub
                     If TYPEEFFET = "VENTE" Then
-                        ' With rows present there can still be no current row. Stop before reading
-                        ' cells.
-                        If IsNothing(StockDataGridViewX.CurrentRow) Then Exit Sub
                         If Not IsDBNull(StockDataGridViewX.CurrentRow.Cells("pourcentage").Value) Then
                             If StockDataGridViewX.CurrentRow.Cells("pourcentage").Value > 0 Then
                                 Prix_venteDoubleInput.Value = StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value + (StockDataGridViewX.CurrentRow.Cells("prix_achat_moyen").Value * (StockDataGridViewX.CurrentRow.Cells("pourcentage").Value / 100))
@@ -318,9 +319,8 @@ Partial Public Class AjoutArticleEffetVenteProduction
         If ProfilesModule.Test_Previlege(My.Settings.UserName, "PArticlesEdit") Then
             If IDTextBox.Text <> "" Then
                 Dim PForm As New ProduitForm
-                ' The product is loaded from the grid's current row, not from IDTextBox. The two
-                ' can differ if the row changed without being loaded.
-                Dim C As DataTable = Article.GetArticleByID(StockDataGridViewX.CurrentRow.Cells("ID").Value)
+                ' The product loaded is the one picked, held in IDTextBox.
+                Dim C As DataTable = Article.GetArticleByID(IDTextBox.Text)
                 ' Stock quantities cannot be edited from this entry point.
                 PForm.Qt_StockDoubleInput.IsInputReadOnly = True
                 PForm.Qt_Stock_facDoubleInput.IsInputReadOnly = True

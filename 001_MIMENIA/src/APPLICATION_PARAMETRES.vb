@@ -58,7 +58,7 @@ Module APPLICATION_PARAMETRES
             da.Fill(Result1)
         Catch ex As Exception
             MessageBox.Show("Invalid" & ex.Message)
-            Return 0
+            Return Nothing
         Finally
         End Try
         Return Result1(0)("VERSION")

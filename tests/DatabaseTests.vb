@@ -36,10 +36,9 @@ Public Class DatabaseTests
         Dim png As New IO.MemoryStream
         b.Save(png, Imaging.ImageFormat.Png)
         Assert.That(Article.Creer("", "", nom, 0, 0, "", 0, 0, 10, 0, 0, 0, 0, 0, 4, 0, 0, 0, "", "", "", "", "", "Article", "", 0, False, 1, "", 0, False, 0, False, 0, b), [Is].True)
-        ' Article.Creer stores the stream's whole buffer (the PNG, then unused zeros).
+        ' Article.Creer stores the PNG's bytes and nothing after them.
         Dim lu As Byte() = Scalaire("SELECT PRIMAGE FROM STOCK WHERE libelle = @p0", nom)
-        Assert.That(lu.Take(png.Length), [Is].EqualTo(png.ToArray))
-        Assert.That(lu.Skip(png.Length), Has.All.EqualTo(0))
+        Assert.That(lu, [Is].EqualTo(png.ToArray))
         TestDb.Query("DELETE FROM STOCK WHERE libelle = @p0", nom)
     End Sub
 

@@ -349,12 +349,12 @@ Public Class DocumentsTests
             With f.Ligne_VenteDataGridViewX.Rows(0)
                 Assert.That(.Cells("quantite").Value, [Is].EqualTo(2.5))
                 Assert.That(.Cells("Nbr_Unite").Value, [Is].EqualTo(4))
-                Assert.That(.Cells("LOTCODE").Value, [Is].EqualTo("12345"))
+                Assert.That(.Cells("LOTCODE").Value, [Is].EqualTo("0012345"))
             End With
             Dialogues(Sub() f.Enregistrer_btn.PerformClick())
             Assert.That(Stock(a), [Is].EqualTo(102.5))
             Dim l = TestDb.Query("SELECT LOTCODE, DATEPEREMP FROM LIGNE_EFFET WHERE EFFETID = @p0", f.IdTextBox.Text)
-            Assert.That(l.Rows(0)("LOTCODE"), [Is].EqualTo("12345"))
+            Assert.That(l.Rows(0)("LOTCODE"), [Is].EqualTo("0012345"))
             Assert.That(l.Rows(0)("DATEPEREMP"), [Is].EqualTo(New Date(2026, 11, 30)))
         Finally
             MIMENIA.My.MySettings.Default.formeReception = forme

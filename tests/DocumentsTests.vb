@@ -55,6 +55,8 @@ Public Class DocumentsTests
         Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
         Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
         Dim id = f.IdTextBox.Text
+        ' The line changed in the line dialog keeps its margin, 3 x (100 - 50).
+        Assert.That(f.BeneficeDoubleInput.Value, [Is].EqualTo(150))
 
         ' 3 x 100, no VAT (VENTE TTC off), cash stamp 1 % + 0.01.
         Dim effet = TestDb.Query("SELECT * FROM EFFET WHERE ID = @p0", id)
@@ -181,6 +183,20 @@ Public Class DocumentsTests
         Assert.That(f.Net_payerDoubleInput.Value, [Is].EqualTo(0))
         Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: Le montant doit etre > 0"}))
         Assert.That(f.IdTextBox.Text, [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Article_vendu_au_poids_compte_la_ligne_sur_son_poids()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle()
+        ' 0.5 kg a unit, sold at 100 the kg: 4 units weigh 2 kg.
+        TestDb.Query("UPDATE STOCK SET Poids = 0.5, prix_par_poids = 1 WHERE Libelle = @p0", a)
+        Dim f = Menu(Of FormEffet)("NouveauBonDeLivraisonToolStripMenuItem_Click")
+        Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, client))
+        Dialogues(Sub() f.AjouterLigne_btn.PerformClick(), Sub(d) Ajouter(CType(d, AjoutArticleEffetVente), a, 4))
+        With f.Ligne_VenteDataGridViewX.Rows(0)
+            Assert.That(.Cells("Poids").Value, [Is].EqualTo(2))
+            Assert.That(.Cells("montant_ht").Value, [Is].EqualTo(200))
+        End With
     End Sub
 
     <Test>

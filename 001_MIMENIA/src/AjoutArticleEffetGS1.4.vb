@@ -50,8 +50,8 @@ Partial Public Class AjoutArticleEffetGS1
             End If
             If varBarCode.Substring(0, 4) = "7030" Then
                 varBarCode = varBarCode.Substring(4)
-                ' Parsing to Double drops leading zeros, so "0001234" is stored as "1234".
-                Me.CodeLot_txt.Text = Double.Parse(varBarCode.Substring(0, 7))
+                ' The lot is kept as scanned, leading zeros included, so "0001234" stays "0001234".
+                Me.CodeLot_txt.Text = varBarCode.Substring(0, 7)
             End If
         Else
 

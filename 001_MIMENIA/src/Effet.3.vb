@@ -290,13 +290,18 @@ Partial Module Effet
                 If IsNothing(LigneVente.Item("IDLigne", i).Value) OrElse LigneVente.Item("IDLigne", i).Value.ToString() = Nothing Then
 
                     '!---------------------NOUVELLE LIGNE ----------------------!
-                    CMD.CommandText = " INSERT INTO LIGNE_EFFET (EFFETID,num_effet ,num,id_article,reference,Designation,Quantite,Poids,Carton,prix_u,tva,ris,montant_ht,unite,CodeBarre," &
+                    ' The line's id is drawn from seq_LigneEffetId first and written with the line, so
+                    ' it is this line's id whoever else saves at the same time.
+                    CMD.CommandText = "SELECT NEXT VALUE FOR seq_LigneEffetId ;"
+                    ID_LIGNE_EFFET = CMD.ExecuteScalar
+                    CMD.CommandText = " INSERT INTO LIGNE_EFFET (ID,EFFETID,num_effet ,num,id_article,reference,Designation,Quantite,Poids,Carton,prix_u,tva,ris,montant_ht,unite,CodeBarre," &
                     "Palette,PMP,U_carton,cart_Palet,U_Poids,TTC,MONTANT_TVA,RIS_CHIFFRE,PREPARER,LOTID,LOTCODE,DATEPEREMP,U_Poids_net,
-                                                            Poids_net,NBR_UNITE,DATEALERT,stockTailleID) VALUES (@EFFETID,@num_effet ,@num,@id_article,@reference,@Designation,@Quantite,@Poids,@Carton,@prix_u,@tva,@ris,@montant_ht,@unite,@CodeBarre," &
+                                                            Poids_net,NBR_UNITE,DATEALERT,stockTailleID) VALUES (@ID,@EFFETID,@num_effet ,@num,@id_article,@reference,@Designation,@Quantite,@Poids,@Carton,@prix_u,@tva,@ris,@montant_ht,@unite,@CodeBarre," &
                     "@Palette,@PMP,@U_carton,@cart_Palet,@U_Poids,@TTC,@MONTANT_TVA,@RIS_CHIFFRE,@PREPARER,@LOTID,@LOTCODE,@DATEPEREMP,@U_Poids_net,
                                                             @Poids_net,@NBR_UNITE,@DATEALERT,@stockTailleID);"
 
                     CMD.Parameters.Clear()
+                    CMD.Parameters.AddWithValue("@ID", ID_LIGNE_EFFET)
                     CMD.Parameters.AddWithValue("@EFFETID", IDEFFET)
                     CMD.Parameters.AddWithValue("@num_effet", NUM_EFFET)
                     CMD.Parameters.AddWithValue("@num", LigneVente.Item("num", i).Value)
@@ -356,8 +361,6 @@ Partial Module Effet
                     CMD.ExecuteNonQuery()
 
 
-                    CMD.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_LigneEffetId' ;"
-                    ID_LIGNE_EFFET = CMD.ExecuteScalar
                     idsLignes(i) = ID_LIGNE_EFFET
 
                     'variable calcul
@@ -381,7 +384,7 @@ Partial Module Effet
                         stockTailleID = ""
                     End If
                     Dim LotID As String = If(IsNothing(LigneVente.Item("LOTID", i).Value), "", LigneVente.Item("LOTID", i).Value)
-                    Dim LIGNE_ID_ARTICLE As String = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> Nothing, LigneVente.Item("id_article", i).Value, DBNull.Value)
+                    Dim LIGNE_ID_ARTICLE As String = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> Nothing, LigneVente.Item("id_article", i).Value.ToString(), "")
 
                     'AUGMENTER LE PRIX ACHAT SI EFfet_type 'achat'
                     If Type_operation = "achat" AndAlso OPERSTOCKSENS <> 0 Then
@@ -525,8 +528,7 @@ Partial Module Effet
                     ' line's num. All matching rows are inserted, and none when nothing matches or
                     ' LigneConsommation is Nothing.
                     If Not IsNothing(LigneConsommation) Then
-                        CMD.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_LigneEffetId' ;"
-                        Dim ID_LIGNE_EFFET_CONSM = CMD.ExecuteScalar
+                        Dim ID_LIGNE_EFFET_CONSM = ID_LIGNE_EFFET
                         ''CONSOMMATION''
 
                         Dim ArticleCodeBarre As String = ""
@@ -576,7 +578,7 @@ Partial Module Effet
                         stockTailleID = ""
                     End If
                     Dim LotID As String = If(IsNothing(LigneVente.Item("LOTID", i).Value), "", LigneVente.Item("LOTID", i).Value)
-                    Dim LIGNE_ID_ARTICLE As String = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> Nothing, LigneVente.Item("id_article", i).Value, DBNull.Value)
+                    Dim LIGNE_ID_ARTICLE As String = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> Nothing, LigneVente.Item("id_article", i).Value.ToString(), "")
                     ' The stored line is undone here with the opposite sign. The re-apply step
                     ' further down then books the grid quantity with the normal sign. Example:
                     ' stored 5, grid 7, sense 1 moves stock by -5 and then +7, a net change of +2.
@@ -774,7 +776,7 @@ Partial Module Effet
                         stockTailleID = ""
                     End If
                     LotID = If(IsNothing(LigneVente.Item("LOTID", i).Value), "", LigneVente.Item("LOTID", i).Value)
-                    LIGNE_ID_ARTICLE = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> Nothing, LigneVente.Item("id_article", i).Value, DBNull.Value)
+                    LIGNE_ID_ARTICLE = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> Nothing, LigneVente.Item("id_article", i).Value.ToString(), "")
 
                     'AUGMENTER LE PRIX ACHAT SI EFfet_type 'achat'
                     If Type_operation = "achat" AndAlso OPERSTOCKSENS <> 0 Then
@@ -899,8 +901,7 @@ Partial Module Effet
                     'CONSOMMATION''
 
                     If Not IsNothing(LigneConsommation) Then
-                        CMD.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_LigneEffetId' ;"
-                        Dim ID_LIGNE_EFFET_CONSM = CMD.ExecuteScalar
+                        Dim ID_LIGNE_EFFET_CONSM = ID_LIGNE_EFFET
                         ''CONSOMMATION''
 
                         Dim ArticleCodeBarre As String = ""

@@ -7,8 +7,8 @@ Partial Public Class ComptoirPOSForm
     Private Sub Designation_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Designation_btn.Click
         If LigneArticles_Grid.RowCount > 0 Then
             Dim frm As New DesignationForm
-            ' A null description is shown as 0 in the editing dialog.
-            frm.Designation_txt.Text = If(IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value) = False, LigneArticles_Grid.CurrentRow.Cells("designation").Value, 0)
+            ' A null description is shown empty in the editing dialog.
+            frm.Designation_txt.Text = If(IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value) = False, LigneArticles_Grid.CurrentRow.Cells("designation").Value, "")
             frm.ShowDialog()
             If frm.valider = True Then
                 LigneArticles_Grid.CurrentRow.Cells("designation").Value = frm.Designation_txt.Text

@@ -162,6 +162,7 @@ Partial Public Class ComptoirPOSForm
                 Ajouter_Ligne()
             End If
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub ListeArticle_Grid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListeArticle_Grid.KeyDown
@@ -203,6 +204,7 @@ Partial Public Class ComptoirPOSForm
             End If
             ChargerBon(F.ArticleGridView.CurrentRow.Cells("ID").Value)
         End If
+        F.Dispose()
 
     End Sub
 

@@ -151,6 +151,20 @@ Public Class PosTests
         Assert.That(Scalaire("SELECT COUNT(*) FROM TIERS WHERE nom = 'Comptoir'"), [Is].EqualTo(1))
     End Sub
 
+    ''' <summary>An article whose barcode is empty in the base (NULL) is sold at the counter all the same.</summary>
+    <Test>
+    Public Sub Comptoir_article_sans_code_barres_ajoute_a_la_vente()
+        Dim a = NouvelArticle()
+        TestDb.Query("UPDATE STOCK SET BARCODE = NULL WHERE Libelle = @p0", a)
+        Dim f = Menu(Of ComptoirForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir"))
+        f.Designation_Radio.Checked = True
+        f.Recherche_txt.Text = a
+        Appeler(f, "Timer1_Tick", f, EventArgs.Empty)
+        Appeler(f, "ListeArticle_Grid_CellDoubleClick", f, New DataGridViewCellEventArgs(0, 0))
+        Clic(f.AddLigne_btn)
+        Assert.That(f.LigneArticles_Grid.RowCount, [Is].EqualTo(1))
+    End Sub
+
     <Test>
     Public Sub Caisse_tactile_favoris_attente_reprise_et_encaissement()
         Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()

@@ -165,6 +165,18 @@ Public Class PosTests
         Assert.That(f.LigneArticles_Grid.RowCount, [Is].EqualTo(1))
     End Sub
 
+    ''' <summary>The simplified counter's search by sale price lists the article at that price.</summary>
+    <Test>
+    Public Sub Comptoir_simplifie_recherche_par_prix()
+        Dim a = NouvelArticle()
+        TestDb.Query("UPDATE STOCK SET prix_vente = 1234 WHERE Libelle = @p0", a)
+        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir simplifié"))
+        f.Prix_Radio.Checked = True
+        f.Recherche_txt.Text = "1234"
+        Appeler(f, "Timer1_Tick", f, EventArgs.Empty)
+        Assert.That(f.ListeArticle_Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Libelle").Value), Has.Member(a))
+    End Sub
+
     <Test>
     Public Sub Caisse_tactile_favoris_attente_reprise_et_encaissement()
         Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()

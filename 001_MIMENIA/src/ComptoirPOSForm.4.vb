@@ -40,11 +40,11 @@ Partial Public Class ComptoirPOSForm
                 ' Provisional values. CalculeTotale recomputes montant_ht and benefice for every
                 ' row from prix_u, Ris, quantite and PMP.
                 Dim ht As Double = SousTo.Value
-                Dim ben As Double = ht - (dtArticle(0)("Prix_achat_moyen") * Qte_Input.Value)
+                Dim ben As Double = ht - (If(Not IsDBNull(dtArticle(0)("Prix_achat_moyen")), dtArticle(0)("Prix_achat_moyen"), 0) * Qte_Input.Value)
                 ' In barcode mode, scanning an article already on the ticket adds to that row's
                 ' quantity instead of adding a new row. Articles with barcode "XXX" and rows
                 ' marked preparer always get their own row.
-                If CodeBarre_Radio.Checked And dtArticle(0)("BARCODE") <> "XXX" Then
+                If CodeBarre_Radio.Checked AndAlso If(Not IsDBNull(dtArticle(0)("BARCODE")), dtArticle(0)("BARCODE"), "") <> "XXX" Then
                     For Each ligne In LigneArticles_Grid.Rows
                         ' preparer can be Nothing or DBNull on new rows. It is forced to False so
                         ' the comparison below has a boolean.
@@ -55,6 +55,7 @@ Partial Public Class ComptoirPOSForm
                         End If
                         If (ligne.Cells("id_article").value = ID_txt.Text) And (ligne.Cells("preparer").value = False) Then
                             ligne.Cells("quantite").Value += Qte_Input.Value
+                            ligne.Cells("Poids").Value = ligne.Cells("U_Poids").Value * ligne.Cells("quantite").Value
                             ID_txt.Text = ""
                             Recherche_txt.Text = ""
                             Qte_Input.Value = 0

@@ -60,7 +60,7 @@ Partial Public Class POSForm
 
                 ' Articles whose barcode is "XXX" always get a new row and are never merged into
                 ' an existing one.
-                If referenceArticle(0).Item("BARCODE") <> "XXX" Then
+                If If(Not IsDBNull(referenceArticle(0).Item("BARCODE")), referenceArticle(0).Item("BARCODE"), "") <> "XXX" Then
                     For Each r In LigneArticles_Grid.Rows
                         ' A line is merged only when both the article ID and the unit price match,
                         ' so the same article at a different price gets its own row.

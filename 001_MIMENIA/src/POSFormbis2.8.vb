@@ -111,7 +111,7 @@ Partial Public Class POSFormbis2
             End If
             If Not (QTE > 0 Or QTE = -1) Then Exit Sub
             Dim ligne As DataGridViewRow = Nothing
-            If dt(0)("BARCODE") <> "XXX" Then
+            If If(Not IsDBNull(dt(0)("BARCODE")), dt(0)("BARCODE"), "") <> "XXX" Then
                 ligne = LigneArticles_Grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) r.Cells("id_article").Value = dt(0)("ID") And r.Cells("prix_u").Value = PRICE And r.Cells("stockTailleID").Value & "" = TailleID)
             End If
             If ligne IsNot Nothing Then

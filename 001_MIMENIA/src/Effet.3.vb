@@ -571,14 +571,14 @@ Partial Module Effet
                     Else
                         NBR_UNITE = 0
                     End If
-                    Dim stockTailleID As String
-                    If LigneVente.Columns.Contains("stockTailleID") Then
-                        stockTailleID = If(IsNothing(LigneVente.Item("stockTailleID", i).Value), "", LigneVente.Item("stockTailleID", i).Value)
-                    Else
-                        stockTailleID = ""
-                    End If
-                    Dim LotID As String = If(IsNothing(LigneVente.Item("LOTID", i).Value), "", LigneVente.Item("LOTID", i).Value)
-                    Dim LIGNE_ID_ARTICLE As String = If(Not IsDBNull(LigneVente.Item("id_article", i).Value) AndAlso LigneVente.Item("id_article", i).Value.ToString() <> Nothing, LigneVente.Item("id_article", i).Value.ToString(), "")
+                    ' The reversal uses the size, lot and article stored on the line, as the grid
+                    ' may hold new ones; the re-apply step further down books the grid's.
+                    CMD.CommandText = "SELECT stockTailleID FROM LIGNE_EFFET WHERE ID = @ID ;"
+                    Dim stockTailleID As String = Convert.ToString(CMD.ExecuteScalar)
+                    CMD.CommandText = "SELECT LOTID FROM LIGNE_EFFET WHERE ID = @ID ;"
+                    Dim LotID As String = Convert.ToString(CMD.ExecuteScalar)
+                    CMD.CommandText = "SELECT id_article FROM LIGNE_EFFET WHERE ID = @ID ;"
+                    Dim LIGNE_ID_ARTICLE As String = Convert.ToString(CMD.ExecuteScalar)
                     ' The stored line is undone here with the opposite sign. The re-apply step
                     ' further down then books the grid quantity with the normal sign. Example:
                     ' stored 5, grid 7, sense 1 moves stock by -5 and then +7, a net change of +2.

@@ -29,13 +29,18 @@ Module Tiers
         CMD.Connection = Principale.con
         CMD.Transaction = transaction
         Try
-            CMD.CommandText = "insert into TIERS (TypeTiers, codeAnalytique, codeCompta, nom, adresse, " &
+            ' The new id is drawn from the sequence seq_TiersId before the insert, so it is this
+            ' row's own whatever other sessions insert meanwhile.
+            CMD.CommandText = "SELECT NEXT VALUE FOR seq_TiersId ;"
+            Dim X = CMD.ExecuteScalar()
+            CMD.CommandText = "insert into TIERS (ID, TypeTiers, codeAnalytique, codeCompta, nom, adresse, " &
                                  "code_postal,pays, ville, mobile, telephone, fax, email, site_web, nom_contact, " &
                                  "observation,adresseLivraison, Solde, SoldeInitiale, rc, nif, ai, ComptBan, " & vbCrLf &
                                  "                                 RIB, Nis,remise_globale,odoo_id,updated_date) " &
-                                 " Values ( @TypeTiers, @codeAnalytique, @codeCompta, @nom, @adresse, @code_postal,@pays, @ville, @mobile, @telephone, @fax, " &
+                                 " Values ( @ID, @TypeTiers, @codeAnalytique, @codeCompta, @nom, @adresse, @code_postal,@pays, @ville, @mobile, @telephone, @fax, " &
                                  "@email, @site_web, @nom_contact, @observation,@adresseLivraison, @Solde, @SoldeInitiale, @rc, " & vbCrLf &
                                  "@nif, @ai, @ComptBan, @RIB, @Nis,@remise_globale,@odoo_id,@updated_date);"
+            CMD.Parameters.AddWithValue("@ID", X)
             CMD.Parameters.AddWithValue("@TypeTiers", TypeTiers)
             CMD.Parameters.AddWithValue("@codeAnalytique", codeAnalytique)
             CMD.Parameters.AddWithValue("@codeCompta", codeCompta)
@@ -68,10 +73,6 @@ Module Tiers
             ' passed as it stands and SQL Server converts it.
             CMD.Parameters.AddWithValue("@updated_date", If(updated_date = "", Now, updated_date))
             CMD.ExecuteNonQuery()
-            ' The new id is taken as the current value of the sequence seq_TiersId. It is read
-            ' inside the same transaction, after the insert.
-            CMD.CommandText = "SELECT current_value FROM sys.sequences WHERE name = 'seq_TiersId' ;"
-            Dim X = CMD.ExecuteScalar()
 
             transaction.Commit()
             Return CInt(X)

@@ -146,6 +146,42 @@ Public Class DocumentsTests
     End Sub
 
     <Test>
+    Public Sub Changer_la_taille_d_une_ligne_enregistree_rend_la_quantite_a_l_ancienne()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), t1 = TestDb.Unique("T"), t2 = TestDb.Unique("T")
+        TestDb.Query("UPDATE STOCK SET manageTaille = 1 WHERE Libelle = @p0", a)
+        For Each t In {t1, t2}
+            Taille.Creer(t)
+            TestDb.Query("INSERT INTO STOCK_TAILLE (PRODID, TAILLEID, QTE) SELECT S.ID, T.ID, 10 FROM STOCK AS S, TAILLE AS T WHERE S.Libelle = @p0 AND T.TAILLE = @p1", a, t)
+        Next
+        Dim choisirTaille = Sub(d As Form, t As String) Dialogues(Sub() CType(d, AjoutArticleEffetVente).SelectTaille_btn.PerformClick(), Sub(s) Choisir(s, t))
+        Dim f = Menu(Of FormEffet)("NouveauBonDeLivraisonToolStripMenuItem_Click")
+        Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, client))
+        Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
+                  Sub(d)
+                      Dim l = CType(d, AjoutArticleEffetVente)
+                      l.Rechercher_txt.Text = a
+                      Appeler(l, "Timer1_Tick", l, EventArgs.Empty)
+                      l.StockDataGridViewX.CurrentCell = l.StockDataGridViewX.Rows(0).Cells("libelle")
+                      Appeler(l, "StockDataGridViewX_CellDoubleClick", l, New DataGridViewCellEventArgs(0, 0))
+                      choisirTaille(d, t1)
+                      l.Quantite_dbl.Value = 2
+                      l.Ajouter_btn.PerformClick()
+                  End Sub)
+        Dialogues(Sub() f.Enregistrer_btn.PerformClick())
+        Dim qte = Function() {t1, t2}.Select(Function(t) Scalaire("SELECT S.QTE FROM STOCK_TAILLE S INNER JOIN TAILLE T ON S.TAILLEID = T.ID WHERE T.TAILLE = @p0", t))
+        Assert.That(qte(), [Is].EqualTo({8, 10}))
+
+        Selectionner(f, 0)
+        Dialogues(Sub() f.ModifierLigne_btn.PerformClick(),
+                  Sub(d)
+                      choisirTaille(d, t2)
+                      CType(d, AjoutArticleEffetVente).Ajouter_btn.PerformClick()
+                  End Sub)
+        Assert.That(Erreurs(Dialogues(Sub() f.Enregistrer_btn.PerformClick())), [Is].Empty)
+        Assert.That(qte(), [Is].EqualTo({10, 8}))
+    End Sub
+
+    <Test>
     Public Sub Etat_du_client_montre_la_piece_et_son_reglement()
         Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
         Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)

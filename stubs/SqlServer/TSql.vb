@@ -294,6 +294,12 @@ Public Class TSql
                 R.Add(New Tok(TK.Word, "sys_indexes"))
                 i += 3 : Continue While
             End If
+            ' sys.fulltext_indexes (object_id) from information_schema
+            If t.IsW("SYS") AndAlso nx IsNot Nothing AndAlso nx.Kind = TK.Dot AndAlso i + 2 < L.Count AndAlso L(i + 2).IsW("FULLTEXT_INDEXES") Then
+                R.Add(New Tok(TK.Group, "", Txt("SELECT DISTINCT 1 AS object_id FROM information_schema.STATISTICS WHERE TABLE_SCHEMA = DATABASE() AND INDEX_TYPE = 'FULLTEXT'")))
+                R.Add(New Tok(TK.Word, "sys_fulltext_indexes"))
+                i += 3 : Continue While
+            End If
             ' INFORMATION_SCHEMA.x holds the current database only, as in SQL Server
             If t.IsW("INFORMATION_SCHEMA") AndAlso nx IsNot Nothing AndAlso nx.Kind = TK.Dot AndAlso i + 2 < L.Count AndAlso L(i + 2).IsName() AndAlso
                     (i + 3 >= L.Count OrElse L(i + 3).Kind <> TK.Dot) Then

@@ -70,8 +70,8 @@ Public Class DatabaseTests
 
     ''' <summary>
     ''' On the final schema every check of the upgrade finds its object and nothing changes; only
-    ''' the two steps SQL Server also refuses on an upgraded base are shown (full-text index already
-    ''' made, index already dropped), then the import window opens.
+    ''' the step SQL Server also refuses on an upgraded base is shown (index already dropped), then
+    ''' the import window opens.
     ''' </summary>
     <Test>
     Public Sub BDD_MAJ_trouve_le_schema_final_en_place()
@@ -80,10 +80,9 @@ Public Class DatabaseTests
                          Scalaire("SELECT COUNT(*) FROM PARAMETRES") & "/" & Scalaire("SELECT COUNT(*) FROM FAVORIS")
         Dim avant = schema()
         Dim vus = Dialogues(Sub() Clic(P, "BDDMAJToolStripMenuItem_Click"))
-        Assert.That(vus.Count, [Is].EqualTo(3), String.Join(vbLf, vus))
-        Assert.That(vus(0), Does.Contain("full-text index"))
-        Assert.That(vus(1), Does.Contain("UniqueIDART_INVENTAIRE"))
-        Assert.That(vus(2), [Is].EqualTo("ImportOldBDDForm"))
+        Assert.That(vus.Count, [Is].EqualTo(2), String.Join(vbLf, vus))
+        Assert.That(vus(0), Does.Contain("UniqueIDART_INVENTAIRE"))
+        Assert.That(vus(1), [Is].EqualTo("ImportOldBDDForm"))
         Assert.That(schema(), [Is].EqualTo(avant))
     End Sub
 

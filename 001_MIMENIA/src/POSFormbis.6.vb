@@ -117,10 +117,13 @@ Partial Public Class POSFormbis
                         If NBR = Parametre.GetByDESIGPAR("DRAWER_SERIAL_PORT")(0).Item("VALPAR_STRING") Then
                             Dim prt As New SerialPort
                             prt.PortName = NBR
-                            prt.Open()
-                            prt.Write("o")
-                            prt.Close()
-                            prt.Dispose()
+                            Try
+                                prt.Open()
+                                prt.Write("o")
+                            Finally
+                                prt.Close()
+                                prt.Dispose()
+                            End Try
                         Else
                         End If
                     Next

@@ -61,6 +61,7 @@ Partial Public Class POSFormbis2
                             If Not (Ds_tmp(0).Item("PRIMAGE") Is Nothing) Then
                                 Using mstream As New System.IO.MemoryStream(Ds_tmp(0).Item("PRIMAGE"), 0, Ds_tmp(0).Item("PRIMAGE").Length)
                                     mstream.Write(Ds_tmp(0).Item("PRIMAGE"), 0, Ds_tmp(0).Item("PRIMAGE").Length)
+                                    mstream.Position = 0
                                     Using srcImg As Image = System.Drawing.Image.FromStream(mstream, True)
                                         Img = New Bitmap(srcImg)
                                     End Using

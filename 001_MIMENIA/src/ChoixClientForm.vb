@@ -68,6 +68,6 @@ Public Class ChoixClientForm
     End Sub
 
     Private Sub TiersDataGridViewX_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TiersDataGridViewX.CellDoubleClick
-        Select_btn_Click(sender, e)
+        If e.RowIndex >= 0 Then Select_btn_Click(sender, e)
     End Sub
 End Class

@@ -96,18 +96,20 @@ Partial Public Class POSFormbis2
                 frm.Article_lbl.Text = dt(0)("libelle")
                 frm.Prix_Input_dbl.Value = PRICE
                 frm.ShowDialog()
-                If Not frm.Valide Then Exit Sub
+                If Not frm.Valide Then frm.Dispose() : Exit Sub
                 QTE = frm.Poids_dbl.Value
+                frm.Dispose()
             End If
             Dim TailleID As String = "", TailleLibelle As String = ""
             If CBool(dt(0)("manageTaille")) Then
                 Dim frm As New SelectTailleForm
                 frm.PRODID = dt(0)("ID")
                 frm.ShowDialog()
-                If Not frm.valide Then Exit Sub
+                If Not frm.valide Then frm.Dispose() : Exit Sub
                 QTE = 1
                 TailleID = frm.TailleID
                 TailleLibelle = " ( " & frm.TailleLibelle & " )"
+                frm.Dispose()
             End If
             If Not (QTE > 0 Or QTE = -1) Then Exit Sub
             Dim ligne As DataGridViewRow = Nothing

@@ -46,11 +46,13 @@ Partial Public Class POSForm
                 gw.Prix_Input_dbl.Value = PRICE
                 gw.ShowDialog()
                 If gw.Valide = False Then
+                    gw.Dispose()
                     Exit Sub
                 Else
                     ' For articles sold in Kg or gr, the typed quantity is replaced by the weight
                     ' from the dialog; cancelling it adds nothing.
                     QTE = gw.Poids_dbl.Value
+                    gw.Dispose()
                 End If
             End If
 

@@ -113,6 +113,15 @@ Public Class PosTests
         Return caisse
     End Function
 
+    ''' <summary>Closes f, answering its closing question (MsgBoxForm) with Annuler.</summary>
+    Private Shared Sub FermerEtAnnuler(ByVal f As Form)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of MsgBoxForm).FirstOrDefault(Function(m) m.Visible)?.Button_Abort.PerformClick()
+        t.Start()
+        f.Close()
+        t.Dispose()
+    End Sub
+
     <Test>
     Public Sub Comptoir_recherche_liste_attente_reprise_et_encaissement()
         Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()
@@ -221,6 +230,15 @@ Public Class PosTests
         Assert.That(s(0)("state"), [Is].EqualTo("closed"))
         Assert.That(s(0)("end_amount"), [Is].EqualTo(430))
         Assert.That(s(0)("compte_amount"), [Is].EqualTo(430))
+    End Sub
+
+    ''' <summary>Annuler at the closing question keeps the touch POS open and its cash session locked.</summary>
+    <Test>
+    Public Sub Fermeture_annulee_garde_la_session_verrouillee()
+        Dim f = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", Suite(NouvelleCaisse(), 0, "Admin"))
+        FermerEtAnnuler(f)
+        Assert.That(f.Visible, [Is].True)
+        Assert.That(Scalaire("SELECT state FROM POS_SESSION WHERE ID = @p0", f.pos_session_id), [Is].EqualTo("locked"))
     End Sub
 
     ''' <summary>

@@ -69,17 +69,20 @@ Public Class DatabaseTests
     End Sub
 
     ''' <summary>
-    ''' On the final schema every check of the upgrade finds its object and nothing changes; only
-    ''' the step SQL Server also refuses on an upgraded base is shown (index already dropped), then
-    ''' the import window opens.
+    ''' On the final schema every check of the upgrade finds its object and nothing changes, also with
+    ''' a Matricule longer than 250 in its column widened to 500; only the step SQL Server also
+    ''' refuses on an upgraded base is shown (index already dropped), then the import window opens.
     ''' </summary>
     <Test>
     Public Sub BDD_MAJ_trouve_le_schema_final_en_place()
         Const sql = "SELECT TABLE_NAME, COLUMN_NAME, DATA_TYPE, CHARACTER_MAXIMUM_LENGTH, IS_NULLABLE, COLUMN_DEFAULT FROM INFORMATION_SCHEMA.COLUMNS ORDER BY TABLE_NAME, COLUMN_NAME"
         Dim schema = Function() String.Join(vbLf, TestDb.Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))) &
                          Scalaire("SELECT COUNT(*) FROM PARAMETRES") & "/" & Scalaire("SELECT COUNT(*) FROM FAVORIS")
+        Dim num = TestDb.Unique("Vehicule")
+        TestDb.Query("INSERT INTO EFFET (type_effet, num_effet, Matricule) VALUES ('fiche de reception vehicule', @p0, @p1)", num, New String("M"c, 300))
         Dim avant = schema()
         Dim vus = Dialogues(Sub() Clic(P, "BDDMAJToolStripMenuItem_Click"))
+        TestDb.Query("DELETE FROM EFFET WHERE num_effet = @p0", num)
         Assert.That(vus.Count, [Is].EqualTo(2), String.Join(vbLf, vus))
         Assert.That(vus(0), Does.Contain("UniqueIDART_INVENTAIRE"))
         Assert.That(vus(1), [Is].EqualTo("ImportOldBDDForm"))

@@ -55,7 +55,7 @@ Partial Public Class ProduitForm
         report.Load(Application.StartupPath + "\Etat\etiquette.frx")
         Dim ds As New DataSet
         Dim Disp As New DataTable
-        Disp = Article.GetArticleByID(IDTextBoxX.Text)
+        Disp = Article.GetArticleByID(CInt(Val(IDTextBoxX.Text)))
         Disp.TableName = "Stock"
         ds.Tables.Add(Disp)
         report.RegisterData(ds)

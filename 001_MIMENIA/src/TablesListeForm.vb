@@ -6,7 +6,9 @@ Public Class TablesListeForm
         Me.TiersGridView.Columns.Clear()
         Me.TiersGridControl.DataSource = TableModule.GetList
         ' Edit and delete still read the hidden ID from the focused row.
-        Me.TiersGridView.Columns("ID").Visible = False
+        If Me.TiersGridView.Columns("ID") IsNot Nothing Then
+            Me.TiersGridView.Columns("ID").Visible = False
+        End If
     End Sub
 
 

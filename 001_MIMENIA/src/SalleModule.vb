@@ -39,8 +39,8 @@ Module SalleModule
             Catch ex1 As Exception
 
 
-                MsgBox("Rollback Exception Type: {0} " + ex1.GetType().ToString())
-                MsgBox("  Message: {0}" + ex1.Message)
+                MsgBox(String.Format("Rollback Exception Type: {0} ", ex1.GetType().ToString()))
+                MsgBox(String.Format("  Message: {0}", ex1.Message))
 
                 Return -1
             End Try

@@ -85,8 +85,8 @@ Module Tiers
                 ' This catch block will handle any errors that may have occurred
                 ' on the server that would cause the rollback to fail, such as
                 ' a closed connection.
-                MsgBox("Rollback Exception Type: {0} " & ex2.GetType.ToString())
-                MsgBox("  Message: {0}" & ex2.Message)
+                MsgBox(String.Format("Rollback Exception Type: {0} ", ex2.GetType.ToString()))
+                MsgBox(String.Format("  Message: {0}", ex2.Message))
                 ' Whether or not the rollback succeeds, the caller receives -1.
                 Return -1
             End Try

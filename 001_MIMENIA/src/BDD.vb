@@ -144,8 +144,8 @@ Module BDD
             Try
                 tran.Rollback()
             Catch ex2 As Exception
-                MsgBox("Rollback Exception Type: {0} " + ex2.GetType().ToString())
-                MsgBox("  Message: {0}" + ex2.Message)
+                MsgBox(String.Format("Rollback Exception Type: {0} ", ex2.GetType().ToString()))
+                MsgBox(String.Format("  Message: {0}", ex2.Message))
                 Return False
             End Try
             Return False

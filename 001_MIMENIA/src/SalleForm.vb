@@ -14,6 +14,7 @@ Public Class SalleForm
             ' list form sets 1 for an existing room.
             If Tag = 0 Then 'creation
                 Dim ID As Integer = SalleModule.Creer(CType(LibelleTextBoxX, TextBoxX).Text)
+                If ID = -1 Then Exit Sub
                 ' The hidden ID_Txt holds the key that Modifier uses.
                 ID_Txt.Text = ID
                 ' Later saves then update this new room instead of inserting another.

@@ -11,7 +11,7 @@ Public Class TypeForm
             ElseIf Me.Tag = 1 Then
                 ' The hidden Old_taille_txt holds the id of the type being renamed.
                 If TypeCharges.Modifer(Old_taille_txt.Text, LibelleTextBoxX.Text) = True Then
-                    Me.Close()
+                    Me.DialogResult = DialogResult.OK
                 End If
             End If
         Catch ex As Exception

@@ -14,19 +14,21 @@ Public Class SalleListeForm
     End Sub
 
     Private Sub Nouveau_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nouveau_btn.Click
-        Dim frm As New SalleForm
-        frm.ShowDialog()
+        Using frm As New SalleForm
+            frm.ShowDialog()
+        End Using
         Actualiser()
     End Sub
 
     Private Sub Edit_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_btn.Click
         ' An empty list has no focused row to read an ID from.
         If TiersGridView.RowCount > 0 Then
-            Dim frm As New SalleForm
-            ' Tag 1 makes SalleForm save as a modification.
-            frm.Tag = 1
-            LoadForm(frm, SalleModule.GetByID(TiersGridView.GetFocusedRowCellValue("ID")))
-            frm.ShowDialog()
+            Using frm As New SalleForm
+                ' Tag 1 makes SalleForm save as a modification.
+                frm.Tag = 1
+                LoadForm(frm, SalleModule.GetByID(TiersGridView.GetFocusedRowCellValue("ID")))
+                frm.ShowDialog()
+            End Using
             Actualiser()
         End If
     End Sub

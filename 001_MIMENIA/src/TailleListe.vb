@@ -32,9 +32,9 @@ Public Class TailleListe
             InterfaceModule.LoadForm(frmT, tbl)
             ' Keeps the size value the row was loaded under.
             frmT.Old_taille_txt.Text = Tailles_DataGridViewX.CurrentRow.Cells("TAILLE").Value
-            frmT.ShowDialog()
+            Dim resultat As DialogResult = frmT.ShowDialog()
             Actualiser()
-            MsgBox(My.Settings.OperationReussie)
+            If resultat = DialogResult.OK Then MsgBox(My.Settings.OperationReussie)
         End If
     End Sub
     '=========================================================================================================================================================================================

@@ -18,7 +18,7 @@ Public Class TailleForm
             ElseIf Me.Tag = 1 Then
                 ' The hidden Old_taille_txt must already hold the current size name.
                 If (Taille.Modifer(Me.Old_taille_txt.Text, Me.LibelleTextBoxX.Text)) Then
-                    Me.Close()
+                    Me.DialogResult = DialogResult.OK
                 End If
             End If
         Catch ex As Exception

@@ -111,6 +111,25 @@ Public Class PrintingTests
         Assert.That(Ligne(texte, a & " "), Does.Contain("| 100"))
     End Sub
 
+    ''' <summary>A new product's label designed and printed before it is saved: the card stays open with what was typed.</summary>
+    <Test>
+    Public Sub Fiche_article_nouvelle_reste_ouverte_apres_son_etiquette()
+        Dim nom = TestDb.Unique("Art")
+        Dim resultat As DialogResult
+        Dialogues(Sub() P.AddArticleside_btn_Click(P, EventArgs.Empty),
+                  Sub(d)
+                      Dim pf = CType(d, ProduitForm)
+                      pf.LibelleTextBoxX.Text = nom
+                      For Each b As Button In {pf.DesignBarcode_btn, pf.PrintBarcode_btn}
+                          Apercu(Sub() b.PerformClick())
+                      Next
+                      resultat = pf.DialogResult
+                      Clic(pf, "Enregistrer_btn_Click")
+                  End Sub)
+        Assert.That(resultat, [Is].EqualTo(DialogResult.None))
+        Assert.That(Scalaire("SELECT COUNT(*) FROM STOCK WHERE Libelle = @p0", nom), [Is].EqualTo(1))
+    End Sub
+
     <Test>
     Public Sub Mouvements_de_stock_imprime_les_lignes_de_la_liste()
         Dim a = NouvelArticle()

@@ -364,4 +364,25 @@ Public Class PosTests
                   End Sub)
         Assert.That(Scalaire("SELECT SALLEID FROM RESTO_TABLE WHERE Libelle = @p0", table), [Is].EqualTo(idSalle))
     End Sub
+
+    ''' <summary>In the room picker, Down pressed with the list focused moves to the next room, not two rooms down.</summary>
+    <Test>
+    Public Sub Selecteur_fleche_bas_dans_la_liste_descend_d_une_ligne()
+        For i = 1 To 3
+            TestDb.Query("INSERT INTO RESTO_SALLE (Libelle) VALUES (@p0)", TestDb.Unique("Salle"))
+        Next
+        Dim ligne As Integer
+        Using t As New TableForm
+            Dialogues(Sub() Clic(t.SelectCompte_txt),
+                      Sub(d)
+                          Dim g = CType(d, SelecteurForm).TableGridView
+                          g.Focus()
+                          g.CurrentCell = g.Rows(0).Cells(1)
+                          SendKeys.SendWait("{DOWN}")
+                          Application.DoEvents()
+                          ligne = g.CurrentRow.Index
+                      End Sub)
+        End Using
+        Assert.That(ligne, [Is].EqualTo(1))
+    End Sub
 End Class

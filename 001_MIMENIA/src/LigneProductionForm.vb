@@ -77,8 +77,10 @@ Public Class LigneProductionForm
 
         If sf.ReturnedFirstField <> String.Empty Then
             ' Setting the ID raises TextChanged, which fills in the product label. A cancelled
-            ' selector leaves the current product in place.
+            ' selector leaves the current product in place. Lots are listed per product, so the
+            ' chosen lot is cleared.
             PRODID_txt.Text = sf.ReturnedFirstField
+            ClearLot_btn_Click(sender, e)
         End If
 
     End Sub

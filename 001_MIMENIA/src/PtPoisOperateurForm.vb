@@ -134,6 +134,8 @@ Public Class PtPoisOperateurForm
                 produit_txt.Text = data_table(0)("libelle")
                 QteUnite_dbl.Text = data_table(0)("carton")
                 Barcode_txt.Text = data_table(0)("BARCODE")
+                ' Lots are listed per product, so the chosen lot is cleared.
+                LOTID_txt.Text = ""
 
             End If
         End If

@@ -209,6 +209,29 @@ Public Class StockTests
         Assert.That(TestDb.Query("SELECT Qt_Stock FROM STOCK WHERE ID=@p0", id).Rows(0)(0), [Is].EqualTo(13))
     End Sub
 
+    ''' <summary>A size picked for one product is dropped when another product is picked: the count goes to that product.</summary>
+    <Test>
+    Public Sub Inventaire_la_taille_ne_passe_pas_a_un_autre_produit()
+        Dim idT = NouvelArticle(TestDb.Unique("InvT"), 0), id = NouvelArticle(TestDb.Unique("InvP"), 10), t = TestDb.Unique("T")
+        TestDb.Query("UPDATE STOCK SET manageTaille=1 WHERE ID=@p0", idT)
+        Taille.Creer(t)
+        Taille.CreerStockTaille(TestDb.Query("SELECT ID FROM TAILLE WHERE TAILLE=@p0", t).Rows(0)("ID").ToString, idT, 5)
+        Dim entete As New InventaireEnteteForm
+        Dialogues(Sub() Clic(entete, "AjouterLigne_btn_Click"),
+                  Sub(f)
+                      Dim inv = CType(f, InventaireForm)
+                      Clic(inv, "SelectTypeDepence_btn_Click")
+                      Clic(inv, "SimpleButton1_Click_1")
+                      Clic(inv, "SelectTypeDepence_btn_Click")
+                      inv.Qte_Stock_new_db.Value = 7
+                      Clic(inv, "Enregistrer_btn_Click")
+                  End Sub,
+                  Prendre("ID", idT), Prendre("TAILLE", t), Prendre("ID", id))
+        Dialogues(Sub() Clic(entete, "Enregistrer_btn_Click"))
+        Assert.That(TestDb.Query("SELECT QTE FROM STOCK_TAILLE WHERE PRODID=@p0", idT).Rows(0)(0), [Is].EqualTo(5))
+        Assert.That(TestDb.Query("SELECT Qt_Stock FROM STOCK WHERE ID=@p0", id).Rows(0)(0), [Is].EqualTo(7))
+    End Sub
+
     ''' <summary>Purchases and sales of the period per product, returns counted against them.</summary>
     <Test>
     Public Sub Mouvements_de_stock_par_produit_sur_la_periode()

@@ -83,7 +83,7 @@ Partial Public Class POSFormbis
                 If (QTE > 0) Or (QTE = -1) Then 'on autorise la vente si la quantité est -1   (cas des produits concours)
 
                     'Vérifier si l'article existe déja
-                    If dt(0)("BARCODE") <> "XXX" Then
+                    If If(Not IsDBNull(dt(0)("BARCODE")), dt(0)("BARCODE"), "") <> "XXX" Then
 
                         ' Only reached when BARCODE is not "XXX"; articles with that barcode never
                         ' merge and always get a new line.

@@ -291,7 +291,7 @@ Partial Public Class POSFormbis
         If LigneArticles_Grid.RowCount = 0 Then Exit Sub
 
         Dim Form As New DesignationForm
-        Form.Designation_txt.Text = CStr(If(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, 0))
+        Form.Designation_txt.Text = CStr(If(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, ""))
         Form.ShowDialog()
         If Form.valider Then
             LigneArticles_Grid.CurrentRow.Cells("designation").Value = Form.Designation_txt.Text

@@ -262,8 +262,8 @@ Partial Public Class POSFormbis2
     Private Sub Designation_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Designation_btn.Click
         If LigneArticles_Grid.RowCount > 0 Then
             Dim Design As New DesignationForm
-            ' A DBNull description is shown as 0.
-            Design.Designation_txt.Text = If(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, 0)
+            ' A DBNull description is shown empty.
+            Design.Designation_txt.Text = If(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, "")
             Design.ShowDialog()
 
             If Design.valider Then

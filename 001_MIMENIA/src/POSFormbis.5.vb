@@ -356,6 +356,7 @@ Partial Public Class POSFormbis
                 Ajouter_Ligne(Qte_Input.Value, Prix_Input.Value, ComptoirListPro.ArticleGridView.Rows(ComptoirListPro.ArticleGridView.CurrentRow.Index).Cells("ID").Value)
             End If
         End If
+        ComptoirListPro.Dispose()
 
     End Sub
     Private Sub MettreAttente_btn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MettreAttente_btn.Click
@@ -383,6 +384,7 @@ Partial Public Class POSFormbis
             End If
             ChargerBon(form.ArticleGridView.CurrentRow.Cells("ID").Value)
         End If
+        form.Dispose()
     End Sub
     Private Sub id_tiers_lbl_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles id_tiers_lbl.TextChanged
         ' A non-numeric id, or an id with no client row, leaves the name and balance unchanged.

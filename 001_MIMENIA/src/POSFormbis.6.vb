@@ -400,6 +400,7 @@ Partial Public Class POSFormbis
 
             End If
         End If
+        comptoirlist.Dispose()
 
     End Sub
 

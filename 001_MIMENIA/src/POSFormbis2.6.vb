@@ -333,6 +333,7 @@ Partial Public Class POSFormbis2
             End If
 
         End If
+        liste_product.Dispose()
 
     End Sub
     Private Sub MettreAttente_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MettreAttente_btn.Click
@@ -353,6 +354,7 @@ Partial Public Class POSFormbis2
         If BonAttente.sELECTIONNER Then
             ChargerBon(BonAttente.ArticleGridView.CurrentRow.Cells.Item("ID").Value)
         End If
+        BonAttente.Dispose()
 
     End Sub
     ''' <summary>

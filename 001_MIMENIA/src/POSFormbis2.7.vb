@@ -356,6 +356,7 @@ Partial Public Class POSFormbis2
 
             End If
         End If
+        cpt.Dispose()
 
 
     End Sub

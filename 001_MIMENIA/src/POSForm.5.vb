@@ -312,6 +312,7 @@ Partial Public Class POSForm
             Dim r As DataGridViewRow = f.ArticleGridView.CurrentRow
             Ajouter_Ligne(1, r.Cells(If(ModePrix_btn.Tag = "Gros", "Prix 3", If(ModePrix_btn.Tag = "Demi-gros", "Prix 2", "Prix 1"))).Value, r.Cells("ID").Value)
         End If
+        f.Dispose()
     End Sub
 
     ''' <summary>

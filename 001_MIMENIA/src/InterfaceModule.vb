@@ -30,7 +30,10 @@ Module InterfaceModule
                         If IsNothing(TableT(0).Item(Ctr.Tag.ToString)) = False AndAlso IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False Then
                             Using MS As MemoryStream = New MemoryStream(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
                                 MS.Write(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
-                                Pic.Image = Image.FromStream(MS, True)
+                                MS.Position = 0
+                                Using streamImage As Image = Image.FromStream(MS, True)
+                                    Pic.Image = New Bitmap(streamImage)
+                                End Using
                             End Using
                         End If
                     End If
@@ -100,7 +103,10 @@ Module InterfaceModule
                         If TableT(0).Item(Ctr.Tag.ToString) IsNot Nothing Then
                             Using MS As MemoryStream = New MemoryStream(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
                                 MS.Write(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
-                                Pic.Image = Image.FromStream(MS, True)
+                                MS.Position = 0
+                                Using streamImage As Image = Image.FromStream(MS, True)
+                                    Pic.Image = New Bitmap(streamImage)
+                                End Using
                             End Using
                         End If
                     End If

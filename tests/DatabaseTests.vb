@@ -36,10 +36,9 @@ Public Class DatabaseTests
         Dim png As New IO.MemoryStream
         b.Save(png, Imaging.ImageFormat.Png)
         Assert.That(Article.Creer("", "", nom, 0, 0, "", 0, 0, 10, 0, 0, 0, 0, 0, 4, 0, 0, 0, "", "", "", "", "", "Article", "", 0, False, 1, "", 0, False, 0, False, 0, b), [Is].True)
-        ' Article.Creer stores the stream's whole buffer (the PNG, then unused zeros).
+        ' Article.Creer stores the PNG's bytes and nothing after them.
         Dim lu As Byte() = Scalaire("SELECT PRIMAGE FROM STOCK WHERE libelle = @p0", nom)
-        Assert.That(lu.Take(png.Length), [Is].EqualTo(png.ToArray))
-        Assert.That(lu.Skip(png.Length), Has.All.EqualTo(0))
+        Assert.That(lu, [Is].EqualTo(png.ToArray))
         TestDb.Query("DELETE FROM STOCK WHERE libelle = @p0", nom)
     End Sub
 
@@ -70,21 +69,23 @@ Public Class DatabaseTests
     End Sub
 
     ''' <summary>
-    ''' On the final schema every check of the upgrade finds its object and nothing changes; only
-    ''' the two steps SQL Server also refuses on an upgraded base are shown (full-text index already
-    ''' made, index already dropped), then the import window opens.
+    ''' On the final schema every check of the upgrade finds its object and nothing changes, also with
+    ''' a Matricule longer than 250 in its column widened to 500; only the step SQL Server also
+    ''' refuses on an upgraded base is shown (index already dropped), then the import window opens.
     ''' </summary>
     <Test>
     Public Sub BDD_MAJ_trouve_le_schema_final_en_place()
         Const sql = "SELECT TABLE_NAME, COLUMN_NAME, DATA_TYPE, CHARACTER_MAXIMUM_LENGTH, IS_NULLABLE, COLUMN_DEFAULT FROM INFORMATION_SCHEMA.COLUMNS ORDER BY TABLE_NAME, COLUMN_NAME"
         Dim schema = Function() String.Join(vbLf, TestDb.Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))) &
                          Scalaire("SELECT COUNT(*) FROM PARAMETRES") & "/" & Scalaire("SELECT COUNT(*) FROM FAVORIS")
+        Dim num = TestDb.Unique("Vehicule")
+        TestDb.Query("INSERT INTO EFFET (type_effet, num_effet, Matricule) VALUES ('fiche de reception vehicule', @p0, @p1)", num, New String("M"c, 300))
         Dim avant = schema()
         Dim vus = Dialogues(Sub() Clic(P, "BDDMAJToolStripMenuItem_Click"))
-        Assert.That(vus.Count, [Is].EqualTo(3), String.Join(vbLf, vus))
-        Assert.That(vus(0), Does.Contain("full-text index"))
-        Assert.That(vus(1), Does.Contain("UniqueIDART_INVENTAIRE"))
-        Assert.That(vus(2), [Is].EqualTo("ImportOldBDDForm"))
+        TestDb.Query("DELETE FROM EFFET WHERE num_effet = @p0", num)
+        Assert.That(vus.Count, [Is].EqualTo(2), String.Join(vbLf, vus))
+        Assert.That(vus(0), Does.Contain("UniqueIDART_INVENTAIRE"))
+        Assert.That(vus(1), [Is].EqualTo("ImportOldBDDForm"))
         Assert.That(schema(), [Is].EqualTo(avant))
     End Sub
 

@@ -55,6 +55,8 @@ Public Class DocumentsTests
         Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
         Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
         Dim id = f.IdTextBox.Text
+        ' The line changed in the line dialog keeps its margin, 3 x (100 - 50).
+        Assert.That(f.BeneficeDoubleInput.Value, [Is].EqualTo(150))
 
         ' 3 x 100, no VAT (VENTE TTC off), cash stamp 1 % + 0.01.
         Dim effet = TestDb.Query("SELECT * FROM EFFET WHERE ID = @p0", id)
@@ -144,6 +146,42 @@ Public Class DocumentsTests
     End Sub
 
     <Test>
+    Public Sub Changer_la_taille_d_une_ligne_enregistree_rend_la_quantite_a_l_ancienne()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), t1 = TestDb.Unique("T"), t2 = TestDb.Unique("T")
+        TestDb.Query("UPDATE STOCK SET manageTaille = 1 WHERE Libelle = @p0", a)
+        For Each t In {t1, t2}
+            Taille.Creer(t)
+            TestDb.Query("INSERT INTO STOCK_TAILLE (PRODID, TAILLEID, QTE) SELECT S.ID, T.ID, 10 FROM STOCK AS S, TAILLE AS T WHERE S.Libelle = @p0 AND T.TAILLE = @p1", a, t)
+        Next
+        Dim choisirTaille = Sub(d As Form, t As String) Dialogues(Sub() CType(d, AjoutArticleEffetVente).SelectTaille_btn.PerformClick(), Sub(s) Choisir(s, t))
+        Dim f = Menu(Of FormEffet)("NouveauBonDeLivraisonToolStripMenuItem_Click")
+        Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, client))
+        Dialogues(Sub() f.AjouterLigne_btn.PerformClick(),
+                  Sub(d)
+                      Dim l = CType(d, AjoutArticleEffetVente)
+                      l.Rechercher_txt.Text = a
+                      Appeler(l, "Timer1_Tick", l, EventArgs.Empty)
+                      l.StockDataGridViewX.CurrentCell = l.StockDataGridViewX.Rows(0).Cells("libelle")
+                      Appeler(l, "StockDataGridViewX_CellDoubleClick", l, New DataGridViewCellEventArgs(0, 0))
+                      choisirTaille(d, t1)
+                      l.Quantite_dbl.Value = 2
+                      l.Ajouter_btn.PerformClick()
+                  End Sub)
+        Dialogues(Sub() f.Enregistrer_btn.PerformClick())
+        Dim qte = Function() {t1, t2}.Select(Function(t) Scalaire("SELECT S.QTE FROM STOCK_TAILLE S INNER JOIN TAILLE T ON S.TAILLEID = T.ID WHERE T.TAILLE = @p0", t))
+        Assert.That(qte(), [Is].EqualTo({8, 10}))
+
+        Selectionner(f, 0)
+        Dialogues(Sub() f.ModifierLigne_btn.PerformClick(),
+                  Sub(d)
+                      choisirTaille(d, t2)
+                      CType(d, AjoutArticleEffetVente).Ajouter_btn.PerformClick()
+                  End Sub)
+        Assert.That(Erreurs(Dialogues(Sub() f.Enregistrer_btn.PerformClick())), [Is].Empty)
+        Assert.That(qte(), [Is].EqualTo({10, 8}))
+    End Sub
+
+    <Test>
     Public Sub Etat_du_client_montre_la_piece_et_son_reglement()
         Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
         Dim f = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b)
@@ -181,6 +219,20 @@ Public Class DocumentsTests
         Assert.That(f.Net_payerDoubleInput.Value, [Is].EqualTo(0))
         Assert.That(Dialogues(Sub() f.Enregistrer_btn.PerformClick()), [Is].EqualTo({"MsgBox: Le montant doit etre > 0"}))
         Assert.That(f.IdTextBox.Text, [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Article_vendu_au_poids_compte_la_ligne_sur_son_poids()
+        Dim client = NouveauTiers("CLIENT"), a = NouvelArticle()
+        ' 0.5 kg a unit, sold at 100 the kg: 4 units weigh 2 kg.
+        TestDb.Query("UPDATE STOCK SET Poids = 0.5, prix_par_poids = 1 WHERE Libelle = @p0", a)
+        Dim f = Menu(Of FormEffet)("NouveauBonDeLivraisonToolStripMenuItem_Click")
+        Dialogues(Sub() f.SelectClient_btn.PerformClick(), Sub(d) Choisir(d, client))
+        Dialogues(Sub() f.AjouterLigne_btn.PerformClick(), Sub(d) Ajouter(CType(d, AjoutArticleEffetVente), a, 4))
+        With f.Ligne_VenteDataGridViewX.Rows(0)
+            Assert.That(.Cells("Poids").Value, [Is].EqualTo(2))
+            Assert.That(.Cells("montant_ht").Value, [Is].EqualTo(200))
+        End With
     End Sub
 
     <Test>
@@ -349,12 +401,12 @@ Public Class DocumentsTests
             With f.Ligne_VenteDataGridViewX.Rows(0)
                 Assert.That(.Cells("quantite").Value, [Is].EqualTo(2.5))
                 Assert.That(.Cells("Nbr_Unite").Value, [Is].EqualTo(4))
-                Assert.That(.Cells("LOTCODE").Value, [Is].EqualTo("12345"))
+                Assert.That(.Cells("LOTCODE").Value, [Is].EqualTo("0012345"))
             End With
             Dialogues(Sub() f.Enregistrer_btn.PerformClick())
             Assert.That(Stock(a), [Is].EqualTo(102.5))
             Dim l = TestDb.Query("SELECT LOTCODE, DATEPEREMP FROM LIGNE_EFFET WHERE EFFETID = @p0", f.IdTextBox.Text)
-            Assert.That(l.Rows(0)("LOTCODE"), [Is].EqualTo("12345"))
+            Assert.That(l.Rows(0)("LOTCODE"), [Is].EqualTo("0012345"))
             Assert.That(l.Rows(0)("DATEPEREMP"), [Is].EqualTo(New Date(2026, 11, 30)))
         Finally
             MIMENIA.My.MySettings.Default.formeReception = forme

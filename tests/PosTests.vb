@@ -113,6 +113,15 @@ Public Class PosTests
         Return caisse
     End Function
 
+    ''' <summary>Closes f, answering its closing question (MsgBoxForm) with Annuler.</summary>
+    Private Shared Sub FermerEtAnnuler(ByVal f As Form)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of MsgBoxForm).FirstOrDefault(Function(m) m.Visible)?.Button_Abort.PerformClick()
+        t.Start()
+        f.Close()
+        t.Dispose()
+    End Sub
+
     <Test>
     Public Sub Comptoir_recherche_liste_attente_reprise_et_encaissement()
         Dim client = NouveauTiers(), a = NouvelArticle(), b = NouvelArticle()
@@ -149,6 +158,32 @@ Public Class PosTests
         VerifierVente(Vente(client), "Bon de livraison", client, a, b, "Bon de livraison")
         ' The walk-in customer is created once, not at every opening.
         Assert.That(Scalaire("SELECT COUNT(*) FROM TIERS WHERE nom = 'Comptoir'"), [Is].EqualTo(1))
+    End Sub
+
+    ''' <summary>An article whose barcode is empty in the base (NULL) is sold at the counter all the same.</summary>
+    <Test>
+    Public Sub Comptoir_article_sans_code_barres_ajoute_a_la_vente()
+        Dim a = NouvelArticle()
+        TestDb.Query("UPDATE STOCK SET BARCODE = NULL WHERE Libelle = @p0", a)
+        Dim f = Menu(Of ComptoirForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir"))
+        f.Designation_Radio.Checked = True
+        f.Recherche_txt.Text = a
+        Appeler(f, "Timer1_Tick", f, EventArgs.Empty)
+        Appeler(f, "ListeArticle_Grid_CellDoubleClick", f, New DataGridViewCellEventArgs(0, 0))
+        Clic(f.AddLigne_btn)
+        Assert.That(f.LigneArticles_Grid.RowCount, [Is].EqualTo(1))
+    End Sub
+
+    ''' <summary>The simplified counter's search by sale price lists the article at that price.</summary>
+    <Test>
+    Public Sub Comptoir_simplifie_recherche_par_prix()
+        Dim a = NouvelArticle()
+        TestDb.Query("UPDATE STOCK SET prix_vente = 1234 WHERE Libelle = @p0", a)
+        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir simplifié"))
+        f.Prix_Radio.Checked = True
+        f.Recherche_txt.Text = "1234"
+        Appeler(f, "Timer1_Tick", f, EventArgs.Empty)
+        Assert.That(f.ListeArticle_Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Libelle").Value), Has.Member(a))
     End Sub
 
     <Test>
@@ -195,6 +230,15 @@ Public Class PosTests
         Assert.That(s(0)("state"), [Is].EqualTo("closed"))
         Assert.That(s(0)("end_amount"), [Is].EqualTo(430))
         Assert.That(s(0)("compte_amount"), [Is].EqualTo(430))
+    End Sub
+
+    ''' <summary>Annuler at the closing question keeps the touch POS open and its cash session locked.</summary>
+    <Test>
+    Public Sub Fermeture_annulee_garde_la_session_verrouillee()
+        Dim f = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", Suite(NouvelleCaisse(), 0, "Admin"))
+        FermerEtAnnuler(f)
+        Assert.That(f.Visible, [Is].True)
+        Assert.That(Scalaire("SELECT state FROM POS_SESSION WHERE ID = @p0", f.pos_session_id), [Is].EqualTo("locked"))
     End Sub
 
     ''' <summary>
@@ -319,5 +363,26 @@ Public Class PosTests
                       Clic(t.Enregistrer_btn)
                   End Sub)
         Assert.That(Scalaire("SELECT SALLEID FROM RESTO_TABLE WHERE Libelle = @p0", table), [Is].EqualTo(idSalle))
+    End Sub
+
+    ''' <summary>In the room picker, Down pressed with the list focused moves to the next room, not two rooms down.</summary>
+    <Test>
+    Public Sub Selecteur_fleche_bas_dans_la_liste_descend_d_une_ligne()
+        For i = 1 To 3
+            TestDb.Query("INSERT INTO RESTO_SALLE (Libelle) VALUES (@p0)", TestDb.Unique("Salle"))
+        Next
+        Dim ligne As Integer
+        Using t As New TableForm
+            Dialogues(Sub() Clic(t.SelectCompte_txt),
+                      Sub(d)
+                          Dim g = CType(d, SelecteurForm).TableGridView
+                          g.Focus()
+                          g.CurrentCell = g.Rows(0).Cells(1)
+                          SendKeys.SendWait("{DOWN}")
+                          Application.DoEvents()
+                          ligne = g.CurrentRow.Index
+                      End Sub)
+        End Using
+        Assert.That(ligne, [Is].EqualTo(1))
     End Sub
 End Class

@@ -50,8 +50,8 @@ Partial Public Class AjoutArticleEffetGS1
             End If
             If varBarCode.Substring(0, 4) = "7030" Then
                 varBarCode = varBarCode.Substring(4)
-                ' Parsing to Double drops leading zeros, so "0001234" is stored as "1234".
-                Me.CodeLot_txt.Text = Double.Parse(varBarCode.Substring(0, 7))
+                ' The lot is kept as scanned, leading zeros included, so "0001234" stays "0001234".
+                Me.CodeLot_txt.Text = varBarCode.Substring(0, 7)
             End If
         Else
 
@@ -206,6 +206,7 @@ Partial Public Class AjoutArticleEffetGS1
         myForm.ListeTailles_Grid.Columns("Taille").ReadOnly = True
         myForm.ListeTailles_Grid.Columns.Add("Quantite", "Quantite")
         myForm.ShowDialog()
+        myForm.Dispose()
 
         Dim myForm2 = New SelecteurForm
         myForm2.TableName = "View_Stock_Taille"
@@ -226,6 +227,7 @@ Partial Public Class AjoutArticleEffetGS1
         If myForm2.ReturnedFirstField <> String.Empty Then
             Me.stockTailleId_txt.Text = myForm2.ReturnedFirstField
         End If
+        myForm2.Dispose()
     End Sub
 
     Private Sub CleanTaille_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanTaille_btn.Click

@@ -7,8 +7,8 @@ Partial Public Class ComptoirPOSForm
     Private Sub Designation_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Designation_btn.Click
         If LigneArticles_Grid.RowCount > 0 Then
             Dim frm As New DesignationForm
-            ' A null description is shown as 0 in the editing dialog.
-            frm.Designation_txt.Text = If(IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value) = False, LigneArticles_Grid.CurrentRow.Cells("designation").Value, 0)
+            ' A null description is shown empty in the editing dialog.
+            frm.Designation_txt.Text = If(IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value) = False, LigneArticles_Grid.CurrentRow.Cells("designation").Value, "")
             frm.ShowDialog()
             If frm.valider = True Then
                 LigneArticles_Grid.CurrentRow.Cells("designation").Value = frm.Designation_txt.Text
@@ -60,7 +60,11 @@ Partial Public Class ComptoirPOSForm
                     ' needs "." as the decimal mark, so 12,5 typed on a French system becomes "
                     ' Prix_vente = 12.5 ".
                     str = " Prix_vente = " & CDbl(Recherche_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
+                    ' The filter applies to the whole article list, read as the designation search
+                    ' reads it with an empty text.
+                    StockBindingSource.DataSource = Article.GetArticleByLibelle("")
                     StockBindingSource.Filter = str
+                    ListeArticle_Grid.DataSource = StockBindingSource
                 Else
                     MsgBox("Veuillez introduire une valeur numérique", MsgBoxStyle.Critical, "Erreur (Valeur numérique obligatoire)")
                     Recherche_txt.Text = ""
@@ -158,6 +162,7 @@ Partial Public Class ComptoirPOSForm
                 Ajouter_Ligne()
             End If
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub ListeArticle_Grid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListeArticle_Grid.KeyDown
@@ -199,6 +204,7 @@ Partial Public Class ComptoirPOSForm
             End If
             ChargerBon(F.ArticleGridView.CurrentRow.Cells("ID").Value)
         End If
+        F.Dispose()
 
     End Sub
 

@@ -30,7 +30,10 @@ Module InterfaceModule
                         If IsNothing(TableT(0).Item(Ctr.Tag.ToString)) = False AndAlso IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False Then
                             Using MS As MemoryStream = New MemoryStream(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
                                 MS.Write(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
-                                Pic.Image = Image.FromStream(MS, True)
+                                MS.Position = 0
+                                Using streamImage As Image = Image.FromStream(MS, True)
+                                    Pic.Image = New Bitmap(streamImage)
+                                End Using
                             End Using
                         End If
                     End If
@@ -62,7 +65,7 @@ Module InterfaceModule
                     text.Text = TableT(0).Item(Ctr.Tag.ToString).ToString
                 ElseIf Ctr.GetType.ToString = "DevExpress.XtraEditors.DateEdit" Then
                     Dim text As DevExpress.XtraEditors.DateEdit = DirectCast(Ctr, DevExpress.XtraEditors.DateEdit)
-                    text.DateTime = TableT(0).Item(Ctr.Tag.ToString)
+                    If IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False Then text.DateTime = TableT(0).Item(Ctr.Tag.ToString)
                 ElseIf Ctr.GetType.ToString = "System.Windows.Forms.DateTimePicker" Then
                     Dim text As System.Windows.Forms.DateTimePicker = DirectCast(Ctr, System.Windows.Forms.DateTimePicker)
                     ' A null date leaves the picker's current value unchanged rather than
@@ -72,10 +75,10 @@ Module InterfaceModule
                     End If
                 ElseIf Ctr.GetType.ToString = "DevExpress.XtraEditors.CheckEdit" Then
                     Dim cb As DevExpress.XtraEditors.CheckEdit = DirectCast(Ctr, DevExpress.XtraEditors.CheckEdit)
-                    cb.Checked = TableT(0).Item(Ctr.Tag.ToString)
+                    cb.Checked = If(IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False, TableT(0).Item(Ctr.Tag.ToString), False)
                 ElseIf Ctr.GetType.ToString = "System.Windows.Forms.CheckBox" Then
                     Dim cb As System.Windows.Forms.CheckBox = DirectCast(Ctr, System.Windows.Forms.CheckBox)
-                    cb.Checked = TableT(0).Item(Ctr.Tag.ToString)
+                    cb.Checked = If(IsDBNull(TableT(0).Item(Ctr.Tag.ToString)) = False, TableT(0).Item(Ctr.Tag.ToString), False)
                 End If
             Else
                 ' Recurses with the same table, so nested controls read the same first row.
@@ -100,7 +103,10 @@ Module InterfaceModule
                         If TableT(0).Item(Ctr.Tag.ToString) IsNot Nothing Then
                             Using MS As MemoryStream = New MemoryStream(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
                                 MS.Write(CType(TableT(0).Item(Ctr.Tag.ToString), Byte()), 0, TableT(0).Item(Ctr.Tag.ToString).Length)
-                                Pic.Image = Image.FromStream(MS, True)
+                                MS.Position = 0
+                                Using streamImage As Image = Image.FromStream(MS, True)
+                                    Pic.Image = New Bitmap(streamImage)
+                                End Using
                             End Using
                         End If
                     End If

@@ -46,11 +46,13 @@ Partial Public Class POSForm
                 gw.Prix_Input_dbl.Value = PRICE
                 gw.ShowDialog()
                 If gw.Valide = False Then
+                    gw.Dispose()
                     Exit Sub
                 Else
                     ' For articles sold in Kg or gr, the typed quantity is replaced by the weight
                     ' from the dialog; cancelling it adds nothing.
                     QTE = gw.Poids_dbl.Value
+                    gw.Dispose()
                 End If
             End If
 
@@ -60,7 +62,7 @@ Partial Public Class POSForm
 
                 ' Articles whose barcode is "XXX" always get a new row and are never merged into
                 ' an existing one.
-                If referenceArticle(0).Item("BARCODE") <> "XXX" Then
+                If If(Not IsDBNull(referenceArticle(0).Item("BARCODE")), referenceArticle(0).Item("BARCODE"), "") <> "XXX" Then
                     For Each r In LigneArticles_Grid.Rows
                         ' A line is merged only when both the article ID and the unit price match,
                         ' so the same article at a different price gets its own row.

@@ -56,6 +56,10 @@ Partial Public Class POSFormbis
             End If
         End If
 
+        If id_tiers_lbl.Text = "" Then
+            MsgBox("Vous devez choisir un Tiers", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         Dim Form As New FormEncaisserTPV
         Form.Imprimer_Check.Checked = Parametre.GetByDESIGPAR("IMPRIMER TICKET")(0)("VALPAR_BIT")
         Form.Total_dbl.Value = Total_ttc_dbl.Value
@@ -287,7 +291,7 @@ Partial Public Class POSFormbis
         If LigneArticles_Grid.RowCount = 0 Then Exit Sub
 
         Dim Form As New DesignationForm
-        Form.Designation_txt.Text = CStr(If(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, 0))
+        Form.Designation_txt.Text = CStr(If(Not IsDBNull(LigneArticles_Grid.CurrentRow.Cells("designation").Value), LigneArticles_Grid.CurrentRow.Cells("designation").Value, ""))
         Form.ShowDialog()
         If Form.valider Then
             LigneArticles_Grid.CurrentRow.Cells("designation").Value = Form.Designation_txt.Text
@@ -352,6 +356,7 @@ Partial Public Class POSFormbis
                 Ajouter_Ligne(Qte_Input.Value, Prix_Input.Value, ComptoirListPro.ArticleGridView.Rows(ComptoirListPro.ArticleGridView.CurrentRow.Index).Cells("ID").Value)
             End If
         End If
+        ComptoirListPro.Dispose()
 
     End Sub
     Private Sub MettreAttente_btn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MettreAttente_btn.Click
@@ -379,6 +384,7 @@ Partial Public Class POSFormbis
             End If
             ChargerBon(form.ArticleGridView.CurrentRow.Cells("ID").Value)
         End If
+        form.Dispose()
     End Sub
     Private Sub id_tiers_lbl_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles id_tiers_lbl.TextChanged
         ' A non-numeric id, or an id with no client row, leaves the name and balance unchanged.

@@ -75,7 +75,10 @@ Partial Public Class POSFormbis
 
                             Using picStream As MemoryStream = New MemoryStream(PROD_Table(0).Item("PRIMAGE"), 0, PROD_Table(0).Item("PRIMAGE").Length())
                                 picStream.Write(PROD_Table(0).Item("PRIMAGE"), 0, PROD_Table(0).Item("PRIMAGE").Length())
-                                IMAGE_DATA = Image.FromStream(picStream, True)
+                                picStream.Position = 0
+                                Using streamImage As Image = Image.FromStream(picStream, True)
+                                    IMAGE_DATA = New Bitmap(streamImage)
+                                End Using
                             End Using
 
                         End If
@@ -114,10 +117,13 @@ Partial Public Class POSFormbis
                         If NBR = Parametre.GetByDESIGPAR("DRAWER_SERIAL_PORT")(0).Item("VALPAR_STRING") Then
                             Dim prt As New SerialPort
                             prt.PortName = NBR
-                            prt.Open()
-                            prt.Write("o")
-                            prt.Close()
-                            prt.Dispose()
+                            Try
+                                prt.Open()
+                                prt.Write("o")
+                            Finally
+                                prt.Close()
+                                prt.Dispose()
+                            End Try
                         Else
                         End If
                     Next
@@ -394,6 +400,7 @@ Partial Public Class POSFormbis
 
             End If
         End If
+        comptoirlist.Dispose()
 
     End Sub
 

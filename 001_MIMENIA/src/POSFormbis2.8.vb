@@ -96,22 +96,24 @@ Partial Public Class POSFormbis2
                 frm.Article_lbl.Text = dt(0)("libelle")
                 frm.Prix_Input_dbl.Value = PRICE
                 frm.ShowDialog()
-                If Not frm.Valide Then Exit Sub
+                If Not frm.Valide Then frm.Dispose() : Exit Sub
                 QTE = frm.Poids_dbl.Value
+                frm.Dispose()
             End If
             Dim TailleID As String = "", TailleLibelle As String = ""
             If CBool(dt(0)("manageTaille")) Then
                 Dim frm As New SelectTailleForm
                 frm.PRODID = dt(0)("ID")
                 frm.ShowDialog()
-                If Not frm.valide Then Exit Sub
+                If Not frm.valide Then frm.Dispose() : Exit Sub
                 QTE = 1
                 TailleID = frm.TailleID
                 TailleLibelle = " ( " & frm.TailleLibelle & " )"
+                frm.Dispose()
             End If
             If Not (QTE > 0 Or QTE = -1) Then Exit Sub
             Dim ligne As DataGridViewRow = Nothing
-            If dt(0)("BARCODE") <> "XXX" Then
+            If If(Not IsDBNull(dt(0)("BARCODE")), dt(0)("BARCODE"), "") <> "XXX" Then
                 ligne = LigneArticles_Grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) r.Cells("id_article").Value = dt(0)("ID") And r.Cells("prix_u").Value = PRICE And r.Cells("stockTailleID").Value & "" = TailleID)
             End If
             If ligne IsNot Nothing Then

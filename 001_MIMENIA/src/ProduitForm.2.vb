@@ -44,7 +44,7 @@ Partial Public Class ProduitForm
     Private Sub DesignBarcode_btn_Click(sender As System.Object, e As System.EventArgs) Handles DesignBarcode_btn.Click
         Dim report As New FastReport.Report()
         report.Load(Application.StartupPath + "\Etat\etiquette.frx")
-        Call CreateDataSet(IDTextBoxX.Text, ReferenceTextBoxX.Text, LibelleTextBoxX.Text, BARCODETextBoxX.Text, Prix_venteDoubleInput.Value)
+        Call CreateDataSet(CInt(Val(IDTextBoxX.Text)), ReferenceTextBoxX.Text, LibelleTextBoxX.Text, BARCODETextBoxX.Text, Prix_venteDoubleInput.Value)
         report.RegisterData(FDataSet)
         report.GetDataSource("Stock").Enabled = True
         report.Design()
@@ -55,7 +55,7 @@ Partial Public Class ProduitForm
         report.Load(Application.StartupPath + "\Etat\etiquette.frx")
         Dim ds As New DataSet
         Dim Disp As New DataTable
-        Disp = Article.GetArticleByID(IDTextBoxX.Text)
+        Disp = Article.GetArticleByID(CInt(Val(IDTextBoxX.Text)))
         Disp.TableName = "Stock"
         ds.Tables.Add(Disp)
         report.RegisterData(ds)

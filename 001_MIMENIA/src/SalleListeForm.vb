@@ -5,26 +5,30 @@ Public Class SalleListeForm
         TiersGridView.Columns.Clear()
         TiersGridControl.DataSource = SalleModule.GetList()
         ' ID stays in the data because edit and delete read it from the focused row.
-        TiersGridView.Columns("ID").Visible = False
+        If TiersGridView.Columns("ID") IsNot Nothing Then
+            TiersGridView.Columns("ID").Visible = False
+        End If
     End Sub
     Private Sub SalleListeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Actualiser()
     End Sub
 
     Private Sub Nouveau_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nouveau_btn.Click
-        Dim frm As New SalleForm
-        frm.ShowDialog()
+        Using frm As New SalleForm
+            frm.ShowDialog()
+        End Using
         Actualiser()
     End Sub
 
     Private Sub Edit_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_btn.Click
         ' An empty list has no focused row to read an ID from.
         If TiersGridView.RowCount > 0 Then
-            Dim frm As New SalleForm
-            ' Tag 1 makes SalleForm save as a modification.
-            frm.Tag = 1
-            LoadForm(frm, SalleModule.GetByID(TiersGridView.GetFocusedRowCellValue("ID")))
-            frm.ShowDialog()
+            Using frm As New SalleForm
+                ' Tag 1 makes SalleForm save as a modification.
+                frm.Tag = 1
+                LoadForm(frm, SalleModule.GetByID(TiersGridView.GetFocusedRowCellValue("ID")))
+                frm.ShowDialog()
+            End Using
             Actualiser()
         End If
     End Sub

@@ -6,7 +6,9 @@ Public Class TablesListeForm
         Me.TiersGridView.Columns.Clear()
         Me.TiersGridControl.DataSource = TableModule.GetList
         ' Edit and delete still read the hidden ID from the focused row.
-        Me.TiersGridView.Columns("ID").Visible = False
+        If Me.TiersGridView.Columns("ID") IsNot Nothing Then
+            Me.TiersGridView.Columns("ID").Visible = False
+        End If
     End Sub
 
 
@@ -15,18 +17,20 @@ Public Class TablesListeForm
         Actualiser()
     End Sub
     Private Sub Nouveau_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nouveau_btn.Click
-        Dim zForm As New TableForm()
-        zForm.ShowDialog()
+        Using zForm As New TableForm()
+            zForm.ShowDialog()
+        End Using
         Actualiser()
     End Sub
 
     Private Sub Edit_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_btn.Click
         ' An empty grid has no focused row to read an ID from.
         If Me.TiersGridView.RowCount > 0 Then
-            Dim zForm As New TableForm()
-            zForm.Tag = 1
-            InterfaceModule.LoadForm(zForm, TableModule.GetByID(Me.TiersGridView.GetFocusedRowCellValue("ID")))
-            zForm.ShowDialog()
+            Using zForm As New TableForm()
+                zForm.Tag = 1
+                InterfaceModule.LoadForm(zForm, TableModule.GetByID(Me.TiersGridView.GetFocusedRowCellValue("ID")))
+                zForm.ShowDialog()
+            End Using
             Actualiser()
         End If
     End Sub

@@ -1,4 +1,0 @@
-Partial Class ParametresForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

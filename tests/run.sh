@@ -16,7 +16,7 @@ trap stop EXIT
 bash stubs/SqlServer/start.sh || exit 1
 export MONO_IOMAP=all LANG=fr_FR.UTF-8
 nunit=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
-cp -r 001_MIMENIA/src/Etat "$(dirname "$nunit")/" 2>/dev/null
+cp -r MIMENIA/src/Etat "$(dirname "$nunit")/" 2>/dev/null
 timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" sh -c 'twm 2>/dev/null & exec mono "$@"' sh "$nunit" tests/bin/Debug/MIMENIA.Tests.dll \
   --inprocess --result="$run/TestResult.xml" --noheader --labels=Before --timeout=180000 "$@"
 result=$(grep -o '<test-run [^>]*>' "$run/TestResult.xml" 2>/dev/null)

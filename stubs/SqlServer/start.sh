@@ -1,6 +1,6 @@
 #!/bin/bash
 # Starts the SQL Server stand-in: MariaDB in a data folder of its own, the MIMENIA database
-# (from 001_MIMENIA/sql/schema.sql, through the stand-in) when absent, then the TDS listener.
+# (from MIMENIA/sql/schema.sql, through the stand-in) when absent, then the TDS listener.
 # Does nothing for a part that already runs. Settings (environment):
 #   MIMENIA_DB_DIR (default ~/.mimenia-db), MIMENIA_DB_PORT (3307), MIMENIA_SQL_PORT (1433)
 set -e
@@ -31,7 +31,7 @@ fi
 
 DLL="$HERE/bin/Release/net10.0/SqlServer.dll"
 build() { [ -n "$BUILT" ] || dotnet build "$HERE/SqlServer.vbproj" -c Release -nologo -v q >"$DIR/build.log" 2>&1 || { cat "$DIR/build.log"; exit 1; }; BUILT=1; }
-SCHEMA="$ROOT/001_MIMENIA/sql/schema.sql"
+SCHEMA="$ROOT/MIMENIA/sql/schema.sql"
 if [ -f "$SCHEMA" ] && ! mariadb --no-defaults --socket="$SOCK" -uroot -e "USE MIMENIA" >/dev/null 2>&1; then
   build
   dotnet "$DLL" --create MIMENIA "$SCHEMA"

@@ -1,4 +1,4 @@
--- MIMENIA database: every table, view, sequence and trigger that 001_MIMENIA/src uses, in the
+-- MIMENIA database: every table, view, sequence and trigger that MIMENIA/src uses, in the
 -- state the "BDD MAJ" upgrade (Principale.MiseAJourBDD.vb) leaves, with the rows the program reads.
 -- Batches are separated by GO; each statement ends with ';'. It loads through the SQL Server
 -- stand-in (stubs/SqlServer) or straight into MariaDB (sql_mode=MSSQL, lower_case_table_names=1)

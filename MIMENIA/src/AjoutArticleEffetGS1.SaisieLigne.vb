@@ -453,7 +453,7 @@ Partial Public Class AjoutArticleEffetGS1
             Else
                 ' The discount percent is amount × 100 / price. For example, 2 on 20 gives 10. A
                 ' zero price gives 0, which avoids dividing by zero.
-                RIS_dbl.Value = CDbl(Ris_chifre_dbl.Value) * 100.0 / CDbl(Prix_venteDoubleInput.Value)
+                RIS_dbl.Value = Ris_chifre_dbl.Value * 100.0 / Prix_venteDoubleInput.Value
             End If
         End If
 
@@ -462,7 +462,7 @@ Partial Public Class AjoutArticleEffetGS1
     Private Sub RIS_dbl_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RIS_dbl.ValueChanged
         If RIS_dbl.Focused = True Then
             ' For example, 10 % of 20 gives an amount of 2.
-            Ris_chifre_dbl.Value = (CDbl(RIS_dbl.Value) * CDbl(Prix_venteDoubleInput.Value)) / 100
+            Ris_chifre_dbl.Value = (RIS_dbl.Value * Prix_venteDoubleInput.Value) / 100
         End If
     End Sub
 

@@ -403,7 +403,7 @@ Partial Public Class ComptoirForm
                 If Me.Designation_Radio.Checked Then
                     SearchListeArticle_Grid.DataSource = Article.GetArticleByLibelle(Recherche_txt.Text)
                 ElseIf Me.CodeBarre_Radio.Checked Then
-                    SearchListeArticle_Grid.DataSource = Article.GetByBARCODE(Recherche_txt.Text, CStr(-1))
+                    SearchListeArticle_Grid.DataSource = Article.GetByBARCODE(Recherche_txt.Text, -1)
                 ElseIf Me.Prix_Radio.Checked Then
                     If IsNumeric(Recherche_txt.Text) Then
                         Dim where As String = ""

@@ -84,8 +84,8 @@ Partial Public Class ComptoirForm
                     Dim poidsUnitaire, poidsNetUnitaire As Double
 
                     ' A missing weight counts as 0, so the line weight is 0 rather than an error.
-                    poidsUnitaire = CDbl(If(Not (IsDBNull(AR(0).Item("Poids"))), AR(0).Item("Poids"), 0))
-                    poidsNetUnitaire = CDbl(If(Not (IsDBNull(AR(0).Item("Poids_net"))), AR(0).Item("Poids_net"), 0))
+                    poidsUnitaire = If(Not (IsDBNull(AR(0).Item("Poids"))), AR(0).Item("Poids"), 0)
+                    poidsNetUnitaire = If(Not (IsDBNull(AR(0).Item("Poids_net"))), AR(0).Item("Poids_net"), 0)
 
                     ' This relies on the row just added being the last row of the grid.
                     With LigneArticles_Grid.Rows(LigneArticles_Grid.RowCount - 1)
@@ -201,7 +201,7 @@ Partial Public Class ComptoirForm
         Next
 
 
-        Nb_Ligne_dbl.Value = CDbl(LigneArticles_Grid.RowCount)
+        Nb_Ligne_dbl.Value = LigneArticles_Grid.RowCount
         total_av_remise_dbl.Value = TotalHT + TotalREMISE
         TotalTVA_dbl.Value = Totaltva
         Remise_dbl.Value = TotalREMISE

@@ -193,7 +193,7 @@ Partial Public Class AjoutArticleEffetGS1
 
     Private Sub Quantite_dbl_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Quantite_dbl.KeyPress
         With e
-            If .KeyChar = ChrW(13) Then
+            If .KeyChar = ChrW(Keys.Enter) Then
 
                 Prix_venteDoubleInput.Focus()
 

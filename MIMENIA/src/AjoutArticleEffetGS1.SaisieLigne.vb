@@ -86,7 +86,7 @@ Partial Public Class AjoutArticleEffetGS1
     End Sub
 
     Private Sub AjoutArticleEffetVente_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Rechercher_txt.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             ' A standalone "03" token wipes every article field and returns to the search box
             ' without adding anything.
@@ -468,7 +468,7 @@ Partial Public Class AjoutArticleEffetGS1
 
     Private Sub Prix_venteDoubleInput_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Prix_venteDoubleInput.KeyPress
         Select Case e.KeyChar
-            Case Chr(13)
+            Case Chr(Keys.Enter)
                 ' Enter in the price field calls the add directly, skipping the ValiderSaisie
                 ' conditions. The quantity check in Ajouter_btn_Click still applies.
                 Ajouter_btn_Click(sender, e)

@@ -139,7 +139,7 @@ Partial Public Class AjoutArticleEffetVente
 
     Private Sub Quantite_dbl_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Quantite_dbl.KeyPress
         With e
-            If .KeyChar = Chr(13) Then
+            If .KeyChar = Chr(Keys.Enter) Then
                 Prix_venteDoubleInput.Focus()
             End If
         End With
@@ -189,7 +189,7 @@ Partial Public Class AjoutArticleEffetVente
     Private Sub StockDataGridViewX_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles StockDataGridViewX.KeyPress
         If StockDataGridViewX.RowCount > 0 Then
             With e
-                If .KeyChar = Chr(32) Then
+                If .KeyChar = Chr(Keys.Space) Then
                     If TYPEEFFET = "VENTE" Then
 
                         ' CurrentRow can be Nothing even when rows exist.

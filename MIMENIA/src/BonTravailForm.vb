@@ -37,11 +37,11 @@ Public Class BonTravailForm
             ' ID_txt.
             If Me.Tag = 0 Then
 
-                Dim ModeReglName As String = ""
-                Dim id As Integer = BonTravailModule.Creer(ModeReglName, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0)
+                Dim numero As String = ""
+                Dim id As Integer = BonTravailModule.Creer(numero, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0)
                 If id = -1 Then Exit Sub
                 ID_txt.Text = id
-                Numero_txt.Text = ModeReglName
+                Numero_txt.Text = numero
             ElseIf Me.Tag = 1 Then
                 If Not BonTravailModule.Modifier(ID_txt.Text, Numero_txt.Text, Me.Date_effetDateTimePicker.Value, Net_payerDoubleInput.Value, 0) Then Exit Sub
             End If

@@ -40,12 +40,12 @@ Partial Public Class ComptoirPOSForm
 
     Private Sub ChargerBon(ByVal EFFETID As String)
         ViderLeBon()
-        Dim Lignes As DataTable, TableName As DataTable = Effet.GetEffetByID(EFFETID)
-        Lignes = Effet.Get_Ligne_Effet_ByID(TableName(0)("ID"))
-        IdTextBox.Text = TableName(0)("ID")
+        Dim Lignes As DataTable, Entete As DataTable = Effet.GetEffetByID(EFFETID)
+        Lignes = Effet.Get_Ligne_Effet_ByID(Entete(0)("ID"))
+        IdTextBox.Text = Entete(0)("ID")
 
-        Num_effet_lbl.Text = TableName(0)("num_effet")
-        id_tiers_lbl.Text = TableName(0)("id_tiers")
+        Num_effet_lbl.Text = Entete(0)("num_effet")
+        id_tiers_lbl.Text = Entete(0)("id_tiers")
 
         If IdTextBox.Text <> "" Then
             Effet.METTRE_ATTENTE(IdTextBox.Text, False)

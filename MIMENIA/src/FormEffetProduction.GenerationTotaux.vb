@@ -25,8 +25,6 @@ Partial Public Class FormEffetProduction
                 If (ValiderCheckBox.Checked Or Not ValiderCheckBox.Checked) And IdTextBox.Text <> "" Then
                     Dim frm_facture = New FormEffetProduction
 
-                    Dim chax As FormEffetProduction
-
                     frm_facture.MdiParent = Principale
                     frm_facture.WindowState = FormWindowState.Maximized
 
@@ -34,20 +32,19 @@ Partial Public Class FormEffetProduction
                     Dim vente_table = Effet.GetEffetByID(IdTextBox.Text)
 
                     LoadForm(frm_facture, vente_table)
-                    chax = frm_facture
                     ' The copy starts with no id and Tag 0. The source id is kept in
                     ' AssocieTextBoxX.
-                    chax.IdTextBox.Text = ""
+                    frm_facture.IdTextBox.Text = ""
                     Dim precision As Integer = Parametre.GetByDESIGPAR("TTC precision")(0).Item("VALPAR")
-                    chax.Tag = 0
-                    chax.TYPEEFFET = TYPEEFFET
-                    chax.Type_effetLabel1.Text = Type
-                    chax.AssocieTextBoxX.Text = IdTextBox.Text
+                    frm_facture.Tag = 0
+                    frm_facture.TYPEEFFET = TYPEEFFET
+                    frm_facture.Type_effetLabel1.Text = Type
+                    frm_facture.AssocieTextBoxX.Text = IdTextBox.Text
                     For k = 0 To lign_vente_table.Rows.Count - 1
-                        chax.Ligne_VenteDataGridViewX.Rows.Add()
-                        With chax.Ligne_VenteDataGridViewX.Rows(chax.Ligne_VenteDataGridViewX.RowCount - 1)
+                        frm_facture.Ligne_VenteDataGridViewX.Rows.Add()
+                        With frm_facture.Ligne_VenteDataGridViewX.Rows(frm_facture.Ligne_VenteDataGridViewX.RowCount - 1)
                             ' Rows are numbered from 1, using the row count after Add.
-                            .Cells("num").Value = chax.Ligne_VenteDataGridViewX.RowCount
+                            .Cells("num").Value = frm_facture.Ligne_VenteDataGridViewX.RowCount
                             .Cells("id_article").Value = lign_vente_table(k)("id_article")
                             .Cells("reference").Value = lign_vente_table(k)("reference")
                             .Cells("designation").Value = lign_vente_table(k)("designation")
@@ -84,8 +81,8 @@ Partial Public Class FormEffetProduction
 
                     'calcul montants
 
-                    chax.calculer_verssement()
-                    chax.Show()
+                    frm_facture.calculer_verssement()
+                    frm_facture.Show()
                 Else
                     MsgBox("Vous devez valider la pièce avantde générer une facture")
                 End If

@@ -184,9 +184,9 @@ Partial Public Class FormEffet
         If Me.Tag = 1 Then
             calculer_verssement()
 
-            ValiderSide_btn.Enabled = Not (CBool(ValiderCheckBox.Checked))
-            Enregistrer_btn.Enabled = Not (CBool(ValiderCheckBox.Checked))
-            Devalider_btn.Enabled = CBool(ValiderCheckBox.Checked)
+            ValiderSide_btn.Enabled = Not ValiderCheckBox.Checked
+            Enregistrer_btn.Enabled = Not ValiderCheckBox.Checked
+            Devalider_btn.Enabled = ValiderCheckBox.Checked
         End If
 
         ' This runs after numbering, so a new document's title already shows its number.

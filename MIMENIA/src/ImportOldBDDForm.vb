@@ -216,7 +216,7 @@ Public Class ImportOldBDDForm
                         ' Substring throws, which ends the section.
                         SQL = SQL & " (" & "'" & DT(i).Item("Libelle").ToString.Replace("'", "''") & "'" & "," & _
                                             DT(i).Item("SOLDE").ToString & "," & _
-                                            "'" & DT(i).Item("DATE_CREATION").ToString.ToString.Substring(0, 10).Replace("'", "''") & "'" & "),"
+                                            "'" & DT(i).Item("DATE_CREATION").ToString.Substring(0, 10).Replace("'", "''") & "'" & "),"
                     Else
                         SQL = SQL & " (" & "'" & DT(i).Item("Libelle").ToString.Replace("'", "''") & "'" & "," & _
                                             DT(i).Item("SOLDE").ToString & "," & _
@@ -639,7 +639,7 @@ Public Class ImportOldBDDForm
                             SQL = SQL & " (" & _
                                     "'" & DT(i).Item("type_effet").ToString.Replace("'", "''") & "'" & "," & _
                                     "'" & DT(i).Item("num_effet").ToString.Replace("'", "''") & "'" & "," & _
-                                    "'" & DT(i).Item("date_effet").ToString.ToString.Substring(0, 10).Replace("'", "''") & "'" & "," & _
+                                    "'" & DT(i).Item("date_effet").ToString.Substring(0, 10).Replace("'", "''") & "'" & "," & _
                                     DT(i).Item("id_tiers").ToString & "," & _
                                     "'" & DT(i).Item("tiers").ToString.Replace("'", "''") & "'" & "," & _
                                     DT(i).Item("montant_ht").ToString.Replace(",", ".") & "," & _
@@ -739,7 +739,7 @@ Public Class ImportOldBDDForm
                             ' Same batching as the Stock import. A Null Code_Tier or Piece_ID
                             ' comes back as "" from ToString and is written as NULL.
                             SQL = SQL & " (" & _
-                            "'" & DT(i).Item("Date_R").ToString.ToString.Substring(0, 10).Replace("'", "''") & "'" & "," & _
+                            "'" & DT(i).Item("Date_R").ToString.Substring(0, 10).Replace("'", "''") & "'" & "," & _
                             "'" & DT(i).Item("compte").ToString.Replace("'", "''") & "'" & "," & _
                             "'" & DT(i).Item("libelle").ToString.Replace("'", "''") & "'" & "," & _
                             "'" & DT(i).Item("piece").ToString.Replace("'", "''") & "'" & "," & _
@@ -762,7 +762,7 @@ Public Class ImportOldBDDForm
                             "'" & DT(i).Item("TYPE_OPR").ToString.Replace("'", "''") & "'),"
                         Else
                             SQL = SQL & " (" & _
-                             "'" & DT(i).Item("Date_R").ToString.ToString.Substring(0, 10).Replace("'", "''") & "'" & "," & _
+                             "'" & DT(i).Item("Date_R").ToString.Substring(0, 10).Replace("'", "''") & "'" & "," & _
                             "'" & DT(i).Item("compte").ToString.Replace("'", "''") & "'" & "," & _
                             "'" & DT(i).Item("libelle").ToString.Replace("'", "''") & "'" & "," & _
                             "'" & DT(i).Item("piece").ToString.Replace("'", "''") & "'" & "," & _

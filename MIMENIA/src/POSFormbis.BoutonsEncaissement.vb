@@ -85,8 +85,7 @@ Partial Public Class POSFormbis
         ' with a freshly drawn number. Otherwise the existing document is converted to a delivery
         ' note and updated in place, keeping Num_effet_lbl as its number.
         If IdTextBox.Text = "" Then
-            Dim numero As String = Numerotation.GetNumEffet("Bon de livraison")
-            Dim N As String = numero
+            Dim N As String = Numerotation.GetNumEffet("Bon de livraison")
             Num_effet_lbl.Text = N
             ' LastOrder receives the id of the new document. The payment record and the ticket
             ' below are both linked through it.

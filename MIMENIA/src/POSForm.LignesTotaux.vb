@@ -153,13 +153,13 @@ Partial Public Class POSForm
 
         Next
         'pour arrondir TTC
-        Dim jj As Integer = Parametre.GetByDESIGPAR("TTC precision")(0).Item("VALPAR")
+        Dim precision_ttc As Integer = Parametre.GetByDESIGPAR("TTC precision")(0).Item("VALPAR")
 
         For r As Integer = 0 To LigneArticles_Grid.Rows.Count - 1 Step 1
             LigneArticles_Grid("RIS_CHIFFRE", r).Value = LigneArticles_Grid("prix_u", r).Value * (LigneArticles_Grid("ris", r).Value / 100)
 
             LigneArticles_Grid("montant_ht", r).Value = (LigneArticles_Grid("prix_u", r).Value - LigneArticles_Grid("RIS_CHIFFRE", r).Value) * LigneArticles_Grid("quantite", r).Value
-            LigneArticles_Grid("MONTANT_TVA", r).Value = Math.Round((LigneArticles_Grid("montant_ht", r).Value * LigneArticles_Grid("tva", r).Value) / 100, jj)
+            LigneArticles_Grid("MONTANT_TVA", r).Value = Math.Round((LigneArticles_Grid("montant_ht", r).Value * LigneArticles_Grid("tva", r).Value) / 100, precision_ttc)
             LigneArticles_Grid("benefice", r).Value = (LigneArticles_Grid("prix_u", r).Value - LigneArticles_Grid("RIS_CHIFFRE", r).Value) * LigneArticles_Grid("quantite", r).Value - LigneArticles_Grid("PMP", r).Value * LigneArticles_Grid("quantite", r).Value
 
             LigneArticles_Grid("TTC", r).Value = LigneArticles_Grid("montant_ht", r).Value + LigneArticles_Grid("MONTANT_TVA", r).Value

@@ -222,11 +222,11 @@ Partial Public Class POSFormbis2
                 LigneArticles_Grid.CurrentRow.Cells("Prix_u").Value = PRIX_FRM.Prix_Input.Value
                 LigneArticles_Grid.CurrentRow.Cells("to_update").Value = "ok"
 
-                Dim prixHT, HT As Object
+                Dim prixHT, marge As Object
                 prixHT = LigneArticles_Grid.CurrentRow.Cells("Quantite").Value * PRIX_FRM.Prix_Input.Value - LigneArticles_Grid.CurrentRow.Cells("Ris").Value
-                HT = prixHT - (LigneArticles_Grid.CurrentRow.Cells("PMP").Value * LigneArticles_Grid.CurrentRow.Cells("Quantite").Value)
+                marge = prixHT - (LigneArticles_Grid.CurrentRow.Cells("PMP").Value * LigneArticles_Grid.CurrentRow.Cells("Quantite").Value)
                 LigneArticles_Grid.CurrentRow.Cells("montant_ht").Value = prixHT
-                LigneArticles_Grid.CurrentRow.Cells("benefice").Value = HT
+                LigneArticles_Grid.CurrentRow.Cells("benefice").Value = marge
                 CalculeTotale()
                 SauvegarderBon()
 

@@ -25,7 +25,7 @@ Partial Public Class POSFormbis2
         Dim Qt_st As Double = 0
         'cherche image produit
         Dim Img As Image
-        Dim tmp2 As Integer = 1
+        Dim i As Integer = 1
         ' Buttons are filled in panel order: the first button gets row 0, the second gets row 1,
         ' and so on.
         For Each bt In FlowLayoutPanel1.Controls
@@ -33,15 +33,15 @@ Partial Public Class POSFormbis2
             Qt_st = 0
             prix = 0
             Img = Nothing
-            If ds.Rows.Count >= tmp2 Then
+            If ds.Rows.Count >= i Then
 
                 ' A row with an empty PRODID still reaches SetValues below, with price 0, stock 0
                 ' and no image.
-                If (ds.Rows(tmp2 - 1).Item("PRODID") = "") Then
+                If (ds.Rows(i - 1).Item("PRODID") = "") Then
 
                 Else
 
-                    Ds_tmp = Article.GetArticleByID(ds.Rows(tmp2 - 1).Item("PRODID"))
+                    Ds_tmp = Article.GetArticleByID(ds.Rows(i - 1).Item("PRODID"))
 
                     If (Ds_tmp.Rows.Count > 0) Then
                         ' The price column follows the mode tag. Any other tag leaves the price at
@@ -72,11 +72,11 @@ Partial Public Class POSFormbis2
                     End If
 
                 End If
-                bt.SetValues(ds.Rows(tmp2 - 1).Item("PRODID"), ds.Rows(tmp2 - 1).Item("libelle"), prix, Img, Qt_st, FAVID, ds.Rows(tmp2 - 1).Item("BTNID"))
+                bt.SetValues(ds.Rows(i - 1).Item("PRODID"), ds.Rows(i - 1).Item("libelle"), prix, Img, Qt_st, FAVID, ds.Rows(i - 1).Item("BTNID"))
 
 
             End If
-            tmp2 += 1
+            i += 1
 
 
         Next

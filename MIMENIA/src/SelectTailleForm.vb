@@ -31,8 +31,8 @@ Public Class SelectTailleForm
         CHARGER_BTNS(PRODID)
     End Sub
     Private Sub CHARGER_BTNS(ByVal PRODID As String)
-        Dim dtttt As New DataTable
-        dtttt = Taille.GetListByPRODID(PRODID)
+        Dim tailles As New DataTable
+        tailles = Taille.GetListByPRODID(PRODID)
         Dim but = New Pos_Butt.PosButt
         For Each but In FlowLayoutPanel1.Controls
             but.Initialiser()
@@ -46,9 +46,9 @@ Public Class SelectTailleForm
             Qte = 0
             Libelle = ""
             ' Button i shows row i-1; rows past six get no button, and unused buttons are hidden.
-            If dtttt.Rows.Count >= i Then
-                Qte = dtttt(i - 1)("Qte")
-                but.SetValues(dtttt(i - 1)("Qte"), dtttt(i - 1)("Taille"), 0.0, img, Qte, "", dtttt(i - 1)("ID").ToString)
+            If tailles.Rows.Count >= i Then
+                Qte = tailles(i - 1)("Qte")
+                but.SetValues(tailles(i - 1)("Qte"), tailles(i - 1)("Taille"), 0.0, img, Qte, "", tailles(i - 1)("ID").ToString)
             Else
                 but.Visible = False
             End If

@@ -5,7 +5,7 @@ Public Class SalleForm
 
     Private Sub Enregistrer_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enregistrer_btn.Click
         Try
-            If CType(LibelleTextBoxX, TextBoxX).Text = "" Then
+            If LibelleTextBoxX.Text = "" Then
                 MsgBox("Le champs libelle est obligatoire", MsgBoxStyle.Critical, "Champ Obligatoire")
                 Exit Sub
             End If
@@ -13,7 +13,7 @@ Public Class SalleForm
             ' Tag is Nothing on a new form, which equals 0 here, so it saves as a creation; the
             ' list form sets 1 for an existing room.
             If Tag = 0 Then 'creation
-                Dim ID As Integer = SalleModule.Creer(CType(LibelleTextBoxX, TextBoxX).Text)
+                Dim ID As Integer = SalleModule.Creer(LibelleTextBoxX.Text)
                 If ID = -1 Then Exit Sub
                 ' The hidden ID_Txt holds the key that Modifier uses.
                 ID_Txt.Text = ID
@@ -21,7 +21,7 @@ Public Class SalleForm
                 Tag = 1
 
             Else 'modification
-                SalleModule.Modifier(ID_Txt.Text, CType(LibelleTextBoxX, TextBoxX).Text)
+                SalleModule.Modifier(ID_Txt.Text, LibelleTextBoxX.Text)
 
             End If
         Catch ex As Exception

@@ -202,10 +202,8 @@ Module ReglementModule
             cmd.Parameters.AddWithValue("@Date_Fin", Date_Fin)
             If Compte <> "" Then cmd.Parameters.AddWithValue("@Compte", Compte)
             If Tiers <> "" Then cmd.Parameters.AddWithValue("@Tiers", Tiers)
-            Dim dtr As DataTable = New DataTable()
             Dim da As SqlDataAdapter = New SqlDataAdapter(cmd)
-            da.Fill(dtr)
-            dt = dtr
+            da.Fill(dt)
             dt.TableName = "REGLEMENT"
             ds.Tables.Add(dt)
             ' These are passed as strings in the current culture's short date format, not as

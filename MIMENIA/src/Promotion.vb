@@ -91,7 +91,7 @@ Module Promotion
         Try
             cmd.Connection = Principale.con
 
-            cmd.CommandText = "insert into PROMOTION (PROMOTIONID, STOCKID, PRIXINITIAL, TAUXREMISE, PRIXPROMOTION) 
+            cmd.CommandText = "insert into PROMOTION_LIGNE (PROMOTIONID, STOCKID, PRIXINITIAL, TAUXREMISE, PRIXPROMOTION) 
                                            Values (@PROMOTIONID, @STOCKID, @PRIXINITIAL, @TAUXREMISE, @PRIXPROMOTION);"
 
             cmd.Parameters.Clear()

@@ -135,14 +135,15 @@ Module Promotion
         Return True
     End Function
 
-    Public Function SupprimerLignePromotion(ByVal ID As String) As Boolean
+    Public Function SupprimerLignePromotion(ByVal PROMOTIONID As Integer, ByVal STOCKID As Integer) As Boolean
         Dim cmd As New SqlCommand
 
         Try
             cmd.Connection = Principale.con
-            cmd.CommandText = "DELETE FROM PROMOTION WHERE ID=@ID;"
+            cmd.CommandText = "DELETE FROM PROMOTION_LIGNE WHERE PROMOTIONID=@PROMOTIONID AND STOCKID=@STOCKID;"
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("@ID", ID)
+            cmd.Parameters.AddWithValue("@PROMOTIONID", PROMOTIONID)
+            cmd.Parameters.AddWithValue("@STOCKID", STOCKID)
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception

@@ -268,6 +268,25 @@ Public Class StockTests
         Assert.That(TestDb.Query("SELECT * FROM PROMOTION WHERE TITRE=@p0", titre).Rows.Count, [Is].EqualTo(0))
     End Sub
 
+    ''' <summary>A promotion line gives its product the promotion price at the till; edited, its new price; deleted, the product's own price again, its campaign kept.</summary>
+    <Test>
+    Public Sub Ligne_de_promotion_creee_modifiee_puis_supprimee_fixe_le_prix_de_caisse()
+        Dim titre = TestDb.Unique("PromoL"), id = NouvelArticle(TestDb.Unique("EnPromo"), 0)
+        Dim prix As New List(Of Double)
+        Dialogues(Sub() Promotion.Creer(titre, Today.AddDays(-1), Today.AddDays(1), 20))
+        Dim promo As Integer = TestDb.Query("SELECT ID FROM PROMOTION WHERE TITRE=@p0", titre).Rows(0)(0)
+        Dialogues(Sub()
+                      Promotion.CreerLignePromotion(promo, id, 10, 20, 8)
+                      prix.Add(Article.GetProduitPromotionPrice(id, "Détail"))
+                      Promotion.ModiferLignePromotion(promo, id, 10, 30, 7)
+                      prix.Add(Article.GetProduitPromotionPrice(id, "Détail"))
+                      Promotion.SupprimerLignePromotion(promo, id)
+                      prix.Add(Article.GetProduitPromotionPrice(id, "Détail"))
+                  End Sub)
+        Assert.That(prix, [Is].EqualTo({8, 7, 10}))
+        Assert.That(TestDb.Query("SELECT * FROM PROMOTION WHERE ID=@p0", promo).Rows.Count, [Is].EqualTo(1))
+    End Sub
+
     ''' <summary>Editing a component line changes its quantity in NOMENCLATURE.</summary>
     <Test>
     Public Sub Composant_modifie_depuis_la_fiche_produit()

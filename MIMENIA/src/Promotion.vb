@@ -111,19 +111,19 @@ Module Promotion
         Return True
     End Function
 
-    Public Function ModiferLignePromotion(ByVal ID As String, ByVal Titre As String, ByVal DateDebut As Date, ByVal DateFin As Date, ByVal TauxRemise As Double) As Boolean
+    Public Function ModiferLignePromotion(ByVal PROMOTIONID As Integer, ByVal STOCKID As Integer, ByVal PRIXINITIAL As Double, ByVal TAUXREMISE As Double, ByVal PRIXPROMOTION As Double) As Boolean
         Dim cmd As New SqlCommand
 
         Try
             cmd.Connection = Principale.con
 
-            cmd.CommandText = "UPDATE PROMOTION SET TITRE=@TITRE, DATEDEBUT=@DATEDEBUT, DATEFIN=@DATEFIN, TAUX_REMISE=@TAUX_REMISE WHERE ID=@ID;"
+            cmd.CommandText = "UPDATE PROMOTION_LIGNE SET PRIXINITIAL=@PRIXINITIAL, TAUXREMISE=@TAUXREMISE, PRIXPROMOTION=@PRIXPROMOTION WHERE PROMOTIONID=@PROMOTIONID AND STOCKID=@STOCKID;"
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("@TITRE", Titre)
-            cmd.Parameters.AddWithValue("@DATEDEBUT", DateDebut)
-            cmd.Parameters.AddWithValue("@DATEFIN", DateFin)
-            cmd.Parameters.AddWithValue("@TAUX_REMISE", TauxRemise)
-            cmd.Parameters.AddWithValue("@ID", ID)
+            cmd.Parameters.AddWithValue("@PRIXINITIAL", PRIXINITIAL)
+            cmd.Parameters.AddWithValue("@TAUXREMISE", TAUXREMISE)
+            cmd.Parameters.AddWithValue("@PRIXPROMOTION", PRIXPROMOTION)
+            cmd.Parameters.AddWithValue("@PROMOTIONID", PROMOTIONID)
+            cmd.Parameters.AddWithValue("@STOCKID", STOCKID)
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception

@@ -330,6 +330,41 @@ Public Class DocumentsTests
                     [Is].EqualTo({"Decaissement/Caisse/-1/500", "Encaissement/" & banque & "/1/500"}))
     End Sub
 
+    ''' <summary>
+    ''' A transfer whose second entry the database refuses (here a check on its label and sign) keeps
+    ''' neither entry, and the form stays open on it.
+    ''' </summary>
+    <Test>
+    Public Sub Reglement_refuse_par_la_base_reste_a_saisir_sans_rien_ecrire()
+        Dim banque = TestDb.Unique("Banque")
+        TestDb.Query("INSERT INTO Compte (Libelle, Solde, STATE, IsCashdrawer) VALUES (@p0, 0, 'closed', 0)", banque)
+        Dim libelle = TestDb.Unique("Refuse")
+        Dim ouverts As New List(Of String)
+        Dim saisir = Sub(d As Form)
+                         If TypeOf d Is SelecteurForm Then Choisir(d, banque)
+                         If TypeOf d Is ReglementForm Then
+                             Dim r = CType(d, ReglementForm)
+                             If r.SelectCompteVers_btn.Visible Then r.SelectCompteVers_btn.PerformClick()
+                             r.LibelleTextBoxX.Text = libelle
+                             r.DoubleInput1.Value = 500
+                             Dim fermee = False
+                             AddHandler r.FormClosing, Sub() fermee = True
+                             r.Enregistrer_btn.PerformClick()
+                             If Not fermee Then ouverts.Add(r.TYPE_REGLEMENT)
+                         End If
+                     End Sub
+        TestDb.Query("ALTER TABLE REGLEMENT ADD CONSTRAINT CK_Refuse CHECK (Libelle <> '" & libelle & "' OR SENS <> -1)")
+        Dim vus As New List(Of String)
+        Try
+            vus.AddRange(Dialogues(Sub() Appeler(P, "VirementDeFondToolStripMenuItem_Click", P, EventArgs.Empty), saisir))
+        Finally
+            TestDb.Query("ALTER TABLE REGLEMENT DROP CONSTRAINT CK_Refuse")
+        End Try
+        Assert.That(Erreurs(vus).Count, [Is].EqualTo(1))
+        Assert.That(ouverts, [Is].EqualTo({"VIREMENT DE FOND"}))
+        Assert.That(Scalaire("SELECT COUNT(*) FROM REGLEMENT WHERE Libelle = @p0", libelle), [Is].EqualTo(0))
+    End Sub
+
     <Test>
     Public Sub Bon_de_production_entre_le_produit_et_ecrit_ses_consommations()
         Dim unite = NouveauTiers("UNITE"), produit = NouvelArticle(), composant = NouvelArticle()

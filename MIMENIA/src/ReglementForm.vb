@@ -63,9 +63,14 @@ Public Class ReglementForm
             Else
                 ' A transfer is saved as two entries with the same amount, date and label: an
                 ' Encaissement (sign 1) on the destination account, then a Decaissement (sign -1)
-                ' on the source account. If the second call throws, the first has already run.
-                ReglementModule.Creer("Encaissement", Date_RDateTimePicker.Value, CompteVers_txt.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, 1, DoubleInput1.Value, My.MySettings.Default.UserName)
-                ReglementModule.Creer("Decaissement", Date_RDateTimePicker.Value, CompteComboBoxEx.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, -1, DoubleInput1.Value, My.MySettings.Default.UserName)
+                ' on the source account, in one transaction: if either fails, neither is kept.
+                Dim tr As SqlClient.SqlTransaction = Principale.con.BeginTransaction("VirementTransaction")
+                If ReglementModule.Creer("Encaissement", Date_RDateTimePicker.Value, CompteVers_txt.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, 1, DoubleInput1.Value, My.MySettings.Default.UserName, tr) = -1 OrElse
+                   ReglementModule.Creer("Decaissement", Date_RDateTimePicker.Value, CompteComboBoxEx.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, -1, DoubleInput1.Value, My.MySettings.Default.UserName, tr) = -1 Then
+                    tr.Rollback()
+                    Return
+                End If
+                tr.Commit()
             End If
 
             ' The form closes only after every save succeeded. On an exception the message is

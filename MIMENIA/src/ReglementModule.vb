@@ -10,11 +10,12 @@ Module ReglementModule
     ''' callers must treat -1 as "not saved".
     ''' </summary>
     Public Function Creer(TYPE_OPR As String, Date_R As Date, Compte As String, Libelle As String, Piece As String, nom As String, Mode As String, Ref As String,
-                                 Code_Tiers As String, Remarque As String, Frais_pour As String, frais_pour_num As String, id_depence As String, Piece_id As String, SENS As Integer, MONTANT As Double, USERCR As String) As Integer
+                                 Code_Tiers As String, Remarque As String, Frais_pour As String, frais_pour_num As String, id_depence As String, Piece_id As String, SENS As Integer, MONTANT As Double, USERCR As String, Optional tr As SqlTransaction = Nothing) As Integer
 
         Dim cmd As SqlCommand = Principale.con.CreateCommand
         Try
             cmd.Connection = Principale.con
+            cmd.Transaction = tr
             ' The id is drawn from seq_ReglementId first and written with the row, so it is this
             ' row's id whoever else saves at the same time.
             cmd.CommandText = "SELECT NEXT VALUE FOR seq_ReglementId ;"

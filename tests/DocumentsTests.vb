@@ -331,8 +331,8 @@ Public Class DocumentsTests
     End Sub
 
     ''' <summary>
-    ''' A transfer whose second entry the database refuses (here a check on its label and sign) keeps
-    ''' neither entry, and the form stays open on it.
+    ''' A payment the database refuses (here a check on its label and sign) keeps the form open on the
+    ''' entry, and a transfer whose second entry is refused keeps neither entry.
     ''' </summary>
     <Test>
     Public Sub Reglement_refuse_par_la_base_reste_a_saisir_sans_rien_ecrire()
@@ -356,12 +356,13 @@ Public Class DocumentsTests
         TestDb.Query("ALTER TABLE REGLEMENT ADD CONSTRAINT CK_Refuse CHECK (Libelle <> '" & libelle & "' OR SENS <> -1)")
         Dim vus As New List(Of String)
         Try
+            vus.AddRange(Dialogues(Sub() Appeler(P, "DécaissementToolStripMenuItem_Click", P, EventArgs.Empty), saisir))
             vus.AddRange(Dialogues(Sub() Appeler(P, "VirementDeFondToolStripMenuItem_Click", P, EventArgs.Empty), saisir))
         Finally
             TestDb.Query("ALTER TABLE REGLEMENT DROP CONSTRAINT CK_Refuse")
         End Try
-        Assert.That(Erreurs(vus).Count, [Is].EqualTo(1))
-        Assert.That(ouverts, [Is].EqualTo({"VIREMENT DE FOND"}))
+        Assert.That(Erreurs(vus).Count, [Is].EqualTo(2))
+        Assert.That(ouverts, [Is].EqualTo({"Decaissement", "VIREMENT DE FOND"}))
         Assert.That(Scalaire("SELECT COUNT(*) FROM REGLEMENT WHERE Libelle = @p0", libelle), [Is].EqualTo(0))
     End Sub
 

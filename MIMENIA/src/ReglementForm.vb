@@ -54,6 +54,7 @@ Public Class ReglementForm
                 ' direction: 1 only for "Encaissement", -1 for any other type, including
                 ' "Decaissement".
                 Dim reg_id = ReglementModule.Creer(TYPE_REGLEMENT, Date_RDateTimePicker.Value, CompteComboBoxEx.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, If(TYPE_REGLEMENT = "Encaissement", 1, -1), DoubleInput1.Value, My.MySettings.Default.UserName)
+                If reg_id = -1 Then Return
 
                 ' The deposit slip is previewed only when the entry returned an id above zero, a
                 ' third party is selected and direct_print_bon_versement is on.
@@ -73,8 +74,8 @@ Public Class ReglementForm
                 tr.Commit()
             End If
 
-            ' The form closes only after every save succeeded. On an exception the message is
-            ' shown and the entries stay editable.
+            ' The form closes only after every save succeeded. On a failed save or an exception the
+            ' message is shown and the entries stay editable.
             Me.Close()
         Catch ex As Exception
 

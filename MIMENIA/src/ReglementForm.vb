@@ -54,6 +54,7 @@ Public Class ReglementForm
                 ' direction: 1 only for "Encaissement", -1 for any other type, including
                 ' "Decaissement".
                 Dim reg_id = ReglementModule.Creer(TYPE_REGLEMENT, Date_RDateTimePicker.Value, CompteComboBoxEx.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, If(TYPE_REGLEMENT = "Encaissement", 1, -1), DoubleInput1.Value, My.MySettings.Default.UserName)
+                If reg_id = -1 Then Return
 
                 ' The deposit slip is previewed only when the entry returned an id above zero, a
                 ' third party is selected and direct_print_bon_versement is on.
@@ -63,13 +64,18 @@ Public Class ReglementForm
             Else
                 ' A transfer is saved as two entries with the same amount, date and label: an
                 ' Encaissement (sign 1) on the destination account, then a Decaissement (sign -1)
-                ' on the source account. If the second call throws, the first has already run.
-                ReglementModule.Creer("Encaissement", Date_RDateTimePicker.Value, CompteVers_txt.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, 1, DoubleInput1.Value, My.MySettings.Default.UserName)
-                ReglementModule.Creer("Decaissement", Date_RDateTimePicker.Value, CompteComboBoxEx.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, -1, DoubleInput1.Value, My.MySettings.Default.UserName)
+                ' on the source account, in one transaction: if either fails, neither is kept.
+                Dim tr As SqlClient.SqlTransaction = Principale.con.BeginTransaction("VirementTransaction")
+                If ReglementModule.Creer("Encaissement", Date_RDateTimePicker.Value, CompteVers_txt.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, 1, DoubleInput1.Value, My.MySettings.Default.UserName, tr) = -1 OrElse
+                   ReglementModule.Creer("Decaissement", Date_RDateTimePicker.Value, CompteComboBoxEx.Text, LibelleTextBoxX.Text, PieceTextBox.Text, NomTiers_txt.Text, ModeComboBoxEx.Text, RefTextBoxX.Text, Code_Tiers_txt.Text, RemarqueTextBoxX.Text, "", "", TypeDepence_ID_txt.Text, PIECE_ID, -1, DoubleInput1.Value, My.MySettings.Default.UserName, tr) = -1 Then
+                    tr.Rollback()
+                    Return
+                End If
+                tr.Commit()
             End If
 
-            ' The form closes only after every save succeeded. On an exception the message is
-            ' shown and the entries stay editable.
+            ' The form closes only after every save succeeded. On a failed save or an exception the
+            ' message is shown and the entries stay editable.
             Me.Close()
         Catch ex As Exception
 

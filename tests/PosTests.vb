@@ -174,16 +174,17 @@ Public Class PosTests
         Assert.That(f.LigneArticles_Grid.RowCount, [Is].EqualTo(1))
     End Sub
 
-    ''' <summary>The simplified counter's search by sale price lists the article at that price.</summary>
-    <Test>
-    Public Sub Comptoir_simplifie_recherche_par_prix()
+    ''' <summary>The counter's and the simplified counter's search by sale price list the article at that price.</summary>
+    <TestCase("Comptoir", "SearchListeArticle_Grid")>
+    <TestCase("Comptoir simplifié", "ListeArticle_Grid")>
+    Public Sub Comptoir_recherche_par_prix(ByVal ecran As String, ByVal grille As String)
         Dim a = NouvelArticle()
         TestDb.Query("UPDATE STOCK SET prix_vente = 1234 WHERE Libelle = @p0", a)
-        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir simplifié"))
-        f.Prix_Radio.Checked = True
-        f.Recherche_txt.Text = "1234"
+        Dim f = Menu(Of Form)("OuvrirComptoirToolStripMenuItem_Click", Suite(ecran))
+        CType(f.Controls.Find("Prix_Radio", True)(0), RadioButton).Checked = True
+        f.Controls.Find("Recherche_txt", True)(0).Text = "1234"
         Appeler(f, "Timer1_Tick", f, EventArgs.Empty)
-        Assert.That(f.ListeArticle_Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Libelle").Value), Has.Member(a))
+        Assert.That(CType(f.Controls.Find(grille, True)(0), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Libelle").Value), Has.Member(a))
     End Sub
 
     <Test>

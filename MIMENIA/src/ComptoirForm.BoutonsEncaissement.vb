@@ -409,7 +409,10 @@ Partial Public Class ComptoirForm
                         Dim where As String = ""
 
 
-                        where = " Prix_vente = " & Recherche_txt.Text & " "
+                        ' As in the simplified counter: the price with "." as decimal mark filters the
+                        ' whole article list, read as the designation search reads it with an empty text.
+                        where = " Prix_vente = " & CDbl(Recherche_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
+                        SearchListeArticle_Grid.DataSource = New DataView(Article.GetArticleByLibelle(""), where, "", DataViewRowState.CurrentRows)
 
                     Else
                         ' A non-numeric price clears the search box and puts focus back for a new

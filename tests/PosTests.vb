@@ -233,6 +233,23 @@ Public Class PosTests
         Assert.That(s(0)("compte_amount"), [Is].EqualTo(430))
     End Sub
 
+    ''' <summary>An order held, taken back from the held list and held again keeps its number.</summary>
+    <Test>
+    Public Sub Bon_repris_puis_remis_en_attente_garde_son_numero()
+        Dim a = NouvelArticle()
+        Favoris(a)
+        Dim f = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", Suite(NouvelleCaisse(), 0, "Admin"))
+        Clic(f.FAV_6_btn)
+        Clic(f.PosButt1)
+        Clic(f.MettreAttente_btn)
+        Dim id = Attente(a)
+        Dim numero = Scalaire("SELECT num_effet FROM EFFET WHERE ID = @p0", id)
+        Dialogues(Sub() Clic(f.BonenAttente_btn), Reponses(id))
+        Assert.That(f.IdTextBox.Text, [Is].EqualTo(id))
+        Clic(f.MettreAttente_btn)
+        Assert.That(Scalaire("SELECT num_effet FROM EFFET WHERE ID = @p0", id), [Is].EqualTo(numero))
+    End Sub
+
     ''' <summary>Annuler at the closing question keeps the touch POS open and its cash session locked.</summary>
     <Test>
     Public Sub Fermeture_annulee_garde_la_session_verrouillee()

@@ -33,9 +33,9 @@ Partial Public Class POSFormbis
             IdTextBox.Text = LastOrder
             Num_effet_lbl.Text = ""
         Else
-            ' An update also takes a new number from the "preparation" sequence, so the stored
-            ' number changes on each save.
-            Dim numEffet As String = Numerotation.GetNumEffet("preparation")
+            ' An update keeps the number stored with the order, so saving it again leaves its
+            ' number as it was.
+            Dim numEffet As String = Effet.GetEffetByID(IdTextBox.Text)(0)("num_effet").ToString
             Effet.Modifier(IdTextBox.Text, "", "", numEffet, Now, Val(id_tiers_lbl.Text), Client_lbl.Text, Val(total_av_remise_dbl.Value), Total_ttc_dbl.Value, "", "A TERME", 0, Total_ttc_dbl.Value, Val(tiers_Solde_DBL.Value), 0, 0, 0, Double.Parse(Remise_dbl.Value), Observation_txt.Text, "", 0, Vendeur_name_lbl.Text, 0, False, False, False, False, False, "", "", "", "", "", "", False, False, False, False, False, False, False, False, False, False, False, "", False, "", "", LigneArticles_Grid, "", 0, "", "", "", "", SOURCE_DEPID, DEST_DEPID, "", "", "", 0, 0, pos_session_id, Nothing)
         End If
 

@@ -251,10 +251,10 @@ Partial Public Class POSFormbis
         If Form.Valider Then
             LigneArticles_Grid.CurrentRow.Cells("Prix_u").Value = Form.Prix_Input.Value
 
-            ' montant_ht is quantity times the new price minus the Ris cell, and benefice is that
-            ' amount minus PMP times quantity. For example, quantity 3, price 10 and Ris 2 give
-            ' 28, and with a PMP of 7 the profit is 28 - 21 = 7.
-            Dim mon As Object = LigneArticles_Grid.CurrentRow.Cells("Quantite").Value * Form.Prix_Input.Value - LigneArticles_Grid.CurrentRow.Cells("Ris").Value
+            ' montant_ht is quantity times the new price less the Ris percent, as CalculeTotale
+            ' reckons it, and benefice is that amount minus PMP times quantity. For example,
+            ' quantity 3, price 10 and Ris 10 give 27, and with a PMP of 7 the profit is 27 - 21 = 6.
+            Dim mon As Object = LigneArticles_Grid.CurrentRow.Cells("Quantite").Value * Form.Prix_Input.Value * (1 - LigneArticles_Grid.CurrentRow.Cells("Ris").Value / 100)
             Dim bef As Object = mon - (LigneArticles_Grid.CurrentRow.Cells("PMP").Value * LigneArticles_Grid.CurrentRow.Cells("Quantite").Value)
             LigneArticles_Grid.CurrentRow.Cells("montant_ht").Value = mon
             LigneArticles_Grid.CurrentRow.Cells("benefice").Value = bef

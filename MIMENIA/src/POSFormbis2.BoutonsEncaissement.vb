@@ -207,9 +207,9 @@ Partial Public Class POSFormbis2
         End If
     End Sub
     ''' <summary>
-    ''' The line amount is the quantity times the new price minus the value in Ris. The profit is
-    ''' that amount minus PMP times the quantity, e.g. 3 at 10 with Ris 2 and PMP 6 gives an amount
-    ''' of 28 and a profit of 10.
+    ''' The line amount is the quantity times the new price less the Ris percent, as CalculeTotale
+    ''' reckons it. The profit is that amount minus PMP times the quantity, e.g. 3 at 10 with Ris 10
+    ''' and PMP 6 gives an amount of 27 and a profit of 9.
     ''' </summary>
     Private Sub Prix_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prix_btn.Click
         If LigneArticles_Grid.RowCount > 0 Then
@@ -223,7 +223,7 @@ Partial Public Class POSFormbis2
                 LigneArticles_Grid.CurrentRow.Cells("to_update").Value = "ok"
 
                 Dim prixHT, marge As Object
-                prixHT = LigneArticles_Grid.CurrentRow.Cells("Quantite").Value * PRIX_FRM.Prix_Input.Value - LigneArticles_Grid.CurrentRow.Cells("Ris").Value
+                prixHT = LigneArticles_Grid.CurrentRow.Cells("Quantite").Value * PRIX_FRM.Prix_Input.Value * (1 - LigneArticles_Grid.CurrentRow.Cells("Ris").Value / 100)
                 marge = prixHT - (LigneArticles_Grid.CurrentRow.Cells("PMP").Value * LigneArticles_Grid.CurrentRow.Cells("Quantite").Value)
                 LigneArticles_Grid.CurrentRow.Cells("montant_ht").Value = prixHT
                 LigneArticles_Grid.CurrentRow.Cells("benefice").Value = marge

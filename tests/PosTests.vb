@@ -174,16 +174,17 @@ Public Class PosTests
         Assert.That(f.LigneArticles_Grid.RowCount, [Is].EqualTo(1))
     End Sub
 
-    ''' <summary>The simplified counter's search by sale price lists the article at that price.</summary>
-    <Test>
-    Public Sub Comptoir_simplifie_recherche_par_prix()
+    ''' <summary>The counter's and the simplified counter's search by sale price list the article at that price.</summary>
+    <TestCase("Comptoir", "SearchListeArticle_Grid")>
+    <TestCase("Comptoir simplifié", "ListeArticle_Grid")>
+    Public Sub Comptoir_recherche_par_prix(ByVal ecran As String, ByVal grille As String)
         Dim a = NouvelArticle()
         TestDb.Query("UPDATE STOCK SET prix_vente = 1234 WHERE Libelle = @p0", a)
-        Dim f = Menu(Of ComptoirPOSForm)("OuvrirComptoirToolStripMenuItem_Click", Suite("Comptoir simplifié"))
-        f.Prix_Radio.Checked = True
-        f.Recherche_txt.Text = "1234"
+        Dim f = Menu(Of Form)("OuvrirComptoirToolStripMenuItem_Click", Suite(ecran))
+        CType(f.Controls.Find("Prix_Radio", True)(0), RadioButton).Checked = True
+        f.Controls.Find("Recherche_txt", True)(0).Text = "1234"
         Appeler(f, "Timer1_Tick", f, EventArgs.Empty)
-        Assert.That(f.ListeArticle_Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Libelle").Value), Has.Member(a))
+        Assert.That(CType(f.Controls.Find(grille, True)(0), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Libelle").Value), Has.Member(a))
     End Sub
 
     <Test>
@@ -230,6 +231,23 @@ Public Class PosTests
         Assert.That(s(0)("state"), [Is].EqualTo("closed"))
         Assert.That(s(0)("end_amount"), [Is].EqualTo(430))
         Assert.That(s(0)("compte_amount"), [Is].EqualTo(430))
+    End Sub
+
+    ''' <summary>An order held, taken back from the held list and held again keeps its number.</summary>
+    <Test>
+    Public Sub Bon_repris_puis_remis_en_attente_garde_son_numero()
+        Dim a = NouvelArticle()
+        Favoris(a)
+        Dim f = Menu(Of POSFormbis)("NouvellePOSSessionToolStripMenuItem_Click", Suite(NouvelleCaisse(), 0, "Admin"))
+        Clic(f.FAV_6_btn)
+        Clic(f.PosButt1)
+        Clic(f.MettreAttente_btn)
+        Dim id = Attente(a)
+        Dim numero = Scalaire("SELECT num_effet FROM EFFET WHERE ID = @p0", id)
+        Dialogues(Sub() Clic(f.BonenAttente_btn), Reponses(id))
+        Assert.That(f.IdTextBox.Text, [Is].EqualTo(id))
+        Clic(f.MettreAttente_btn)
+        Assert.That(Scalaire("SELECT num_effet FROM EFFET WHERE ID = @p0", id), [Is].EqualTo(numero))
     End Sub
 
     ''' <summary>Annuler at the closing question keeps the touch POS open and its cash session locked.</summary>

@@ -291,13 +291,19 @@ Public Class DocumentsTests
     Public Sub Etat_des_ventes_liste_les_lignes_de_la_periode()
         Dim client = NouveauTiers("CLIENT"), a = NouvelArticle(), b = NouvelArticle()
         Dim num = Piece("NouveauBonDeLivraisonToolStripMenuItem_Click", client, a, b).Num_venteTextBox.Text
+        Dim retour = Piece("NouveauBonDeRetourClientToolStripMenuItem_Click", client, a, b).Num_venteTextBox.Text
+        ' The dashboard recomputes the line margins: 3 x (100 - 50), negative for the return.
+        Assert.That(Dialogues(Sub() Clic(Menu(Of TBForm)("StatistiquesToolStripMenuItem_Click").REcalculerBenefice_btn)), [Is].Empty)
         Dim etat = Menu(Of ETAT_VETE_FORM)("JournalDesVentesParArticleToolStripMenuItem_Click")
-        etat.Numero_txt.Text = num
-        etat.Actualiser_btn.PerformClick()
-        Dim table = CType(etat.Etat_DataGridViewX.DataSource, DataTable)
-        Assert.That(table.Rows.Count, [Is].EqualTo(1))
-        Assert.That(table.Rows(0)("PRODDESIGN"), [Is].EqualTo(a))
-        Assert.That(table.Rows(0)("QTE"), [Is].EqualTo(3))
+        For Each cas In {New With {.num = num, .qte = 3, .marge = 150}, New With {.num = retour, .qte = -3, .marge = -150}}
+            etat.Numero_txt.Text = cas.num
+            etat.Actualiser_btn.PerformClick()
+            Dim table = CType(etat.Etat_DataGridViewX.DataSource, DataTable)
+            Assert.That(table.Rows.Count, [Is].EqualTo(1))
+            Assert.That(table.Rows(0)("PRODDESIGN"), [Is].EqualTo(a))
+            Assert.That(table.Rows(0)("QTE"), [Is].EqualTo(cas.qte))
+            Assert.That(table.Rows(0)("MARGE"), [Is].EqualTo(cas.marge))
+        Next
     End Sub
 
     <Test>

@@ -327,6 +327,8 @@ Public Class TiersTests
         Dim id = CStr(TestDb.Query("SELECT ID FROM TIERS WHERE nom=@p0", nom).Rows(0)(0))
         TestDb.Query("INSERT INTO REGLEMENT (Code_Tiers, Date_R, MONTANT, SENS, Libelle) VALUES (@p0, @p1, 10, 1, 'avant')", CInt(id), New Date(2024, 1, 10))
         TestDb.Query("INSERT INTO REGLEMENT (Code_Tiers, Date_R, MONTANT, SENS, Libelle) VALUES (@p0, @p1, 4, 1, 'pendant')", CInt(id), New Date(2024, 2, 10))
+        TestDb.Query("INSERT INTO REGLEMENT (Code_Tiers, Date_R, MONTANT, SENS, Libelle) VALUES (@p0, @p1, 1, 1, 'debut')", CInt(id), New Date(2024, 2, 5))
+        TestDb.Query("INSERT INTO REGLEMENT (Code_Tiers, Date_R, MONTANT, SENS, Libelle) VALUES (@p0, @p1, 2, 1, 'fin')", CInt(id), New Date(2024, 2, 20))
         ' A French culture writes 2.5 as "2,5" and the date as 01/02/2024.
         Dim culture = Thread.CurrentThread.CurrentCulture
         Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
@@ -337,7 +339,8 @@ Public Class TiersTests
             Thread.CurrentThread.CurrentCulture = culture
         End Try
         Assert.That(dt, [Is].Not.Null)
-        Assert.That(dt.Rows.Count, [Is].EqualTo(2))
+        ' The opening balance first, then the operations by date.
+        Assert.That(dt.Rows.Cast(Of DataRow).Select(Function(r) r("Libelle").ToString.Trim), [Is].EqualTo({"Ancien Solde", "debut", "pendant", "fin"}))
         Dim ancien = dt.Select("Libelle LIKE 'Ancien Solde*'")(0)
         Assert.That(CDbl(ancien("Solde")), [Is].EqualTo(2.5))
         Assert.That(CDate(ancien("Date")), [Is].EqualTo(New Date(2024, 2, 1)))

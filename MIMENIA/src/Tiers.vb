@@ -488,7 +488,7 @@ Module Tiers
             cmd.CommandText += " UNION  SELECT    idEffet as IDEFFET,idTiers as TIERSID,NOM,[Date_operation] as [Date], Libelle, CAST(MONTANT AS DECIMAL(22,2)) as Montant , CAST(Versement AS DECIMAL(22,2)) as Versement,CAST(MONTANT-Versement AS DECIMAL(22,2)) as Solde,  idReglement " &
                 " FROM dbo.Lst_EtatTiers_View " &
                 " WHERE    CAST([Date_operation] as DATE)  BETWEEN CAST(@DATEDEBUT as DATE) And CAST(@DATEFIN as DATE)  And (Montant <> 0 Or Versement <> 0)  " &
-                " And UPPER(TypeTiers)=UPPER(@TIERSTYPE) " + If(id_Tiers <> "", " And idTiers=@TIERSID ", "")
+                " And UPPER(TypeTiers)=UPPER(@TIERSTYPE) " + If(id_Tiers <> "", " And idTiers=@TIERSID ", "") + If(SecondTiers_id = "", " ORDER BY Date,idEffet,libelle ", "")
             If SecondTiers_id <> "" Then
 
                 cmd.CommandText += " UNION  SELECT    idEffet as IDEFFET,idTiers as TIERSID,NOM,[Date_operation] as [Date], Libelle, CAST(MONTANT AS DECIMAL(22,2)) as Montant , CAST(Versement AS DECIMAL(22,2)) as Versement,CAST(MONTANT-Versement AS DECIMAL(22,2)) as Solde,  idReglement " &

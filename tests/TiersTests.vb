@@ -318,6 +318,12 @@ Public Class TiersTests
         StringAssert.Contains("ClientS Non réglés", texte)
         StringAssert.Contains(nom, texte)
         StringAssert.DoesNotContain(regle, texte)
+        ' A list query that fails shows its error and no report.
+        Dialogues(Sub() Tiers.PrintClientNonRegles("Client", "inconnue"),
+                  Sub(f)
+                      StringAssert.StartsWith("Invalid", TestOutils.Texte(f))
+                      f.DialogResult = DialogResult.OK
+                  End Sub)
     End Sub
 
     <Test>

@@ -571,6 +571,10 @@ Module Tiers
 
         Dim dataTable As DataTable = New DataTable()
         dataTable = GetList_Non_Solde(TypeTiers, Order_by)
+        If IsNothing(dataTable) Then
+            report.Dispose()
+            Exit Sub
+        End If
         dataTable.TableName = "TIERS"
         dataSet1.Tables.Add(dataTable)
         dataTable = Entreprise.GetAll()

@@ -826,8 +826,7 @@ Module Article
     ''' <summary>
     ''' Each space-separated word of Texte must match, and the matches are combined with AND across
     ''' words. A word matches when it appears in reference, famille, BARCODE or libelle. It also
-    ''' matches when it appears in a supplementary barcode that equals the main BARCODE of the
-    ''' article.
+    ''' matches when it appears in one of the article's supplementary barcodes.
     ''' </summary>
     Public Function GetList(ByVal Texte As String, ByVal Disponible As Boolean, ByVal Actif As Boolean, ByVal all As Boolean, ByVal Bloque As Boolean, ByVal Repture As Boolean, ByVal SeuilAlert As Boolean) As DataTable
         Dim Cmd As New SqlCommand

@@ -166,10 +166,14 @@ Public Class StockTests
         Assert.That(TestDb.Query("SELECT DEPINTITULE FROM DEPOT WHERE DEPCODE=@p0", code).Rows(0)(0), [Is].EqualTo("Dépôt " & code))
     End Sub
 
-    ''' <summary>Stock > Inventaires > Nouveau: a counted line sets the product's stock to the count.</summary>
+    ''' <summary>
+    ''' Stock > Inventaires > Nouveau: a counted line, edited and saved again, sets the product's stock to the count
+    ''' and is kept as expected (théorique) and counted (physique) figures of stock (S) and invoiced stock (F).
+    ''' </summary>
     <Test>
     Public Sub Inventaire_fixe_le_stock_compte()
         Dim id = NouvelArticle(TestDb.Unique("Inv"), 10)
+        TestDb.Query("UPDATE STOCK SET Qt_stock_fac=12 WHERE ID=@p0", id)
         Clic(P, "InventairesToolStripMenuItem_Click")
         Clic(P.MdiChildren.OfType(Of ListeInventaires).First, "Nouveau_btn_Click")
         Dim entete = P.MdiChildren.OfType(Of InventaireEnteteForm).Last
@@ -181,9 +185,14 @@ Public Class StockTests
                       Clic(inv, "Enregistrer_btn_Click")
                   End Sub,
                   Prendre("ID", id))
+        Choisir(entete.Ligne_VenteDataGridViewX, "ARTID", id)
+        Dialogues(Sub() Clic(entete, "ModifierLigne_btn_Click"), Sub(f) Clic(f, "Enregistrer_btn_Click"))
+        Dim ligne = entete.Ligne_VenteDataGridViewX.Rows(0)
+        Assert.That({"QTETHEORIQUES", "QTEPHYSIQUES", "QTEECARTS"}.Select(Function(c) CDbl(ligne.Cells(c).Value)), [Is].EqualTo({10, 7, 3}))
         Dialogues(Sub() Clic(entete, "Enregistrer_btn_Click"))
-        Assert.That(TestDb.Query("SELECT Qt_Stock FROM STOCK WHERE ID=@p0", id).Rows(0)(0), [Is].EqualTo(7))
-        Assert.That(TestDb.Query("SELECT QTEPHYSIQUEF FROM INVENTAIRE_LIGNE WHERE ARTID=@p0 AND INVID=@p1", id, entete.INVID_txt.Text).Rows(0)(0), [Is].EqualTo(7))
+        Assert.That(TestDb.Query("SELECT Qt_Stock, Qt_stock_fac FROM STOCK WHERE ID=@p0", id).Rows(0).ItemArray, [Is].EqualTo({7, 12}))
+        Assert.That(TestDb.Query("SELECT QTETHEORIQUES, QTEPHYSIQUES, QTETHEORIQUEF, QTEPHYSIQUEF FROM INVENTAIRE_LIGNE WHERE ARTID=@p0 AND INVID=@p1", id, entete.INVID_txt.Text).Rows(0).ItemArray,
+                    [Is].EqualTo({10, 7, 12, 12}))
     End Sub
 
     ''' <summary>A lot line counts the lot; the product's stock becomes the sum of its lots.</summary>

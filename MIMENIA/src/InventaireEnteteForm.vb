@@ -40,10 +40,10 @@ Public Class InventaireEnteteForm
             F.CUMP_dbl.Value = CDbl(Ligne_VenteDataGridViewX.CurrentRow.Cells("CUMP").Value)
             F.Observation_txt.Text = Ligne_VenteDataGridViewX.CurrentRow.Cells("NOTE").Value.ToString
             ' Empty database values in the quantity cells reach the dialog as 0.
-            F.Qte_Fact_act_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUES").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUES").Value)
-            F.Qte_Stock_act_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUES").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUES").Value)
-            F.Qte_Fact_new_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUEf").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUEf").Value)
-            F.Qte_Stock_new_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUEf").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUEf").Value)
+            F.Qte_Stock_act_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUES").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUES").Value)
+            F.Qte_Stock_new_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUES").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUES").Value)
+            F.Qte_Fact_act_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUEf").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTETHEORIQUEf").Value)
+            F.Qte_Fact_new_db.Text = If(IsDBNull(Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUEf").Value), 0, Ligne_VenteDataGridViewX.CurrentRow.Cells("QTEPHYSIQUEf").Value)
             F.ShowDialog()
 
         End If

@@ -63,13 +63,13 @@ Public Class InventaireForm
             With ventef.Ligne_VenteDataGridViewX.Rows(LineIndex)
                 .Cells("ARTID").Value = ID_article_txt.Text
                 .Cells("ARTDESIGNATION").Value = Libelle_txt.Text
-                .Cells("QTETHEORIQUES").Value = Qte_Fact_act_db.Value
-                .Cells("QTEPHYSIQUES").Value = Qte_Stock_act_db.Value
+                .Cells("QTETHEORIQUES").Value = Qte_Stock_act_db.Value
+                .Cells("QTEPHYSIQUES").Value = Qte_Stock_new_db.Value
                 ' Gap is current minus counted. Example: stock 10, counted 8, so QTEECARTS is 2; a
                 ' surplus gives a negative gap.
                 .Cells("QTEECARTS").Value = (Qte_Stock_act_db.Value - Qte_Stock_new_db.Value)
-                .Cells("QTETHEORIQUEf").Value = Qte_Fact_new_db.Value
-                .Cells("QTEPHYSIQUEf").Value = Qte_Stock_new_db.Value
+                .Cells("QTETHEORIQUEf").Value = Qte_Fact_act_db.Value
+                .Cells("QTEPHYSIQUEf").Value = Qte_Fact_new_db.Value
                 .Cells("CUMP").Value = CUMP_dbl.Value
                 .Cells("QTEECARTF").Value = (Qte_Fact_act_db.Value - Qte_Fact_new_db.Value)
                 ' Value uses the counted quantity, not the current one. Example: counted 8 at CUMP

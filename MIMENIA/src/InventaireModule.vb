@@ -65,32 +65,32 @@ Module InventaireModule
                 End If
 
                 ' Only a line with neither a lot nor a size sets the article's own STOCK row. The
-                ' F columns drive stock: the physical F figure goes to Qt_stock and the
-                ' theoretical F figure to Qt_stock_fac.
+                ' physical (counted) figures drive stock: the S figure goes to Qt_stock and the
+                ' F figure to Qt_stock_fac.
                 If LOT = "" And TAILLE = "" Then
-                    cmd.CommandText = " UPDATE STOCK SET Qt_stock = @QTEPHYSIQUEF, Qt_stock_fac = @QTETHEORIQUEF WHERE ID=@ARTID;"
+                    cmd.CommandText = " UPDATE STOCK SET Qt_stock = @QTEPHYSIQUES, Qt_stock_fac = @QTEPHYSIQUEF WHERE ID=@ARTID;"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@ARTID", LignesInventaire("ARTID", I).Value)
-                    cmd.Parameters.AddWithValue("@QTETHEORIQUEF", LignesInventaire("QTETHEORIQUEF", I).Value)
+                    cmd.Parameters.AddWithValue("@QTEPHYSIQUES", LignesInventaire("QTEPHYSIQUES", I).Value)
                     cmd.Parameters.AddWithValue("@QTEPHYSIQUEF", LignesInventaire("QTEPHYSIQUEF", I).Value)
                     cmd.ExecuteNonQuery()
                 End If
 
-                ' A size line sets that size's quantity to the physical F figure. A line with both
+                ' A size line sets that size's quantity to the physical S figure. A line with both
                 ' a size and a lot updates both, and leaves STOCK untouched.
                 If TAILLE <> "" Then
                     cmd.CommandText = " UPDATE STOCK_TAILLE SET QTE = @QTE  WHERE ID=@TAILLEID;"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@TAILLEID", TAILLE)
-                    cmd.Parameters.AddWithValue("@QTE", LignesInventaire("QTEPHYSIQUEF", I).Value)
+                    cmd.Parameters.AddWithValue("@QTE", LignesInventaire("QTEPHYSIQUES", I).Value)
                     cmd.ExecuteNonQuery()
 
                 End If
                 If LOT <> "" Then
-                    cmd.CommandText = " UPDATE LOT SET QTE = @QTEPHYSIQUEF WHERE ID=@LOTID;"
+                    cmd.CommandText = " UPDATE LOT SET QTE = @QTEPHYSIQUES WHERE ID=@LOTID;"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@LOTID", LOT)
-                    cmd.Parameters.AddWithValue("@QTEPHYSIQUEF", LignesInventaire("QTEPHYSIQUEF", I).Value)
+                    cmd.Parameters.AddWithValue("@QTEPHYSIQUES", LignesInventaire("QTEPHYSIQUES", I).Value)
                     cmd.ExecuteNonQuery()
                 End If
             Next
@@ -173,10 +173,10 @@ Module InventaireModule
                 ' Here a line with neither a lot nor a size sets STOCK, a size line sets
                 ' STOCK_TAILLE and a lot line sets LOT.
                 If LOT = "" And TAILLE = "" Then
-                    cmd.CommandText = " UPDATE STOCK SET Qt_stock = @QTEPHYSIQUEF, Qt_stock_fac = @QTETHEORIQUEF WHERE ID=@ARTID;"
+                    cmd.CommandText = " UPDATE STOCK SET Qt_stock = @QTEPHYSIQUES, Qt_stock_fac = @QTEPHYSIQUEF WHERE ID=@ARTID;"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@ARTID", LignesInventaire("ARTID", I).Value)
-                    cmd.Parameters.AddWithValue("@QTETHEORIQUEF", LignesInventaire("QTETHEORIQUEF", I).Value)
+                    cmd.Parameters.AddWithValue("@QTEPHYSIQUES", LignesInventaire("QTEPHYSIQUES", I).Value)
                     cmd.Parameters.AddWithValue("@QTEPHYSIQUEF", LignesInventaire("QTEPHYSIQUEF", I).Value)
                     cmd.ExecuteNonQuery()
                 End If
@@ -184,15 +184,15 @@ Module InventaireModule
                     cmd.CommandText = " UPDATE STOCK_TAILLE SET QTE = @QTE  WHERE ID=@TAILLEID;"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@TAILLEID", TAILLE)
-                    cmd.Parameters.AddWithValue("@QTE", LignesInventaire("QTEPHYSIQUEF", I).Value)
+                    cmd.Parameters.AddWithValue("@QTE", LignesInventaire("QTEPHYSIQUES", I).Value)
                     cmd.ExecuteNonQuery()
                 End If
                 If LOT <> "" Then
 
-                    cmd.CommandText = " UPDATE LOT SET QTE = @QTEPHYSIQUEF WHERE ID=@LOTID;"
+                    cmd.CommandText = " UPDATE LOT SET QTE = @QTEPHYSIQUES WHERE ID=@LOTID;"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@LOTID", LOT)
-                    cmd.Parameters.AddWithValue("@QTEPHYSIQUEF", LignesInventaire("QTEPHYSIQUEF", I).Value)
+                    cmd.Parameters.AddWithValue("@QTEPHYSIQUES", LignesInventaire("QTEPHYSIQUES", I).Value)
                     cmd.ExecuteNonQuery()
                 End If
 

@@ -41,12 +41,12 @@ Public Class InventaireReajusterForm
         With MyRetour.Ligne_VenteDataGridViewX.Rows(LineIndex)
             .Cells("ARTID").Value = ID_article_txt.Text
             .Cells("ARTDESIGNATION").Value = Libelle_txt.Text
-            .Cells("QTETHEORIQUES").Value = Qte_Fact_act_db.Value
-            .Cells("QTEPHYSIQUES").Value = Qte_Stock_act_db.Value
+            .Cells("QTETHEORIQUES").Value = Qte_Stock_act_db.Value
+            .Cells("QTEPHYSIQUES").Value = Qte_Stock_new_db.Value
             ' Gap is current minus new, e.g. 10 in stock set to 7 gives 3.
             .Cells("QTEECARTS").Value = Qte_Stock_act_db.Value - Qte_Stock_new_db.Value
-            .Cells("QTETHEORIQUEf").Value = Qte_Fact_new_db.Value
-            .Cells("QTEPHYSIQUEf").Value = Qte_Stock_new_db.Value
+            .Cells("QTETHEORIQUEf").Value = Qte_Fact_act_db.Value
+            .Cells("QTEPHYSIQUEf").Value = Qte_Fact_new_db.Value
             .Cells("CUMP").Value = CUMP_dbl.Value
            
             .Cells("QTEECARTF").Value = Qte_Fact_act_db.Value - Qte_Fact_new_db.Value

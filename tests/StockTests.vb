@@ -62,7 +62,11 @@ Public Class StockTests
                       ttc = pf.TTC1_Double.Value
                       Clic(pf, "Enregistrer_btn_Click")
                   End Sub,
-                  Prendre("TVA", 19),
+                  Sub(f)
+                      ' The VAT picker shows one column: Down moves within it.
+                      Appeler(f, "Form_KeyDown", f, New KeyEventArgs(Keys.Down))
+                      Prendre("TVA", 19)(f)
+                  End Sub,
                   Sub(f)
                       Dim lf = CType(f, ListeFamille)
                       lf.Libelle_txt.Text = fam

@@ -28,25 +28,25 @@ Public Class SelecteurForm
 
     ''' <summary>
     ''' Cells(1) is targeted rather than Cells(0) because column 0 is hidden when FirstFieldVisible
-    ''' is False, so the grid must show at least two columns. With no current row, the first row is
-    ''' selected instead of moving.
+    ''' is False; a picker of the first field alone has only Cells(0). With no current row, the first
+    ''' row is selected instead of moving.
     ''' </summary>
     Private Sub UpLigne_btn_Click()
         If TableGridView.RowCount > 0 Then
             If IsNothing(TableGridView.CurrentRow) Then
-                TableGridView.CurrentCell = TableGridView.Rows(0).Cells(1)
+                TableGridView.CurrentCell = TableGridView.Rows(0).Cells(Math.Min(1, TableGridView.ColumnCount - 1))
                 Return
             End If
-            If TableGridView.CurrentRow.Index > 0 Then TableGridView.CurrentCell = TableGridView.Rows(TableGridView.CurrentRow.Index - 1).Cells(1)
+            If TableGridView.CurrentRow.Index > 0 Then TableGridView.CurrentCell = TableGridView.Rows(TableGridView.CurrentRow.Index - 1).Cells(Math.Min(1, TableGridView.ColumnCount - 1))
         End If
     End Sub
     Private Sub DownLine_btn_Click()
         If TableGridView.RowCount > 0 Then
             If IsNothing(TableGridView.CurrentRow) Then
-                TableGridView.CurrentCell = TableGridView.Rows(0).Cells(1)
+                TableGridView.CurrentCell = TableGridView.Rows(0).Cells(Math.Min(1, TableGridView.ColumnCount - 1))
                 Return
             End If
-            If TableGridView.CurrentRow.Index < TableGridView.RowCount - 1 Then TableGridView.CurrentCell = TableGridView.Rows(TableGridView.CurrentRow.Index + 1).Cells(1)
+            If TableGridView.CurrentRow.Index < TableGridView.RowCount - 1 Then TableGridView.CurrentCell = TableGridView.Rows(TableGridView.CurrentRow.Index + 1).Cells(Math.Min(1, TableGridView.ColumnCount - 1))
         End If
     End Sub
 

@@ -38,12 +38,12 @@ Public Class PtPoisOperateurForm
         Dim data_table As New DataTable
         data_table = Effet.Get_Ligne_Effet_ByID(mrp_production_id_txt.Text)
         DataGridView1.DataSource = data_table
-        DataGridView1.Columns("ID").Visible = False
         For i As Integer = 0 To DataGridView1.ColumnCount - 1
             DataGridView1.Columns(i).Visible = False
         Next
         ' An empty result can have no columns, and looking up these names would then fail.
         If DataGridView1.Columns.Count <> 0 Then
+            DataGridView1.Columns("ID").Visible = False
             DataGridView1.Columns("Designation").Visible = True
             DataGridView1.Columns("created_date").Visible = True
         End If
